@@ -1,0 +1,54 @@
+Partial Class MDI1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmmchrpg4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem52 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmmrapggliste2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmrapggliste3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem53 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmmrapprs2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmrapprs3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmrappch_02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmfatal_a2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmfatal_e2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem54 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmmfatal_h1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmfatal_h2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmrapbnk_2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmrapkasa_2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmrapkasa_3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmrapceks_2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmrapceks_3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmm_pv_rap2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmm_pv_rap3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmm_mvrd_r2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmm_mvrd_sat As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmrap_vpro_2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem55 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmmrap_vpro_3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem56 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmm_vprorapsub As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmm_vprosub1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmm_vprosub2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmrap_vos2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmrpakr_4gsatg As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem57 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmrpakr_5gsatg As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmrpakr_6gsatg As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmrpakr_7gsatg As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem58 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmmrapem_05 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmrapem_06 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmrapem_07 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmrapem_08 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmchrpg5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem59 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmmchrpg6 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmchrpg7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmchrpg8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmrapggliste4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmrapprs4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmrapprs5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem60 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmmar_i1 As System.Windows.Forms.ToolStripMenuItem
+End Class

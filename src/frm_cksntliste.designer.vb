@@ -1,0 +1,725 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frm_cksntliste
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_cksntliste))
+        Me.img16 = New System.Windows.Forms.ImageList(Me.components)
+        Me.img24 = New System.Windows.Forms.ImageList(Me.components)
+        Me.tstrip = New System.Windows.Forms.ToolStrip()
+        Me.btnkapat = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.btnyeni = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.btndetay = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.tlli_mesaj = New System.Windows.Forms.ToolStripLabel()
+        Me.btnbul = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
+        Me.txtbul = New System.Windows.Forms.ToolStripTextBox()
+        Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator()
+        Me.cmbara = New System.Windows.Forms.ToolStripComboBox()
+        Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
+        Me.lblilk = New System.Windows.Forms.ToolStripLabel()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Panelsol = New System.Windows.Forms.Panel()
+        Me.lbllivarsa = New System.Windows.Forms.Label()
+        Me.tv1 = New System.Windows.Forms.TreeView()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.rdSenet = New System.Windows.Forms.RadioButton()
+        Me.rdCEK = New System.Windows.Forms.RadioButton()
+        Me.rdTum = New System.Windows.Forms.RadioButton()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.cmbxsor = New System.Windows.Forms.ComboBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.dt1 = New System.Windows.Forms.DateTimePicker()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.btntarbak = New System.Windows.Forms.Button()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.dt2 = New System.Windows.Forms.DateTimePicker()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.lvtoplam = New System.Windows.Forms.ListView()
+        Me.xxaciklama = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xxtoplsm = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.lv1 = New System.Windows.Forms.ListView()
+        Me.xxxidxx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xturx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xbnkax = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xsubexx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xhesapnox = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xceknox = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xkesiyede = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xvadexx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xevraksahipx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xxtutarxx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xdvzx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xchkodcx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xchadxx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xistarihx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xaciklamax = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xtkshesapx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xciroch = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ContextAKL = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.cmmyenistok = New System.Windows.Forms.ToolStripMenuItem()
+        Me.cmmkartdetay = New System.Windows.Forms.ToolStripMenuItem()
+        Me.cmmevdekont = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.cmmliste = New System.Windows.Forms.ToolStripMenuItem()
+        Me.cmmayarvarsa = New System.Windows.Forms.ToolStripMenuItem()
+        Me.cmmexcell = New System.Windows.Forms.ToolStripMenuItem()
+        Me.tstrip.SuspendLayout()
+        Me.Panelsol.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.ContextAKL.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'img16
+        '
+        Me.img16.ImageStream = CType(resources.GetObject("img16.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.img16.TransparentColor = System.Drawing.Color.Transparent
+        Me.img16.Images.SetKeyName(0, "_bullet_arrow_down.png")
+        Me.img16.Images.SetKeyName(1, "_bullet_arrow_up.png")
+        Me.img16.Images.SetKeyName(2, "_bullet_blue.png")
+        Me.img16.Images.SetKeyName(3, "ui_layered_pane.png")
+        Me.img16.Images.SetKeyName(4, "ui-button.png")
+        Me.img16.Images.SetKeyName(5, "ui-button-navigation.png")
+        Me.img16.Images.SetKeyName(6, "ui-buttons.png")
+        Me.img16.Images.SetKeyName(7, "ui-button-toggle.png")
+        Me.img16.Images.SetKeyName(8, "navigation-000-button-white.png")
+        '
+        'img24
+        '
+        Me.img24.ImageStream = CType(resources.GetObject("img24.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.img24.TransparentColor = System.Drawing.Color.Transparent
+        Me.img24.Images.SetKeyName(0, "p7_doc_import.png")
+        Me.img24.Images.SetKeyName(1, "lock.png")
+        Me.img24.Images.SetKeyName(2, "ui-color-picker.png")
+        Me.img24.Images.SetKeyName(3, "ui-toolbar.png")
+        Me.img24.Images.SetKeyName(4, "ui-accordion.png")
+        Me.img24.Images.SetKeyName(5, "zone.png")
+        '
+        'tstrip
+        '
+        Me.tstrip.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.tstrip.ImageScalingSize = New System.Drawing.Size(24, 24)
+        Me.tstrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnkapat, Me.ToolStripSeparator1, Me.btnyeni, Me.ToolStripSeparator2, Me.btndetay, Me.ToolStripSeparator3, Me.tlli_mesaj, Me.btnbul, Me.ToolStripSeparator4, Me.txtbul, Me.ToolStripSeparator6, Me.cmbara, Me.ToolStripSeparator5, Me.ToolStripSeparator7, Me.lblilk})
+        Me.tstrip.Location = New System.Drawing.Point(0, 570)
+        Me.tstrip.Name = "tstrip"
+        Me.tstrip.Size = New System.Drawing.Size(1283, 31)
+        Me.tstrip.TabIndex = 1
+        Me.tstrip.Text = "ToolStrip1"
+        '
+        'btnkapat
+        '
+        Me.btnkapat.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.btnkapat.Image = CType(resources.GetObject("btnkapat.Image"), System.Drawing.Image)
+        Me.btnkapat.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnkapat.Name = "btnkapat"
+        Me.btnkapat.Size = New System.Drawing.Size(65, 28)
+        Me.btnkapat.Text = "Kapa&t"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 31)
+        '
+        'btnyeni
+        '
+        Me.btnyeni.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.btnyeni.Image = CType(resources.GetObject("btnyeni.Image"), System.Drawing.Image)
+        Me.btnyeni.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnyeni.Name = "btnyeni"
+        Me.btnyeni.Size = New System.Drawing.Size(57, 28)
+        Me.btnyeni.Text = "&Yeni"
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 31)
+        '
+        'btndetay
+        '
+        Me.btndetay.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.btndetay.Image = CType(resources.GetObject("btndetay.Image"), System.Drawing.Image)
+        Me.btndetay.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btndetay.Name = "btndetay"
+        Me.btndetay.Size = New System.Drawing.Size(99, 28)
+        Me.btndetay.Text = "Evrak &Detayı"
+        '
+        'ToolStripSeparator3
+        '
+        Me.ToolStripSeparator3.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(6, 31)
+        '
+        'tlli_mesaj
+        '
+        Me.tlli_mesaj.Name = "tlli_mesaj"
+        Me.tlli_mesaj.Size = New System.Drawing.Size(98, 28)
+        Me.tlli_mesaj.Text = "0 Kayıt Listelendi."
+        '
+        'btnbul
+        '
+        Me.btnbul.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.btnbul.Image = CType(resources.GetObject("btnbul.Image"), System.Drawing.Image)
+        Me.btnbul.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnbul.Name = "btnbul"
+        Me.btnbul.Size = New System.Drawing.Size(52, 28)
+        Me.btnbul.Text = "&Bul"
+        '
+        'ToolStripSeparator4
+        '
+        Me.ToolStripSeparator4.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
+        Me.ToolStripSeparator4.Size = New System.Drawing.Size(6, 31)
+        '
+        'txtbul
+        '
+        Me.txtbul.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.txtbul.AutoSize = False
+        Me.txtbul.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.txtbul.Name = "txtbul"
+        Me.txtbul.Size = New System.Drawing.Size(140, 31)
+        '
+        'ToolStripSeparator6
+        '
+        Me.ToolStripSeparator6.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripSeparator6.Name = "ToolStripSeparator6"
+        Me.ToolStripSeparator6.Size = New System.Drawing.Size(6, 31)
+        '
+        'cmbara
+        '
+        Me.cmbara.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.cmbara.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbara.Name = "cmbara"
+        Me.cmbara.Size = New System.Drawing.Size(121, 31)
+        '
+        'ToolStripSeparator5
+        '
+        Me.ToolStripSeparator5.Name = "ToolStripSeparator5"
+        Me.ToolStripSeparator5.Size = New System.Drawing.Size(6, 31)
+        '
+        'ToolStripSeparator7
+        '
+        Me.ToolStripSeparator7.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripSeparator7.Name = "ToolStripSeparator7"
+        Me.ToolStripSeparator7.Size = New System.Drawing.Size(6, 31)
+        '
+        'lblilk
+        '
+        Me.lblilk.Name = "lblilk"
+        Me.lblilk.Size = New System.Drawing.Size(13, 28)
+        Me.lblilk.Text = "0"
+        Me.lblilk.Visible = False
+        '
+        'Panel4
+        '
+        Me.Panel4.BackColor = System.Drawing.Color.Silver
+        Me.Panel4.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Panel4.Location = New System.Drawing.Point(0, 566)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(1283, 4)
+        Me.Panel4.TabIndex = 17
+        '
+        'Panelsol
+        '
+        Me.Panelsol.Controls.Add(Me.lbllivarsa)
+        Me.Panelsol.Controls.Add(Me.tv1)
+        Me.Panelsol.Controls.Add(Me.Panel3)
+        Me.Panelsol.Controls.Add(Me.Panel1)
+        Me.Panelsol.Controls.Add(Me.Panel2)
+        Me.Panelsol.Dock = System.Windows.Forms.DockStyle.Left
+        Me.Panelsol.Location = New System.Drawing.Point(0, 0)
+        Me.Panelsol.Name = "Panelsol"
+        Me.Panelsol.Size = New System.Drawing.Size(220, 566)
+        Me.Panelsol.TabIndex = 18
+        '
+        'lbllivarsa
+        '
+        Me.lbllivarsa.AutoSize = True
+        Me.lbllivarsa.Location = New System.Drawing.Point(61, 330)
+        Me.lbllivarsa.Name = "lbllivarsa"
+        Me.lbllivarsa.Size = New System.Drawing.Size(13, 13)
+        Me.lbllivarsa.TabIndex = 6
+        Me.lbllivarsa.Text = "0"
+        Me.lbllivarsa.Visible = False
+        '
+        'tv1
+        '
+        Me.tv1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tv1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.tv1.FullRowSelect = True
+        Me.tv1.HideSelection = False
+        Me.tv1.ImageIndex = 0
+        Me.tv1.ImageList = Me.img16
+        Me.tv1.Location = New System.Drawing.Point(0, 26)
+        Me.tv1.Name = "tv1"
+        Me.tv1.SelectedImageIndex = 8
+        Me.tv1.Size = New System.Drawing.Size(220, 297)
+        Me.tv1.TabIndex = 2
+        '
+        'Panel3
+        '
+        Me.Panel3.Controls.Add(Me.rdSenet)
+        Me.Panel3.Controls.Add(Me.rdCEK)
+        Me.Panel3.Controls.Add(Me.rdTum)
+        Me.Panel3.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel3.Location = New System.Drawing.Point(0, 0)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(220, 26)
+        Me.Panel3.TabIndex = 5
+        '
+        'rdSenet
+        '
+        Me.rdSenet.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.rdSenet.Location = New System.Drawing.Point(137, 4)
+        Me.rdSenet.Name = "rdSenet"
+        Me.rdSenet.Size = New System.Drawing.Size(59, 17)
+        Me.rdSenet.TabIndex = 2
+        Me.rdSenet.Text = "Senet"
+        Me.rdSenet.UseVisualStyleBackColor = True
+        '
+        'rdCEK
+        '
+        Me.rdCEK.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.rdCEK.Location = New System.Drawing.Point(72, 4)
+        Me.rdCEK.Name = "rdCEK"
+        Me.rdCEK.Size = New System.Drawing.Size(59, 17)
+        Me.rdCEK.TabIndex = 1
+        Me.rdCEK.Text = "Çek"
+        Me.rdCEK.UseVisualStyleBackColor = True
+        '
+        'rdTum
+        '
+        Me.rdTum.Checked = True
+        Me.rdTum.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.rdTum.Location = New System.Drawing.Point(7, 4)
+        Me.rdTum.Name = "rdTum"
+        Me.rdTum.Size = New System.Drawing.Size(59, 17)
+        Me.rdTum.TabIndex = 0
+        Me.rdTum.TabStop = True
+        Me.rdTum.Text = "Tümü"
+        Me.rdTum.UseVisualStyleBackColor = True
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.Label5)
+        Me.Panel1.Controls.Add(Me.cmbxsor)
+        Me.Panel1.Controls.Add(Me.Label2)
+        Me.Panel1.Controls.Add(Me.dt1)
+        Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel1.Controls.Add(Me.btntarbak)
+        Me.Panel1.Controls.Add(Me.Label4)
+        Me.Panel1.Controls.Add(Me.dt2)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Panel1.Location = New System.Drawing.Point(0, 323)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(220, 113)
+        Me.Panel1.TabIndex = 3
+        '
+        'Label5
+        '
+        Me.Label5.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label5.Location = New System.Drawing.Point(6, 85)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(66, 18)
+        Me.Label5.TabIndex = 40
+        Me.Label5.Text = "Sorgu :"
+        Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'cmbxsor
+        '
+        Me.cmbxsor.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbxsor.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.cmbxsor.FormattingEnabled = True
+        Me.cmbxsor.Location = New System.Drawing.Point(74, 83)
+        Me.cmbxsor.Name = "cmbxsor"
+        Me.cmbxsor.Size = New System.Drawing.Size(101, 24)
+        Me.cmbxsor.TabIndex = 39
+        '
+        'Label2
+        '
+        Me.Label2.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label2.Location = New System.Drawing.Point(6, 29)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(66, 18)
+        Me.Label2.TabIndex = 38
+        Me.Label2.Text = "Başlangıç :"
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'dt1
+        '
+        Me.dt1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.dt1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dt1.Location = New System.Drawing.Point(74, 27)
+        Me.dt1.Name = "dt1"
+        Me.dt1.Size = New System.Drawing.Size(101, 23)
+        Me.dt1.TabIndex = 37
+        '
+        'Label1
+        '
+        Me.Label1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label1.Location = New System.Drawing.Point(0, 0)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(220, 19)
+        Me.Label1.TabIndex = 36
+        Me.Label1.Text = "Vade Tarihi Filtresi"
+        '
+        'btntarbak
+        '
+        Me.btntarbak.Image = CType(resources.GetObject("btntarbak.Image"), System.Drawing.Image)
+        Me.btntarbak.Location = New System.Drawing.Point(181, 25)
+        Me.btntarbak.Name = "btntarbak"
+        Me.btntarbak.Size = New System.Drawing.Size(31, 83)
+        Me.btntarbak.TabIndex = 35
+        Me.btntarbak.UseVisualStyleBackColor = True
+        '
+        'Label4
+        '
+        Me.Label4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label4.Location = New System.Drawing.Point(6, 58)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(66, 18)
+        Me.Label4.TabIndex = 34
+        Me.Label4.Text = "Bitiş :"
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'dt2
+        '
+        Me.dt2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.dt2.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dt2.Location = New System.Drawing.Point(74, 56)
+        Me.dt2.Name = "dt2"
+        Me.dt2.Size = New System.Drawing.Size(101, 23)
+        Me.dt2.TabIndex = 31
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.lvtoplam)
+        Me.Panel2.Controls.Add(Me.Label3)
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Panel2.Location = New System.Drawing.Point(0, 436)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(220, 130)
+        Me.Panel2.TabIndex = 4
+        '
+        'lvtoplam
+        '
+        Me.lvtoplam.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.xxaciklama, Me.xxtoplsm})
+        Me.lvtoplam.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lvtoplam.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lvtoplam.FullRowSelect = True
+        Me.lvtoplam.GridLines = True
+        Me.lvtoplam.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.None
+        Me.lvtoplam.Location = New System.Drawing.Point(0, 19)
+        Me.lvtoplam.Name = "lvtoplam"
+        Me.lvtoplam.Size = New System.Drawing.Size(220, 111)
+        Me.lvtoplam.TabIndex = 38
+        Me.lvtoplam.UseCompatibleStateImageBehavior = False
+        Me.lvtoplam.View = System.Windows.Forms.View.Details
+        '
+        'xxaciklama
+        '
+        Me.xxaciklama.Width = 106
+        '
+        'xxtoplsm
+        '
+        Me.xxtoplsm.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.xxtoplsm.Width = 92
+        '
+        'Label3
+        '
+        Me.Label3.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label3.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label3.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label3.Location = New System.Drawing.Point(0, 0)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(220, 19)
+        Me.Label3.TabIndex = 37
+        Me.Label3.Text = "Liste Toplamları"
+        '
+        'lv1
+        '
+        Me.lv1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.xxxidxx, Me.xturx, Me.xbnkax, Me.xsubexx, Me.xhesapnox, Me.xceknox, Me.xkesiyede, Me.xvadexx, Me.xevraksahipx, Me.xxtutarxx, Me.xdvzx, Me.xchkodcx, Me.xchadxx, Me.xistarihx, Me.xaciklamax, Me.xtkshesapx, Me.xciroch})
+        Me.lv1.ContextMenuStrip = Me.ContextAKL
+        Me.lv1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lv1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lv1.FullRowSelect = True
+        Me.lv1.GridLines = True
+        Me.lv1.HideSelection = False
+        Me.lv1.Location = New System.Drawing.Point(220, 0)
+        Me.lv1.Name = "lv1"
+        Me.lv1.Size = New System.Drawing.Size(1063, 566)
+        Me.lv1.SmallImageList = Me.img24
+        Me.lv1.TabIndex = 19
+        Me.lv1.UseCompatibleStateImageBehavior = False
+        Me.lv1.View = System.Windows.Forms.View.Details
+        '
+        'xxxidxx
+        '
+        Me.xxxidxx.Tag = "String"
+        Me.xxxidxx.Text = "..."
+        Me.xxxidxx.Width = 28
+        '
+        'xturx
+        '
+        Me.xturx.Tag = "String"
+        Me.xturx.Text = "Tür"
+        Me.xturx.Width = 70
+        '
+        'xbnkax
+        '
+        Me.xbnkax.Tag = "String"
+        Me.xbnkax.Text = "Banka"
+        Me.xbnkax.Width = 110
+        '
+        'xsubexx
+        '
+        Me.xsubexx.Tag = "String"
+        Me.xsubexx.Text = "Şube"
+        Me.xsubexx.Width = 80
+        '
+        'xhesapnox
+        '
+        Me.xhesapnox.Tag = "String"
+        Me.xhesapnox.Text = "Bnk.Hesap No"
+        '
+        'xceknox
+        '
+        Me.xceknox.Tag = "String"
+        Me.xceknox.Text = "Evrak No"
+        '
+        'xkesiyede
+        '
+        Me.xkesiyede.Tag = "String"
+        Me.xkesiyede.Text = "Keşide Yeri"
+        '
+        'xvadexx
+        '
+        Me.xvadexx.Tag = "date"
+        Me.xvadexx.Text = "Vade"
+        '
+        'xevraksahipx
+        '
+        Me.xevraksahipx.Tag = "String"
+        Me.xevraksahipx.Text = "Evrak Sahibi"
+        '
+        'xxtutarxx
+        '
+        Me.xxtutarxx.Tag = "numeric"
+        Me.xxtutarxx.Text = "Tutar"
+        Me.xxtutarxx.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'xdvzx
+        '
+        Me.xdvzx.Tag = "String"
+        Me.xdvzx.Text = "Döviz"
+        '
+        'xchkodcx
+        '
+        Me.xchkodcx.Tag = "String"
+        Me.xchkodcx.Text = "C/H Kod"
+        '
+        'xchadxx
+        '
+        Me.xchadxx.Tag = "String"
+        Me.xchadxx.Text = "C/H Ad-Ünvan"
+        Me.xchadxx.Width = 120
+        '
+        'xistarihx
+        '
+        Me.xistarihx.Tag = "date"
+        Me.xistarihx.Text = "İşl.Tarihi"
+        '
+        'xaciklamax
+        '
+        Me.xaciklamax.Tag = "String"
+        Me.xaciklamax.Text = "Açıklama"
+        '
+        'xtkshesapx
+        '
+        Me.xtkshesapx.Tag = "String"
+        Me.xtkshesapx.Text = "Takas H.No"
+        '
+        'xciroch
+        '
+        Me.xciroch.Tag = "String"
+        Me.xciroch.Text = "Ciro C/H"
+        '
+        'ContextAKL
+        '
+        Me.ContextAKL.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.cmmyenistok, Me.cmmkartdetay, Me.cmmevdekont, Me.ToolStripMenuItem2, Me.cmmliste})
+        Me.ContextAKL.Name = "ContextAKL"
+        Me.ContextAKL.Size = New System.Drawing.Size(154, 98)
+        '
+        'cmmyenistok
+        '
+        Me.cmmyenistok.Image = CType(resources.GetObject("cmmyenistok.Image"), System.Drawing.Image)
+        Me.cmmyenistok.Name = "cmmyenistok"
+        Me.cmmyenistok.Size = New System.Drawing.Size(153, 22)
+        Me.cmmyenistok.Text = "Yeni Çek-Senet"
+        '
+        'cmmkartdetay
+        '
+        Me.cmmkartdetay.Name = "cmmkartdetay"
+        Me.cmmkartdetay.Size = New System.Drawing.Size(153, 22)
+        Me.cmmkartdetay.Text = "Evrak Detayı"
+        '
+        'cmmevdekont
+        '
+        Me.cmmevdekont.Image = CType(resources.GetObject("cmmevdekont.Image"), System.Drawing.Image)
+        Me.cmmevdekont.Name = "cmmevdekont"
+        Me.cmmevdekont.Size = New System.Drawing.Size(153, 22)
+        Me.cmmevdekont.Text = "Evrak Dekontu"
+        '
+        'ToolStripMenuItem2
+        '
+        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
+        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(150, 6)
+        '
+        'cmmliste
+        '
+        Me.cmmliste.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.cmmayarvarsa, Me.cmmexcell})
+        Me.cmmliste.Name = "cmmliste"
+        Me.cmmliste.Size = New System.Drawing.Size(153, 22)
+        Me.cmmliste.Text = "Liste"
+        '
+        'cmmayarvarsa
+        '
+        Me.cmmayarvarsa.Name = "cmmayarvarsa"
+        Me.cmmayarvarsa.Size = New System.Drawing.Size(166, 22)
+        Me.cmmayarvarsa.Text = "Varsayılan Ayarlar"
+        '
+        'cmmexcell
+        '
+        Me.cmmexcell.Image = CType(resources.GetObject("cmmexcell.Image"), System.Drawing.Image)
+        Me.cmmexcell.Name = "cmmexcell"
+        Me.cmmexcell.Size = New System.Drawing.Size(166, 22)
+        Me.cmmexcell.Text = "Excell'e Gönder"
+        '
+        'frm_cksntliste
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1283, 601)
+        Me.Controls.Add(Me.lv1)
+        Me.Controls.Add(Me.Panelsol)
+        Me.Controls.Add(Me.Panel4)
+        Me.Controls.Add(Me.tstrip)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "frm_cksntliste"
+        Me.Text = "Çek-Senet Listesi"
+        Me.tstrip.ResumeLayout(False)
+        Me.tstrip.PerformLayout()
+        Me.Panelsol.ResumeLayout(False)
+        Me.Panelsol.PerformLayout()
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel2.ResumeLayout(False)
+        Me.ContextAKL.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents img16 As System.Windows.Forms.ImageList
+    Friend WithEvents img24 As System.Windows.Forms.ImageList
+    Friend WithEvents tstrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnkapat As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnyeni As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btndetay As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlli_mesaj As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents btnbul As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents txtbul As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmbara As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents lblilk As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panelsol As System.Windows.Forms.Panel
+    Friend WithEvents tv1 As System.Windows.Forms.TreeView
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents btntarbak As System.Windows.Forms.Button
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents dt2 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents lvtoplam As System.Windows.Forms.ListView
+    Friend WithEvents xxaciklama As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xxtoplsm As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lv1 As System.Windows.Forms.ListView
+    Friend WithEvents xxxidxx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xturx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xbnkax As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xsubexx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents rdSenet As System.Windows.Forms.RadioButton
+    Friend WithEvents rdCEK As System.Windows.Forms.RadioButton
+    Friend WithEvents rdTum As System.Windows.Forms.RadioButton
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents dt1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents xhesapnox As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xceknox As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xkesiyede As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xvadexx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xevraksahipx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xxtutarxx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xdvzx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xchkodcx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xchadxx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xistarihx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xaciklamax As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xtkshesapx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xciroch As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents cmbxsor As System.Windows.Forms.ComboBox
+    Friend WithEvents ContextAKL As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmmyenistok As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmkartdetay As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmmliste As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmayarvarsa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmexcell As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbllivarsa As System.Windows.Forms.Label
+    Friend WithEvents cmmevdekont As System.Windows.Forms.ToolStripMenuItem
+End Class

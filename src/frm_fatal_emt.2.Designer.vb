@@ -1,0 +1,62 @@
+Partial Class frm_fatal_emt
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents cmkaismenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmm_yeni As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmduzelt As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmmsill As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmm_kaydet As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmm_vazgec As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmekk As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmekle_ack As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmekle_masraf As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmmekle_irsaliye As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents tl_mesaj As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents GroupSet1 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnyeniden As System.Windows.Forms.Button
+    Friend WithEvents txtozelkod As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents dtvade As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents cmbdepo As System.Windows.Forms.ComboBox
+    Friend WithEvents txtfatno As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents dtsaat As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents dttarih As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtiskonto As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents cmbch As System.Windows.Forms.ComboBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cmbfattur As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents GroupSet2 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtbrmotv As System.Windows.Forms.TextBox
+    Friend WithEvents txtkdvyuzde As System.Windows.Forms.TextBox
+    Friend WithEvents txtsatiskonto1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtsatiskyuzde1 As System.Windows.Forms.TextBox
+    Friend WithEvents cmbbirim As System.Windows.Forms.ComboBox
+    Friend WithEvents txtbarkod As System.Windows.Forms.TextBox
+    Friend WithEvents txtmiktar As System.Windows.Forms.TextBox
+    Friend WithEvents btnekle As System.Windows.Forms.Button
+    Friend WithEvents lv1 As System.Windows.Forms.ListView
+    Friend WithEvents xstkkodx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xstkadx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xbarkodxx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xbirimx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xmiktarxxx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xbirimfiyatxx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xsatiskyzdex As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xsatiskontox As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xkdvyzdex As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xbrmotvx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xtutarx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xasilmiktarxxx As System.Windows.Forms.ColumnHeader
+
+End Class

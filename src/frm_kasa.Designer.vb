@@ -1,0 +1,700 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frm_kasa
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frm_kasa))
+        Me.img24 = New System.Windows.Forms.ImageList(Me.components)
+        Me.img16 = New System.Windows.Forms.ImageList(Me.components)
+        Me.tstrip = New System.Windows.Forms.ToolStrip()
+        Me.btnkapat = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.btnislemm = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
+        Me.tlli_mesaj = New System.Windows.Forms.ToolStripLabel()
+        Me.btnbul = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
+        Me.txtbul = New System.Windows.Forms.ToolStripTextBox()
+        Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator()
+        Me.cmbzaman = New System.Windows.Forms.ToolStripComboBox()
+        Me.cmbara = New System.Windows.Forms.ToolStripComboBox()
+        Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
+        Me.lblilk = New System.Windows.Forms.ToolStripLabel()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.Panelsol = New System.Windows.Forms.Panel()
+        Me.tv1 = New System.Windows.Forms.TreeView()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.btntarbak = New System.Windows.Forms.Button()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.dtx = New System.Windows.Forms.DateTimePicker()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.lblyarina = New System.Windows.Forms.Label()
+        Me.lbldunden = New System.Windows.Forms.Label()
+        Me.lbldoviz = New System.Windows.Forms.Label()
+        Me.lbllivarsa = New System.Windows.Forms.Label()
+        Me.lblseckasa = New System.Windows.Forms.Label()
+        Me.lvtoplam = New System.Windows.Forms.ListView()
+        Me.xxaciklama = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xxtoplsm = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.lv1 = New System.Windows.Forms.ListView()
+        Me.xkytx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xtarihsaatx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xbelgenox = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xkkodxx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xadxx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xgirenx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xcikanxx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xaciklamax = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xislturx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xvrdnox = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xfatnox = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xkrstipx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xkarsikodx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xbelgeidx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xkasakodx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xdvzx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xTLdegerx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xozelkodx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.xissonkabakx = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
+        Me.ContextAKL = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.cmmyeniislem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.cmmsill = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.cmmliste = New System.Windows.Forms.ToolStripMenuItem()
+        Me.cmmayarvarsa = New System.Windows.Forms.ToolStripMenuItem()
+        Me.cmmexcell = New System.Windows.Forms.ToolStripMenuItem()
+        Me.cmmdonemselkasaiss = New System.Windows.Forms.ToolStripMenuItem()
+        Me.cmmsecdekontyaz = New System.Windows.Forms.ToolStripMenuItem()
+        Me.tstrip.SuspendLayout()
+        Me.Panelsol.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.ContextAKL.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'img24
+        '
+        Me.img24.ImageStream = CType(resources.GetObject("img24.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.img24.TransparentColor = System.Drawing.Color.Transparent
+        Me.img24.Images.SetKeyName(0, "p7_doc_import.png")
+        Me.img24.Images.SetKeyName(1, "lock.png")
+        Me.img24.Images.SetKeyName(2, "ui-color-picker.png")
+        Me.img24.Images.SetKeyName(3, "ui-toolbar.png")
+        Me.img24.Images.SetKeyName(4, "ui-accordion.png")
+        Me.img24.Images.SetKeyName(5, "user11.png")
+        Me.img24.Images.SetKeyName(6, "sitemap.png")
+        '
+        'img16
+        '
+        Me.img16.ImageStream = CType(resources.GetObject("img16.ImageStream"), System.Windows.Forms.ImageListStreamer)
+        Me.img16.TransparentColor = System.Drawing.Color.Transparent
+        Me.img16.Images.SetKeyName(0, "_bullet_arrow_down.png")
+        Me.img16.Images.SetKeyName(1, "_bullet_arrow_up.png")
+        Me.img16.Images.SetKeyName(2, "_bullet_blue.png")
+        Me.img16.Images.SetKeyName(3, "ui_layered_pane.png")
+        Me.img16.Images.SetKeyName(4, "ui-button.png")
+        Me.img16.Images.SetKeyName(5, "ui-button-navigation.png")
+        Me.img16.Images.SetKeyName(6, "ui-buttons.png")
+        Me.img16.Images.SetKeyName(7, "ui-button-toggle.png")
+        Me.img16.Images.SetKeyName(8, "navigation-000-button-white.png")
+        '
+        'tstrip
+        '
+        Me.tstrip.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.tstrip.ImageScalingSize = New System.Drawing.Size(24, 24)
+        Me.tstrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btnkapat, Me.ToolStripSeparator1, Me.btnislemm, Me.ToolStripSeparator2, Me.ToolStripSeparator3, Me.tlli_mesaj, Me.btnbul, Me.ToolStripSeparator4, Me.txtbul, Me.ToolStripSeparator6, Me.cmbzaman, Me.cmbara, Me.ToolStripSeparator5, Me.ToolStripSeparator7, Me.lblilk})
+        Me.tstrip.Location = New System.Drawing.Point(0, 594)
+        Me.tstrip.Name = "tstrip"
+        Me.tstrip.Size = New System.Drawing.Size(1311, 31)
+        Me.tstrip.TabIndex = 1
+        Me.tstrip.Text = "ToolStrip1"
+        '
+        'btnkapat
+        '
+        Me.btnkapat.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.btnkapat.Image = CType(resources.GetObject("btnkapat.Image"), System.Drawing.Image)
+        Me.btnkapat.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnkapat.Name = "btnkapat"
+        Me.btnkapat.Size = New System.Drawing.Size(65, 28)
+        Me.btnkapat.Text = "Kapa&t"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 31)
+        '
+        'btnislemm
+        '
+        Me.btnislemm.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.btnislemm.Image = CType(resources.GetObject("btnislemm.Image"), System.Drawing.Image)
+        Me.btnislemm.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnislemm.Name = "btnislemm"
+        Me.btnislemm.Size = New System.Drawing.Size(121, 28)
+        Me.btnislemm.Text = "&Yeni Kasa İşlemi "
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 31)
+        '
+        'ToolStripSeparator3
+        '
+        Me.ToolStripSeparator3.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(6, 31)
+        '
+        'tlli_mesaj
+        '
+        Me.tlli_mesaj.Name = "tlli_mesaj"
+        Me.tlli_mesaj.Size = New System.Drawing.Size(98, 28)
+        Me.tlli_mesaj.Text = "0 Kayıt Listelendi."
+        '
+        'btnbul
+        '
+        Me.btnbul.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.btnbul.Image = CType(resources.GetObject("btnbul.Image"), System.Drawing.Image)
+        Me.btnbul.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btnbul.Name = "btnbul"
+        Me.btnbul.Size = New System.Drawing.Size(52, 28)
+        Me.btnbul.Text = "&Bul"
+        '
+        'ToolStripSeparator4
+        '
+        Me.ToolStripSeparator4.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
+        Me.ToolStripSeparator4.Size = New System.Drawing.Size(6, 31)
+        '
+        'txtbul
+        '
+        Me.txtbul.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.txtbul.AutoSize = False
+        Me.txtbul.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.txtbul.Name = "txtbul"
+        Me.txtbul.Size = New System.Drawing.Size(140, 31)
+        '
+        'ToolStripSeparator6
+        '
+        Me.ToolStripSeparator6.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripSeparator6.Name = "ToolStripSeparator6"
+        Me.ToolStripSeparator6.Size = New System.Drawing.Size(6, 31)
+        '
+        'cmbzaman
+        '
+        Me.cmbzaman.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.cmbzaman.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbzaman.Name = "cmbzaman"
+        Me.cmbzaman.Size = New System.Drawing.Size(121, 31)
+        '
+        'cmbara
+        '
+        Me.cmbara.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.cmbara.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cmbara.Name = "cmbara"
+        Me.cmbara.Size = New System.Drawing.Size(121, 31)
+        '
+        'ToolStripSeparator5
+        '
+        Me.ToolStripSeparator5.Name = "ToolStripSeparator5"
+        Me.ToolStripSeparator5.Size = New System.Drawing.Size(6, 31)
+        '
+        'ToolStripSeparator7
+        '
+        Me.ToolStripSeparator7.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.ToolStripSeparator7.Name = "ToolStripSeparator7"
+        Me.ToolStripSeparator7.Size = New System.Drawing.Size(6, 31)
+        '
+        'lblilk
+        '
+        Me.lblilk.Name = "lblilk"
+        Me.lblilk.Size = New System.Drawing.Size(13, 28)
+        Me.lblilk.Text = "0"
+        Me.lblilk.Visible = False
+        '
+        'Panel4
+        '
+        Me.Panel4.BackColor = System.Drawing.Color.Silver
+        Me.Panel4.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Panel4.Location = New System.Drawing.Point(0, 590)
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Size = New System.Drawing.Size(1311, 4)
+        Me.Panel4.TabIndex = 17
+        '
+        'Panelsol
+        '
+        Me.Panelsol.Controls.Add(Me.tv1)
+        Me.Panelsol.Controls.Add(Me.Panel1)
+        Me.Panelsol.Controls.Add(Me.Panel2)
+        Me.Panelsol.Dock = System.Windows.Forms.DockStyle.Left
+        Me.Panelsol.Location = New System.Drawing.Point(0, 0)
+        Me.Panelsol.Name = "Panelsol"
+        Me.Panelsol.Size = New System.Drawing.Size(220, 590)
+        Me.Panelsol.TabIndex = 18
+        '
+        'tv1
+        '
+        Me.tv1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tv1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.tv1.FullRowSelect = True
+        Me.tv1.HideSelection = False
+        Me.tv1.ImageIndex = 0
+        Me.tv1.ImageList = Me.img16
+        Me.tv1.Location = New System.Drawing.Point(0, 0)
+        Me.tv1.Name = "tv1"
+        Me.tv1.SelectedImageIndex = 8
+        Me.tv1.Size = New System.Drawing.Size(220, 310)
+        Me.tv1.TabIndex = 2
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel1.Controls.Add(Me.btntarbak)
+        Me.Panel1.Controls.Add(Me.Label4)
+        Me.Panel1.Controls.Add(Me.dtx)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Panel1.Location = New System.Drawing.Point(0, 310)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(220, 60)
+        Me.Panel1.TabIndex = 3
+        '
+        'Label1
+        '
+        Me.Label1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label1.Location = New System.Drawing.Point(0, 0)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(220, 19)
+        Me.Label1.TabIndex = 36
+        Me.Label1.Text = "Kasa Tarihi"
+        '
+        'btntarbak
+        '
+        Me.btntarbak.Image = CType(resources.GetObject("btntarbak.Image"), System.Drawing.Image)
+        Me.btntarbak.Location = New System.Drawing.Point(152, 26)
+        Me.btntarbak.Name = "btntarbak"
+        Me.btntarbak.Size = New System.Drawing.Size(57, 25)
+        Me.btntarbak.TabIndex = 35
+        Me.btntarbak.UseVisualStyleBackColor = True
+        '
+        'Label4
+        '
+        Me.Label4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Label4.Location = New System.Drawing.Point(9, 29)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(42, 18)
+        Me.Label4.TabIndex = 34
+        Me.Label4.Text = "Tarih :"
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'dtx
+        '
+        Me.dtx.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.dtx.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtx.Location = New System.Drawing.Point(52, 27)
+        Me.dtx.Name = "dtx"
+        Me.dtx.Size = New System.Drawing.Size(96, 23)
+        Me.dtx.TabIndex = 31
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.lblyarina)
+        Me.Panel2.Controls.Add(Me.lbldunden)
+        Me.Panel2.Controls.Add(Me.lbldoviz)
+        Me.Panel2.Controls.Add(Me.lbllivarsa)
+        Me.Panel2.Controls.Add(Me.lblseckasa)
+        Me.Panel2.Controls.Add(Me.lvtoplam)
+        Me.Panel2.Controls.Add(Me.Label3)
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Panel2.Location = New System.Drawing.Point(0, 370)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(220, 220)
+        Me.Panel2.TabIndex = 4
+        '
+        'lblyarina
+        '
+        Me.lblyarina.AutoSize = True
+        Me.lblyarina.Location = New System.Drawing.Point(114, 100)
+        Me.lblyarina.Name = "lblyarina"
+        Me.lblyarina.Size = New System.Drawing.Size(13, 13)
+        Me.lblyarina.TabIndex = 42
+        Me.lblyarina.Text = "0"
+        Me.lblyarina.Visible = False
+        '
+        'lbldunden
+        '
+        Me.lbldunden.AutoSize = True
+        Me.lbldunden.Location = New System.Drawing.Point(76, 100)
+        Me.lbldunden.Name = "lbldunden"
+        Me.lbldunden.Size = New System.Drawing.Size(13, 13)
+        Me.lbldunden.TabIndex = 41
+        Me.lbldunden.Text = "0"
+        Me.lbldunden.Visible = False
+        '
+        'lbldoviz
+        '
+        Me.lbldoviz.AutoSize = True
+        Me.lbldoviz.Location = New System.Drawing.Point(129, 54)
+        Me.lbldoviz.Name = "lbldoviz"
+        Me.lbldoviz.Size = New System.Drawing.Size(20, 13)
+        Me.lbldoviz.TabIndex = 40
+        Me.lbldoviz.Text = "TL"
+        Me.lbldoviz.Visible = False
+        '
+        'lbllivarsa
+        '
+        Me.lbllivarsa.AutoSize = True
+        Me.lbllivarsa.Location = New System.Drawing.Point(82, 54)
+        Me.lbllivarsa.Name = "lbllivarsa"
+        Me.lbllivarsa.Size = New System.Drawing.Size(13, 13)
+        Me.lbllivarsa.TabIndex = 5
+        Me.lbllivarsa.Text = "0"
+        Me.lbllivarsa.Visible = False
+        '
+        'lblseckasa
+        '
+        Me.lblseckasa.AutoSize = True
+        Me.lblseckasa.Location = New System.Drawing.Point(101, 54)
+        Me.lblseckasa.Name = "lblseckasa"
+        Me.lblseckasa.Size = New System.Drawing.Size(13, 13)
+        Me.lblseckasa.TabIndex = 39
+        Me.lblseckasa.Text = "0"
+        Me.lblseckasa.Visible = False
+        '
+        'lvtoplam
+        '
+        Me.lvtoplam.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.xxaciklama, Me.xxtoplsm})
+        Me.lvtoplam.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lvtoplam.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lvtoplam.FullRowSelect = True
+        Me.lvtoplam.GridLines = True
+        Me.lvtoplam.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.None
+        Me.lvtoplam.Location = New System.Drawing.Point(0, 19)
+        Me.lvtoplam.Name = "lvtoplam"
+        Me.lvtoplam.Size = New System.Drawing.Size(220, 201)
+        Me.lvtoplam.TabIndex = 38
+        Me.lvtoplam.UseCompatibleStateImageBehavior = False
+        Me.lvtoplam.View = System.Windows.Forms.View.Details
+        '
+        'xxaciklama
+        '
+        Me.xxaciklama.Width = 106
+        '
+        'xxtoplsm
+        '
+        Me.xxtoplsm.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.xxtoplsm.Width = 92
+        '
+        'Label3
+        '
+        Me.Label3.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.Label3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label3.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label3.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Label3.Location = New System.Drawing.Point(0, 0)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(220, 19)
+        Me.Label3.TabIndex = 37
+        Me.Label3.Text = "Liste Toplamları"
+        '
+        'lv1
+        '
+        Me.lv1.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.xkytx, Me.xtarihsaatx, Me.xbelgenox, Me.xkkodxx, Me.xadxx, Me.xgirenx, Me.xcikanxx, Me.xaciklamax, Me.xislturx, Me.xvrdnox, Me.xfatnox, Me.xkrstipx, Me.xkarsikodx, Me.xbelgeidx, Me.xkasakodx, Me.xdvzx, Me.xTLdegerx, Me.xozelkodx, Me.xissonkabakx})
+        Me.lv1.ContextMenuStrip = Me.ContextAKL
+        Me.lv1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lv1.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.lv1.FullRowSelect = True
+        Me.lv1.GridLines = True
+        Me.lv1.HideSelection = False
+        Me.lv1.Location = New System.Drawing.Point(220, 0)
+        Me.lv1.Name = "lv1"
+        Me.lv1.Size = New System.Drawing.Size(1091, 590)
+        Me.lv1.SmallImageList = Me.img24
+        Me.lv1.TabIndex = 19
+        Me.lv1.UseCompatibleStateImageBehavior = False
+        Me.lv1.View = System.Windows.Forms.View.Details
+        '
+        'xkytx
+        '
+        Me.xkytx.Tag = "String"
+        Me.xkytx.Text = "..."
+        '
+        'xtarihsaatx
+        '
+        Me.xtarihsaatx.Tag = "date"
+        Me.xtarihsaatx.Text = "Tarih"
+        '
+        'xbelgenox
+        '
+        Me.xbelgenox.Tag = "String"
+        Me.xbelgenox.Text = "Belge No"
+        Me.xbelgenox.Width = 80
+        '
+        'xkkodxx
+        '
+        Me.xkkodxx.Tag = "String"
+        Me.xkkodxx.Text = "Kısa Kod"
+        '
+        'xadxx
+        '
+        Me.xadxx.Tag = "String"
+        Me.xadxx.Text = "Ad-Ünvan"
+        Me.xadxx.Width = 120
+        '
+        'xgirenx
+        '
+        Me.xgirenx.Tag = "numeric"
+        Me.xgirenx.Text = "Giren"
+        Me.xgirenx.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'xcikanxx
+        '
+        Me.xcikanxx.Tag = "numeric"
+        Me.xcikanxx.Text = "Çıkan"
+        Me.xcikanxx.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'xaciklamax
+        '
+        Me.xaciklamax.Tag = "String"
+        Me.xaciklamax.Text = "Açıklama"
+        Me.xaciklamax.Width = 220
+        '
+        'xislturx
+        '
+        Me.xislturx.Tag = "String"
+        Me.xislturx.Text = "İşlem Türü"
+        '
+        'xvrdnox
+        '
+        Me.xvrdnox.Tag = "String"
+        Me.xvrdnox.Text = "VRD No"
+        '
+        'xfatnox
+        '
+        Me.xfatnox.Tag = "String"
+        Me.xfatnox.Text = "FTR No"
+        '
+        'xkrstipx
+        '
+        Me.xkrstipx.Tag = "String"
+        Me.xkrstipx.Text = "Karşı Tip"
+        '
+        'xkarsikodx
+        '
+        Me.xkarsikodx.Tag = "String"
+        Me.xkarsikodx.Text = "Karşı Kod"
+        '
+        'xbelgeidx
+        '
+        Me.xbelgeidx.Tag = "String"
+        Me.xbelgeidx.Text = "Belge Kimliği"
+        '
+        'xkasakodx
+        '
+        Me.xkasakodx.Tag = "String"
+        Me.xkasakodx.Text = "Kasa Kodu"
+        '
+        'xdvzx
+        '
+        Me.xdvzx.Tag = "String"
+        Me.xdvzx.Text = "Döviz"
+        '
+        'xTLdegerx
+        '
+        Me.xTLdegerx.Tag = "numeric"
+        Me.xTLdegerx.Text = "TL Değer"
+        Me.xTLdegerx.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'xozelkodx
+        '
+        Me.xozelkodx.Tag = "String"
+        Me.xozelkodx.Text = "Özel Kod"
+        '
+        'xissonkabakx
+        '
+        Me.xissonkabakx.Tag = "numeric"
+        Me.xissonkabakx.Text = "İşlem Sonu Kart Bky"
+        Me.xissonkabakx.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'ContextAKL
+        '
+        Me.ContextAKL.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.cmmyeniislem, Me.ToolStripMenuItem1, Me.cmmsecdekontyaz, Me.cmmsill, Me.ToolStripMenuItem2, Me.cmmliste, Me.cmmdonemselkasaiss})
+        Me.ContextAKL.Name = "ContextAKL"
+        Me.ContextAKL.Size = New System.Drawing.Size(239, 148)
+        '
+        'cmmyeniislem
+        '
+        Me.cmmyeniislem.Image = CType(resources.GetObject("cmmyeniislem.Image"), System.Drawing.Image)
+        Me.cmmyeniislem.Name = "cmmyeniislem"
+        Me.cmmyeniislem.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.F12), System.Windows.Forms.Keys)
+        Me.cmmyeniislem.Size = New System.Drawing.Size(238, 22)
+        Me.cmmyeniislem.Text = "Yeni Kasa İşlemi"
+        '
+        'ToolStripMenuItem1
+        '
+        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
+        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(235, 6)
+        '
+        'cmmsill
+        '
+        Me.cmmsill.Image = CType(resources.GetObject("cmmsill.Image"), System.Drawing.Image)
+        Me.cmmsill.Name = "cmmsill"
+        Me.cmmsill.Size = New System.Drawing.Size(238, 22)
+        Me.cmmsill.Text = "Seçili İşlemi Sil"
+        '
+        'ToolStripMenuItem2
+        '
+        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
+        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(235, 6)
+        '
+        'cmmliste
+        '
+        Me.cmmliste.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.cmmayarvarsa, Me.cmmexcell})
+        Me.cmmliste.Name = "cmmliste"
+        Me.cmmliste.Size = New System.Drawing.Size(238, 22)
+        Me.cmmliste.Text = "Liste"
+        '
+        'cmmayarvarsa
+        '
+        Me.cmmayarvarsa.Name = "cmmayarvarsa"
+        Me.cmmayarvarsa.Size = New System.Drawing.Size(166, 22)
+        Me.cmmayarvarsa.Text = "Varsayılan Ayarlar"
+        '
+        'cmmexcell
+        '
+        Me.cmmexcell.Image = CType(resources.GetObject("cmmexcell.Image"), System.Drawing.Image)
+        Me.cmmexcell.Name = "cmmexcell"
+        Me.cmmexcell.Size = New System.Drawing.Size(166, 22)
+        Me.cmmexcell.Text = "Excell'e Gönder"
+        '
+        'cmmdonemselkasaiss
+        '
+        Me.cmmdonemselkasaiss.Name = "cmmdonemselkasaiss"
+        Me.cmmdonemselkasaiss.Size = New System.Drawing.Size(238, 22)
+        Me.cmmdonemselkasaiss.Text = "Kasa Gün Sonu Raporu"
+        '
+        'cmmsecdekontyaz
+        '
+        Me.cmmsecdekontyaz.Image = CType(resources.GetObject("cmmsecdekontyaz.Image"), System.Drawing.Image)
+        Me.cmmsecdekontyaz.Name = "cmmsecdekontyaz"
+        Me.cmmsecdekontyaz.Size = New System.Drawing.Size(238, 22)
+        Me.cmmsecdekontyaz.Text = "Seçili İşlemin Dekontunu Yazdır"
+        '
+        'frm_kasa
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1311, 625)
+        Me.Controls.Add(Me.lv1)
+        Me.Controls.Add(Me.Panelsol)
+        Me.Controls.Add(Me.Panel4)
+        Me.Controls.Add(Me.tstrip)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "frm_kasa"
+        Me.Text = "Merkez Kasa"
+        Me.tstrip.ResumeLayout(False)
+        Me.tstrip.PerformLayout()
+        Me.Panelsol.ResumeLayout(False)
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        Me.ContextAKL.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents img24 As System.Windows.Forms.ImageList
+    Friend WithEvents img16 As System.Windows.Forms.ImageList
+    Friend WithEvents tstrip As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnkapat As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnislemm As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tlli_mesaj As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents btnbul As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents txtbul As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmbara As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents lblilk As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panelsol As System.Windows.Forms.Panel
+    Friend WithEvents tv1 As System.Windows.Forms.TreeView
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents btntarbak As System.Windows.Forms.Button
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents dtx As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents lvtoplam As System.Windows.Forms.ListView
+    Friend WithEvents xxaciklama As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xxtoplsm As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lv1 As System.Windows.Forms.ListView
+    Friend WithEvents xkytx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xtarihsaatx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xbelgenox As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xkkodxx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xadxx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xgirenx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xcikanxx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xaciklamax As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xislturx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xvrdnox As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xfatnox As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xkrstipx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xkarsikodx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xbelgeidx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xkasakodx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xdvzx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xTLdegerx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents cmbzaman As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents xozelkodx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents xissonkabakx As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ContextAKL As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmmyeniislem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmmsill As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmmliste As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmayarvarsa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmmexcell As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbllivarsa As System.Windows.Forms.Label
+    Friend WithEvents lblseckasa As System.Windows.Forms.Label
+    Friend WithEvents lbldoviz As System.Windows.Forms.Label
+    Friend WithEvents cmmdonemselkasaiss As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblyarina As System.Windows.Forms.Label
+    Friend WithEvents lbldunden As System.Windows.Forms.Label
+    Friend WithEvents cmmsecdekontyaz As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -22,7 +22,7 @@ Partial Module Modgenel
     Dim cmdIP1 As SqlCommand
     Dim cmdIP2 As SqlCommand
     Dim cmdIP3 As SqlCommand
-    Public conAC As OleDb.OleDbConnection
+    Public conAC As New OleDb.OleDbConnection
     Public Sub save_prsgrp(ByVal grp_id_ As String, ByVal prs_grp_ As String, ByVal ilce_ As String, ByVal il_ As String, ByVal prim_ As String, ByVal avma_ As String, ByVal sbidd_ As String, ByVal CONNSTR As String)
         a1sql = "INSERT INTO [tbl_prsgrp] ([prsgrp_id],[prs_grp],[maxuye],[aciklama],[maasgunu],[ilce],[il],[prshesap],[prmtip],[prmyuzde],[avansmaasyz],[uyes],[grp_crt],[sahip],[sbid]) VALUES "
         ' Numbers go through CType, which reads them with the current culture, then through Str,
@@ -192,7 +192,7 @@ Partial Module Modgenel
     ''' Otherwise trailing zeros are dropped and it gives 1,234.5. Separators follow the current
     ''' culture. Input that cannot be parsed is returned unchanged.
     ''' </summary>
-    Public Function paraformat(ByVal deger_ As String, ByVal kacli As String, ByVal yuvarlama_ As Boolean)
+    Public Function paraformat(ByVal deger_ As String, ByVal kacli As String, Optional ByVal yuvarlama_ As Boolean = False)
         Try
             If yuvarlama_ Then
                 If kacli = "2" Then

@@ -768,9 +768,9 @@ Public Class frm_aktivite
     Private Sub cmmpaylas_Click(sender As Object, e As EventArgs) Handles cmmpaylas.Click
         Dim cn_ As String = ""
         If rdsun1.Checked = True Then
-            cn_ = "Data Source=203.0.113.10;Database=demo_ms;user=demo_user;password=<PASSWORD>;"
+            cn_ = "Data Source=" & My.Settings.LisansSunucu1 & ";Database=demo_ms;user=demo_user;password=<PASSWORD>;"
         Else
-            cn_ = "Data Source=203.0.113.20;Database=demo_db2;user=demo_user2;password=<PASSWORD>;"
+            cn_ = "Data Source=" & My.Settings.LisansSunucu2 & ";Database=demo_db2;user=demo_user2;password=<PASSWORD>;"
         End If
         Try
             ConAti = New SqlClient.SqlConnection(cn_)

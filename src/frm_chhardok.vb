@@ -72,7 +72,7 @@ Partial Public Class frm_chhardok
     ''' Decimal keeps money sums exact. For example, 0.1D + 0.2D equals 0.3D, while the same sum in
     ''' Double does not.
     ''' </summary>
-    Dim ingCount, ingDount As Decimal
+    Dim ingCount, ingDount As Integer
     ''' <summary>
     ''' These totals and balances are held as text, so convert them with CDec or Decimal.Parse
     ''' before doing arithmetic. When both operands are Strings, "+" joins the text: "10" + "5"

@@ -47,6 +47,6 @@ Partial Public Class frm_chyeni
     ''' Decimal keeps values exact and starts at 0. Adding to it without resetting it first carries
     ''' the old total over from the previous record.
     ''' </summary>
-    Dim ingCount As Decimal
+    Dim ingCount As Integer
 
 End Class

@@ -102,6 +102,6 @@ Partial Public Class frm_fatsat_std
     ''' ingCount starts at 0. Decimal division by zero throws DivideByZeroException rather than
     ''' giving infinity, so any division by this value needs a nonzero check first.
     ''' </summary>
-    Dim ingCount As Decimal
+    Dim ingCount As Integer
 
 End Class

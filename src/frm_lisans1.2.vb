@@ -79,12 +79,12 @@ Partial Public Class frm_lisans1
         ' Any value other than "1" or "2" leaves the connection string empty, so Open fails and
         ' only the message is shown.
         If licsunucu_ = "1" Then
-            yt = "Data Source=203.0.113.10;" +
+            yt = "Data Source=" & My.Settings.LisansSunucu1 & ";" +
                   "Database=lisans_db1;" +
                   "user=lisans_user1;" +
                   "password=<PASSWORD_1>;"
         ElseIf licsunucu_ = "2" Then
-            yt = "Data Source=203.0.113.20;" +
+            yt = "Data Source=" & My.Settings.LisansSunucu2 & ";" +
                     "Database=lisans_db2;" +
                   "user=lisans_user2;" +
                     "password=<PASSWORD_2>;"

@@ -82,7 +82,7 @@ Partial Public Class frm_mavardislem
     ''' Both names are Decimal and start at 0. Decimal keeps base-10 amounts exact, so 0.1 plus 0.2
     ''' gives exactly 0.3, with none of the binary rounding a Double would add.
     ''' </summary>
-    Dim ingCount, ingSount As Decimal
+    Dim ingCount, ingSount As Integer
 
     ''' <summary>
     ''' This one command object is shared across the form's methods. Its CommandText and Parameters

@@ -253,8 +253,8 @@ Public Class frm_mavarsatis
 
         If Not closing Then
             Dim limit As UInt64 = 0
-            Dim zdatetime As [Integer] = 0
-            Dim ecrdatetime As [Integer] = 0
+            Dim zdatetime As Integer = 0
+            Dim ecrdatetime As Integer = 0
             ' Each query runs only if the previous one returned OK, so the message shows the
             ' detail of the first failure.
             Dim limitResult As InposExtError = InposExt.SaleLimit(timeout, limit)

@@ -20,7 +20,7 @@ Partial Public Class frm_povardislem
     ''' At class level Dim declares a Private field, the same as the Private declarations below.
     ''' Decimal keeps base-ten fractions exact, with no binary rounding.
     ''' </summary>
-    Dim ingCount As Decimal
+    Dim ingCount As Integer
     ''' <summary>
     ''' String fields start as Nothing until assigned. Values read back from them need an explicit
     ''' conversion to take part in arithmetic.

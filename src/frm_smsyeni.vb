@@ -151,7 +151,7 @@ Public Class frm_smsyeni
         End If
         btntopgonderch.Enabled = False
         System.Windows.Forms.Application.DoEvents()
-        apiurl = "http://www.ayfatel.com/services/api.php?islem=sms"
+        apiurl = My.Settings.SmsApiUrl
         aratoplama = ""
         str1 = "<BILGI><KULLANICI_ADI>" & MDI1.lblsms_user.Text & "</KULLANICI_ADI><SIFRE>" & MDI1.lblsms_pass.Text & "</SIFRE><BASLIK>" & MDI1.lblsms_server.Text & "</BASLIK></BILGI><ISLEM>"
         tbar1.Maximum = lvch.Items.Count

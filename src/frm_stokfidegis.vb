@@ -206,7 +206,7 @@ Public Class frm_stokfidegis
 
             Try
                 txtsat1.Focus()
-            Catch ex As Exception
+            Catch ex1 As Exception
             End Try
 
         End Try

@@ -108,7 +108,7 @@ Partial Public Class frm_vosislem
     ''' As a Decimal this keeps fractional values exactly, so sums and comparisons show no
     ''' floating-point rounding.
     ''' </summary>
-    Dim ingCount As Decimal
+    Dim ingCount As Integer
 
 
 

@@ -117,5 +117,5 @@ Partial Public Class frm_vproislem
     ''' never inherits these values from a previous one.
     ''' </summary>
     Dim ozelurunmu As Boolean
-    Dim ingCount As Decimal
+    Dim ingCount As Integer
 End Class

@@ -33,6 +33,34 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        'Licence servers 1 and 2 (frm_lisans1, frm_aktivite) and the SMS gateway (XMLPOST); on this machine they point at the local stand-ins.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")> _
+        Public ReadOnly Property LisansSunucu1() As String
+            Get
+                Return CType(Me("LisansSunucu1"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")> _
+        Public ReadOnly Property LisansSunucu2() As String
+            Get
+                Return CType(Me("LisansSunucu2"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:8089/api?islem=sms")> _
+        Public ReadOnly Property SmsApiUrl() As String
+            Get
+                Return CType(Me("SmsApiUrl"), String)
+            End Get
+        End Property
     End Class
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _

@@ -62,6 +62,33 @@ Partial Module Modgenel
     Private k1sql As String
     Private sid_sayac As Integer
 
+    ''' <summary>
+    ''' The connection and command objects of the module's save routines only get their
+    ''' ConnectionString and Connection set when a routine runs, so they are made here, once,
+    ''' before the module is first used. conAC is the PETGEN master connection baglantiSTART opens.
+    ''' </summary>
+    Sub New()
+        Randomize()
+        ' A failure here would leave the whole module unusable, so a missing OleDb provider only
+        ' leaves conAC unset; baglantiSTART then reports it.
+        Try
+            conAC = New OleDb.OleDbConnection
+        Catch ex As Exception
+        End Try
+        DBRPA1 = New SqlConnection : DBRPA2 = New SqlConnection : DBRPA3 = New SqlConnection
+        cmdRPA1 = New SqlCommand : cmdRPA2 = New SqlCommand : cmdRPA3 = New SqlCommand
+        DBIE2 = New SqlConnection : DBIE3 = New SqlConnection : DBIE4 = New SqlConnection
+        DBIE5 = New SqlConnection : DBIE6 = New SqlConnection : DBIE7 = New SqlConnection : DBIE8 = New SqlConnection
+        cmdIE2 = New SqlCommand : cmdIE3 = New SqlCommand : cmdIE4 = New SqlCommand
+        cmdIE5 = New SqlCommand : cmdIE6 = New SqlCommand : cmdIE7 = New SqlCommand : cmdIE8 = New SqlCommand
+        DBIA1 = New SqlConnection : DBIA2 = New SqlConnection : DBIA3 = New SqlConnection : DBIA4 = New SqlConnection
+        DBIA5 = New SqlConnection : DBIA6 = New SqlConnection : DBIA7 = New SqlConnection : DBIA8 = New SqlConnection : DBIA9 = New SqlConnection
+        cmdIA1 = New SqlCommand : cmdIA2 = New SqlCommand : cmdIA3 = New SqlCommand : cmdIA4 = New SqlCommand
+        cmdIA5 = New SqlCommand : cmdIA6 = New SqlCommand : cmdIA7 = New SqlCommand : cmdIA8 = New SqlCommand : cmdIA9 = New SqlCommand
+        DBIP1 = New SqlConnection : DBIP2 = New SqlConnection : DBIP3 = New SqlConnection
+        cmdIP1 = New SqlCommand : cmdIP2 = New SqlCommand : cmdIP3 = New SqlCommand
+    End Sub
+
     Private Sub prmK(ByVal cmd_ As SqlCommand, ByVal ad_ As String, ByVal deger_ As Object)
         If deger_ Is Nothing Then deger_ = ""
         cmd_.Parameters.AddWithValue(ad_, deger_)
@@ -103,11 +130,11 @@ Partial Module Modgenel
     ''' </summary>
     Public Function sidolustur() As String
         sid_sayac = (sid_sayac + 1) Mod 100
-        Randomize()
         sidolustur = Now.ToString("yyMMddHHmmssfff") & Format(sid_sayac, "00") & Format(Int(Rnd() * 100), "00")
     End Function
     ''' <summary>
-    ''' The id of a new shift (pump "P…" or market "M…" vardiya): date and time to the second.
+    ''' The id of a new shift (vardiya; the market shift puts "M" before it): date and time to the
+    ''' second.
     ''' </summary>
     Public Function VRDsidolustur() As String
         VRDsidolustur = Now.ToString("yyMMddHHmmss")
@@ -239,7 +266,7 @@ Partial Module Modgenel
         If Len(hesapno_) > 30 Then hesapno_ = hesapno_.Substring(0, 30)
         If Len(aciklama_) > 100 Then aciklama_ = aciklama_.Substring(0, 100)
         k1sql = "INSERT INTO [tbl_ycekmst] ([cek_id],[cek_tur],[banka],[sube],[hesapno],[cekno],[kesideyer],[vadetarihi],[ceksahibi],[tutar],[doviz],[ch_ad],[ch_kod],[tarih],[aciklama],[ozelkod1],[ozelkod2],[dovizalkur],[dovizsatkur],[odenen],[kalan],[cek_crt],[sahip],[sbid],[rp1],[rp2],[tkshsp],[ext1],[ext2],[ext3],[ext4],[ext5]) VALUES " &
-                "(@cek_id,@cek_tur,@banka,@sube,@hesapno,@cekno,@kesideyer, convert(datetime,@vadetarihi,103), @ceksahibi, @tutar, 'TL', @ch_ad, @ch_kod, convert(datetime,@tarih,103), @aciklama, @ozelkod1, @ozelkod2, 1, 1, 0, @tutar, convert(datetime,@cek_crt,103), @sahip, @sbid, @rp1, @rp2, @ozelkod1, 0, 0, 0, 0, 0)"
+                "(@cek_id,@cek_tur,@banka,@sube,@hesapno,@cekno,@kesideyer, convert(datetime,@vadetarihi,103), @ceksahibi, @tutar, 'TL', @ch_ad, @ch_kod, convert(datetime,@tarih,103), @aciklama, @ozelkod1, @ozelkod2, 1, 1, 0, @kalan, convert(datetime,@cek_crt,103), @sahip, @sbid, @rp1, @rp2, @tkshsp, 0, 0, 0, 0, 0)"
         Try
             DBIK1.ConnectionString = connSTR_
             cmdIK1.Connection = DBIK1
@@ -261,12 +288,15 @@ Partial Module Modgenel
             prmK(cmdIK1, "@vadetarihi", vadetarihi_)
             prmK(cmdIK1, "@ceksahibi", ceksahibi_)
             prmK(cmdIK1, "@tutar", CDbl(tutar_))
+            prmK(cmdIK1, "@kalan", CDbl(tutar_))
             prmK(cmdIK1, "@ch_ad", ch_ad_)
             prmK(cmdIK1, "@ch_kod", ch_kod_)
             prmK(cmdIK1, "@tarih", tarih_)
             prmK(cmdIK1, "@aciklama", aciklama_)
             prmK(cmdIK1, "@ozelkod1", ozelkod1_)
             prmK(cmdIK1, "@ozelkod2", ozelkod2_)
+            ' The clearing account number the form keeps in ozelkod1 is also the cheque's tkshsp.
+            prmK(cmdIK1, "@tkshsp", ozelkod1_)
             prmK(cmdIK1, "@cek_crt", Date.Today.ToShortDateString)
             prmK(cmdIK1, "@sahip", MDI1.lb_kullanici.Text)
             prmK(cmdIK1, "@sbid", sbidd_)

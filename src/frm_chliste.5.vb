@@ -50,8 +50,6 @@ Partial Public Class frm_chliste
                 li.SubItems.Add(dread2("iletil").ToString)
                 li.SubItems.Add(dread2("vdaire").ToString)
                 li.SubItems.Add(dread2("vno").ToString)
-                ' Debtor accounts are tinted like the other lists tint money owed.
-                If CDbl(bkch) < 0 Then li.ForeColor = Color.DarkRed
                 topchbak = CDbl(topchbak) + CDbl(bkch)
                 topalabak = CDbl(topalabak) + CDbl(bkalc)
                 topbobak = CDbl(topbobak) + CDbl(bkbrc)
@@ -84,8 +82,9 @@ Partial Public Class frm_chliste
     ''' Sets mm to 1 when a card is selected in the list, else 0.
     ''' </summary>
     Public Sub kartsecilimi()
+        Dim secili As String
         Try
-            A1DEGER = lv1.SelectedItems(0).Text
+            secili = lv1.SelectedItems(0).Text
             mm = 1
         Catch ex As Exception
             mm = 0

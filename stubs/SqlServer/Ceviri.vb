@@ -252,7 +252,7 @@ Friend Module Ceviri
             Case TypeOf v Is String
                 Return Tok.MetinTok(CStr(v))
             Case TypeOf v Is DateTime
-                Dim t = Tok.MetinTok(CDate(v).ToString("yyyy-MM-dd HH:mm:ss.fff", Tr))
+                Dim t = New Tok(TokTur.Kelime, "CAST('" & CDate(v).ToString("yyyy-MM-dd HH:mm:ss.fff", Tr) & "' AS DATETIME(3))")
                 t.Tarih = True
                 Return t
             Case TypeOf v Is Boolean
@@ -333,6 +333,9 @@ Friend Module Ceviri
             If (x.Es("dbo") OrElse (x.Tur = TokTur.Kimlik AndAlso String.Equals(x.Deger, "dbo", StringComparison.OrdinalIgnoreCase))) AndAlso sonraki IsNot Nothing AndAlso sonraki.Yazi = "." AndAlso (s.Count = 0 OrElse s(s.Count - 1).Yazi <> ".") Then
                 i += 2 : Continue While
             End If
+            If (x.Es("CLUSTERED") OrElse x.Es("NONCLUSTERED")) AndAlso (ddl OrElse (sonraki IsNot Nothing AndAlso sonraki.Es("INDEX"))) Then
+                i += 1 : Continue While
+            End If
             ' WITH (NOLOCK)
             If x.Es("WITH") AndAlso cagri AndAlso i + 3 < t.Count AndAlso t(i + 2).Es("NOLOCK") AndAlso t(i + 3).Yazi = ")" Then
                 i += 4 : Continue While
@@ -365,7 +368,6 @@ Friend Module Ceviri
                     i = son + 1
                     Continue While
                 End If
-                If x.Es("CLUSTERED") OrElse x.Es("NONCLUSTERED") Then i += 1 : Continue While
                 If x.Es("COLLATE") Then i += 2 : Continue While
                 If (x.Es("ON") OrElse x.Es("TEXTIMAGE_ON")) AndAlso sonraki IsNot Nothing AndAlso (sonraki.Es("PRIMARY") OrElse (sonraki.Tur = TokTur.Kimlik AndAlso String.Equals(sonraki.Deger, "PRIMARY", StringComparison.OrdinalIgnoreCase))) Then
                     i += 2 : Continue While
@@ -486,7 +488,7 @@ Friend Module Ceviri
                     l.Add(K("CAST")) : l.Add(Isr("(")) : l.Add(t) : l.Add(K("AS")) : l.Add(K(If(tip = "date", "DATE", "DATETIME(3)"))) : l.Add(Isr(")"))
                     Return l
                 End If
-                If deger.Count = 1 AndAlso deger(0).Es("NULL") Then Return deger
+                If deger.Count = 1 AndAlso (deger(0).Es("NULL") OrElse deger(0).Tarih) Then Return deger
                 Dim v = "(" & Birlestir(deger) & ")"
                 Dim n = "REPLACE(REPLACE(" & v & ", '.', '/'), '-', '/')"
                 Dim ifade As String
@@ -734,6 +736,25 @@ Friend Module Ceviri
                 Next
                 Dim ek As New List(Of Tok) From {K("LIMIT")}
                 ek.AddRange(n)
+                ' MariaDB takes no LIMIT in an IN (…) subquery: wrap it in a derived table
+                Dim ac = -1
+                If e < t.Count Then
+                    d = 0
+                    For j = i - 1 To 0 Step -1
+                        If t(j).Yazi = ")" Then d += 1
+                        If t(j).Yazi = "(" Then
+                            If d = 0 Then ac = j : Exit For
+                            d -= 1
+                        End If
+                    Next
+                End If
+                If ac > 0 AndAlso (t(ac - 1).Es("IN") OrElse t(ac - 1).Es("ANY") OrElse t(ac - 1).Es("ALL") OrElse t(ac - 1).Es("SOME")) Then
+                    ek.Add(Isr(")")) : ek.Add(K("AS")) : ek.Add(K("`_top`"))
+                    t.InsertRange(e, ek)
+                    t.InsertRange(ac + 1, {K("SELECT"), Isr("*"), K("FROM"), Isr("(")})
+                    i += 4
+                    Continue While
+                End If
                 t.InsertRange(e, ek)
                 Continue While
             End If

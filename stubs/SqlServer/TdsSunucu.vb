@@ -17,7 +17,32 @@ Friend Class TdsSunucu
         port = port_
     End Sub
 
+    ' Stands in for the SQL Server Browser (MC-SQLR) on UDP 1434, so that "host\INSTANCE" in a
+    ' connection string finds this server's port whatever the instance name.
+    Public Sub TarayiciDinle()
+        Try
+            Dim u As New UdpClient(New IPEndPoint(IPAddress.Loopback, 1434))
+            While True
+                Dim uzak As New IPEndPoint(IPAddress.Any, 0)
+                Dim istek = u.Receive(uzak)
+                If istek.Length = 0 OrElse Not (istek(0) = 2 OrElse istek(0) = 3 OrElse istek(0) = 4) Then Continue While
+                Dim ornek = "MSSQLSERVER"
+                If istek(0) = 4 AndAlso istek.Length > 1 Then ornek = Encoding.ASCII.GetString(istek, 1, istek.Length - 1).TrimEnd(ChrW(0))
+                Dim b = Encoding.ASCII.GetBytes("ServerName;" & Environment.MachineName & ";InstanceName;" & ornek & ";IsClustered;No;Version;13.0.4224.16;tcp;" & port & ";;")
+                Dim yanit(b.Length + 2) As Byte
+                yanit(0) = 5 : yanit(1) = CByte(b.Length And &HFF) : yanit(2) = CByte(b.Length >> 8)
+                Array.Copy(b, 0, yanit, 3, b.Length)
+                u.Send(yanit, yanit.Length, uzak)
+            End While
+        Catch ex As SocketException
+            Console.Error.WriteLine("SQL Browser stand-in (UDP 1434) not started: " & ex.Message)
+        End Try
+    End Sub
+
     Public Sub Dinle()
+        Dim tarayici As New Thread(AddressOf TarayiciDinle)
+        tarayici.IsBackground = True
+        tarayici.Start()
         Dim l As New TcpListener(IPAddress.Loopback, port)
         l.Start()
         Console.WriteLine("SQL Server stand-in listening on 127.0.0.1:" & port & " (MariaDB on port " & Yurutucu.MariaPort & ")")
@@ -82,7 +107,8 @@ Friend Class TdsOturum
     Private doneDurum As Integer, doneKomut As Integer, doneSayi As Long
     Private hataOldu As Boolean
 
-    Private Shared ReadOnly Harmanlama As Byte() = {&H9, &H4, &HD0, &H0, &H34}
+    ' Turkish_CI_AS (LCID 0x041F, code page 1254 for varchar data)
+    Private Shared ReadOnly Harmanlama As Byte() = {&H1F, &H4, &HD0, &H0, &H0}
 
     Public Sub New(c As TcpClient)
         istemci = c
@@ -434,6 +460,17 @@ Friend Class TdsOturum
     End Function
 
     Public Overrides Sub Satir(d As Object())
+        ' a value that can't be written drops the whole row, so the stream stays whole for the error
+        Dim bas = y.Ms.Length
+        Try
+            SatirYaz(d)
+        Catch
+            y.Ms.SetLength(bas)
+            Throw
+        End Try
+    End Sub
+
+    Private Sub SatirYaz(d As Object())
         y.B(&HD1)
         For j = 0 To d.Length - 1
             Dim c = acikSutunlar(j)
@@ -523,7 +560,7 @@ Friend Class TdsOturum
         Dim bits = Decimal.GetBits(v)
         Dim negatif = bits(3) < 0
         Dim vOlcek = (bits(3) >> 16) And &HFF
-        Dim m As BigInteger = (New BigInteger(CUInt(bits(2))) << 64) Or (New BigInteger(CUInt(bits(1))) << 32) Or New BigInteger(CUInt(bits(0)))
+        Dim m As BigInteger = (New BigInteger(CLng(bits(2)) And &HFFFFFFFFL) << 64) Or (New BigInteger(CLng(bits(1)) And &HFFFFFFFFL) << 32) Or New BigInteger(CLng(bits(0)) And &HFFFFFFFFL)
         If vOlcek < olcek Then
             m *= BigInteger.Pow(10, olcek - vOlcek)
         ElseIf vOlcek > olcek Then

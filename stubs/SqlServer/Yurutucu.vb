@@ -187,7 +187,7 @@ Friend Class Yurutucu
         k = Ceviri.DegiskenKoy(k, degiskenler)
         If ilk = "CREATE" AndAlso k.Count >= 3 AndAlso k(1).Es("DATABASE") Then
             ' CREATE DATABASE [x] ON PRIMARY (…) LOG ON (…): the files are MariaDB's business
-            Yurut("CREATE DATABASE " & Ceviri.KimlikYaz(Ad(k(2))) & " CHARACTER SET utf8mb4 COLLATE utf8mb4_unicode_ci", s, 0)
+            Yurut("CREATE DATABASE " & Ceviri.KimlikYaz(Ad(k(2))) & " CHARACTER SET utf8mb4 COLLATE utf8mb4_turkish_ci", s, 0)
             Return
         End If
         Dim komut = 0

@@ -36,7 +36,8 @@ bind-address=127.0.0.1
 user=root
 lower_case_table_names=1
 character-set-server=utf8mb4
-collation-server=utf8mb4_unicode_ci
+collation-server=utf8mb4_turkish_ci
+wait_timeout=31536000
 innodb_buffer_pool_size=128M
 EOF
   if [ ! -d "$DATA_DIR/mariadb/mysql" ]; then
@@ -44,7 +45,7 @@ EOF
       || { cat "$DATA_DIR/mariadb-install.log" >&2; return 1; }
   fi
   if ! listening "$MARIADB_PORT"; then
-    nohup mariadbd --defaults-file="$CNF" >/dev/null 2>&1 &
+    nohup "$(command -v mariadbd || echo /usr/sbin/mariadbd)" --defaults-file="$CNF" >/dev/null 2>&1 &
     wait_port "$MARIADB_PORT" mariadb || { tail -20 "$DATA_DIR/mariadb.err" >&2; return 1; }
   fi
 }
@@ -75,7 +76,7 @@ case "${1:-start}" in
     start_mariadb
     build
     start_server
-    for db in "$@"; do load "$db"; done
+    for db in "$@"; do load "$db" || echo "warning: $db was loaded with errors (see above)" >&2; done
     echo "SQL Server stand-in on 127.0.0.1:$SQLSERVER_PORT, MariaDB on 127.0.0.1:$MARIADB_PORT (data $DATA_DIR/mariadb)"
     ;;
   load)

@@ -22,7 +22,7 @@ Partial Module Modgenel
     Dim cmdIP1 As SqlCommand
     Dim cmdIP2 As SqlCommand
     Dim cmdIP3 As SqlCommand
-    Public conAC As New OleDb.OleDbConnection
+    Public conAC As OleDb.OleDbConnection
     Public Sub save_prsgrp(ByVal grp_id_ As String, ByVal prs_grp_ As String, ByVal ilce_ As String, ByVal il_ As String, ByVal prim_ As String, ByVal avma_ As String, ByVal sbidd_ As String, ByVal CONNSTR As String)
         a1sql = "INSERT INTO [tbl_prsgrp] ([prsgrp_id],[prs_grp],[maxuye],[aciklama],[maasgunu],[ilce],[il],[prshesap],[prmtip],[prmyuzde],[avansmaasyz],[uyes],[grp_crt],[sahip],[sbid]) VALUES "
         ' Numbers go through CType, which reads them with the current culture, then through Str,

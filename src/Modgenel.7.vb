@@ -69,12 +69,7 @@ Partial Module Modgenel
     ''' </summary>
     Sub New()
         Randomize()
-        ' A failure here would leave the whole module unusable, so a missing OleDb provider only
-        ' leaves conAC unset; baglantiSTART then reports it.
-        Try
-            conAC = New OleDb.OleDbConnection
-        Catch ex As Exception
-        End Try
+        conAC = New OleDb.OleDbConnection
         DBRPA1 = New SqlConnection : DBRPA2 = New SqlConnection : DBRPA3 = New SqlConnection
         cmdRPA1 = New SqlCommand : cmdRPA2 = New SqlCommand : cmdRPA3 = New SqlCommand
         DBIE2 = New SqlConnection : DBIE3 = New SqlConnection : DBIE4 = New SqlConnection

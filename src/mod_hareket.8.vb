@@ -11,6 +11,20 @@ Partial Module mod_hareket
     Private cmdPS8 As New SqlCommand
     Private dreadPS8 As SqlDataReader
 
+    ''' <summary>
+    ''' The movement routines of mod_hareket only set ConnectionString and Connection on their
+    ''' connection and command objects, so the objects are made here, once, before the module is
+    ''' first used.
+    ''' </summary>
+    Sub New()
+        DBINC1 = New SqlConnection : cmdINC1 = New SqlCommand
+        DBINC2 = New SqlConnection
+        DBIND2 = New SqlConnection : DBIND3 = New SqlConnection
+        cmdIND2 = New SqlCommand : cmdIND3 = New SqlCommand
+        DBINB1 = New SqlConnection : DBING1 = New SqlConnection : DBINP1 = New SqlConnection
+        cmdINB1 = New SqlCommand : cmdINP1 = New SqlCommand : cmdING1 = New SqlCommand
+    End Sub
+
     Private Sub ps8_ac()
         DBPS8.ConnectionString = MDI1.lblstrCN.Text
         cmdPS8.Connection = DBPS8

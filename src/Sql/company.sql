@@ -78,6 +78,31 @@ CREATE TABLE [rpr_chhrk] (
     [vardiyano] nvarchar(100) NULL
 );
 
+CREATE TABLE [rpr_chplkdetay] (
+    [birimfiyat] decimal(18,4) NULL DEFAULT 0,
+    [miktar] decimal(18,4) NULL DEFAULT 0,
+    [sad] nvarchar(100) NULL,
+    [stk_kod] nvarchar(100) NULL,
+    [tutar] decimal(18,4) NULL DEFAULT 0
+);
+
+CREATE TABLE [rpr_chplksec] (
+    [aciklama] nvarchar(250) NULL,
+    [alacak] decimal(18,4) NULL DEFAULT 0,
+    [belgeid] nvarchar(100) NULL,
+    [belgeno] nvarchar(100) NULL,
+    [borc] decimal(18,4) NULL DEFAULT 0,
+    [ch_ad] nvarchar(150) NULL,
+    [ch_kod] nvarchar(100) NULL,
+    [ch_plaka] nvarchar(100) NULL,
+    [ftrno] nvarchar(100) NULL,
+    [islemtur] nvarchar(100) NULL,
+    [karsikod] nvarchar(100) NULL,
+    [karsitur] nvarchar(100) NULL,
+    [tarih] datetime NULL,
+    [vadetarih] datetime NULL
+);
+
 CREATE TABLE [rpr_emthrk] (
     [aciklama] nvarchar(250) NULL,
     [bakiye] decimal(18,4) NULL DEFAULT 0,
@@ -95,6 +120,27 @@ CREATE TABLE [rpr_emthrk] (
     [vrdno] nvarchar(100) NULL
 );
 
+CREATE TABLE [rpr_fatalsatgenel] (
+    [alsat] nvarchar(100) NULL,
+    [alt_ara] decimal(18,4) NULL DEFAULT 0,
+    [alt_artieksi] decimal(18,4) NULL DEFAULT 0,
+    [alt_geneltoplam] decimal(18,4) NULL DEFAULT 0,
+    [alt_iskontolu] decimal(18,4) NULL DEFAULT 0,
+    [alt_isktutar] decimal(18,4) NULL DEFAULT 0,
+    [alt_iskyuzde] decimal(18,4) NULL DEFAULT 0,
+    [alt_kdv] decimal(18,4) NULL DEFAULT 0,
+    [chad] nvarchar(150) NULL,
+    [chkod] nvarchar(100) NULL,
+    [ftr_no] nvarchar(100) NULL,
+    [ftr_ozelkod] nvarchar(100) NULL,
+    [ftr_tarih] datetime NULL,
+    [ftr_tur] nvarchar(100) NULL,
+    [ftr_vade] datetime NULL,
+    [masraf] decimal(18,4) NULL DEFAULT 0,
+    [otvtutar] decimal(18,4) NULL DEFAULT 0,
+    [rprno] nvarchar(100) NULL
+);
+
 CREATE TABLE [rpr_gghrk] (
     [aciklama] nvarchar(250) NULL,
     [alacak] decimal(18,4) NULL DEFAULT 0,
@@ -107,6 +153,47 @@ CREATE TABLE [rpr_gghrk] (
     [islemtur] nvarchar(100) NULL,
     [tarih] datetime NULL,
     [vrdno] nvarchar(100) NULL
+);
+
+CREATE TABLE [rpr_gungider] (
+    [cikislar] decimal(18,4) NULL DEFAULT 0,
+    [gg_ad] nvarchar(150) NULL,
+    [gg_kod] nvarchar(100) NULL,
+    [girisler] decimal(18,4) NULL DEFAULT 0,
+    [kar] decimal(18,4) NULL DEFAULT 0,
+    [rprno] nvarchar(100) NULL,
+    [tarih1] datetime NULL,
+    [tarih2] datetime NULL,
+    [tutar] decimal(18,4) NULL DEFAULT 0
+);
+
+CREATE TABLE [rpr_gunluksatisanl] (
+    [alistutari] decimal(18,4) NULL DEFAULT 0,
+    [brutkar] decimal(18,4) NULL DEFAULT 0,
+    [cikan] decimal(18,4) NULL DEFAULT 0,
+    [grupadi] nvarchar(150) NULL,
+    [iskontot] decimal(18,4) NULL DEFAULT 0,
+    [ortalisfiyati] decimal(18,4) NULL DEFAULT 0,
+    [ortsatisfiyati] decimal(18,4) NULL DEFAULT 0,
+    [rprno] nvarchar(100) NULL,
+    [satistutari] decimal(18,4) NULL DEFAULT 0,
+    [stktur] nvarchar(100) NULL,
+    [tarih1] datetime NULL,
+    [tarih2] datetime NULL
+);
+
+CREATE TABLE [rpr_nislmst] (
+    [akrstok] decimal(18,4) NULL DEFAULT 0,
+    [alcekler] decimal(18,4) NULL DEFAULT 0,
+    [bankalar] decimal(18,4) NULL DEFAULT 0,
+    [chalacak] decimal(18,4) NULL DEFAULT 0,
+    [chborc] decimal(18,4) NULL DEFAULT 0,
+    [emtstok] decimal(18,4) NULL DEFAULT 0,
+    [kasalar] decimal(18,4) NULL DEFAULT 0,
+    [prstoplam] decimal(18,4) NULL DEFAULT 0,
+    [rprno] decimal(18,4) NULL DEFAULT 0,
+    [tarih] datetime NULL,
+    [vercekler] decimal(18,4) NULL DEFAULT 0
 );
 
 CREATE TABLE [rpr_pchhrk] (
@@ -156,11 +243,11 @@ CREATE TABLE [tbl_akrftarih] (
 );
 
 CREATE TABLE [tbl_akrgrp] (
+    [grpint] int IDENTITY(1,1) PRIMARY KEY,
     [aciklama] nvarchar(250) NULL,
     [akr_grp] nvarchar(100) NULL,
     [akrgrp_id] nvarchar(100) NULL,
     [grp_crt] datetime NULL,
-    [grpint] int NULL DEFAULT 0,
     [karlilik1] decimal(18,4) NULL DEFAULT 0,
     [karlilik2] decimal(18,4) NULL DEFAULT 0,
     [karlilik3] decimal(18,4) NULL DEFAULT 0,
@@ -369,6 +456,7 @@ CREATE TABLE [tbl_chfiszim] (
 );
 
 CREATE TABLE [tbl_chgrp] (
+    [grpint] int IDENTITY(1,1) PRIMARY KEY,
     [aciklama] nvarchar(250) NULL,
     [ch_grp] nvarchar(100) NULL,
     [chgrp_id] nvarchar(100) NULL,
@@ -377,7 +465,6 @@ CREATE TABLE [tbl_chgrp] (
     [ftraiskyz] decimal(18,4) NULL DEFAULT 0,
     [ftravade] int NULL DEFAULT 0,
     [grp_crt] datetime NULL,
-    [grpint] int NULL DEFAULT 0,
     [maxuye] int NULL DEFAULT 0,
     [sahip] nvarchar(100) NULL,
     [sbid] int NULL DEFAULT 0,
@@ -550,6 +637,7 @@ CREATE TABLE [tbl_chplaka] (
 );
 
 CREATE TABLE [tbl_chsnf] (
+    [snfint] int IDENTITY(1,1) PRIMARY KEY,
     [aciklama] nvarchar(250) NULL,
     [ch_grp] nvarchar(100) NULL,
     [ch_snf] nvarchar(100) NULL,
@@ -561,7 +649,6 @@ CREATE TABLE [tbl_chsnf] (
     [sahip] nvarchar(100) NULL,
     [sbid] int NULL DEFAULT 0,
     [snf_crt] datetime NULL,
-    [snfint] int NULL DEFAULT 0,
     [uyes] int NULL DEFAULT 0
 );
 
@@ -612,12 +699,12 @@ CREATE TABLE [tbl_emtftarih] (
 );
 
 CREATE TABLE [tbl_emtgrp] (
+    [grpint] int IDENTITY(1,1) PRIMARY KEY,
     [aciklama] nvarchar(250) NULL,
     [departman] int NULL DEFAULT 0,
     [emt_grp] nvarchar(100) NULL,
     [emtgrp_id] nvarchar(100) NULL,
     [grp_crt] datetime NULL,
-    [grpint] int NULL DEFAULT 0,
     [karlilik1] decimal(18,4) NULL DEFAULT 0,
     [karlilik2] decimal(18,4) NULL DEFAULT 0,
     [karlilik3] decimal(18,4) NULL DEFAULT 0,
@@ -677,7 +764,7 @@ CREATE TABLE [tbl_emtstk] (
     [emt_grp] nvarchar(100) NULL,
     [grpint] int NULL DEFAULT 0,
     [min_miktar] decimal(18,4) NULL DEFAULT 0,
-    [mrksat] int NULL DEFAULT 0,
+    [mrksat] int NULL DEFAULT 1,
     [negsev] bit NULL DEFAULT 0,
     [ozelkod1] nvarchar(100) NULL,
     [ozelkod2] nvarchar(100) NULL,
@@ -1171,6 +1258,7 @@ CREATE TABLE [tbl_irsemtalm] (
 );
 
 CREATE TABLE [tbl_ksadet] (
+    [ksa_recno] int IDENTITY(1,1) PRIMARY KEY,
     [aciklama] nvarchar(250) NULL,
     [belgeid] nvarchar(100) NULL,
     [belgeno] nvarchar(100) NULL,
@@ -1188,7 +1276,6 @@ CREATE TABLE [tbl_ksadet] (
     [kkod] nvarchar(100) NULL,
     [krtgncbky] decimal(18,4) NULL DEFAULT 0,
     [ksa_kod] nvarchar(100) NULL,
-    [ksa_recno] nvarchar(100) NULL,
     [ksi_crt] datetime NULL,
     [sahip] nvarchar(100) NULL,
     [tarih] datetime NULL,
@@ -1354,14 +1441,17 @@ CREATE TABLE [tbl_ozlrapor] (
     [aciklama] nvarchar(250) NULL,
     [rprcrt] datetime NULL,
     [rprprm1] nvarchar(100) NULL,
-    [rprprm2] nvarchar(100) NULL
+    [rprprm2] nvarchar(100) NULL,
+    [rprprm3] nvarchar(100) NULL,
+    [rprprm4] nvarchar(100) NULL,
+    [rprprm5] nvarchar(100) NULL
 );
 
 CREATE TABLE [tbl_pchgrp] (
+    [grpint] int IDENTITY(1,1) PRIMARY KEY,
     [aciklama] nvarchar(250) NULL,
     [extra] decimal(18,4) NULL DEFAULT 0,
     [grp_crt] datetime NULL,
-    [grpint] int NULL DEFAULT 0,
     [il] nvarchar(100) NULL,
     [ilce] nvarchar(100) NULL,
     [maxuye] int NULL DEFAULT 0,
@@ -1466,10 +1556,10 @@ CREATE TABLE [tbl_prmmst] (
 );
 
 CREATE TABLE [tbl_prsgrp] (
+    [grpint] int IDENTITY(1,1) PRIMARY KEY,
     [aciklama] nvarchar(250) NULL,
     [avansmaasyz] decimal(18,4) NULL DEFAULT 0,
     [grp_crt] datetime NULL,
-    [grpint] int NULL DEFAULT 0,
     [il] nvarchar(100) NULL,
     [ilce] nvarchar(100) NULL,
     [maasgunu] decimal(18,4) NULL DEFAULT 0,
@@ -1969,6 +2059,21 @@ CREATE TABLE [tbl_ychfismst] (
     [fibelgid] nvarchar(100) NULL,
     [sahip] nvarchar(100) NULL,
     [sbid] int NULL DEFAULT 0
+);
+
+CREATE TABLE [tbl_yzcfatdet] (
+    [birim] nvarchar(100) NULL,
+    [birimfiyat] decimal(18,4) NULL DEFAULT 0,
+    [ftr_ids] nvarchar(100) NULL,
+    [kdvyuzde] decimal(18,4) NULL DEFAULT 0,
+    [kesafet] decimal(18,4) NULL DEFAULT 0,
+    [miktar] decimal(18,4) NULL DEFAULT 0,
+    [satirisktutar] decimal(18,4) NULL DEFAULT 0,
+    [satiriskyuzde] decimal(18,4) NULL DEFAULT 0,
+    [satirkdvsi] decimal(18,4) NULL DEFAULT 0,
+    [stokad] nvarchar(100) NULL,
+    [stokkod] nvarchar(100) NULL,
+    [tutar] decimal(18,4) NULL DEFAULT 0
 );
 
 GO

@@ -185,11 +185,13 @@ Friend Module Ceviri
         Dim derinlik = 0
         Dim ilk As String = Nothing
         Dim onceki As Tok = Nothing
+        Dim values = False
         Dim bitir = Sub()
                         If cur.Count > 0 Then sonuc.Add(cur)
                         cur = New List(Of Tok)
                         ilk = Nothing
                         onceki = Nothing
+                        values = False
                     End Sub
         For Each t In Anlamli(l)
             If t.Yazi = "(" Then derinlik += 1
@@ -198,9 +200,10 @@ Friend Module Ceviri
                 bitir()
                 Continue For
             End If
-            If derinlik = 0 AndAlso ilk IsNot Nothing AndAlso t.Tur = TokTur.Kelime AndAlso YeniKomutMu(t, ilk, onceki) Then
+            If derinlik = 0 AndAlso ilk IsNot Nothing AndAlso t.Tur = TokTur.Kelime AndAlso YeniKomutMu(t, If(values, "INSERT…VALUES", ilk), onceki) Then
                 bitir()
             End If
+            If derinlik = 0 AndAlso (t.Es("VALUES") OrElse (t.Es("SELECT") AndAlso ilk = "INSERT")) Then values = True
             If ilk Is Nothing Then ilk = t.Yazi.ToUpperInvariant()
             cur.Add(t)
             onceki = t

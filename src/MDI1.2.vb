@@ -455,12 +455,444 @@ Partial Public Class MDI1
     Private Sub cmmsqlscript_Click(sender As Object, e As EventArgs) Handles cmmsqlscript.Click
         frm_sql.Show()
     End Sub
-    Private Sub cmmsmsgon_Click(sender As Object, e As EventArgs)
+    Private Sub cmmsmsgon_Click(sender As Object, e As EventArgs) Handles cmmsmsgon.Click
         frm_smsyeni.Show()
         frm_smsyeni.tekmesaj("")
     End Sub
-    Private Sub cmmvdetayvsatanal4_Click(sender As Object, e As EventArgs)
+    Private Sub cmmvdetayvsatanal4_Click(sender As Object, e As EventArgs) Handles cmmvdetayvsatanal4.Click
         frm_report3.Show()
         frm_report3.rapor_pmpvardiya(13)
+    End Sub
+    ' Stok
+    Private Sub cmstok_akLST_Click(sender As Object, e As EventArgs) Handles cmstok_akLST.Click
+        frm_akrliste.Show()
+        frm_akrliste.listeyukle()
+    End Sub
+    Private Sub cmstok_akYeni_Click(sender As Object, e As EventArgs) Handles cmstok_akYeni.Click
+        frm_akryeni.Show()
+        frm_akryeni.belirle_yeni()
+    End Sub
+    Private Sub cmmsttransfer_Click(sender As Object, e As EventArgs) Handles cmmsttransfer.Click
+        frm_akrstoktrans.Show()
+        frm_akrstoktrans.xyeniset()
+    End Sub
+    Private Sub cmstok_emLST_Click(sender As Object, e As EventArgs) Handles cmstok_emLST.Click
+        frm_emtliste.Show()
+        frm_emtliste.listeyukle()
+    End Sub
+    Private Sub cmstok_emYeni_Click(sender As Object, e As EventArgs) Handles cmstok_emYeni.Click
+        frm_emtyeni.Show()
+        frm_emtyeni.belirle_yeni()
+    End Sub
+    Private Sub cmmemtsay_Click(sender As Object, e As EventArgs) Handles cmmemtsay.Click
+        frm_emtsayimliste.Show()
+        frm_emtsayimliste.listeyukle()
+    End Sub
+    Private Sub cmmendptrnliste_Click(sender As Object, e As EventArgs) Handles cmmendptrnliste.Click
+        frm_emtdepotrlist.Show()
+        frm_emtdepotrlist.listeyukle()
+    End Sub
+    Private Sub cmmyenideptrans_Click(sender As Object, e As EventArgs) Handles cmmyenideptrans.Click
+        frm_emtdepotran.Show()
+        frm_emtdepotran.xyeniset()
+    End Sub
+    Private Sub cmmbarkfideg_Click(sender As Object, e As EventArgs) Handles cmmbarkfideg.Click
+        frm_emtbarkFiyat.Show()
+        frm_emtbarkFiyat.xyeniset()
+    End Sub
+    Private Sub cmmstokharfis_Click(sender As Object, e As EventArgs) Handles cmmstokharfis.Click
+        frm_stokhrkfis.Show()
+        frm_stokhrkfis.set_yeni()
+    End Sub
+    Private Sub cmmstokfiyatdeg_Click(sender As Object, e As EventArgs) Handles cmmstokfiyatdeg.Click
+        frm_stokfidegis.Show()
+        frm_stokfidegis.ilk()
+    End Sub
+    Private Sub cmstoktan_akgrp_Click(sender As Object, e As EventArgs) Handles cmstoktan_akgrp.Click
+        frm_tanaktgrp.Show()
+        frm_tanaktgrp.listeyukle()
+    End Sub
+    Private Sub cmstoktan_emgrp_Click(sender As Object, e As EventArgs) Handles cmstoktan_emgrp.Click
+        frm_tanemtgrp.Show()
+        frm_tanemtgrp.listeyukle()
+    End Sub
+    ' Cari
+    Private Sub cmms_liste_Click(sender As Object, e As EventArgs) Handles cmms_liste.Click
+        frm_chliste.Show()
+        frm_chliste.listeyukle()
+    End Sub
+    Private Sub cmms_yeni_Click(sender As Object, e As EventArgs) Handles cmms_yeni.Click
+        frm_chyeni.Show()
+        frm_chyeni.belirle_yeni()
+    End Sub
+    Private Sub cmms_u_fyfiyat_Click(sender As Object, e As EventArgs) Handles cmms_u_fyfiyat.Click
+        frm_chyenifiyat.Show()
+        frm_chyenifiyat.ilkyukleme()
+    End Sub
+    Private Sub cmms_u_ffatura_Click(sender As Object, e As EventArgs) Handles cmms_u_ffatura.Click
+        frm_chfisfat.Show()
+        frm_chfisfat.fisfatmasteryukle()
+    End Sub
+    Private Sub cmms_u_vadef_Click(sender As Object, e As EventArgs) Handles cmms_u_vadef.Click
+        frm_chvadefarki.Show()
+        frm_chvadefarki.belirle_yeni()
+    End Sub
+    Private Sub cmc_ggliste_Click(sender As Object, e As EventArgs) Handles cmc_ggliste.Click
+        frm_ggkliste.Show()
+        frm_ggkliste.listeyukle()
+    End Sub
+    Private Sub cmm_ggkyeni_Click(sender As Object, e As EventArgs) Handles cmm_ggkyeni.Click
+        frm_ggkyeni.Show()
+        frm_ggkyeni.belirle_yeni()
+    End Sub
+    Private Sub cmc_pliste_Click(sender As Object, e As EventArgs) Handles cmc_pliste.Click
+        frm_prsliste.Show()
+        frm_prsliste.listeyukle()
+    End Sub
+    Private Sub cmc_yenipers_Click(sender As Object, e As EventArgs) Handles cmc_yenipers.Click
+        frm_prsyeni.Show()
+        frm_prsyeni.belirle_yeni()
+    End Sub
+    Private Sub cmmpermaasak_Click(sender As Object, e As EventArgs) Handles cmmpermaasak.Click
+        frm_prsmaas.Show()
+    End Sub
+    Private Sub cmc_prkchls_Click(sender As Object, e As EventArgs) Handles cmc_prkchls.Click
+        frm_pchliste.Show()
+        frm_pchliste.listeyukle()
+    End Sub
+    Private Sub cmms_i_mahsup_Click(sender As Object, e As EventArgs) Handles cmms_i_mahsup.Click
+        frm_chmahsup.Show()
+    End Sub
+    Private Sub cmms_i_hrkfis_Click(sender As Object, e As EventArgs) Handles cmms_i_hrkfis.Click
+        frm_chborcfisi.Show()
+        frm_chborcfisi.xyeniset()
+    End Sub
+    Private Sub cmch_tanmsgrp_Click(sender As Object, e As EventArgs) Handles cmch_tanmsgrp.Click
+        frm_tanchgrp.Show()
+        frm_tanchgrp.listeyukle()
+    End Sub
+    Private Sub cmch_tanmssnf_Click(sender As Object, e As EventArgs) Handles cmch_tanmssnf.Click
+        frm_tanchsnf.Show()
+        frm_tanchsnf.listeyukle()
+    End Sub
+    Private Sub cmch_tanpchgrp_Click(sender As Object, e As EventArgs) Handles cmch_tanpchgrp.Click
+        frm_tanpchgrp.Show()
+        frm_tanpchgrp.listeyukle()
+    End Sub
+    Private Sub cmch_tanprsgrp_Click(sender As Object, e As EventArgs) Handles cmch_tanprsgrp.Click
+        frm_tanprsgrp.Show()
+        frm_tanprsgrp.listeyukle()
+    End Sub
+    ' Fatura - İrsaliye
+    Private Sub cmf_af_alis_Click(sender As Object, e As EventArgs) Handles cmf_af_alis.Click
+        frm_fatalliste.Show()
+        frm_fatalliste.listeyukle()
+    End Sub
+    Private Sub cmmfat_akyeni_Click(sender As Object, e As EventArgs) Handles cmmfat_akyeni.Click
+        frm_fatal_akr.Show()
+        frm_fatal_akr.xyeniset()
+    End Sub
+    Private Sub cmmfat_emtyeni_Click(sender As Object, e As EventArgs) Handles cmmfat_emtyeni.Click
+        frm_fatal_emt.Show()
+        frm_fatal_emt.xyeniset()
+    End Sub
+    Private Sub cmmfat_hizmyeni_Click(sender As Object, e As EventArgs) Handles cmmfat_hizmyeni.Click
+        frm_fatHizmet.Show()
+        frm_fatHizmet.xyeniset()
+    End Sub
+    Private Sub cmf_sf_lsi_Click(sender As Object, e As EventArgs) Handles cmf_sf_lsi.Click
+        frm_fatsatliste.Show()
+        frm_fatsatliste.listeyukle()
+    End Sub
+    Private Sub cmmyenisatfat_Click(sender As Object, e As EventArgs) Handles cmmyenisatfat.Click
+        frm_fatsat_std.Show()
+        frm_fatsat_std.xyeniset()
+    End Sub
+    Private Sub cmf_ir_ilis_Click(sender As Object, e As EventArgs) Handles cmf_ir_ilis.Click
+        frm_irsalliste.Show()
+        frm_irsalliste.listeyukle()
+    End Sub
+    Private Sub cmmirsal_yenialiss1_Click(sender As Object, e As EventArgs) Handles cmmirsal_yenialiss1.Click
+        frm_irsalyeni.Show()
+        frm_irsalyeni.ilkyuklemeler()
+        frm_irsalyeni.xyeniset()
+    End Sub
+    Private Sub cmmfatkontrol_Click(sender As Object, e As EventArgs) Handles cmmfatkontrol.Click
+        frm_chfisfat_kontrol.Show()
+    End Sub
+    ' Banka, Kasa, Çek-Senet
+    Private Sub cmmb_hliste_Click(sender As Object, e As EventArgs) Handles cmmb_hliste.Click
+        frm_bnkliste.Show()
+        frm_bnkliste.listeyukle()
+    End Sub
+    Private Sub cmmb_hyeni_Click(sender As Object, e As EventArgs) Handles cmmb_hyeni.Click
+        frm_bnkyeni.Show()
+        frm_bnkyeni.belirle_yeni()
+    End Sub
+    Private Sub cmmb_h_haval_Click(sender As Object, e As EventArgs) Handles cmmb_h_haval.Click
+        frm_bnkislem.Show()
+        frm_bnkislem.xyeniset()
+    End Sub
+    Private Sub cmmb_h_kkt_Click(sender As Object, e As EventArgs) Handles cmmb_h_kkt.Click
+        frm_bnkkktislem.Show()
+        frm_bnkkktislem.xyeniset()
+    End Sub
+    Private Sub cmbnk_tangrp_Click(sender As Object, e As EventArgs) Handles cmbnk_tangrp.Click
+        frm_tanbnkgrp.Show()
+        frm_tanbnkgrp.listeyukle()
+    End Sub
+    Private Sub cmk_kasam_Click(sender As Object, e As EventArgs) Handles cmk_kasam.Click
+        frm_kasa.Show()
+        frm_kasa.listeyukle()
+    End Sub
+    Private Sub cmks_tkasa_Click(sender As Object, e As EventArgs) Handles cmks_tkasa.Click
+        frm_tankasa.Show()
+        frm_tankasa.listeyukle()
+    End Sub
+    Private Sub cmcs_cslis_Click(sender As Object, e As EventArgs) Handles cmcs_cslis.Click
+        frm_cksntliste.Show()
+        frm_cksntliste.listeyukle()
+    End Sub
+    Private Sub cm_csyeni_Click(sender As Object, e As EventArgs) Handles cm_csyeni.Click
+        frm_cksntyeni.Show()
+        frm_cksntyeni.ilkyuklemeler()
+        frm_cksntyeni.belirle_yeni()
+    End Sub
+    ' Vardiya
+    Private Sub cmv_pv_plis_Click(sender As Object, e As EventArgs) Handles cmv_pv_plis.Click
+        frm_povardliste.Show()
+        frm_povardliste.listeyukle()
+    End Sub
+    Private Sub cmm_pvrd_yeni_Click(sender As Object, e As EventArgs) Handles cmm_pvrd_yeni.Click
+        frm_povaryeni.Show()
+    End Sub
+    ''' <summary>
+    ''' Opens the branch's open pump shift (pvdurum "Açık") the way the shift list's detail does.
+    ''' With none or several open, the shift list opens so that one can be picked there.
+    ''' </summary>
+    Private Sub cmv_pv_islem_Click(sender As Object, e As EventArgs) Handles cmv_pv_islem.Click
+        gelen_vrdid = "" : gelen_ada = "" : mm = 0
+        Try
+            cmd5 = New SqlClient.SqlCommand("Select top 2 pvrid, pvrada From tbl_pvrdada where left(pvdurum,1) = 'A' and sbid = @sbid order by actarih desc", conS)
+            cmd5.Parameters.AddWithValue("@sbid", CInt(lb_sube.Text * 1))
+            dread5 = cmd5.ExecuteReader
+            Do While dread5.Read
+                mm = mm + 1
+                gelen_vrdid = dread5("pvrid").ToString
+                gelen_ada = dread5("pvrada").ToString
+            Loop
+            dread5.Close()
+            cmd5.Dispose()
+        Catch ex As Exception
+            mm = 0
+            xmesaj("SEL tbl_pvrdada", Err.Description, False)
+            Try : dread5.Close() : Catch ex2 As Exception : End Try
+        End Try
+        If mm <> 1 Then
+            xmesaj(Me.Text, "Açık Vardiya Seçiniz..", False)
+            frm_povardliste.Show()
+            frm_povardliste.listeyukle()
+            Exit Sub
+        End If
+        frm_povardislem.Show()
+        frm_povardislem.belirle(gelen_vrdid, gelen_ada)
+    End Sub
+    Private Sub cmv_mv_lis_Click(sender As Object, e As EventArgs) Handles cmv_mv_lis.Click
+        frm_mavardliste.Show()
+        frm_mavardliste.listeyukle()
+    End Sub
+    Private Sub cmm_m_vrdyeni_Click(sender As Object, e As EventArgs) Handles cmm_m_vrdyeni.Click
+        frm_mavaryeni.Show()
+        frm_mavaryeni.yeni()
+    End Sub
+    ''' <summary>
+    ''' Opens the branch's open market shift (durum "Açık") as the market shift list's detail does,
+    ''' passing shift number, cashier and till. With none or several open, the list opens.
+    ''' </summary>
+    Private Sub cmv_mv_islem_Click(sender As Object, e As EventArgs) Handles cmv_mv_islem.Click
+        gelen_vrdid = "" : gelen_vkasiyer = "" : gelen_vkasa = "" : mm = 0
+        Try
+            cmd5 = New SqlClient.SqlCommand("Select top 2 mvrno, prsad, mvrkasa From tbl_mrkkasa where left(durum,1) = 'A' and sbid = @sbid order by actrh desc", conS)
+            cmd5.Parameters.AddWithValue("@sbid", CInt(lb_sube.Text * 1))
+            dread5 = cmd5.ExecuteReader
+            Do While dread5.Read
+                mm = mm + 1
+                gelen_vrdid = dread5("mvrno").ToString
+                gelen_vkasiyer = dread5("prsad").ToString
+                gelen_vkasa = dread5("mvrkasa").ToString
+            Loop
+            dread5.Close()
+            cmd5.Dispose()
+        Catch ex As Exception
+            mm = 0
+            xmesaj("SEL tbl_mrkkasa", Err.Description, False)
+            Try : dread5.Close() : Catch ex2 As Exception : End Try
+        End Try
+        If mm <> 1 Then
+            xmesaj(Me.Text, "Açık Vardiya Seçiniz..", False)
+            frm_mavardliste.Show()
+            frm_mavardliste.listeyukle()
+            Exit Sub
+        End If
+        frm_mavardislem.Show()
+        frm_mavardislem.belirle(gelen_vrdid, gelen_vkasiyer, gelen_vkasa)
+    End Sub
+    Private Sub cmmyagbosalt_Click(sender As Object, e As EventArgs) Handles cmmyagbosalt.Click
+        frm_akryagbosalt.Show()
+        frm_akryagbosalt.start()
+    End Sub
+    Private Sub cmvrd_tanada_Click(sender As Object, e As EventArgs) Handles cmvrd_tanada.Click
+        frm_tanvrdada.Show()
+        frm_tanvrdada.listeyukle()
+    End Sub
+    Private Sub cmvrd_tansayac_Click(sender As Object, e As EventArgs) Handles cmvrd_tansayac.Click
+        frm_tansayac.Show()
+        frm_tansayac.listeyukle()
+    End Sub
+    ' Kartlı Sistem
+    Private Sub cmksis_yenvprois_Click(sender As Object, e As EventArgs) Handles cmksis_yenvprois.Click
+        frm_vproislem.Show()
+        frm_vproislem.belirle()
+    End Sub
+    Private Sub cmksis_vprohavu_Click(sender As Object, e As EventArgs) Handles cmksis_vprohavu.Click
+        frm_vprohavuz.Show()
+        frm_vprohavuz.belirle()
+    End Sub
+    Private Sub cmvos_krtliste_Click(sender As Object, e As EventArgs) Handles cmvos_krtliste.Click
+        frm_voskartliste.Show()
+        frm_voskartliste.listeyukle()
+    End Sub
+    Private Sub cmmvosyenikart_Click(sender As Object, e As EventArgs) Handles cmmvosyenikart.Click
+        frm_voskartyeni.Show()
+        frm_voskartyeni.ilk_yukle()
+        frm_voskartyeni.belirle_yeni()
+    End Sub
+    Private Sub cmvos_yeniis_Click(sender As Object, e As EventArgs) Handles cmvos_yeniis.Click
+        frm_vosislem.Show()
+        frm_vosislem.belirle()
+    End Sub
+    ''' <summary>
+    ''' Opened from the menu the pool has no shift to post into; only a "VRD" caller moves slips.
+    ''' </summary>
+    Private Sub cmvos_havuz_Click(sender As Object, e As EventArgs) Handles cmvos_havuz.Click
+        frm_voshavuz.Show()
+        frm_voshavuz.belirle("MDI", "0", "0")
+    End Sub
+    Private Sub cmksis_tankampliste_Click(sender As Object, e As EventArgs) Handles cmksis_tankampliste.Click
+        frm_kampanLst.Show()
+        frm_kampanLst.listeyukle()
+    End Sub
+    Private Sub cmksis_tanvosterm_Click(sender As Object, e As EventArgs) Handles cmksis_tanvosterm.Click
+        frm_tanvosterm.Show()
+        frm_tanvosterm.listeyukle()
+    End Sub
+    ' Diğer - Tanımlar
+    Private Sub cmgtan_doviz_Click(sender As Object, e As EventArgs) Handles cmgtan_doviz.Click
+        frm_tandoviz.Show()
+        frm_tandoviz.listeyukle()
+    End Sub
+    Private Sub cmgtan_kullanici_Click(sender As Object, e As EventArgs) Handles cmgtan_kullanici.Click
+        frm_tankullanici.Show()
+        frm_tankullanici.listeyukle()
+    End Sub
+    Private Sub cmgtan_kulgrp_Click(sender As Object, e As EventArgs) Handles cmgtan_kulgrp.Click
+        frm_tankulgrup.Show()
+        frm_tankulgrup.listeyukle()
+    End Sub
+    Private Sub cmgtan_sms_Click(sender As Object, e As EventArgs) Handles cmgtan_sms.Click
+        frm_tansms.Show()
+        frm_tansms.belirleilk()
+    End Sub
+    Private Sub cmgtan_mail_Click(sender As Object, e As EventArgs) Handles cmgtan_mail.Click
+        frm_tanmail.Show()
+        frm_tanmail.belirleilk()
+    End Sub
+    Private Sub cmmotoparamet_Click(sender As Object, e As EventArgs) Handles cmmotoparamet.Click
+        frm_tanotomas.Show()
+        frm_tanotomas.start()
+    End Sub
+#Region "Ajanda"
+    ''' <summary>
+    ''' The agenda keeps one note per user, day and month in TBL_USEMSG; the login shows today's
+    ''' note. lb_kullanici holds the user name the login reads it with.
+    ''' </summary>
+    Sub ajandayukle()
+        txtjannot.Text = ver_ogunkumesaj(lb_kullanici.Text, DateTimePicker1.Value.Day, DateTimePicker1.Value.Month)
+    End Sub
+    Private Sub btnj_kaydet_Click(sender As Object, e As EventArgs) Handles btnj_kaydet.Click
+        save_usemsg(lb_kullanici.Text, DateTimePicker1.Value.Day, DateTimePicker1.Value.Month, txtjannot.Text)
+        If int_kullanici1 = 1 Then xmesaj("Ajanda", "Not Kaydedildi..", False)
+    End Sub
+    Private Sub btnj_yenile_Click(sender As Object, e As EventArgs) Handles btnj_yenile.Click
+        ajandayukle()
+    End Sub
+    Private Sub btnj_sil_Click(sender As Object, e As EventArgs) Handles btnj_sil.Click
+        ans = MsgBox("Bu Günün Notu Silinsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
+        If ans = vbNo Then Exit Sub
+        Try
+            cmd5 = New SqlClient.SqlCommand("DELETE FROM TBL_USEMSG where userid = @userid and mday = @mday and mmonth = @mmonth", conR)
+            cmd5.Parameters.AddWithValue("@userid", lb_kullanici.Text)
+            cmd5.Parameters.AddWithValue("@mday", DateTimePicker1.Value.Day)
+            cmd5.Parameters.AddWithValue("@mmonth", DateTimePicker1.Value.Month)
+            cmd5.ExecuteNonQuery()
+            cmd5.Dispose()
+            txtjannot.Text = ""
+        Catch ex As Exception
+            xmesaj("DEL TBL_USEMSG", Err.Description, False)
+        End Try
+    End Sub
+    Private Sub DateTimePicker1_ValueChanged(sender As Object, e As EventArgs) Handles DateTimePicker1.ValueChanged
+        ajandayukle()
+    End Sub
+    ''' <summary>
+    ''' Folds the agenda panel to its title and button strips (lblpandurum "0") and opens it to its
+    ''' designer height again (lblpandurum "1").
+    ''' </summary>
+    Sub panelkapa()
+        PanelMesaj.Height = Panel2.Height + Panel3.Height
+        lblpandurum.Text = "0"
+    End Sub
+    Private Sub btnpanKapa_Click(sender As Object, e As EventArgs) Handles btnpanKapa.Click
+        panelkapa()
+    End Sub
+    Private Sub btnpanAc_Click(sender As Object, e As EventArgs) Handles btnpanAc.Click
+        PanelMesaj.Height = 373
+        lblpandurum.Text = "1"
+    End Sub
+    Private Sub txtjannot_GotFocus(sender As Object, e As EventArgs) Handles txtjannot.GotFocus
+        txtjannot.BackColor = Color.LightYellow
+    End Sub
+    Private Sub txtjannot_LostFocus(sender As Object, e As EventArgs) Handles txtjannot.LostFocus
+        txtjannot.BackColor = Color.FromArgb(224, 224, 224)
+    End Sub
+    Private Sub txtjannot_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtjannot.KeyPress
+        ' A note is stored with at most 249 characters (save_usemsg cuts the rest).
+        If Len(txtjannot.Text) > 248 And e.KeyChar <> ControlChars.Back And txtjannot.SelectionLength = 0 Then e.Handled = True
+    End Sub
+    ''' <summary>
+    ''' Runs once, five seconds after the login enabled it: a user without the agenda right
+    ''' (Labeljanda) loses the panel, and an empty day note folds it away.
+    ''' </summary>
+    Private Sub TimerStart_Tick(sender As Object, e As EventArgs) Handles TimerStart.Tick
+        TimerStart.Enabled = False
+        If Labeljanda.Text <> "1" Then
+            PanelMesaj.Visible = False
+        ElseIf Trim(txtjannot.Text) = "" Then
+            panelkapa()
+        End If
+    End Sub
+#End Region
+    ''' <summary>
+    ''' Switching user closes the open windows and this one and shows the login again, which opens
+    ''' the main window for the new user.
+    ''' </summary>
+    Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
+        ans = MsgBox("Kullanıcı Değiştirilsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
+        If ans = vbNo Then Exit Sub
+        For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If frm IsNot Me Then frm.Close()
+        Next
+        frm_login.Show()
+        Me.Close()
     End Sub
 End Class

@@ -1,11 +1,11 @@
 Partial Public Class frm_chliste
     Inherits System.Windows.Forms.Form
 
-    Private Sub frm_chliste_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frm_chliste_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         lisayarkaydet()
     End Sub
 
-    Private Sub frm_chliste_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frm_chliste_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The menu item is enabled only when this file exists at load time.
         If IO.File.Exists("C:\Priretia\IXVOZA\PRIRETIA\S033.txt") Then cmmseckasms.Enabled = True Else cmmseckasms.Enabled = False
         filtreyukle()

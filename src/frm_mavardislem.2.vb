@@ -3,7 +3,7 @@ Imports System.Data.SqlClient
 Partial Public Class frm_mavardislem
     Inherits System.Windows.Forms.Form
 
-    Private Sub frm_mavardislem_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frm_mavardislem_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Width = 514
         Me.Height = 582
         ' The acceptance group and the tabs share GroupBox1's column, so both layouts fill the

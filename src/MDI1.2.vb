@@ -562,6 +562,7 @@ Partial Public Class MDI1
     End Sub
     Private Sub cmms_i_mahsup_Click(sender As Object, e As EventArgs) Handles cmms_i_mahsup.Click
         frm_chmahsup.Show()
+        frm_chmahsup.xyeniset()
     End Sub
     Private Sub cmms_i_hrkfis_Click(sender As Object, e As EventArgs) Handles cmms_i_hrkfis.Click
         frm_chborcfisi.Show()
@@ -870,16 +871,12 @@ Partial Public Class MDI1
         If Len(txtjannot.Text) > 248 And e.KeyChar <> ControlChars.Back And txtjannot.SelectionLength = 0 Then e.Handled = True
     End Sub
     ''' <summary>
-    ''' Runs once, five seconds after the login enabled it: a user without the agenda right
-    ''' (Labeljanda) loses the panel, and an empty day note folds it away.
+    ''' Runs once, five seconds after the login enabled it: for a user without the agenda right
+    ''' (Labeljanda) or with no note for today the agenda folds, leaving the quick-launch bar.
     ''' </summary>
     Private Sub TimerStart_Tick(sender As Object, e As EventArgs) Handles TimerStart.Tick
         TimerStart.Enabled = False
-        If Labeljanda.Text <> "1" Then
-            PanelMesaj.Visible = False
-        ElseIf Trim(txtjannot.Text) = "" Then
-            panelkapa()
-        End If
+        If Labeljanda.Text <> "1" Or Trim(txtjannot.Text) = "" Then panelkapa()
     End Sub
 #End Region
     ''' <summary>
@@ -894,5 +891,13 @@ Partial Public Class MDI1
         Next
         frm_login.Show()
         Me.Close()
+    End Sub
+    Private Sub YeniPrkMüşteriKartıToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles YeniPrkMüşteriKartıToolStripMenuItem.Click
+        frm_pchyeni.Show()
+        frm_pchyeni.belirle_yeni()
+    End Sub
+    Private Sub cmmpchsms_Click(sender As Object, e As EventArgs) Handles cmmpchsms.Click
+        frm_smsyeni.Show()
+        frm_smsyeni.tekmesaj("")
     End Sub
 End Class

@@ -64,12 +64,12 @@ Partial Public Class MDI1
     ''' </summary>
     Private Sub hizlimenu_Click(ByVal sender As Object, ByVal e As EventArgs)
         kommut = CType(sender, ToolStripItem).Tag.ToString
-        Dim bulunan() As ToolStripItem = MenuStrip.Items.Find(kommut, True)
-        If bulunan.Length = 0 Then
+        Dim bulunan As ToolStripItem = menubul(MenuStrip.Items, kommut)
+        If bulunan Is Nothing Then
             xmesaj("Hızlı Menü", kommut & " Menüde Bulunamadı.", False)
             Exit Sub
         End If
-        Dim ust As ToolStripItem = bulunan(0)
+        Dim ust As ToolStripItem = bulunan
         Do While ust IsNot Nothing
             If ust.Enabled = False Then
                 xmesaj("Hızlı Menü", "Bu İşlem İçin Yetkiniz Yok !", True)
@@ -77,8 +77,23 @@ Partial Public Class MDI1
             End If
             ust = ust.OwnerItem
         Loop
-        bulunan(0).PerformClick()
+        bulunan.PerformClick()
     End Sub
+
+    ''' <summary>
+    ''' The menu item of the given Name, searched through every drop-down level (Mono's
+    ''' Items.Find does not look into the drop-downs).
+    ''' </summary>
+    Private Function menubul(ByVal ogeler_ As ToolStripItemCollection, ByVal ad_ As String) As ToolStripItem
+        For Each oge As ToolStripItem In ogeler_
+            If String.Equals(oge.Name, ad_, StringComparison.OrdinalIgnoreCase) Then Return oge
+            If TypeOf oge Is ToolStripDropDownItem Then
+                Dim alt As ToolStripItem = menubul(CType(oge, ToolStripDropDownItem).DropDownItems, ad_)
+                If alt IsNot Nothing Then Return alt
+            End If
+        Next
+        Return Nothing
+    End Function
 #End Region
 
 #Region "SMS"

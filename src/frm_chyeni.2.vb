@@ -1,7 +1,7 @@
 Partial Public Class frm_chyeni
     Inherits System.Windows.Forms.Form
 
-    Private Sub frm_chyeni_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frm_chyeni_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The form is given a fixed size when it loads.
         Me.Height = 619
         Me.Width = 1044

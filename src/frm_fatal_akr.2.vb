@@ -15,7 +15,7 @@ Partial Public Class frm_fatal_akr
     ''' Lays out the form, fills the pickers and leaves it idle. GroupMasraf is placed exactly over
     ''' GroupSet3, so only one of the two should be visible at a time; xacilisset hides GroupMasraf.
     ''' </summary>
-    Private Sub frm_fatal_akr_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frm_fatal_akr_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Width = 1016
         Me.Height = 689
         cmbfattur.Items.Clear()

@@ -1,7 +1,7 @@
 Partial Public Class frm_fatal_emt
     Inherits System.Windows.Forms.Form
 
-    Private Sub frm_fatal_emt_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frm_fatal_emt_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Width = 1020
         Me.Height = 700

@@ -5,7 +5,7 @@ Partial Public Class frm_fatsat_std
     ''' <summary>
     ''' Sizes the window, fills the selection lists and then applies the starting entry state.
     ''' </summary>
-    Private Sub frm_fatsat_std_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frm_fatsat_std_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Fixed size of 1016 by 675 pixels, set in code on every load.
         Me.Width = 1016
         Me.Height = 675

@@ -3,7 +3,7 @@ Imports InposExt.Net
 Partial Public Class frm_povardislem
     Inherits System.Windows.Forms.Form
 
-    Private Sub frm_povardislem_Load(sender As Object, e As EventArgs)
+    Private Sub frm_povardislem_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Width = 530
         Me.Height = 572
         GroupKabul.Visible = False

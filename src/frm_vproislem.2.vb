@@ -5,7 +5,7 @@ Partial Class frm_vproislem
     ''' Sets the form to a fixed 720 by 500 size, hides PanPic2, calls otoayaroku, then fills the
     ''' payment type list.
     ''' </summary>
-    Private Sub frm_vproislem_Load(sender As Object, e As EventArgs)
+    Private Sub frm_vproislem_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' This overrides any size set in the designer each time the form loads.
         Me.Width = 720

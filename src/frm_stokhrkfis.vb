@@ -26,6 +26,7 @@ Public Class frm_stokhrkfis
             cmbdepo.Items.Add(d.ToString)
         Next
         cmbdepo.SelectedIndex = 0
+        cmbdepo.Enabled = False
         cmbkarsitur.Items.Clear()
         cmbkarsitur.Items.Add("Müşteri-Satıcı")
         cmbkarsitur.Items.Add("Gelir-Gider")

@@ -182,6 +182,62 @@ CREATE TABLE [rpr_gunluksatisanl] (
     [tarih2] datetime NULL
 );
 
+CREATE TABLE [rpr_nislakdrm] (
+    [alisdeger] decimal(18,4) NULL DEFAULT 0,
+    [grup] nvarchar(100) NULL,
+    [miktar] decimal(18,4) NULL DEFAULT 0,
+    [satisdeger] decimal(18,4) NULL DEFAULT 0,
+    [subekod] nvarchar(100) NULL
+);
+
+CREATE TABLE [rpr_nislbnk] (
+    [bakiye] decimal(18,4) NULL DEFAULT 0,
+    [hesap] nvarchar(100) NULL,
+    [posbakiye] decimal(18,4) NULL DEFAULT 0,
+    [subekod] nvarchar(100) NULL
+);
+
+CREATE TABLE [rpr_nislcekal] (
+    [bakiye] decimal(18,4) NULL DEFAULT 0,
+    [cektur] nvarchar(100) NULL,
+    [subekod] nvarchar(100) NULL,
+    [tutar] decimal(18,4) NULL DEFAULT 0
+);
+
+CREATE TABLE [rpr_nislcekver] (
+    [bakiye] decimal(18,4) NULL DEFAULT 0,
+    [cektur] nvarchar(100) NULL,
+    [subekod] nvarchar(100) NULL,
+    [tutar] decimal(18,4) NULL DEFAULT 0
+);
+
+CREATE TABLE [rpr_nislchal] (
+    [grup] nvarchar(100) NULL,
+    [subekod] nvarchar(100) NULL,
+    [tutar] decimal(18,4) NULL DEFAULT 0
+);
+
+CREATE TABLE [rpr_nislchbo] (
+    [grup] nvarchar(100) NULL,
+    [subekod] nvarchar(100) NULL,
+    [tutar] decimal(18,4) NULL DEFAULT 0
+);
+
+CREATE TABLE [rpr_nislemtdrm] (
+    [alisdeger] decimal(18,4) NULL DEFAULT 0,
+    [grup] nvarchar(100) NULL,
+    [miktar] decimal(18,4) NULL DEFAULT 0,
+    [satisdeger] decimal(18,4) NULL DEFAULT 0,
+    [subekod] nvarchar(100) NULL
+);
+
+CREATE TABLE [rpr_nislksa] (
+    [bakiye] decimal(18,4) NULL DEFAULT 0,
+    [hesap] nvarchar(100) NULL,
+    [posbakiye] decimal(18,4) NULL DEFAULT 0,
+    [subekod] nvarchar(100) NULL
+);
+
 CREATE TABLE [rpr_nislmst] (
     [akrstok] decimal(18,4) NULL DEFAULT 0,
     [alcekler] decimal(18,4) NULL DEFAULT 0,
@@ -194,6 +250,12 @@ CREATE TABLE [rpr_nislmst] (
     [rprno] decimal(18,4) NULL DEFAULT 0,
     [tarih] datetime NULL,
     [vercekler] decimal(18,4) NULL DEFAULT 0
+);
+
+CREATE TABLE [rpr_nislprs] (
+    [grup] nvarchar(100) NULL,
+    [subekod] nvarchar(100) NULL,
+    [tutar] decimal(18,4) NULL DEFAULT 0
 );
 
 CREATE TABLE [rpr_pchhrk] (
@@ -430,7 +492,13 @@ CREATE TABLE [tbl_bnkposdkrt] (
 );
 
 CREATE TABLE [tbl_chffabdet] (
-    [ffkimlik] nvarchar(100) NULL
+    [chad] nvarchar(150) NULL,
+    [chkod] nvarchar(100) NULL,
+    [ffkimlik] nvarchar(100) NULL,
+    [fissayi] int NULL DEFAULT 0,
+    [ftr_ids] nvarchar(100) NULL,
+    [ftr_no] nvarchar(100) NULL,
+    [tutar] decimal(18,4) NULL DEFAULT 0
 );
 
 CREATE TABLE [tbl_chffabmst] (
@@ -2074,6 +2142,53 @@ CREATE TABLE [tbl_yzcfatdet] (
     [stokad] nvarchar(100) NULL,
     [stokkod] nvarchar(100) NULL,
     [tutar] decimal(18,4) NULL DEFAULT 0
+);
+
+CREATE TABLE [tbl_yzcfatmst] (
+    [aciklama] nvarchar(250) NULL,
+    [adres] nvarchar(250) NULL,
+    [alt_akraratopl] decimal(18,4) NULL DEFAULT 0,
+    [alt_akrkdvtoplam] decimal(18,4) NULL DEFAULT 0,
+    [alt_akrsatiriskonto] decimal(18,4) NULL DEFAULT 0,
+    [alt_ara] decimal(18,4) NULL DEFAULT 0,
+    [alt_artieksi] decimal(18,4) NULL DEFAULT 0,
+    [alt_emtaratoplam] decimal(18,4) NULL DEFAULT 0,
+    [alt_emtkdvtoplam] decimal(18,4) NULL DEFAULT 0,
+    [alt_emtsatiriskonto] decimal(18,4) NULL DEFAULT 0,
+    [alt_geneltoplam] decimal(18,4) NULL DEFAULT 0,
+    [alt_iskontolu] decimal(18,4) NULL DEFAULT 0,
+    [alt_isktutar] decimal(18,4) NULL DEFAULT 0,
+    [alt_iskyuzde] decimal(18,4) NULL DEFAULT 0,
+    [alt_kdv] decimal(18,4) NULL DEFAULT 0,
+    [chad] nvarchar(150) NULL,
+    [chguncelbky] decimal(18,4) NULL DEFAULT 0,
+    [chkod] nvarchar(100) NULL,
+    [ent_ack] nvarchar(250) NULL,
+    [ent_sahip] nvarchar(100) NULL,
+    [ent_trh] datetime NULL,
+    [fiilitarih] datetime NULL,
+    [ftr_crt] datetime NULL,
+    [ftr_ent1] nvarchar(100) NULL,
+    [ftr_ent2] nvarchar(100) NULL,
+    [ftr_ids] nvarchar(100) NULL,
+    [ftr_no] nvarchar(100) NULL,
+    [ftr_ozelkod] nvarchar(100) NULL,
+    [ftr_sahip] nvarchar(100) NULL,
+    [ftr_tarih] datetime NULL,
+    [ftr_tur] nvarchar(100) NULL,
+    [ftr_vade] datetime NULL,
+    [ftr_yazi] nvarchar(100) NULL,
+    [ftrbaslik] nvarchar(250) NULL,
+    [ftrdonem] nvarchar(100) NULL,
+    [il] nvarchar(100) NULL,
+    [ilce] nvarchar(100) NULL,
+    [kalantutar] decimal(18,4) NULL DEFAULT 0,
+    [odenentutar] decimal(18,4) NULL DEFAULT 0,
+    [plaka] nvarchar(100) NULL,
+    [sbid] int NULL DEFAULT 0,
+    [tckimlik] nvarchar(100) NULL,
+    [vd] nvarchar(100) NULL,
+    [vn] nvarchar(100) NULL
 );
 
 GO

@@ -10,9 +10,9 @@ Imports System.Threading
 ''' hands it (frm_login.sifrebasarili). Tests begin behind the login's licence check.
 ''' Message boxes and the password prompt (Dialog1) are answered by a watcher thread.
 ''' </summary>
-Public Module Ortam
+Friend Module Ortam
     Public Const Sunucu As String = "127.0.0.1"
-    Public Const Vt As String = "ixvoza_test"
+    Public ReadOnly Vt As String = If(Environment.GetEnvironmentVariable("IXVOZA_TEST_DB"), "ixvoza_test")
     Public Const YetkiSifresi As String = "1234"
     ''' <summary>The answer given to the next Yes/No message boxes.</summary>
     Public Cevap As DialogResult = DialogResult.Yes
@@ -87,7 +87,8 @@ Public Module Ortam
             CType(f, Dialog1).OK_Button.PerformClick()
             Exit Sub
         End If
-        Mesajlar.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+        Dim metin = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Mesajlar.Add(f.Text & ": " & If(metin Is Nothing, "", CStr(metin.GetValue(f))))
         Dim dugmeler = f.Controls.OfType(Of Button)().ToList()
         Dim d = If(dugmeler.FirstOrDefault(Function(b) b.DialogResult = Cevap), dugmeler.FirstOrDefault())
         If d IsNot Nothing Then d.PerformClick()

@@ -11,7 +11,6 @@ Public Class StokTestleri
         fr.txtdepartman.Text = "1" : fr.txtkdv.Text = "20" : fr.txtsatis1.Text = "150,50" : fr.cmbbirim.Text = "Adet"
         fr.txtbarkod.Text = "8690001"
         fr.btnkaydet.PerformClick()
-        IO.File.WriteAllText("/tmp/testlog.txt", String.Join(" | ", Mesajlar) & " / " & F.MDI1.tlmesaj.Text)
         Assert.Equal("Motor Yağı 1L", Deger("SELECT stk_ad FROM tbl_emtstk WHERE stk_kod=@p0", "E001"))
         Assert.Equal(150.5, CDbl(Deger("SELECT satisfiyat1 FROM tbl_emtstk WHERE stk_kod=@p0", "E001")))
     End Sub

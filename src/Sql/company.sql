@@ -624,7 +624,7 @@ CREATE TABLE [tbl_chmst] (
     [chlimit] decimal(18,4) NULL DEFAULT 0,
     [chresim] nvarchar(250) NULL,
     [chthssms] int NULL DEFAULT 0,
-    [chvossms] int NULL DEFAULT 0,
+    [chvossms] bit NULL DEFAULT 0,
     [fat_adres] nvarchar(250) NULL,
     [fat_baslik] nvarchar(250) NULL,
     [fat_il] nvarchar(100) NULL,

@@ -746,6 +746,12 @@ CREATE TABLE [tbl_emtbrm] (
     [ebirim] nvarchar(100) NULL
 );
 
+INSERT INTO [tbl_emtbrm] ([ebirim]) VALUES (N'Adet');
+INSERT INTO [tbl_emtbrm] ([ebirim]) VALUES (N'Kg');
+INSERT INTO [tbl_emtbrm] ([ebirim]) VALUES (N'Litre');
+INSERT INTO [tbl_emtbrm] ([ebirim]) VALUES (N'Paket');
+INSERT INTO [tbl_emtbrm] ([ebirim]) VALUES (N'Koli');
+
 CREATE TABLE [tbl_emtdptrn] (
     [alndpo] nvarchar(100) NULL,
     [belgeid] nvarchar(100) NULL,

@@ -6,8 +6,8 @@ Imports System.Data.SqlClient
 ''' conS, like the edit_ and push_ routines. A code argument of "*" means every code. The routines
 ''' that delete ledger rows (ch, prs, bnk, gg and the "islem" stock deletes) read the codes of the
 ''' rows first and push those cards afterwards, so the card balances read as before the posting.
-''' The plain stock deletes (delete_emthrk_karsikod, delete_akrhrk_karsikod with False) leave the
-''' push to their callers, which all push the stock cards they loaded.
+''' The plain fuel delete (delete_akrhrk_karsikod with False) leaves the push to its callers,
+''' which all push the stock cards they loaded.
 ''' </summary>
 Module Moddelete
     Private cmdDL As SqlCommand
@@ -185,7 +185,7 @@ Module Moddelete
         hareketsil("tbl_akrhrk", "stk_kod", "karsikod", karsikod_, stk_kod_, "", "AKR")
     End Sub
     Public Sub delete_emthrk_karsikod(ByVal karsikod_ As String)
-        hareketsil("tbl_emthrk", "stk_kod", "karsikod", karsikod_, "*", "", "")
+        hareketsil("tbl_emthrk", "stk_kod", "karsikod", karsikod_, "*", "", "EMT")
     End Sub
     Public Sub delete_emthrk_BelgeID(ByVal belgeid_ As String, ByVal stk_kod_ As String)
         hareketsil("tbl_emthrk", "stk_kod", "belgeid", belgeid_, stk_kod_, "", "EMT")

@@ -400,7 +400,7 @@ Public Class frm_stokhardok
 
                 delete_akrhrk_blgid(lv1.SelectedItems(0).SubItems(16).Text, lblkod.Text)
                 Application.DoEvents()
-                delete_akrhrk_karsikod(lv1.SelectedItems(0).SubItems(15).Text, True)
+                delete_akrhrk_karsikod(lv1.SelectedItems(0).SubItems(16).Text, True)
 
                 'listeyukle Bu Form İçin !
                 listeyukle()

@@ -84,14 +84,13 @@ Public Class frm_stokhrkfis
     ''' A slip holds one stock type only, so changing the type empties the lines.
     ''' </summary>
     Private Sub cmbstoktur_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbstoktur.SelectedIndexChanged
-        If Not cmbstoktur.Focused Then Exit Sub
         lv1.Items.Clear()
         listehesapla()
         stoklistesi()
         cmbdepo.Enabled = (cmbstoktur.SelectedIndex = 1)
     End Sub
     Private Sub cmbkarsitur_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbkarsitur.SelectedIndexChanged
-        If cmbkarsitur.Focused Then kartlistesi()
+        kartlistesi()
     End Sub
     Private Sub cmbkarsikart_LostFocus(sender As Object, e As EventArgs) Handles cmbkarsikart.LostFocus
         If cmbkarsikart.Text = "" Then Exit Sub

@@ -375,14 +375,28 @@ Public Class StokTestleri
         y.btnkaydet.PerformClick()
         Dim no = CStr(Deger("SELECT sayimno FROM tbl_emtsymmst WHERE aciklama=@p0", "STK Buji sayımı"))
         Assert.Equal(10.0, Sayi("SELECT vmiktar FROM tbl_emtsymdet WHERE sayimno=@p0 AND kod=@p1", no, "STK-E060"))
-        ' Open the count from the list and count the group: 7 found.
+        ' The count sheet prints through frm_report2.
         Dim r = Satir(l.lv1, 2, "STK Buji sayımı")
         r.Selected = True
+        l.cmmsaysablon.PerformClick()
+        Assert.Equal("emt_sayimsablon1", F.frm_report2.C1R.ReportName)
+        Assert.Equal("sayimno ='" & no & "'", F.frm_report2.C1R.DataSource.Filter)
+        F.frm_report2.Close()
+        ' Open the count from the list and count its group.
         l.btndetay.PerformClick()
         y.lvgrp.Items(0).Selected = True
         y.btnyeni.PerformClick()
         Dim d = F.frm_emtsayimdevam
         Assert.Equal("STK-E060", d.lblstokkod.Text)
+        ' Counting by barcode writes the line at once.
+        d.btnbarkoku.PerformClick()
+        d.txtbabarkod.Text = "8690060" : d.txtbabul.PerformClick()
+        Assert.Equal("STK Buji", d.lblba_stokad.Text)
+        d.txtbasimdi.Text = "8" : Birak(d.txtbasimdi)
+        d.btn_bakaydet.PerformClick()
+        Assert.Equal(2.0, Sayi("SELECT fark FROM tbl_emtsymdet WHERE sayimno=@p0 AND kod=@p1", no, "STK-E060"))
+        d.btnba_gizle.PerformClick()
+        ' Counting in the list: 7 found.
         d.txtsayilan.Text = "7" : Birak(d.txtsayilan)
         d.btnekle.PerformClick()
         d.btnkaydet.PerformClick()

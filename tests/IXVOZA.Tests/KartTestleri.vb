@@ -1,0 +1,239 @@
+''' <summary>
+''' Card systems (VPRO points, VOS credit cards), management analyses and their report menus.
+''' Codes and names start with KRT. The cards, accounts and stocks these jobs need are made once
+''' by the program's own module routines (Hazir), since their forms belong to other areas.
+''' </summary>
+Public Class KartTestleri
+    Private Shared hazirlandi As Boolean
+    Const Benzin As String = "KRT Benzin"
+    Const Gider As String = "KRT Promosyon Gideri"
+    Const Cari As String = "KRT Nakliyat"
+    Const Plaka As String = "34KRT01"
+    Const Pompaci As String = "KRT Pompacı"
+    Const VprKart As String = "1111222233334444"   ' sub 2222, stored 111133334444
+    Const VosKart As String = "1234555512345678"   ' sub 5555, stored 123412345678
+
+    Public Sub New()
+        Hazirla()
+        Mesajlar.Clear()
+        Cevap = DialogResult.Yes
+        If hazirlandi Then Exit Sub
+        F.MDI1.Labelcon.Text = Baglanti
+        ' the master database PETGEN, opened as the login opens it
+        If Not bag_start Then baglantiSTART(Application.StartupPath & "\Zeta")
+        save_ggkart("Gider", "KRTG1", Gider, "-", "-", "-", "0", "0", "0", "0", "-", 0, 0, 0, 0, 2, 0, "-")
+        save_akarstok("KRT", "KRTB1", Benzin, "-", "0,75", "20", "40", "40", "40", "10000", "0", "-", "-", "-", "0", 0, 0, 0, 0, 1, "-")
+        save_chmst("KRT", "-", "KRTC1", "-", Cari, "-", "-", "30", "30", "0", "0", "10000", "10000", "-", "0", "0", "0",
+                   "Gün", "30", 0, 1, 0, 0, 0, 1, 1, "-", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-")
+        save_prsmst("KRT", "KRTP1", "-", Pompaci, "-", "-", "-", "-", "-", "-", "-", "-", "-", "-", "1", "0", "-", "-",
+                    Date.Today.ToShortDateString, Date.Today.ToShortDateString, "Aktif", 0, 1, 0, 0, 0, 1, "-", "0")
+        save_PCHmst("KRTM1", "KRT", "KRTM1", "KRT Müşteri", "34KRT02", "-", "-", "0", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-",
+                    "01.01.1980", "-", "-", 1, "Standart", "Aktif", "111133334444", "111133334444", 0, "-")
+        hazirlandi = True
+    End Sub
+
+    Private Shared Function Rapor3() As C1.Win.C1Report.C1Report
+        Return F.frm_report3.C1R
+    End Function
+
+    Private Shared Function Liste(lv As ListView) As String
+        Return String.Join("|", lv.Items.Cast(Of ListViewItem).Select(Function(i) String.Join(";", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))))
+    End Function
+
+    ''' <summary>A VPRO campaign for sub 2222 on KRT Benzin, 2 % on cash, slips printed.</summary>
+    Private Sub KampanyaTanimla(ad As String, min As String, max As String, alt As String)
+        F.MDI1.cmksis_tankampliste.PerformClick()
+        F.frm_kampanLst.tl_yeni.PerformClick()
+        Dim k = F.frm_kampanyeni
+        k.txtad.Text = ad : k.cmbtip.SelectedIndex = 0 : k.cmbgider.Text = Gider
+        k.txtsub.Text = alt : k.txtmin.Text = min : k.txtmax.Text = max : k.cmbbelyazdir.SelectedIndex = 1
+        k.cmbstok.Text = Benzin : k.txtnakit.Text = "2"
+        k.btnekle.PerformClick()
+        k.btnkaydet.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub VproKampanyasiTanimlanirListelenirHataliTanimReddedilir()
+        KampanyaTanimla("KRT Kampanya", "10", "1000", "2222")
+        Assert.Equal("E", Deger("SELECT belgeyazdirim FROM tbl_prmmst WHERE prom_ad=@p0", "KRT Kampanya"))
+        Assert.Equal(2.0, CDbl(Deger("SELECT d.nakityzd FROM tbl_prmdet d JOIN tbl_prmmst m ON m.prm_no=d.prm_no WHERE m.prom_ad=@p0 AND d.stk_kod='KRTB1'", "KRT Kampanya")))
+        Assert.Contains("KRT Kampanya", Liste(F.frm_kampanLst.lv1))
+        ' minimum above maximum, and a sub code shorter than 4 digits, are refused
+        KampanyaTanimla("KRT Ters", "1000", "10", "3333")
+        KampanyaTanimla("KRT Kısa", "10", "1000", "33")
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Max ve Min"))
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Geçersiz Sub"))
+        Assert.Equal(0L, CLng(Deger("SELECT COUNT(*) FROM tbl_prmmst WHERE prom_ad IN ('KRT Ters','KRT Kısa')")))
+        F.frm_kampanyeni.Close()
+    End Sub
+
+    Private Sub VproKampanyaVarsa()
+        If CLng(Deger("SELECT COUNT(*) FROM tbl_prmmst WHERE kartsub='2222'")) = 0 Then KampanyaTanimla("KRT Kampanya", "10", "1000", "2222")
+        F.frm_kampanyeni.Close()
+    End Sub
+
+    <Fact>
+    Public Sub VproPuanKazanmaKaydedilirFisiBasilirHavuzdaGorunur()
+        VproKampanyaVarsa()
+        F.MDI1.cmksis_yenvprois.PerformClick()
+        Dim v = F.frm_vproislem
+        v.txtkartno.Text = VprKart
+        v.kartsorgula()
+        Assert.Equal("KRTM1", v.lblPCHKOD.Text)
+        v.btnyenipuan.PerformClick()
+        v.Comboodeme.Text = "Nakit" : v.Combostok.Text = Benzin : v.stokbilgioku()
+        ' an amount above the campaign's maximum is refused
+        v.txttutar.Text = "5000"
+        v.btnkaydet1.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("İzin Verilenden Yüksek"))
+        v.btnkaydet1.Enabled = True
+        v.txttutar.Text = "500"
+        v.btnkaydet1.PerformClick()
+        Dim belge = CStr(Deger("SELECT belgeno FROM tbl_pchhrk WHERE pch_kod='KRTM1' AND islemtur='Puan Kazanma'"))
+        Assert.Equal(10.0, CDbl(Deger("SELECT alacak FROM tbl_pchhrk WHERE belgeno=@p0", belge)))
+        Assert.Equal("fis_vpropuan", F.frm_report2.C1R.ReportName)
+        Assert.Contains(belge, F.frm_report2.C1R.DataSource.Filter)
+        F.MDI1.cmksis_vprohavu.PerformClick()
+        Assert.Contains(belge, Liste(F.frm_vprohavuz.lv1))
+        F.frm_vprohavuz.Close()
+    End Sub
+
+    <Fact>
+    Public Sub VosTerminaliTanimlanirEksikBilgiReddedilir()
+        VosTerminalVarsa()
+        Assert.Equal("Merkez", Deger("SELECT trmtip FROM tbl_vosterm WHERE trmad='KRT Merkez'"))
+        Assert.Contains("KRT Merkez", Liste(F.frm_tanvosterm.lv1))
+        Dim t = F.frm_tanvosterm
+        t.btnyeni.PerformClick()
+        t.txtad.Text = "KRT Eksik" : t.txtsub.Text = "6666"
+        t.btnkaydet.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Bilgileri Tam Doldurunuz"))
+        Assert.Equal(0L, CLng(Deger("SELECT COUNT(*) FROM tbl_vosterm WHERE trmad='KRT Eksik'")))
+        t.Close()
+    End Sub
+
+    Private Sub VosTerminalVarsa()
+        F.MDI1.cmksis_tanvosterm.PerformClick()
+        If CLng(Deger("SELECT COUNT(*) FROM tbl_vosterm WHERE trmad='KRT Merkez'")) > 0 Then Exit Sub
+        Dim t = F.frm_tanvosterm
+        t.btnyeni.PerformClick()
+        t.txtad.Text = "KRT Merkez" : t.txtsub.Text = "5555" : t.cmbtur.Text = "Merkez"
+        t.txtserver.Text = Sunucu : t.txtvt.Text = Vt : t.txtkul.Text = "sa" : t.txtsifre.Text = "sa"
+        t.btnkaydet.PerformClick()
+    End Sub
+
+    ' This company in the master database PETGEN, as frm_tanfirma records it.
+    Private Sub FirmaVarsa()
+        Dim t = F.frm_tanfirma
+        t.Show()
+        t.listeyukle()
+        If Liste(t.lv1).Contains("KRT Firma") Then t.Close() : Exit Sub
+        t.btnyeni.PerformClick()
+        t.txtad.Text = "KRT Firma" : t.txtserver.Text = Sunucu : t.txtvt.Text = Vt
+        t.txtkullanici.Text = "sa" : t.txtsifre.Text = "sa" : t.txtyedklasor.Text = "/tmp/krtyedek"
+        t.btnkaydet.PerformClick()
+        t.Close()
+    End Sub
+
+    Private Sub VosKartVarsa()
+        If CLng(Deger("SELECT COUNT(*) FROM tbl_voskart WHERE kartno='123412345678'")) > 0 Then Exit Sub
+        F.MDI1.cmmvosyenikart.PerformClick()
+        Dim k = F.frm_voskartyeni
+        k.cmbCH.Text = Cari : k.chbilgisial()
+        k.cmbplaka.Text = Plaka : k.plakabilgisial()
+        k.txtkullanici.Text = "KRT Sürücü" : k.txtkartno.Text = "123412345678" : k.txtislemlimit.Text = "1000"
+        k.btnkaydet.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub VosKartiVerilirListelenirEksikBilgiVeBaskaCarininPlakasiReddedilir()
+        VosKartVarsa()
+        Assert.Equal("KRTC1", Deger("SELECT ch_kod FROM tbl_voskart WHERE kartno='123412345678'"))
+        Assert.Equal("KRTC1", Deger("SELECT ch_kod FROM tbl_chplaka WHERE ch_plaka=@p0", Plaka))
+        F.MDI1.cmvos_krtliste.PerformClick()
+        Assert.Contains("123412345678", Liste(F.frm_voskartliste.lv1))
+        F.frm_voskartliste.Close()
+        Dim k = F.frm_voskartyeni
+        F.MDI1.cmmvosyenikart.PerformClick()
+        k.cmbCH.Text = Cari : k.chbilgisial()
+        k.btnkaydet.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Zorunlu Alanları"))
+        ' the plate of KRT Nakliyat can't go on a card of another account
+        save_chmst("KRT", "-", "KRTC2", "-", "KRT Lojistik", "-", "-", "30", "30", "0", "0", "10000", "10000", "-", "0", "0", "0",
+                   "Gün", "30", 0, 1, 0, 0, 0, 1, 1, "-", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-")
+        F.MDI1.cmmvosyenikart.PerformClick()
+        k.cmbCH.Text = "KRT Lojistik" : k.chbilgisial()
+        k.cmbplaka.Text = Plaka : k.plakabilgisial()
+        k.txtkullanici.Text = "KRT Sürücü 2" : k.txtkartno.Text = "123499999999"
+        k.btnkaydet.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Başka Bir Cari"))
+        Assert.Equal(0L, CLng(Deger("SELECT COUNT(*) FROM tbl_voskart WHERE kartno='123499999999'")))
+        k.Close()
+    End Sub
+
+    <Fact>
+    Public Sub VosFisiKaydedilirLimitAsimiReddedilirHavuzdaVardiyayaAktarilir()
+        VosTerminalVarsa()
+        VosKartVarsa()
+        FirmaVarsa()
+        F.MDI1.Labelfirma.Text = "KRT Firma"
+        F.MDI1.cmvos_yeniis.PerformClick()
+        Dim v = F.frm_vosislem
+        Assert.Equal("KRT Firma", v.cmbfirma.Text)
+        v.txtkartno.Text = VosKart
+        v.kartsorgula()
+        Assert.Equal(Cari, v.Labelfirmaad.Text)
+        v.btn_k1_manuel.PerformClick()
+        v.Combopersonel.Text = Pompaci : v.Comboplaka.Text = Plaka
+        v.Combostok.Text = Benzin : v.stokbilgioku()
+        v.txtarackm.Text = "12000"
+        v.txttutar.Text = "1500"
+        v.btnkaydet1.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Tek Seferde"))
+        v.txttutar.Text = "400"
+        v.btnkaydet1.PerformClick()
+        Dim fis = CStr(Deger("SELECT fisno FROM tbl_vosislem WHERE kartno='123412345678' AND durum='Bekleyen'"))
+        Assert.Equal(10.0, CDbl(Deger("SELECT miktar FROM tbl_vosislem WHERE fisno=@p0", fis)))
+        Assert.Equal("fis_vposvrs", v.c1r.ReportName)
+        ' from the menu the pool lists the slip but has no shift to move it into
+        F.MDI1.cmvos_havuz.PerformClick()
+        Dim h = F.frm_voshavuz
+        h.chktum.Checked = True : h.btnyenile2.PerformClick()
+        Assert.Contains(fis, Liste(h.lv1))
+        h.lv1.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(6).Text = fis).Checked = True
+        h.btnsecfisvrd.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Vardiyadan Yönlendirilmemiş"))
+        ' opened for a shift it moves the checked slip into it
+        h.belirle("VRD", "KRTV1", "1")
+        h.lv1.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(6).Text = fis).Checked = True
+        h.btnsecfisvrd.PerformClick()
+        Assert.Equal("Aktarılan -VRD", Deger("SELECT durum FROM tbl_vosislem WHERE fisno=@p0", fis))
+        Assert.Equal(400.0, CDbl(Deger("SELECT tutar FROM tbl_pvrdvrsmst WHERE belgeno=@p0", fis)))
+        v.Close()
+        ' the card's movement list shows the slip and prints the card statement
+        F.MDI1.cmvos_krtliste.PerformClick()
+        Dim l = F.frm_voskartliste
+        l.lv1.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems(7).Text = "123412345678").Selected = True
+        l.cmmhardok.PerformClick()
+        Assert.Contains(fis, Liste(F.frm_voskhardokum.lv1))
+        F.frm_voskhardokum.btnyazdir.PerformClick()
+        Assert.Equal("hrk_voskart", F.frm_report2.C1R.ReportName)
+        Assert.Contains("123412345678", F.frm_report2.C1R.DataSource.Filter)
+        F.frm_voskhardokum.Close()
+        l.Close()
+    End Sub
+
+    <Fact>
+    Public Sub KartliSistemRaporMenuleriRaporuYukler()
+        F.MDI1.cmmrap_vpro_1.PerformClick()
+        Assert.Equal("lst_kampanliste", Rapor3().ReportName)
+        Assert.EndsWith("RPRT1.XML", Rapor3().FileName)
+        Assert.Equal(Baglanti, Rapor3().Sections.Detail.Fields("Subreport").Subreport.DataSource.ConnectionString)
+        F.MDI1.cmm_vprosub2.PerformClick()
+        Assert.Equal("vprosb02", Rapor3().ReportName)
+        Assert.Equal(Baglanti, Rapor3().DataSource.ConnectionString)
+        F.MDI1.cmmrap_vos2.PerformClick()
+        Assert.Equal("vos_islemanaliz1", Rapor3().ReportName)
+        F.frm_report3.Close()
+    End Sub
+End Class

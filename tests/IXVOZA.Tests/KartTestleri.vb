@@ -22,6 +22,7 @@ Public Class KartTestleri
         ' the master database PETGEN, opened as the login opens it
         If Not bag_start Then baglantiSTART(Application.StartupPath & "\Zeta")
         save_ggkart("Gider", "KRTG1", Gider, "-", "-", "-", "0", "0", "0", "0", "-", 0, 0, 0, 0, 2, 0, "-")
+        save_akrgrp(sidolustur(), "KRT", "0,75", "20", "0", F.MDI1.lblstrCN.Text, "1")
         save_akarstok("KRT", "KRTB1", Benzin, "-", "0,75", "20", "40", "40", "40", "10000", "0", "-", "-", "-", "0", 0, 0, 0, 0, 1, "-")
         save_chmst("KRT", "-", "KRTC1", "-", Cari, "-", "-", "30", "30", "0", "0", "10000", "10000", "-", "0", "0", "0",
                    "Gün", "30", 0, 1, 0, 0, 0, 1, 1, "-", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-")
@@ -235,5 +236,92 @@ Public Class KartTestleri
         F.MDI1.cmmrap_vos2.PerformClick()
         Assert.Equal("vos_islemanaliz1", Rapor3().ReportName)
         F.frm_report3.Close()
+    End Sub
+    ' Fuel KRT Benzin: 1000 l bought at 30, 100 l sold at 40 today (a gross profit of 1000).
+    Private Shared hareketVar As Boolean
+    Private Sub AkaryakitHareketleri()
+        If hareketVar Then Exit Sub
+        Dim bugun = Date.Today.ToShortDateString
+        xakarhrk("KRTB1", bugun, "KRTA1", "KRT alış", "1000", "0", "Alış Faturası", "30", "0", "0", "30", "40", "0", "-", "-", "KRTA1", "-", 1, True, conS)
+        xakarhrk("KRTB1", bugun, "KRTS1", "KRT satış", "0", "100", "Vardiya", "40", "0", "0", "30", "40", "0", "-", "-", "KRTS1", "-", 1, True, conS)
+        hareketVar = True
+    End Sub
+
+    <Fact>
+    Public Sub DonemselSatisAnaliziGrupBazindaListelenirBasilirTersTarihReddedilir()
+        AkaryakitHareketleri()
+        F.MDI1.cmyon_analsatis1.PerformClick()
+        Dim a = F.frm_yon_gunluksatanaliz
+        a.chkak.Checked = True : a.chkem.Checked = True
+        a.btnhazirla.PerformClick()
+        Dim satir = a.lv1.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Akaryakıt")
+        Assert.Equal("100,00", satir.SubItems(2).Text)
+        Assert.Equal("1.000,00", satir.SubItems(7).Text)
+        a.btnyazdir.PerformClick()
+        Assert.Equal("gnl_akremtcikislar", Rapor3().ReportName)
+        Assert.True(CLng(Deger("SELECT COUNT(*) FROM rpr_gunluksatisanl")) > 0)
+        a.dt1.Value = a.dt2.Value.AddDays(1)
+        a.btnhazirla.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Başlangıç ve Bitiş"))
+        a.Close()
+        F.frm_report3.Close()
+    End Sub
+
+    <Fact>
+    Public Sub GenelKarlilikRaporuBrutKariGosterirVeBasilir()
+        AkaryakitHareketleri()
+        F.MDI1.cmyon_genelkar1.PerformClick()
+        Dim g = F.frm_yongenkar
+        g.chkak.Checked = True
+        g.btnhazirla.PerformClick()
+        Assert.Contains("Brüt Kar;1.000,00", Liste(g.lvson))
+        g.btnyazdir.PerformClick()
+        Assert.Equal("gnl_gnlkranlz", Rapor3().ReportName)
+        Assert.Equal(Baglanti, Rapor3().Sections(6).Fields("Subreport").Subreport.DataSource.ConnectionString)
+        g.Close()
+        F.frm_report3.Close()
+    End Sub
+
+    <Fact>
+    Public Sub NetIsletmeSermayesiHesaplanirVeBasilir()
+        AkaryakitHareketleri()
+        F.MDI1.cmyon_netislanl.PerformClick()
+        Dim n = F.frm_netisletme
+        Assert.Contains("KRT;900;0,00;36.000,00;A", Liste(n.lvstok))
+        n.btnyazdir.PerformClick()
+        Assert.Equal("gnl_netislmst1", Rapor3().ReportName)
+        Assert.Equal(Baglanti, Rapor3().Sections(5).Fields("Subreport9").Subreport.DataSource.ConnectionString)
+        n.Close()
+        F.frm_report3.Close()
+    End Sub
+
+    <Fact>
+    Public Sub IsletmeSermayeTakibiStokDegeriniVerirExceleAktarilir()
+        AkaryakitHareketleri()
+        F.MDI1.cmyon_islsermat.PerformClick()
+        Dim t = F.frm_yonnistakip
+        t.btnhazirla.PerformClick()
+        Assert.Contains("Akr.Stok Değeri;27.000,00", Liste(t.lv1))
+        t.btnyazdir.PerformClick()
+        Bekle(800)
+        Assert.Contains("Akr.Stok Değeri", IO.File.ReadAllText(ComStandIn.Workbook.SonDosya))
+        t.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DonemselFirmaIslemAnaliziVeAylikKarlilikHazirlanir()
+        AkaryakitHareketleri()
+        F.MDI1.cmyon_dnfiranal1.PerformClick()
+        Dim a = F.frm_yonianal
+        a.btnhazirla.PerformClick()
+        Assert.Contains("KRT Benzin", Liste(a.lv1))
+        a.btnexcell.PerformClick()
+        a.Close()
+        F.MDI1.cmyon_aykarlik.PerformClick()
+        Dim k = F.frm_yonkaranal2
+        k.btnhazirla.PerformClick()
+        Assert.Contains("KRT Benzin", Liste(k.lvak))
+        k.btnexcell.PerformClick()
+        k.Close()
     End Sub
 End Class

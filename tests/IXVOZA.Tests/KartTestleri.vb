@@ -30,7 +30,29 @@ Public Class KartTestleri
                     Date.Today.ToShortDateString, Date.Today.ToShortDateString, "Aktif", 0, 1, 0, 0, 0, 1, "-", "0")
         save_PCHmst("KRTM1", "KRT", "KRTM1", "KRT Müşteri", "34KRT02", "-", "-", "0", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-",
                     "01.01.1980", "-", "-", 1, "Standart", "Aktif", "111133334444", "111133334444", 0, "-")
+        Dim izleyici As New Threading.Thread(AddressOf InputBoxYanitla) With {.IsBackground = True}
+        izleyici.Start()
         hazirlandi = True
+    End Sub
+
+    ' The answer typed into the next InputBox (a plain Form with a TextBox and an OK button).
+    Private Shared Girdi As String = ""
+    Private Shared Sub InputBoxYanitla()
+        Do
+            Threading.Thread.Sleep(100)
+            Try
+                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    If f.GetType() Is GetType(Form) AndAlso f.Controls.OfType(Of TextBox).Any() Then
+                        f.BeginInvoke(New Action(Sub()
+                                                     If Not f.Visible Then Exit Sub
+                                                     f.Controls.OfType(Of TextBox).First().Text = Girdi
+                                                     f.Controls.OfType(Of Button).First(Function(b) b.DialogResult = DialogResult.OK).PerformClick()
+                                                 End Sub))
+                    End If
+                Next
+            Catch
+            End Try
+        Loop
     End Sub
 
     Private Shared Function Rapor3() As C1.Win.C1Report.C1Report
@@ -73,30 +95,66 @@ Public Class KartTestleri
         F.frm_kampanyeni.Close()
     End Sub
 
-    <Fact>
-    Public Sub VproPuanKazanmaKaydedilirFisiBasilirHavuzdaGorunur()
+    ' Earns points on the VPRO card through frm_vproislem: 500 paid in cash for KRT Benzin.
+    Private Function PuanKazan(tutar As String) As frm_vproislem
         VproKampanyaVarsa()
         F.MDI1.cmksis_yenvprois.PerformClick()
         Dim v = F.frm_vproislem
         v.txtkartno.Text = VprKart
         v.kartsorgula()
-        Assert.Equal("KRTM1", v.lblPCHKOD.Text)
         v.btnyenipuan.PerformClick()
         v.Comboodeme.Text = "Nakit" : v.Combostok.Text = Benzin : v.stokbilgioku()
-        ' an amount above the campaign's maximum is refused
-        v.txttutar.Text = "5000"
+        v.txttutar.Text = tutar
         v.btnkaydet1.PerformClick()
+        Return v
+    End Function
+
+    <Fact>
+    Public Sub VproPuanKazanmaKaydedilirFisiBasilirHavuzdaGorunur()
+        ' an amount above the campaign's maximum is refused
+        Dim v = PuanKazan("5000")
+        Assert.Equal("KRTM1", v.lblPCHKOD.Text)
         Assert.Contains(Mesajlar, Function(m) m.Contains("İzin Verilenden Yüksek"))
         v.btnkaydet1.Enabled = True
         v.txttutar.Text = "500"
         v.btnkaydet1.PerformClick()
-        Dim belge = CStr(Deger("SELECT belgeno FROM tbl_pchhrk WHERE pch_kod='KRTM1' AND islemtur='Puan Kazanma'"))
+        Dim belge = CStr(Deger("SELECT belgeno FROM tbl_pchhrk WHERE pch_kod='KRTM1' AND islemtur='Puan Kazanma' AND tutar=500"))
         Assert.Equal(10.0, CDbl(Deger("SELECT alacak FROM tbl_pchhrk WHERE belgeno=@p0", belge)))
         Assert.Equal("fis_vpropuan", F.frm_report2.C1R.ReportName)
         Assert.Contains(belge, F.frm_report2.C1R.DataSource.Filter)
+        ' the form's own list of the latest transactions
+        v.btnislemliste.PerformClick()
+        Assert.Contains(belge, Liste(v.lv1))
         F.MDI1.cmksis_vprohavu.PerformClick()
         Assert.Contains(belge, Liste(F.frm_vprohavuz.lv1))
         F.frm_vprohavuz.Close()
+        v.Close()
+    End Sub
+
+    <Fact>
+    Public Sub VproPuanKullanilirUrunCikarFisiBasilirFazlaPuanReddedilir()
+        save_emtistok("KRT", "KRTE1", "KRT Çikolata", "-", "20", "0", "1", "-", "-", 1, 0, 0, 0, 0, 0, 0, 0, "Adet", "869KRT1", "25", "25", "5", "1", "-")
+        PuanKazan("500").Close()
+        push_vproPCH("KRTM1", "*")   ' the balance as frm_pchliste recalculates it
+        Dim bakiye = CDbl(Deger("SELECT pcpubakiye FROM tbl_pchmst WHERE pch_kod='KRTM1'"))
+        F.MDI1.cmksis_yenvprois.PerformClick()
+        Dim v = F.frm_vproislem
+        v.txtkartno.Text = VprKart
+        v.kartsorgula()
+        v.btnpukullan.PerformClick()
+        v.lvk1.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "KRT Çikolata").Selected = True
+        Girdi = CStr(bakiye + 1)
+        v.btnekle.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Yeterli Puan Yok"))
+        Girdi = "10"
+        v.btnekle.PerformClick()
+        v.btnkaydet_5.PerformClick()
+        Dim belge = CStr(Deger("SELECT belgeno FROM tbl_pchhrk WHERE pch_kod='KRTM1' AND islemtur='Puan Kullanma'"))
+        Assert.Equal(10.0, CDbl(Deger("SELECT borc FROM tbl_pchhrk WHERE belgeno=@p0", belge)))
+        Assert.Equal(2.0, CDbl(Deger("SELECT SUM(cikan) FROM tbl_emthrk WHERE stk_kod='KRTE1'")))
+        Assert.Equal("fis_vpropuankln", F.frm_report2.C1R.ReportName)
+        Assert.Contains(belge, F.frm_report2.C1R.DataSource.Filter)
+        v.Close()
     End Sub
 
     <Fact>

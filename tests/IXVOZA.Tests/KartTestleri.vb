@@ -96,11 +96,11 @@ Public Class KartTestleri
     End Sub
 
     ' Earns points on the VPRO card through frm_vproislem: 500 paid in cash for KRT Benzin.
-    Private Function PuanKazan(tutar As String) As frm_vproislem
+    Private Function PuanKazan(tutar As String, Optional kart As String = VprKart) As frm_vproislem
         VproKampanyaVarsa()
         F.MDI1.cmksis_yenvprois.PerformClick()
         Dim v = F.frm_vproislem
-        v.txtkartno.Text = VprKart
+        v.txtkartno.Text = kart
         v.kartsorgula()
         v.btnyenipuan.PerformClick()
         v.Comboodeme.Text = "Nakit" : v.Combostok.Text = Benzin : v.stokbilgioku()
@@ -132,6 +132,22 @@ Public Class KartTestleri
     End Sub
 
     <Fact>
+    Public Sub VproKartiGundeDorttenFazlaKazanimdaIptalOlur()
+        save_PCHmst("KRTM2", "KRT", "KRTM2", "KRT Müşteri 2", "34KRT03", "-", "-", "0", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-",
+                    "01.01.1980", "-", "-", 1, "Standart", "Aktif", "111155556666", "111155556666", 0, "-")
+        For i = 1 To 4
+            PuanKazan("100", "1111222255556666").Close()
+        Next
+        Assert.Equal(4L, CLng(Deger("SELECT COUNT(*) FROM tbl_pchhrk WHERE pch_kod='KRTM2'")))
+        ' the fifth reading of the day cancels the card, and a cancelled card earns nothing more
+        PuanKazan("100", "1111222255556666").Close()
+        Assert.Equal("İptal", Deger("SELECT kartdurum FROM tbl_pchmst WHERE pch_kod='KRTM2'"))
+        PuanKazan("100", "1111222255556666").Close()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Sadece Aktif Kartlar"))
+        Assert.Equal(5L, CLng(Deger("SELECT COUNT(*) FROM tbl_pchhrk WHERE pch_kod='KRTM2'")))
+    End Sub
+
+    <Fact>
     Public Sub VproPuanKullanilirUrunCikarFisiBasilirFazlaPuanReddedilir()
         save_emtistok("KRT", "KRTE1", "KRT Çikolata", "-", "20", "0", "1", "-", "-", 1, 0, 0, 0, 0, 0, 0, 0, "Adet", "869KRT1", "25", "25", "5", "1", "-")
         PuanKazan("500").Close()
@@ -150,7 +166,7 @@ Public Class KartTestleri
         v.btnekle.PerformClick()
         v.btnkaydet_5.PerformClick()
         Dim belge = CStr(Deger("SELECT belgeno FROM tbl_pchhrk WHERE pch_kod='KRTM1' AND islemtur='Puan Kullanma'"))
-        Assert.Equal(10.0, CDbl(Deger("SELECT borc FROM tbl_pchhrk WHERE belgeno=@p0", belge)))
+        Assert.Equal(10.0, CDbl(Deger("SELECT borc FROM tbl_pchhrk WHERE belgeno=@p0 AND islemtur='Puan Kullanma'", belge)))
         Assert.Equal(2.0, CDbl(Deger("SELECT SUM(cikan) FROM tbl_emthrk WHERE stk_kod='KRTE1'")))
         Assert.Equal("fis_vpropuankln", F.frm_report2.C1R.ReportName)
         Assert.Contains(belge, F.frm_report2.C1R.DataSource.Filter)

@@ -55,6 +55,16 @@ Public Class KartTestleri
         Loop
     End Sub
 
+    ' A mouse click on a control whose Click event the form handles.
+    Private Shared Sub Tikla(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub Sec(lv As ListView, metin As String)
+        lv.SelectedItems.Clear()
+        lv.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Any(Function(x) x.Text = metin)).Selected = True
+    End Sub
+
     Private Shared Function Rapor3() As C1.Win.C1Report.C1Report
         Return F.frm_report3.C1R
     End Function
@@ -88,6 +98,26 @@ Public Class KartTestleri
         Assert.Contains(Mesajlar, Function(m) m.Contains("Geçersiz Sub"))
         Assert.Equal(0L, CLng(Deger("SELECT COUNT(*) FROM tbl_prmmst WHERE prom_ad IN ('KRT Ters','KRT Kısa')")))
         F.frm_kampanyeni.Close()
+    End Sub
+
+    <Fact>
+    Public Sub VproKampanyasiDuzeltilirVeSilinir()
+        KampanyaTanimla("KRT Yaz", "10", "500", "7777")
+        Dim no = CStr(Deger("SELECT prm_no FROM tbl_prmmst WHERE prom_ad='KRT Yaz'"))
+        Dim l = F.frm_kampanLst
+        Sec(l.lv1, no)
+        l.cmmduzelt.PerformClick()
+        F.frm_kampanyeni.txtad.Text = "KRT Yaz Sonu"
+        F.frm_kampanyeni.btnkaydet.PerformClick()
+        Assert.Equal("KRT Yaz Sonu", Deger("SELECT prom_ad FROM tbl_prmmst WHERE prm_no=@p0", no))
+        Assert.Equal(1L, CLng(Deger("SELECT COUNT(*) FROM tbl_prmdet WHERE prm_no=@p0", no)))
+        Sec(l.lv1, no)
+        l.cmmsil.PerformClick()
+        Assert.Equal(0L, CLng(Deger("SELECT COUNT(*) FROM tbl_prmmst WHERE prm_no=@p0", no)))
+        Assert.Equal(0L, CLng(Deger("SELECT COUNT(*) FROM tbl_prmdet WHERE prm_no=@p0", no)))
+        Assert.DoesNotContain(no, Liste(l.lv1))
+        F.frm_kampanyeni.Close()
+        l.Close()
     End Sub
 
     Private Sub VproKampanyaVarsa()
@@ -184,6 +214,20 @@ Public Class KartTestleri
         t.btnkaydet.PerformClick()
         Assert.Contains(Mesajlar, Function(m) m.Contains("Bilgileri Tam Doldurunuz"))
         Assert.Equal(0L, CLng(Deger("SELECT COUNT(*) FROM tbl_vosterm WHERE trmad='KRT Eksik'")))
+        t.btnvazgec.PerformClick()
+        ' a terminal picked from the list is corrected, then deleted
+        t.btnyeni.PerformClick()
+        t.txtad.Text = "KRT Uç" : t.txtsub.Text = "6666" : t.cmbtur.Text = "Terminal"
+        t.txtserver.Text = Sunucu : t.txtvt.Text = Vt : t.txtkul.Text = "sa" : t.txtsifre.Text = "sa"
+        t.btnkaydet.PerformClick()
+        Sec(t.lv1, "KRT Uç") : Tikla(t.lv1)
+        t.cmmduzelt.PerformClick()
+        t.txtsub.Text = "6667"
+        t.btnkaydet.PerformClick()
+        Assert.Equal("6667", Deger("SELECT trmsub FROM tbl_vosterm WHERE trmad='KRT Uç'"))
+        Sec(t.lv1, "KRT Uç") : Tikla(t.lv1)
+        t.cmmsil.PerformClick()
+        Assert.Equal(0L, CLng(Deger("SELECT COUNT(*) FROM tbl_vosterm WHERE trmad='KRT Uç'")))
         t.Close()
     End Sub
 
@@ -244,6 +288,26 @@ Public Class KartTestleri
         Assert.Contains(Mesajlar, Function(m) m.Contains("Başka Bir Cari"))
         Assert.Equal(0L, CLng(Deger("SELECT COUNT(*) FROM tbl_voskart WHERE kartno='123499999999'")))
         k.Close()
+        ' a second card of KRT Nakliyat: its details are corrected, and without movements it is deleted
+        F.MDI1.cmmvosyenikart.PerformClick()
+        k = F.frm_voskartyeni
+        k.cmbCH.Text = Cari : k.chbilgisial()
+        k.cmbplaka.Text = Plaka : k.plakabilgisial()
+        k.txtkartno.Text = "123488887777" : k.txtislemlimit.Text = "500"
+        k.btnkaydet.PerformClick()
+        F.MDI1.cmvos_krtliste.PerformClick()
+        Sec(F.frm_voskartliste.lv1, "123488887777")
+        F.frm_voskartliste.btnkadetay.PerformClick()
+        k = F.frm_voskartyeni
+        k.cmm_duzelt.PerformClick()
+        k.txtislemlimit.Text = "2000"
+        k.btnkaydet.PerformClick()
+        Assert.Equal(2000.0, CDbl(Deger("SELECT kartlimit FROM tbl_voskart WHERE kartno='123488887777'")))
+        Sec(F.frm_voskartliste.lv1, "123488887777")
+        F.frm_voskartliste.btnkadetay.PerformClick()
+        F.frm_voskartyeni.cmm_sil.PerformClick()
+        Assert.Equal(0L, CLng(Deger("SELECT COUNT(*) FROM tbl_voskart WHERE kartno='123488887777'")))
+        F.frm_voskartliste.Close()
     End Sub
 
     <Fact>
@@ -295,6 +359,12 @@ Public Class KartTestleri
         Assert.Equal("hrk_voskart", F.frm_report2.C1R.ReportName)
         Assert.Contains("123412345678", F.frm_report2.C1R.DataSource.Filter)
         F.frm_voskhardokum.Close()
+        ' a card with movements is not deleted
+        l.btnkadetay.PerformClick()
+        F.frm_voskartyeni.cmm_sil.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Hareket mevcut"))
+        Assert.Equal(1L, CLng(Deger("SELECT COUNT(*) FROM tbl_voskart WHERE kartno='123412345678'")))
+        F.frm_voskartyeni.Close()
         l.Close()
     End Sub
 

@@ -331,7 +331,7 @@ Public Class KartTestleri
         Assert.Contains(Mesajlar, Function(m) m.Contains("Tek Seferde"))
         v.txttutar.Text = "400"
         v.btnkaydet1.PerformClick()
-        Dim fis = CStr(Deger("SELECT fisno FROM tbl_vosislem WHERE kartno='123412345678' AND durum='Bekleyen'"))
+        Dim fis = CStr(Deger("SELECT fisno FROM tbl_vosislem WHERE kartno='123412345678' AND durum='Bekleyen' AND tutar=400"))
         Assert.Equal(10.0, CDbl(Deger("SELECT miktar FROM tbl_vosislem WHERE fisno=@p0", fis)))
         Assert.Equal("fis_vposvrs", v.c1r.ReportName)
         ' from the menu the pool lists the slip but has no shift to move it into
@@ -366,6 +366,38 @@ Public Class KartTestleri
         Assert.Equal(1L, CLng(Deger("SELECT COUNT(*) FROM tbl_voskart WHERE kartno='123412345678'")))
         F.frm_voskartyeni.Close()
         l.Close()
+    End Sub
+
+    <Fact>
+    Public Sub VosOnlinePompaSatisiSecilipFiseAktarilir()
+        VosTerminalVarsa()
+        VosKartVarsa()
+        FirmaVarsa()
+        ' the pump automation's sales file of today, where AtiPromo.ini points
+        Dim klasor = "/tmp/krtonline"
+        IO.Directory.CreateDirectory(klasor)
+        IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "ATI/SET"))
+        IO.File.WriteAllText(IO.Path.Combine(Application.StartupPath, "ATI/SET/AtiPromo.ini"),
+                             "[autocon]" & vbCrLf & "drv=" & klasor & vbCrLf & "ltcarpan=100" & vbCrLf & "[autoname]" & vbCrLf & "BENZIN=KRTB1" & vbCrLf)
+        Dim satir = (Now.ToString("dd.MM.yyyy") & "   " & Now.ToString("HH:mm")).PadRight(58) & "00001".PadRight(8) & "POMPACI1 ".PadRight(12) &
+                    "BENZIN".PadRight(13) & "    500".PadRight(11) & "        20000".PadRight(17) & " 40000"
+        satir = satir.PadRight(223) & "00077"
+        IO.File.WriteAllText(IO.Path.Combine(klasor, "RS" & Now.ToString("ddMMyy") & ".T1"), satir & vbCrLf, Text.Encoding.GetEncoding("iso-8859-9"))
+        F.MDI1.Labelfirma.Text = "KRT Firma"
+        F.MDI1.cmvos_yeniis.PerformClick()
+        Dim v = F.frm_vosislem
+        v.txtkartno.Text = VosKart
+        v.kartsorgula()
+        v.btn_k1_online.PerformClick()
+        Dim o = F.frm_vosonline
+        Assert.Equal("00077;" & Now.ToString("dd.MM.yyyy") & " " & Now.ToString("HH:mm") & ";00001;POMPACI1;BENZIN;5;200,00;40;00077;KRTB1", Liste(o.lv1))
+        o.lv1.Items(0).Selected = True
+        o.secgonder()
+        v.Combopersonel.Text = Pompaci
+        v.btnkaydet1.PerformClick()
+        Assert.Equal(5.0, CDbl(Deger("SELECT miktar FROM tbl_vosislem WHERE kartno='123412345678' AND tutar=200 AND stokkod='KRTB1'")))
+        Assert.EndsWith("077", CStr(Deger("SELECT fisno FROM tbl_vosislem WHERE kartno='123412345678' AND tutar=200")))
+        v.Close()
     End Sub
 
     <Fact>

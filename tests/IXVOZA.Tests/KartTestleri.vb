@@ -22,6 +22,7 @@ Public Class KartTestleri
         ' the master database PETGEN, opened as the login opens it
         If Not bag_start Then baglantiSTART(Application.StartupPath & "\Zeta")
         save_ggkart("Gider", "KRTG1", Gider, "-", "-", "-", "0", "0", "0", "0", "-", 0, 0, 0, 0, 2, 0, "-")
+        save_emtistok("KRT", "KRTE1", "KRT Çikolata", "-", "20", "0", "1", "-", "-", 1, 0, 0, 0, 0, 0, 0, 0, "Adet", "869KRT1", "25", "25", "5", "1", "-")
         save_akrgrp(sidolustur(), "KRT", "0,75", "20", "0", F.MDI1.lblstrCN.Text, "1")
         save_akarstok("KRT", "KRTB1", Benzin, "-", "0,75", "20", "40", "40", "40", "10000", "0", "-", "-", "-", "0", 0, 0, 0, 0, 1, "-")
         save_chmst("KRT", "-", "KRTC1", "-", Cari, "-", "-", "30", "30", "0", "0", "10000", "10000", "-", "0", "0", "0",
@@ -179,7 +180,6 @@ Public Class KartTestleri
 
     <Fact>
     Public Sub VproPuanKullanilirUrunCikarFisiBasilirFazlaPuanReddedilir()
-        save_emtistok("KRT", "KRTE1", "KRT Çikolata", "-", "20", "0", "1", "-", "-", 1, 0, 0, 0, 0, 0, 0, 0, "Adet", "869KRT1", "25", "25", "5", "1", "-")
         PuanKazan("500").Close()
         push_vproPCH("KRTM1", "*")   ' the balance as frm_pchliste recalculates it
         Dim bakiye = CDbl(Deger("SELECT pcpubakiye FROM tbl_pchmst WHERE pch_kod='KRTM1'"))
@@ -197,7 +197,7 @@ Public Class KartTestleri
         v.btnkaydet_5.PerformClick()
         Dim belge = CStr(Deger("SELECT belgeno FROM tbl_pchhrk WHERE pch_kod='KRTM1' AND islemtur='Puan Kullanma'"))
         Assert.Equal(10.0, CDbl(Deger("SELECT borc FROM tbl_pchhrk WHERE belgeno=@p0 AND islemtur='Puan Kullanma'", belge)))
-        Assert.Equal(2.0, CDbl(Deger("SELECT SUM(cikan) FROM tbl_emthrk WHERE stk_kod='KRTE1'")))
+        Assert.Equal(2.0, CDbl(Deger("SELECT SUM(cikan) FROM tbl_emthrk WHERE stk_kod='KRTE1' AND islemtur='Promosyon'")))
         Assert.Equal("fis_vpropuankln", F.frm_report2.C1R.ReportName)
         Assert.Contains(belge, F.frm_report2.C1R.DataSource.Filter)
         v.Close()
@@ -420,6 +420,7 @@ Public Class KartTestleri
         Dim bugun = Date.Today.ToShortDateString
         xakarhrk("KRTB1", bugun, "KRTA1", "KRT alış", "1000", "0", "Alış Faturası", "30", "0", "0", "30", "40", "0", "-", "-", "KRTA1", "-", 1, True, conS)
         xakarhrk("KRTB1", bugun, "KRTS1", "KRT satış", "0", "100", "Vardiya", "40", "0", "0", "30", "40", "0", "-", "-", "KRTS1", "-", 1, True, conS)
+        xemthrk("KRTE1", bugun, "KRTS2", "KRT market satışı", "0", "3", "Market Satışı", "25", "0", "0", "20", "25", "0", "-", "-", "KRTS2", "-", "0", 1, 1, True)
         hareketVar = True
     End Sub
 
@@ -433,6 +434,7 @@ Public Class KartTestleri
         Dim satir = a.lv1.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Akaryakıt")
         Assert.Equal("100,00", satir.SubItems(2).Text)
         Assert.Equal("1.000,00", satir.SubItems(7).Text)
+        Assert.Contains(a.lv1.Items.Cast(Of ListViewItem), Function(i) i.Text = "Emtia")
         a.btnyazdir.PerformClick()
         Assert.Equal("gnl_akremtcikislar", Rapor3().ReportName)
         Assert.True(CLng(Deger("SELECT COUNT(*) FROM rpr_gunluksatisanl")) > 0)
@@ -466,6 +468,11 @@ Public Class KartTestleri
         Assert.Contains("KRT;900;0,00;36.000,00;A", Liste(n.lvstok))
         n.btnyazdir.PerformClick()
         Assert.Equal("gnl_netislmst1", Rapor3().ReportName)
+        ' the status-bar summary of the main window is refreshed the same way
+        F.MDI1.Labelnet.Text = "0"
+        F.MDI1.cmmnisyenile.PerformClick()
+        Assert.Equal(n.Labelnet.Text, F.MDI1.Labelnet.Text)
+        Assert.NotEqual("0", F.MDI1.Labelnet.Text)
         Assert.Equal(Baglanti, Rapor3().Sections(5).Fields("Subreport9").Subreport.DataSource.ConnectionString)
         n.Close()
         F.frm_report3.Close()

@@ -449,10 +449,12 @@ Public Class KartTestleri
     Public Sub GenelKarlilikRaporuBrutKariGosterirVeBasilir()
         AkaryakitHareketleri()
         F.MDI1.cmyon_genelkar1.PerformClick()
+        xgelgithrk("KRTG1", Date.Today.ToShortDateString, "KRTG1", "KRT gider", "200", "0", "Gider Fişi", "0", "-", "-", "KRTG1", "-", 2, "1", F.MDI1.lblstrCN.Text, False)
         Dim g = F.frm_yongenkar
-        g.chkak.Checked = True
+        g.chkak.Checked = True : g.chkem.Checked = False
         g.btnhazirla.PerformClick()
-        Assert.Contains("Brüt Kar;1.000,00", Liste(g.lvson))
+        Assert.Contains(Gider & ";KRTG1;200,00", Liste(g.lvg))
+        Assert.Contains("Brüt Kar;1.000,00|Diğer Gelirler;0,00|Giderler;200,00|Karlılık;800,00", Liste(g.lvson))
         g.btnyazdir.PerformClick()
         Assert.Equal("gnl_gnlkranlz", Rapor3().ReportName)
         Assert.Equal(Baglanti, Rapor3().Sections(6).Fields("Subreport").Subreport.DataSource.ConnectionString)
@@ -497,14 +499,19 @@ Public Class KartTestleri
         F.MDI1.cmyon_dnfiranal1.PerformClick()
         Dim a = F.frm_yonianal
         a.btnhazirla.PerformClick()
-        Assert.Contains("KRT Benzin", Liste(a.lv1))
+        Assert.Contains("KRTB1 / KRT Benzin;100;40;4.000,00", Liste(a.lv1))
         a.btnexcell.PerformClick()
+        Bekle(800)
+        Assert.Contains("KRTB1 / KRT Benzin", IO.File.ReadAllText(ComStandIn.Workbook.SonDosya))
         a.Close()
         F.MDI1.cmyon_aykarlik.PerformClick()
         Dim k = F.frm_yonkaranal2
         k.btnhazirla.PerformClick()
-        Assert.Contains("KRT Benzin", Liste(k.lvak))
+        Assert.Contains("KRTB1;KRT Benzin;0,00;0,00;1.000,00;30.000,00;100,00;4.000,00;900,00;27.000,00;1.000,00", Liste(k.lvak))
+        Assert.Contains("0000;Akaryakıt Satış Karı;1.000,00", Liste(k.lvgelir))
         k.btnexcell.PerformClick()
+        Bekle(800)
+        Assert.Contains("Emtia;", IO.File.ReadAllText(ComStandIn.Workbook.SonDosya))
         k.Close()
     End Sub
 End Class

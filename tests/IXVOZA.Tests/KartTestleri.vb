@@ -145,6 +145,14 @@ Public Class KartTestleri
         ' an amount above the campaign's maximum is refused
         Dim v = PuanKazan("5000")
         Assert.Equal("KRTM1", v.lblPCHKOD.Text)
+        ' an unknown card is refused when read
+        v.txtkartno.Text = "9999888877776666"
+        v.kartsorgula()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Hatalı / Geçersiz Kart"))
+        v.txtkartno.Text = VprKart
+        v.kartsorgula()
+        v.btnyenipuan.PerformClick()
+        v.Comboodeme.Text = "Nakit" : v.Combostok.Text = Benzin : v.stokbilgioku()
         Assert.Contains(Mesajlar, Function(m) m.Contains("İzin Verilenden Yüksek"))
         v.btnkaydet1.Enabled = True
         v.txttutar.Text = "500"
@@ -295,14 +303,25 @@ Public Class KartTestleri
         k.cmbplaka.Text = Plaka : k.plakabilgisial()
         k.txtkartno.Text = "123488887777" : k.txtislemlimit.Text = "500"
         k.btnkaydet.PerformClick()
+        k.Close()
         F.MDI1.cmvos_krtliste.PerformClick()
         Sec(F.frm_voskartliste.lv1, "123488887777")
         F.frm_voskartliste.btnkadetay.PerformClick()
         k = F.frm_voskartyeni
         k.cmm_duzelt.PerformClick()
-        k.txtislemlimit.Text = "2000"
+        k.txtislemlimit.Text = "2000" : k.cmbdurum.Text = "Kayıp Çalıntı"
         k.btnkaydet.PerformClick()
         Assert.Equal(2000.0, CDbl(Deger("SELECT kartlimit FROM tbl_voskart WHERE kartno='123488887777'")))
+        ' a card marked lost or stolen takes no slip
+        FirmaVarsa()
+        F.MDI1.Labelfirma.Text = "KRT Firma"
+        F.MDI1.cmvos_yeniis.PerformClick()
+        F.frm_vosislem.txtkartno.Text = "1234555588887777"
+        F.frm_vosislem.kartsorgula()
+        F.frm_vosislem.btn_k1_manuel.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Karta El Koy"))
+        F.frm_vosislem.Close()
+        F.frm_voskartliste.tv1.SelectedNode = F.frm_voskartliste.tv1.Nodes(0)   ' all cards
         Sec(F.frm_voskartliste.lv1, "123488887777")
         F.frm_voskartliste.btnkadetay.PerformClick()
         F.frm_voskartyeni.cmm_sil.PerformClick()

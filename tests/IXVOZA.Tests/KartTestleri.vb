@@ -161,9 +161,13 @@ Public Class KartTestleri
         Assert.Equal(10.0, CDbl(Deger("SELECT alacak FROM tbl_pchhrk WHERE belgeno=@p0", belge)))
         Assert.Equal("fis_vpropuan", F.frm_report2.C1R.ReportName)
         Assert.Contains(belge, F.frm_report2.C1R.DataSource.Filter)
-        ' the form's own list of the latest transactions
+        ' the form's own list of the latest transactions, where a slip is printed again
         v.btnislemliste.PerformClick()
         Assert.Contains(belge, Liste(v.lv1))
+        F.frm_report2.C1R.ReportName = ""
+        Sec(v.lv1, "Puan Kazanma")
+        v.btnyazdir3.PerformClick()
+        Assert.Equal("fis_vpropuan", F.frm_report2.C1R.ReportName)
         F.MDI1.cmksis_vprohavu.PerformClick()
         Assert.Contains(belge, Liste(F.frm_vprohavuz.lv1))
         F.frm_vprohavuz.Close()
@@ -405,8 +409,10 @@ Public Class KartTestleri
         F.MDI1.Labelfirma.Text = "KRT Firma"
         F.MDI1.cmvos_yeniis.PerformClick()
         Dim v = F.frm_vosislem
-        v.txtkartno.Text = VosKart
-        v.kartsorgula()
+        ' the card is found by its user's name
+        Girdi = "KRT Sürücü"
+        v.btnmusteriara.PerformClick()
+        Assert.Equal(Cari, v.Labelfirmaad.Text)
         v.btn_k1_online.PerformClick()
         Dim o = F.frm_vosonline
         Assert.Equal("00077;" & Now.ToString("dd.MM.yyyy") & " " & Now.ToString("HH:mm") & ";00001;POMPACI1;BENZIN;5;200,00;40;00077;KRTB1", Liste(o.lv1))
@@ -415,7 +421,15 @@ Public Class KartTestleri
         v.Combopersonel.Text = Pompaci
         v.btnkaydet1.PerformClick()
         Assert.Equal(5.0, CDbl(Deger("SELECT miktar FROM tbl_vosislem WHERE kartno='123412345678' AND tutar=200 AND stokkod='KRTB1'")))
-        Assert.EndsWith("077", CStr(Deger("SELECT fisno FROM tbl_vosislem WHERE kartno='123412345678' AND tutar=200")))
+        Dim fis = CStr(Deger("SELECT fisno FROM tbl_vosislem WHERE kartno='123412345678' AND tutar=200"))
+        Assert.EndsWith("077", fis)
+        ' the waiting slips are listed and one is printed again
+        v.btnislemliste.PerformClick()
+        Sec(v.lv1, fis)
+        v.c1r.ReportName = ""
+        v.btnyazdir3.PerformClick()
+        Assert.Equal("fis_vposvrs", v.c1r.ReportName)
+        Assert.Contains(fis, v.c1r.DataSource.Filter)
         v.Close()
     End Sub
 

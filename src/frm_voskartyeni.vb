@@ -12,7 +12,7 @@ Public Class frm_voskartyeni
         cmbdurum.Items.Clear()
         cmbdurum.Items.Add("Aktif")
         cmbdurum.Items.Add("Pasif")
-        cmbdurum.Items.Add("Kayıp Çalıntı")
+        cmbdurum.Items.Add("Kayıp/Çalıntı")
         cmbdurum.SelectedIndex = 0
         cmbkm.Items.Clear()
         cmbkm.Items.Add("E")

@@ -14,7 +14,7 @@ Public Class KartTestleri
     Const VosKart As String = "1234555512345678"   ' sub 5555, stored 123412345678
 
     Public Sub New()
-        Hazirla()
+        Hazirla("kart")
         Mesajlar.Clear()
         Cevap = DialogResult.Yes
         If hazirlandi Then Exit Sub
@@ -313,7 +313,7 @@ Public Class KartTestleri
         F.frm_voskartliste.btnkadetay.PerformClick()
         k = F.frm_voskartyeni
         k.cmm_duzelt.PerformClick()
-        k.txtislemlimit.Text = "2000" : k.cmbdurum.Text = "Kayıp Çalıntı"
+        k.txtislemlimit.Text = "2000" : k.cmbdurum.Text = "Kayıp/Çalıntı"
         k.btnkaydet.PerformClick()
         Assert.Equal(2000.0, CDbl(Deger("SELECT kartlimit FROM tbl_voskart WHERE kartno='123488887777'")))
         ' a card marked lost or stolen takes no slip

@@ -12,7 +12,9 @@ Imports System.Threading
 ''' </summary>
 Friend Module Ortam
     Public Const Sunucu As String = "127.0.0.1"
-    Public ReadOnly Vt As String = If(Environment.GetEnvironmentVariable("IXVOZA_TEST_DB"), "ixvoza_test")
+    Private ReadOnly VtKok As String = If(Environment.GetEnvironmentVariable("IXVOZA_TEST_DB"), "ixvoza_test")
+    ' The database the tests of the current class work on: each class gets its own.
+    Public Vt As String
     Public Const YetkiSifresi As String = "1234"
     ''' <summary>The answer given to the next Yes/No message boxes.</summary>
     Public Cevap As DialogResult = DialogResult.Yes
@@ -33,10 +35,15 @@ Friend Module Ortam
         End Get
     End Property
 
-    Public Sub Hazirla()
-        If hazir Then Exit Sub
+    Public Sub Hazirla(alan As String)
+        If Vt = VtKok & "_" & alan Then Exit Sub
+        Vt = VtKok & "_" & alan
         Dim kok = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../.."))
-        Kabuk(IO.Path.Combine(kok, "stubs/SqlServer/run.sh"), "start")
+        If Not hazir Then
+            Kabuk(IO.Path.Combine(kok, "stubs/SqlServer/run.sh"), "start")
+            ' The master database is made anew from its schema on the first connection.
+            IO.File.Delete(IO.Path.Combine(Application.StartupPath, "Zeta", "PETGEN.MDB"))
+        End If
         Using c As New SqlConnection("Data Source=" & Sunucu & ";Database=master;user=sa;password=sa;")
             c.Open()
             Dim k As New SqlCommand("DROP DATABASE IF EXISTS " & Vt, c)
@@ -53,6 +60,7 @@ Friend Module Ortam
         F.MDI1.lb_kullanici.Text = "test"
         F.MDI1.Labelkullid.Text = "1"
         F.MDI1.lblyetsifre.Text = YetkiSifresi
+        If hazir Then Exit Sub
         F.MDI1.Show()
         Dim izleyici As New Thread(AddressOf Izle) With {.IsBackground = True}
         izleyici.Start()
@@ -90,7 +98,7 @@ Friend Module Ortam
         Dim metin = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Mesajlar.Add(f.Text & ": " & If(metin Is Nothing, "", CStr(metin.GetValue(f))))
         Dim dugmeler = f.Controls.OfType(Of Button)().ToList()
-        Dim d = If(dugmeler.FirstOrDefault(Function(b) b.DialogResult = Cevap), dugmeler.FirstOrDefault())
+        Dim d = If(dugmeler.FirstOrDefault(Function(b) b.DialogResult = Cevap OrElse b.Text.Replace("&", "") = Cevap.ToString()), dugmeler.FirstOrDefault())
         If d IsNot Nothing Then d.PerformClick()
     End Sub
 

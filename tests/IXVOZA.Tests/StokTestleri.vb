@@ -5,7 +5,7 @@
 ''' </summary>
 Public Class StokTestleri
     Public Sub New()
-        Hazirla()
+        Hazirla("stok")
     End Sub
 
 #Region "Helpers"

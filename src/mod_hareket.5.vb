@@ -353,7 +353,7 @@ Partial Module mod_hareket
 
     Public Sub irs_detaylariekleEMT(ByVal irsno_ As String)
         Try
-            cmd2S = New SqlClient.SqlCommand("Select * From tbl_irsemtald where irs_ids =@irs_ids", conR)
+            cmd2S = New SqlClient.SqlCommand("Select * From tbl_irsemtald where irs_ids =@irs_ids", conV)
             cmd2S.Parameters.AddWithValue("@irs_ids", If(irsno_, ""))
             dread2S = cmd2S.ExecuteReader()
             Do While dread2S.Read = True

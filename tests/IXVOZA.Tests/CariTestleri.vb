@@ -42,6 +42,47 @@ Public Class CariTestleri
         fr.Close()
     End Sub
 
+    ''' <summary>A fuel stock card (group and card through frm_tanaktgrp and frm_akryeni).</summary>
+    Friend Shared Sub AkrKartYap(kod As String, ad As String, fiyat As String)
+        If CInt(Deger("SELECT count(*) FROM tbl_akrgrp WHERE akr_grp=@p0", "CRAKRGRP")) = 0 Then
+            F.MDI1.cmstoktan_akgrp.PerformClick()
+            Dim g = F.frm_tanaktgrp
+            g.btnyeni.PerformClick()
+            g.txtad.Text = "CRAKRGRP" : g.txtkdv.Text = "20" : g.txtkesafet.Text = "0,83"
+            g.btnkaydet.PerformClick()
+            g.Close()
+        End If
+        If CInt(Deger("SELECT count(*) FROM tbl_akrstk WHERE stk_kod=@p0", kod)) > 0 Then Exit Sub
+        F.MDI1.cmstok_akYeni.PerformClick()
+        Dim fr = F.frm_akryeni
+        fr.cmbgrp.Text = "CRAKRGRP" : Olay(fr, "cmbgrp_LostFocus")
+        fr.txtkod.Text = kod : fr.txtad.Text = ad : fr.txtkapasite.Text = "10000" : fr.txtskesafet.Text = "0,83"
+        fr.txtkdv.Text = "20" : fr.txtsatis1.Text = fiyat
+        Mesajlar.Clear()
+        fr.btnkaydet.PerformClick()
+        Yaz("kart.txt", kod & ": " & String.Join(" / ", Mesajlar) & " | " & F.MDI1.tlmesaj.Text)
+        fr.Close()
+    End Sub
+
+    ''' <summary>A debit (Borç) or credit (Alacak) slip on an account, entered in frm_chborcfisi.</summary>
+    Friend Shared Sub BorcFisiYap(chad As String, plaka As String, stokad As String, miktar As String, Optional alacak As Boolean = False, Optional karsitur As Integer = 0, Optional karsikart As String = "")
+        F.MDI1.cmms_i_hrkfis.PerformClick()
+        Dim fr = F.frm_chborcfisi
+        fr.cmbfistur.SelectedIndex = If(alacak, 1, 0)
+        fr.cmbch.Text = chad : Olay(fr, "cmbch_LostFocus")
+        fr.cmbplaka.Text = plaka
+        fr.cmbkarsitur.SelectedIndex = karsitur : Olay(fr, "cmbkarsitur_LostFocus")
+        If karsikart <> "" Then fr.cmbkarsikart.Text = karsikart : Olay(fr, "cmbkarsikart_LostFocus")
+        fr.cmbsttur.SelectedIndex = 0
+        fr.cmbstok.Text = stokad : Olay(fr, "cmbstok_LostFocus")
+        fr.txtmiktar.Text = miktar : Olay(fr, "txtmiktar_LostFocus")
+        fr.btnekle.PerformClick()
+        Mesajlar.Clear()
+        fr.btnkaydet.PerformClick()
+        Yaz("fis.txt", chad & ": " & String.Join(" / ", Mesajlar) & " | " & F.MDI1.tlmesaj.Text)
+        fr.Close()
+    End Sub
+
     ''' <summary>Raises a control event that PerformClick can't (LostFocus, KeyPress, …) by calling the form's handler.</summary>
     Friend Shared Sub Olay(fr As Object, isim As String, Optional e As EventArgs = Nothing)
         Dim m = fr.GetType().GetMethod(isim, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
@@ -92,5 +133,25 @@ Public Class CariTestleri
         Dim adlar = fr.lv1.Items.Cast(Of ListViewItem).Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))).ToList()
         Yaz("liste.txt", String.Join(vbLf, adlar))
         Assert.Contains(adlar, Function(a) a.Contains("CR LİSTE DÖRT"))
+    End Sub
+
+    ' --- slips ---
+
+    <Fact>
+    Public Sub BorcFisiCariVeStogaIslenirAlacakFisiDuser()
+        AkrKartYap("CRAKR1", "CR MOTORİN", "40")
+        ChKartYap("CR010", "CR FİŞ MÜŞTERİ")
+        ChKartYap("CR011", "CR KARŞI HESAP")
+        BorcFisiYap("CR FİŞ MÜŞTERİ", "06CR010", "CR MOTORİN", "10")
+        Assert.Equal(400.0, CDbl(Deger("SELECT sum(borc) FROM tbl_chhrk WHERE ch_kod=@p0", "CR010")))
+        Assert.Equal("CR010", Deger("SELECT ch_kod FROM tbl_chplaka WHERE ch_plaka=@p0", "06CR010"))
+        Assert.Equal(10.0, CDbl(Deger("SELECT sum(cikan) FROM tbl_akrhrk WHERE stk_kod=@p0", "CRAKR1")))
+        Assert.Equal(400.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR010")))
+        BorcFisiYap("CR FİŞ MÜŞTERİ", "06CR010", "CR MOTORİN", "5", alacak:=True)
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Stok Kartları Olamaz"))
+        BorcFisiYap("CR FİŞ MÜŞTERİ", "06CR010", "CR MOTORİN", "5", alacak:=True, karsitur:=2, karsikart:="CR KARŞI HESAP")
+        Assert.Equal(200.0, CDbl(Deger("SELECT sum(alacak) FROM tbl_chhrk WHERE ch_kod=@p0", "CR010")))
+        Assert.Equal(200.0, CDbl(Deger("SELECT sum(borc) FROM tbl_chhrk WHERE ch_kod=@p0", "CR011")))
+        Assert.Equal(200.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR010")))
     End Sub
 End Class

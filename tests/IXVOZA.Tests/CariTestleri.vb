@@ -83,6 +83,21 @@ Public Class CariTestleri
         fr.Close()
     End Sub
 
+    ''' <summary>Opens the account list and selects the account's row.</summary>
+    Friend Shared Function ListedeSec(kod As String) As frm_chliste
+        F.MDI1.cmms_liste.PerformClick()
+        Dim fr = F.frm_chliste
+        fr.listeyukle()
+        For Each i As ListViewItem In fr.lv1.Items
+            i.Selected = (i.SubItems(2).Text = kod)
+        Next
+        Return fr
+    End Function
+
+    Private Shared Function Satirlar(lv As ListView) As List(Of String)
+        Return lv.Items.Cast(Of ListViewItem).Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(x) x.Text))).ToList()
+    End Function
+
     ''' <summary>Raises a control event that PerformClick can't (LostFocus, KeyPress, …) by calling the form's handler.</summary>
     Friend Shared Sub Olay(fr As Object, isim As String, Optional e As EventArgs = Nothing)
         Dim m = fr.GetType().GetMethod(isim, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
@@ -130,7 +145,7 @@ Public Class CariTestleri
         F.MDI1.cmms_liste.PerformClick()
         Dim fr = F.frm_chliste
         Bekle()
-        Dim adlar = fr.lv1.Items.Cast(Of ListViewItem).Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text))).ToList()
+        Dim adlar = Satirlar(fr.lv1)
         Yaz("liste.txt", String.Join(vbLf, adlar))
         Assert.Contains(adlar, Function(a) a.Contains("CR LİSTE DÖRT"))
     End Sub
@@ -153,5 +168,29 @@ Public Class CariTestleri
         Assert.Equal(200.0, CDbl(Deger("SELECT sum(alacak) FROM tbl_chhrk WHERE ch_kod=@p0", "CR010")))
         Assert.Equal(200.0, CDbl(Deger("SELECT sum(borc) FROM tbl_chhrk WHERE ch_kod=@p0", "CR011")))
         Assert.Equal(200.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR010")))
+    End Sub
+
+    <Fact>
+    Public Sub HareketDokumuYazdirilirFisAcilipSilinir()
+        AkrKartYap("CRAKR1", "CR MOTORİN", "40")
+        ChKartYap("CR020", "CR DÖKÜM MÜŞTERİ")
+        BorcFisiYap("CR DÖKÜM MÜŞTERİ", "06CR020", "CR MOTORİN", "10")
+        ListedeSec("CR020").cmmhardok.PerformClick()
+        Dim dk = F.frm_chhardok
+        Dim satir = dk.lv1.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems.Count > 7 AndAlso i.SubItems(7).Text = "Borç Fişi")
+        Assert.Equal(400.0, CDbl(satir.SubItems(4).Text))
+        dk.cmmdok_standart.PerformClick()
+        Assert.Equal("hrk_chstd1", F.frm_report2.C1R.ReportName)
+        Assert.Contains("rpr_chhrk", F.frm_report2.C1R.DataSource.RecordSource)
+        Assert.True(CInt(Deger("SELECT count(*) FROM rpr_chhrk WHERE ch_kod=@p0", "CR020")) > 0)
+        F.frm_report2.Close()
+        satir.Selected = True
+        dk.cmmislemdetay.PerformClick()
+        Dim fis = F.frm_chborcfisi
+        Assert.Equal(1, fis.lv1.Items.Count)
+        fis.cmmsill.PerformClick()
+        Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_chhrk WHERE ch_kod=@p0", "CR020")))
+        Assert.Equal(0.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR020")))
+        dk.Close()
     End Sub
 End Class

@@ -83,6 +83,18 @@ Public Class CariTestleri
         fr.Close()
     End Sub
 
+    ''' <summary>An income/expense card made in frm_ggkyeni (menu Yeni Gelir-Gider Kartı).</summary>
+    Friend Shared Sub GgKartYap(kod As String, ad As String, grp As String)
+        If CInt(Deger("SELECT count(*) FROM tbl_ggmst WHERE gg_kod=@p0", kod)) > 0 Then Exit Sub
+        F.MDI1.cmm_ggkyeni.PerformClick()
+        Dim fr = F.frm_ggkyeni
+        fr.cmbgrp.Text = grp : fr.txtkod.Text = kod : fr.txtad.Text = ad
+        Mesajlar.Clear()
+        fr.btnkaydet.PerformClick()
+        Yaz("kart.txt", kod & ": " & String.Join(" / ", Mesajlar) & " | " & F.MDI1.tlmesaj.Text)
+        fr.Close()
+    End Sub
+
     ''' <summary>Opens the account list and selects the account's row.</summary>
     Friend Shared Function ListedeSec(kod As String) As frm_chliste
         F.MDI1.cmms_liste.PerformClick()
@@ -192,5 +204,41 @@ Public Class CariTestleri
         Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_chhrk WHERE ch_kod=@p0", "CR020")))
         Assert.Equal(0.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR020")))
         dk.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FisZimmetlemeListedenKaydedilirAraligiDenetler()
+        ChKartYap("CR030", "CR ZİMMET MÜŞTERİ")
+        ListedeSec("CR030").cmmfiszim.PerformClick()
+        Dim fr = F.frm_chfiszimmet
+        fr.btnyeni.PerformClick()
+        fr.txtbaslangic.Text = "150" : fr.txtbitis.Text = "100"
+        Mesajlar.Clear()
+        fr.btnkaydet.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Başlangıç ve Bitiş"))
+        fr.txtbitis.Text = "200" : fr.txttesalan.Text = "ALİ VELİ"
+        fr.btnkaydet.PerformClick()
+        Assert.Equal("200", CStr(Deger("SELECT bitis FROM tbl_chfiszim WHERE chkod=@p0", "CR030")))
+        Assert.Equal(1, fr.lv1.Items.Count)
+        fr.lv1.Items(0).Selected = True
+        fr.cmmseczimsil.PerformClick()
+        Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_chfiszim WHERE chkod=@p0", "CR030")))
+        fr.Close()
+    End Sub
+
+    <Fact>
+    Public Sub MutabakatFarkiCariyeVeGidereIslenir()
+        GgKartYap("CRVF1", "CR VADE FARKI GİDER", "Vade Farkı")
+        ChKartYap("CR031", "CR MUTABAKAT MÜŞTERİ")
+        ListedeSec("CR031").cmmhesapmuta.PerformClick()
+        Dim fr = F.frm_chmutabakat
+        Mesajlar.Clear()
+        fr.btnkaydet.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Geçersiz Fark"))
+        fr.cmbgider.Text = "CR VADE FARKI GİDER" : fr.txttutar.Text = "250"
+        fr.btnkaydet.PerformClick()
+        Assert.Equal(250.0, CDbl(Deger("SELECT borc FROM tbl_chhrk WHERE ch_kod=@p0 AND islemtur='Mutabakat'", "CR031")))
+        Assert.Equal(250.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR031")))
+        Assert.Equal(250.0, CDbl(Deger("SELECT sum(alacak) FROM tbl_gghrk WHERE gg_kod=@p0", "CRVF1")))
     End Sub
 End Class

@@ -241,4 +241,47 @@ Public Class CariTestleri
         Assert.Equal(250.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR031")))
         Assert.Equal(250.0, CDbl(Deger("SELECT sum(alacak) FROM tbl_gghrk WHERE gg_kod=@p0", "CRVF1")))
     End Sub
+
+    <Fact>
+    Public Sub ListedenNakitTahsilatKasayaVeCariyeIslenir()
+        ChKartYap("CR040", "CR KASA MÜŞTERİ")
+        If CInt(Deger("SELECT count(*) FROM tbl_ksatan WHERE ksa_kod=@p0", "CRKASA")) = 0 Then
+            F.MDI1.cmks_tkasa.PerformClick()
+            Dim k = F.frm_tankasa
+            k.btnyeni.PerformClick()
+            k.txtad.Text = "CRKASA" : k.cmbdoviz.Text = "TL"
+            k.btnkaydet.PerformClick()
+            k.Close()
+        End If
+        F.MDI1.Labelakkasa.Text = "CRKASA"
+        ListedeSec("CR040").cmmnaktah.PerformClick()
+        Dim fr = F.frm_kasaislem
+        Assert.Equal("CR KASA MÜŞTERİ", fr.cmbkart.Text)
+        fr.txttutar.Text = "150"
+        Mesajlar.Clear()
+        fr.btnkaydet.PerformClick()
+        Yaz("kasa.txt", String.Join(" / ", Mesajlar) & " | " & F.MDI1.tlmesaj.Text)
+        Assert.Equal(150.0, CDbl(Deger("SELECT giren FROM tbl_ksadet WHERE ksa_kod=@p0 AND kkod=@p1", "CRKASA", "CR040")))
+        Assert.Equal(150.0, CDbl(Deger("SELECT alacak FROM tbl_chhrk WHERE ch_kod=@p0 AND islemtur='Nakit Tahsilat'", "CR040")))
+        Assert.Equal(-150.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR040")))
+        fr.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ListedenKartVeHavaleFormuCariIleAcilirExcelAktarilir()
+        ChKartYap("CR041", "CR BANKA MÜŞTERİ")
+        Dim ls = ListedeSec("CR041")
+        ls.cmmkredkartrahsil.PerformClick()
+        Assert.Equal("CR041", F.frm_bnkkktislem.lblkod.Text)
+        Assert.Equal("CR BANKA MÜŞTERİ", F.frm_bnkkktislem.cmbkart.Text)
+        F.frm_bnkkktislem.Close()
+        ls.cmmhaveft.PerformClick()
+        Assert.Equal("CR041", F.frm_bnkislem.lblkod.Text)
+        Assert.Equal("CR BANKA MÜŞTERİ", F.frm_bnkislem.cmbkart.Text)
+        F.frm_bnkislem.Close()
+        ComStandIn.Workbook.SonDosya = Nothing
+        ls.cmmexcell.PerformClick()
+        Bekle(800)
+        Assert.Contains("CR BANKA MÜŞTERİ", IO.File.ReadAllText(ComStandIn.Workbook.SonDosya))
+    End Sub
 End Class

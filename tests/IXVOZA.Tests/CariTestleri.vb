@@ -284,4 +284,38 @@ Public Class CariTestleri
         Bekle(800)
         Assert.Contains("CR BANKA MÜŞTERİ", IO.File.ReadAllText(ComStandIn.Workbook.SonDosya))
     End Sub
+
+    <Fact>
+    Public Sub FislereYeniFiyatUygulanirFarkGelireYazilir()
+        AkrKartYap("CRAKR2", "CR BENZİN", "40")
+        ChKartYap("CR050", "CR YENİ FİYAT MÜŞTERİ", "CRFYT", "CRFYTSNF")
+        BorcFisiYap("CR YENİ FİYAT MÜŞTERİ", "06CR050", "CR BENZİN", "10")
+        GgKartYap("CRFF1", "CR FİYAT FARKI", "Gelir")
+        push_akrstok_fiyat("CRAKR2", False, "0", "45", "45", "20", "0,83", "0", "0")
+        F.MDI1.Labelffg.Text = "0"
+        F.MDI1.cmms_u_fyfiyat.PerformClick()
+        Dim fr = F.frm_chyenifiyat
+        fr.cmbgrp.Text = "CRFYT" : Olay(fr, "cmbgrp_LostFocus")
+        fr.cmbsnf.Text = "Tüm Sınıflar" : Olay(fr, "cmbsnf_LostFocus")
+        fr.dttarih2.Value = Date.Today.AddDays(1)
+        fr.btnlistele.PerformClick()
+        Assert.Equal(1, fr.lv1.Items.Count)
+        Mesajlar.Clear()
+        fr.btnkaydet.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Fiyat Farkı Gelir Kartı"))
+        fr.Close()
+        F.MDI1.Labelffg.Text = "CRFF1"
+        F.MDI1.cmms_u_fyfiyat.PerformClick()
+        fr = F.frm_chyenifiyat
+        fr.cmbgrp.Text = "CRFYT" : Olay(fr, "cmbgrp_LostFocus")
+        fr.cmbsnf.Text = "Tüm Sınıflar" : Olay(fr, "cmbsnf_LostFocus")
+        fr.dttarih2.Value = Date.Today.AddDays(1)
+        fr.btnlistele.PerformClick()
+        fr.btnkaydet.PerformClick()
+        Assert.Equal(450.0, CDbl(Deger("SELECT borc FROM tbl_chhrk WHERE ch_kod=@p0", "CR050")))
+        Assert.Equal(45.0, CDbl(Deger("SELECT birimfiyat FROM tbl_chhdt WHERE chkod=@p0", "CR050")))
+        Assert.Equal(450.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR050")))
+        Assert.Equal(50.0, CDbl(Deger("SELECT alacak FROM tbl_gghrk WHERE gg_kod=@p0", "CRFF1")))
+        fr.Close()
+    End Sub
 End Class

@@ -318,4 +318,34 @@ Public Class CariTestleri
         Assert.Equal(50.0, CDbl(Deger("SELECT alacak FROM tbl_gghrk WHERE gg_kod=@p0", "CRFF1")))
         fr.Close()
     End Sub
+
+    <Fact>
+    Public Sub FislerdenFaturaOlusturulurVeGeriAlinir()
+        AkrKartYap("CRAKR1", "CR MOTORİN", "40")
+        ChKartYap("CR060", "CR FATURA MÜŞTERİ", "CRFAT", "CRFATSNF")
+        BorcFisiYap("CR FATURA MÜŞTERİ", "06CR060", "CR MOTORİN", "10")
+        F.MDI1.cmms_u_ffatura.PerformClick()
+        Dim ff = F.frm_chfisfat
+        ff.toolyeni.PerformClick()
+        Dim fr = F.frm_chfislerdenyeni
+        fr.cmbgrup.Text = "CRFAT"
+        fr.btnlistele.PerformClick()
+        Assert.Equal(1, fr.lv1.Items.Count)
+        Mesajlar.Clear()
+        fr.btnolustur.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("İlk Fatura Numarası"))
+        fr.txtbasfatno.Text = "CRF0001"
+        fr.btnolustur.PerformClick()
+        Assert.Equal(400.0, CDbl(Deger("SELECT alt_geneltoplam FROM tbl_ftsstdmst WHERE chkod=@p0", "CR060")))
+        Assert.Equal("CRF0001", Deger("SELECT ftrno FROM tbl_chhrk WHERE ch_kod=@p0 AND borc>0", "CR060"))
+        Assert.Equal(400.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR060")))
+        fr.Close()
+        Dim run = ff.lv4.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = "CRFAT")
+        run.Selected = True
+        ff.cmugerivesil.PerformClick()
+        Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_ftsstdmst WHERE chkod=@p0", "CR060")))
+        Assert.Equal("Borç Fişi", Deger("SELECT islemtur FROM tbl_chhrk WHERE ch_kod=@p0 AND borc>0", "CR060"))
+        Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_chhrk WHERE ch_kod=@p0 AND ftrno<>'0'", "CR060")))
+        ff.Close()
+    End Sub
 End Class

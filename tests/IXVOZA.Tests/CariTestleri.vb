@@ -84,11 +84,11 @@ Public Class CariTestleri
     End Sub
 
     ''' <summary>An income/expense card made in frm_ggkyeni (menu Yeni Gelir-Gider Kartı).</summary>
-    Friend Shared Sub GgKartYap(kod As String, ad As String, grp As String)
+    Friend Shared Sub GgKartYap(kod As String, ad As String, grp As String, Optional vadefark As String = "")
         If CInt(Deger("SELECT count(*) FROM tbl_ggmst WHERE gg_kod=@p0", kod)) > 0 Then Exit Sub
         F.MDI1.cmm_ggkyeni.PerformClick()
         Dim fr = F.frm_ggkyeni
-        fr.cmbgrp.Text = grp : fr.txtkod.Text = kod : fr.txtad.Text = ad
+        fr.cmbgrp.Text = grp : fr.txtkod.Text = kod : fr.txtad.Text = ad : fr.txtvadefark.Text = vadefark
         Mesajlar.Clear()
         fr.btnkaydet.PerformClick()
         Yaz("kart.txt", kod & ": " & String.Join(" / ", Mesajlar) & " | " & F.MDI1.tlmesaj.Text)
@@ -347,5 +347,28 @@ Public Class CariTestleri
         Assert.Equal("Borç Fişi", Deger("SELECT islemtur FROM tbl_chhrk WHERE ch_kod=@p0 AND borc>0", "CR060"))
         Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_chhrk WHERE ch_kod=@p0 AND ftrno<>'0'", "CR060")))
         ff.Close()
+    End Sub
+
+    <Fact>
+    Public Sub VadeFarkiHesaplanipCariyeVeKartaIslenir()
+        AkrKartYap("CRAKR1", "CR MOTORİN", "40")
+        ChKartYap("CR070", "CR VADE MÜŞTERİ", "CRVADE", "CRVADESNF")
+        BorcFisiYap("CR VADE MÜŞTERİ", "06CR070", "CR MOTORİN", "10")
+        GgKartYap("CRVF2", "CR VADE FARKI İKİ", "Vade Farkı", "2")
+        F.MDI1.cmms_u_vadef.PerformClick()
+        Dim fr = F.frm_chvadefarki
+        fr.cmbgrp.Text = "CRVADE"
+        Mesajlar.Clear()
+        fr.btnlistele.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Vade Farkı Kartı Seçimi"))
+        fr.cmbvf.Text = "CR VADE FARKI İKİ" : Olay(fr, "cmbvf_LostFocus")
+        fr.btnlistele.PerformClick()
+        Assert.Equal(1, fr.lv1.Items.Count)
+        Assert.Equal(8.0, CDbl(fr.lv1.Items(0).SubItems(9).Text))
+        fr.btnkaydet.PerformClick()
+        Assert.Equal(8.0, CDbl(Deger("SELECT borc FROM tbl_chhrk WHERE ch_kod=@p0 AND islemtur='Vade Farkı'", "CR070")))
+        Assert.Equal(408.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR070")))
+        Assert.Equal(8.0, CDbl(Deger("SELECT alacak FROM tbl_gghrk WHERE gg_kod=@p0", "CRVF2")))
+        fr.Close()
     End Sub
 End Class

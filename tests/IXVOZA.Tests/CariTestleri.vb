@@ -371,4 +371,30 @@ Public Class CariTestleri
         Assert.Equal(8.0, CDbl(Deger("SELECT alacak FROM tbl_gghrk WHERE gg_kod=@p0", "CRVF2")))
         fr.Close()
     End Sub
+
+    <Fact>
+    Public Sub MahsupIkiHesabaIslenirDokumdenIkiTarafiSilinir()
+        ChKartYap("CR080", "CR MAHSUP BORÇLU")
+        ChKartYap("CR081", "CR MAHSUP ALACAKLI")
+        F.MDI1.cmms_i_mahsup.PerformClick()
+        Dim fr = F.frm_chmahsup
+        fr.cmbkart1.Text = "CR MAHSUP BORÇLU" : Olay(fr, "cmbkart1_LostFocus")
+        fr.cmbkart2.Text = "CR MAHSUP BORÇLU" : Olay(fr, "cmbkart2_LostFocus")
+        fr.txttutar.Text = "100"
+        Mesajlar.Clear()
+        fr.btnkaydet.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Aynı Hesaplar"))
+        fr.cmbkart2.Text = "CR MAHSUP ALACAKLI" : Olay(fr, "cmbkart2_LostFocus")
+        fr.btnkaydet.PerformClick()
+        Assert.Equal(100.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR080")))
+        Assert.Equal(-100.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR081")))
+        fr.Close()
+        ListedeSec("CR080").cmmhardok.PerformClick()
+        Dim dk = F.frm_chhardok
+        dk.lv1.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems.Count > 7 AndAlso i.SubItems(7).Text = "Mahsup İşlemi").Selected = True
+        dk.cmmsecsil.PerformClick()
+        Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_chhrk WHERE ch_kod IN ('CR080','CR081')")))
+        Assert.Equal(0.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR081")))
+        dk.Close()
+    End Sub
 End Class

@@ -95,6 +95,27 @@ Public Class CariTestleri
         fr.Close()
     End Sub
 
+    ''' <summary>A staff card (group through frm_tanprsgrp, card through frm_prsyeni).</summary>
+    Friend Shared Sub PrsKartYap(kod As String, ad As String, netmaas As String)
+        If CInt(Deger("SELECT count(*) FROM tbl_prsgrp WHERE prs_grp=@p0", "CRPRSGRP")) = 0 Then
+            F.MDI1.cmch_tanprsgrp.PerformClick()
+            Dim g = F.frm_tanprsgrp
+            g.btnyeni.PerformClick()
+            g.txtad.Text = "CRPRSGRP"
+            g.btnkaydet.PerformClick()
+            g.Close()
+        End If
+        If CInt(Deger("SELECT count(*) FROM tbl_prsmst WHERE prs_kod=@p0", kod)) > 0 Then Exit Sub
+        F.MDI1.cmc_yenipers.PerformClick()
+        Dim fr = F.frm_prsyeni
+        fr.cmbgrp.Text = "CRPRSGRP" : Olay(fr, "cmbgrp_LostFocus")
+        fr.txtkod.Text = kod : fr.txtad.Text = ad : fr.txtnetmaas.Text = netmaas : fr.txtgsm.Text = "05329998877"
+        Mesajlar.Clear()
+        fr.btnkaydet.PerformClick()
+        Yaz("kart.txt", kod & ": " & String.Join(" / ", Mesajlar) & " | " & F.MDI1.tlmesaj.Text)
+        fr.Close()
+    End Sub
+
     ''' <summary>Opens the account list and selects the account's row.</summary>
     Friend Shared Function ListedeSec(kod As String) As frm_chliste
         F.MDI1.cmms_liste.PerformClick()
@@ -102,6 +123,17 @@ Public Class CariTestleri
         fr.listeyukle()
         For Each i As ListViewItem In fr.lv1.Items
             i.Selected = (i.SubItems(2).Text = kod)
+        Next
+        Return fr
+    End Function
+
+    ''' <summary>Opens the income/expense list, picks the card's group in the tree and selects the card.</summary>
+    Friend Shared Function GgListedeSec(kod As String, grp As String) As frm_ggkliste
+        F.MDI1.cmc_ggliste.PerformClick()
+        Dim fr = F.frm_ggkliste
+        fr.tv1.SelectedNode = fr.tv1.Nodes(0).Nodes(grp)
+        For Each i As ListViewItem In fr.lv1.Items
+            i.Selected = (i.SubItems(1).Text = kod)
         Next
         Return fr
     End Function
@@ -396,5 +428,68 @@ Public Class CariTestleri
         Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_chhrk WHERE ch_kod IN ('CR080','CR081')")))
         Assert.Equal(0.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR081")))
         dk.Close()
+    End Sub
+
+    <Fact>
+    Public Sub GelirGiderListesiHareketDokumuYazdirilir()
+        GgKartYap("CRVF3", "CR VADE FARKI ÜÇ", "Vade Farkı")
+        ChKartYap("CR090", "CR GG MÜŞTERİ")
+        ListedeSec("CR090").cmmhesapmuta.PerformClick()
+        F.frm_chmutabakat.cmbgider.Text = "CR VADE FARKI ÜÇ" : F.frm_chmutabakat.txttutar.Text = "75"
+        F.frm_chmutabakat.btnkaydet.PerformClick()
+        Dim ls = GgListedeSec("CRVF3", "Vade Farkı")
+        ls.cmmhardok.PerformClick()
+        Dim dk = F.frm_ggprhardokum
+        Dim satir = dk.lv1.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems.Count > 7 AndAlso i.SubItems(7).Text = "Mutabakat")
+        Assert.Equal(75.0, CDbl(satir.SubItems(5).Text))
+        dk.btnyazdir.PerformClick()
+        Assert.Equal("hrk_ggk", F.frm_report2.C1R.ReportName)
+        Assert.Equal("gg_kod ='CRVF3'", F.frm_report2.C1R.DataSource.Filter)
+        Assert.True(CInt(Deger("SELECT count(*) FROM rpr_gghrk WHERE gg_kod=@p0", "CRVF3")) > 0)
+        F.frm_report2.Close()
+        satir.Selected = True
+        Mesajlar.Clear()
+        dk.cmmsecsil.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Bu Bölümden Silinemez"))
+        dk.Close()
+        ls.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PersonelMaasiAktarilirGiderDokumundenGeriAlinir()
+        PrsKartYap("CRP01", "CR PERSONEL BİR", "1000")
+        GgKartYap("CRMAAS", "CR MAAŞ GİDERİ", "Gider")
+        Assert.Equal(1000.0, CDbl(Deger("SELECT netmaas FROM tbl_prsmst WHERE prs_kod=@p0", "CRP01")))
+        F.MDI1.Labelprsmaasgider.Text = "CRMAAS"
+        F.MDI1.cmmpermaasak.PerformClick()
+        Dim fr = F.frm_prsmaas
+        Mesajlar.Clear()
+        fr.btnkaydet.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Seçim Yapınız"))
+        fr.lv1.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "CRP01").Checked = True
+        fr.btnkaydet.PerformClick()
+        Assert.Equal(1000.0, CDbl(Deger("SELECT alacak FROM tbl_prshrk WHERE prs_kod=@p0 AND islemtur='Maaş Aktarımı'", "CRP01")))
+        Assert.Equal(1000.0, CDbl(Deger("SELECT borc FROM tbl_gghrk WHERE gg_kod=@p0", "CRMAAS")))
+        F.MDI1.cmc_pliste.PerformClick()
+        Dim pl = F.frm_prsliste
+        For Each i As ListViewItem In pl.lv1.Items
+            i.Selected = (i.SubItems(1).Text = "CRP01")
+        Next
+        pl.cmmhardok.PerformClick()
+        F.frm_ggprhardokum.btnyazdir.PerformClick()
+        Assert.Equal("hrk_prs", F.frm_report2.C1R.ReportName)
+        Assert.Equal("prs_kod ='CRP01'", F.frm_report2.C1R.DataSource.Filter)
+        F.frm_report2.Close()
+        F.frm_ggprhardokum.Close()
+        pl.Close()
+        Dim ls = GgListedeSec("CRMAAS", "Gider")
+        ls.cmmhardok.PerformClick()
+        Dim dk = F.frm_ggprhardokum
+        dk.lv1.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems.Count > 7 AndAlso i.SubItems(7).Text = "Maaş Aktarımı").Selected = True
+        dk.cmmsecsil.PerformClick()
+        Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_prshrk WHERE prs_kod=@p0", "CRP01")))
+        Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_gghrk WHERE gg_kod=@p0", "CRMAAS")))
+        dk.Close()
+        ls.Close()
     End Sub
 End Class

@@ -116,6 +116,27 @@ Public Class CariTestleri
         fr.Close()
     End Sub
 
+    ''' <summary>A retail customer card (group through frm_tanpchgrp, card through frm_pchyeni).</summary>
+    Friend Shared Sub PchKartYap(kod As String, ad As String)
+        If CInt(Deger("SELECT count(*) FROM tbl_pchgrp WHERE pch_grp=@p0", "CRPCHGRP")) = 0 Then
+            F.MDI1.cmch_tanpchgrp.PerformClick()
+            Dim g = F.frm_tanpchgrp
+            g.btnyeni.PerformClick()
+            g.txtad.Text = "CRPCHGRP"
+            g.btnkaydet.PerformClick()
+            g.Close()
+        End If
+        If CInt(Deger("SELECT count(*) FROM tbl_pchmst WHERE pch_kod=@p0", kod)) > 0 Then Exit Sub
+        F.MDI1.YeniPrkMüşteriKartıToolStripMenuItem.PerformClick()
+        Dim fr = F.frm_pchyeni
+        fr.cmbgrp.Text = "CRPCHGRP" : Olay(fr, "cmbgrp_LostFocus")
+        fr.txtkod.Text = kod : fr.txtad.Text = ad : fr.txtgsmm.Text = "05321234567"
+        Mesajlar.Clear()
+        fr.btnkaydet.PerformClick()
+        Yaz("kart.txt", kod & ": " & String.Join(" / ", Mesajlar) & " | " & F.MDI1.tlmesaj.Text)
+        fr.Close()
+    End Sub
+
     ''' <summary>Opens the account list and selects the account's row.</summary>
     Friend Shared Function ListedeSec(kod As String) As frm_chliste
         F.MDI1.cmms_liste.PerformClick()
@@ -489,6 +510,40 @@ Public Class CariTestleri
         dk.cmmsecsil.PerformClick()
         Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_prshrk WHERE prs_kod=@p0", "CRP01")))
         Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_gghrk WHERE gg_kod=@p0", "CRMAAS")))
+        dk.Close()
+        ls.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PerakendeMusteriKaydedilirDokumuYazdirilir()
+        PchKartYap("CRK01", "CR PERAKENDE BİR")
+        Assert.Equal("CR PERAKENDE BİR", Deger("SELECT pch_ad FROM tbl_pchmst WHERE pch_kod=@p0", "CRK01"))
+        F.MDI1.YeniPrkMüşteriKartıToolStripMenuItem.PerformClick()
+        F.frm_pchyeni.cmbgrp.Text = "CRPCHGRP"
+        F.frm_pchyeni.txtkod.Text = "CRK09" : F.frm_pchyeni.txtad.Text = "AB"
+        Mesajlar.Clear()
+        F.frm_pchyeni.btnkaydet.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Geçerli Bir C/H Ünvanı"))
+        F.frm_pchyeni.txtad.Text = "CR PERAKENDE BİR"
+        F.frm_pchyeni.btnkaydet.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("daha önce kaydedilmiş"))
+        Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_pchmst WHERE pch_kod=@p0", "CRK09")))
+        F.frm_pchyeni.Close()
+        save_vpro_islem("CRK01", "0", "test", Date.Today.ToShortDateString & " 10:00", "CRB1", "Puan", "0", "50", "Puan Kazanma", "-", "-", "0", "0", "0", "0", "-", "Plakasız", "-", "test", "-", "0", "1", F.MDI1.lblstrCN.Text)
+        F.MDI1.cmc_prkchls.PerformClick()
+        Dim ls = F.frm_pchliste
+        ls.tv1.SelectedNode = ls.tv1.Nodes(0)
+        For Each i As ListViewItem In ls.lv1.Items
+            i.Selected = (i.SubItems(1).Text = "CRK01")
+        Next
+        ls.cmmhardok.PerformClick()
+        Dim dk = F.frm_pchdokum
+        Assert.Contains(Satirlar(dk.lv1), Function(r) r.Contains("CRB1"))
+        dk.btnyazdir.PerformClick()
+        Assert.Equal("hrk_pchstd", F.frm_report2.C1R.ReportName)
+        Assert.Equal("pch_kod ='CRK01'", F.frm_report2.C1R.DataSource.Filter)
+        Assert.True(CInt(Deger("SELECT count(*) FROM rpr_pchhrk WHERE pch_kod=@p0", "CRK01")) > 0)
+        F.frm_report2.Close()
         dk.Close()
         ls.Close()
     End Sub

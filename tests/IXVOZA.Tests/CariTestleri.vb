@@ -137,6 +137,43 @@ Public Class CariTestleri
         fr.Close()
     End Sub
 
+    ''' <summary>
+    ''' Starts the SMS gateway stand-in (stubs/Sms) where My.Settings.SmsApiUrl points, unless it
+    ''' already listens there, and sets the SMS account labels as MDI1.smsbilgial does after login.
+    ''' </summary>
+    Friend Shared Sub SmsHazirla()
+        Dim adres As New Uri(IXVOZA.My.MySettings.Default.SmsApiUrl)
+        Dim dinliyor As Boolean
+        Try
+            Using t As New Net.Sockets.TcpClient(adres.Host, adres.Port)
+                dinliyor = True
+            End Using
+        Catch
+        End Try
+        If Not dinliyor Then
+            Dim kok = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../.."))
+            Dim b = Process.Start(New ProcessStartInfo("dotnet", "build " & IO.Path.Combine(kok, "stubs/Sms/SmsGateway.vbproj") & " -nologo -v q") With {.UseShellExecute = False})
+            b.WaitForExit()
+            Dim klasor = IO.Path.Combine(IO.Path.GetTempPath(), "ixvoza-sms")
+            IO.Directory.CreateDirectory(klasor)
+            ' Its console goes to a file: the test host's output may close before the gateway ends.
+            Dim komut = "nohup mono '" & IO.Path.Combine(kok, "stubs/Sms/bin/Debug/SmsGateway.exe") & "' " & adres.GetLeftPart(UriPartial.Authority) & "/ '" & klasor & "' >'" & klasor & "/gateway.log' 2>&1 &"
+            Dim g As New ProcessStartInfo("bash") With {.UseShellExecute = False}
+            g.Arguments = "-c """ & komut & """"
+            Process.Start(g).WaitForExit()
+            For i = 1 To 50
+                Try
+                    Using t As New Net.Sockets.TcpClient(adres.Host, adres.Port)
+                        Exit For
+                    End Using
+                Catch
+                    Threading.Thread.Sleep(200)
+                End Try
+            Next
+        End If
+        F.MDI1.lblsms_user.Text = "crkullanici" : F.MDI1.lblsms_pass.Text = "crsifre" : F.MDI1.lblsms_server.Text = "CRBASLIK"
+    End Sub
+
     ''' <summary>Opens the account list and selects the account's row.</summary>
     Friend Shared Function ListedeSec(kod As String) As frm_chliste
         F.MDI1.cmms_liste.PerformClick()
@@ -546,5 +583,41 @@ Public Class CariTestleri
         F.frm_report2.Close()
         dk.Close()
         ls.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SmsListedenTekVeGrubaGonderilir()
+        SmsHazirla()
+        ChKartYap("CR100", "CR SMS MÜŞTERİ", "CRSMS", "CRSMSSNF")
+        ' The list's own "SMS Gönder" is on only where the SMS module's flag file is installed.
+        Assert.False(ListedeSec("CR100").cmmseckasms.Enabled)
+        F.MDI1.cmmsmsgon.PerformClick()
+        Dim fr = F.frm_smsyeni
+        Assert.Equal("", fr.txttekgsm.Text)
+        fr.txttekgsm.Text = "05321112233" : fr.txttekmesaj.Text = "CR deneme mesajı"
+        Mesajlar.Clear()
+        fr.btntekgonder.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains(": OK "))
+        fr.txttekgsm.Text = "0532"
+        fr.btntekgonder.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Geçersiz GSM"))
+        fr.Close()
+        F.MDI1.cmmsmsgon.PerformClick()
+        fr = F.frm_smsyeni
+        Dim sayfa As Control = fr.btngosterch
+        Do Until TypeOf sayfa Is TabPage : sayfa = sayfa.Parent : Loop
+        fr.TabControl1.SelectedTab = CType(sayfa, TabPage)
+        fr.cmbchgrp.Text = "CRSMS" : Olay(fr, "cmbchgrp_LostFocus")
+        fr.btngosterch.PerformClick()
+        Assert.Equal("CR SMS MÜŞTERİ", fr.lvch.Items.Cast(Of ListViewItem).Single().SubItems(1).Text)
+        fr.btnsecch.PerformClick()
+        fr.txttopmesaj_ch.Text = "CR toplu mesaj"
+        Mesajlar.Clear()
+        fr.btntopgonderch.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains(": OK ") AndAlso m.EndsWith(" 1"))
+        fr.Close()
+        F.MDI1.cmmpchsms.PerformClick()
+        Assert.True(F.frm_smsyeni.Visible)
+        F.frm_smsyeni.Close()
     End Sub
 End Class

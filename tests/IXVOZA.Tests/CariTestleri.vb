@@ -176,9 +176,13 @@ Public Class CariTestleri
 
     ''' <summary>Opens the account list and selects the account's row.</summary>
     Friend Shared Function ListedeSec(kod As String) As frm_chliste
+        ' Reopened, as its group tree is read only when it opens.
+        For Each acik In Application.OpenForms.OfType(Of frm_chliste).ToList()
+            acik.Close()
+        Next
         F.MDI1.cmms_liste.PerformClick()
         Dim fr = F.frm_chliste
-        fr.listeyukle()
+        fr.tv1.SelectedNode = fr.tv1.Nodes(CStr(Deger("SELECT ch_grp FROM tbl_chmst WHERE ch_kod=@p0", kod)))
         For Each i As ListViewItem In fr.lv1.Items
             i.Selected = (i.SubItems(2).Text = kod)
         Next
@@ -244,9 +248,7 @@ Public Class CariTestleri
     <Fact>
     Public Sub ListeKartlariGosterir()
         ChKartYap("CR004", "CR LİSTE DÖRT")
-        F.MDI1.cmms_liste.PerformClick()
-        Dim fr = F.frm_chliste
-        Bekle()
+        Dim fr = ListedeSec("CR004")
         Dim adlar = Satirlar(fr.lv1)
         Yaz("liste.txt", String.Join(vbLf, adlar))
         Assert.Contains(adlar, Function(a) a.Contains("CR LİSTE DÖRT"))
@@ -256,17 +258,17 @@ Public Class CariTestleri
 
     <Fact>
     Public Sub BorcFisiCariVeStogaIslenirAlacakFisiDuser()
-        AkrKartYap("CRAKR1", "CR MOTORİN", "40")
+        AkrKartYap("CRAKR3", "CR LPG", "40")
         ChKartYap("CR010", "CR FİŞ MÜŞTERİ")
         ChKartYap("CR011", "CR KARŞI HESAP")
-        BorcFisiYap("CR FİŞ MÜŞTERİ", "06CR010", "CR MOTORİN", "10")
+        BorcFisiYap("CR FİŞ MÜŞTERİ", "06CR010", "CR LPG", "10")
         Assert.Equal(400.0, CDbl(Deger("SELECT sum(borc) FROM tbl_chhrk WHERE ch_kod=@p0", "CR010")))
         Assert.Equal("CR010", Deger("SELECT ch_kod FROM tbl_chplaka WHERE ch_plaka=@p0", "06CR010"))
-        Assert.Equal(10.0, CDbl(Deger("SELECT sum(cikan) FROM tbl_akrhrk WHERE stk_kod=@p0", "CRAKR1")))
+        Assert.Equal(10.0, CDbl(Deger("SELECT sum(cikan) FROM tbl_akrhrk WHERE stk_kod=@p0", "CRAKR3")))
         Assert.Equal(400.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR010")))
-        BorcFisiYap("CR FİŞ MÜŞTERİ", "06CR010", "CR MOTORİN", "5", alacak:=True)
+        BorcFisiYap("CR FİŞ MÜŞTERİ", "06CR010", "CR LPG", "5", alacak:=True)
         Assert.Contains(Mesajlar, Function(m) m.Contains("Stok Kartları Olamaz"))
-        BorcFisiYap("CR FİŞ MÜŞTERİ", "06CR010", "CR MOTORİN", "5", alacak:=True, karsitur:=2, karsikart:="CR KARŞI HESAP")
+        BorcFisiYap("CR FİŞ MÜŞTERİ", "06CR010", "CR LPG", "5", alacak:=True, karsitur:=2, karsikart:="CR KARŞI HESAP")
         Assert.Equal(200.0, CDbl(Deger("SELECT sum(alacak) FROM tbl_chhrk WHERE ch_kod=@p0", "CR010")))
         Assert.Equal(200.0, CDbl(Deger("SELECT sum(borc) FROM tbl_chhrk WHERE ch_kod=@p0", "CR011")))
         Assert.Equal(200.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR010")))
@@ -619,5 +621,68 @@ Public Class CariTestleri
         F.MDI1.cmmpchsms.PerformClick()
         Assert.True(F.frm_smsyeni.Visible)
         F.frm_smsyeni.Close()
+    End Sub
+
+    ' --- reports ---
+
+    <Fact>
+    Public Sub RaporMenuleriDuzeniVeBaglantiyiVerir()
+        Dim menuler As New Dictionary(Of ToolStripMenuItem, String) From {
+            {F.MDI1.cmmchrapgen1, "lst_chkbakiye"}, {F.MDI1.cmmchrpg2, "lst_chkiletisim"},
+            {F.MDI1.cmmchrpg3, "chk_etiketiletisim"}, {F.MDI1.cmmchrpg5, "chk_limaschbak"},
+            {F.MDI1.cmmrapggliste1, "lst_ggkliste"}, {F.MDI1.cmmrapggliste2, "ggk_donemsel1"},
+            {F.MDI1.cmmrapggliste3, "ggk_donemsel2"}, {F.MDI1.cmmrapggliste4, "ggk_donemsel3"},
+            {F.MDI1.cmmrapprs1, "lst_prsbakiye"}, {F.MDI1.cmmrapprs2, "prs_islemanaliz"},
+            {F.MDI1.cmmrapprs3, "prs_islemanaliz1"}, {F.MDI1.cmmrapprs5, "prs_mvrper"},
+            {F.MDI1.cmmrappch_01, "lst_pchiletisim"}, {F.MDI1.cmmrappch_02, "lst_pchpubakiye"}}
+        For Each m In menuler
+            m.Key.PerformClick()
+            Assert.Equal(m.Value, F.frm_report3.C1R.ReportName)
+            Assert.Equal(F.MDI1.Labelcon.Text, F.frm_report3.C1R.DataSource.ConnectionString)
+            F.frm_report3.Close()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub SecimliBakiyeVeIslemAnaliziRaporuFiltreyiVerir()
+        ChKartYap("CR110", "CR RAPOR MÜŞTERİ", "CRRAPOR", "CRRAPSNF")
+        F.MDI1.cmmchrpg4.PerformClick()
+        Dim fr = F.frm_zzchrp1
+        fr.cmbgrp.Text = "CRRAPOR" : Olay(fr, "cmbgrp_LostFocus")
+        fr.cmbtur.SelectedIndex = 1 : fr.cmbsira.SelectedIndex = 2
+        fr.btngoster.PerformClick()
+        Assert.Equal("lst_chkbakiye3", F.frm_report3.C1R.ReportName)
+        Assert.Equal("ch_grp ='CRRAPOR' and bakiyech < 0 ", F.frm_report3.C1R.DataSource.Filter)
+        F.frm_report3.Close()
+        F.MDI1.cmmchrpg6.PerformClick()
+        Dim an = F.frm_zzchislemanal
+        an.cmbtur.Text = "Borç Fişi"
+        an.btngoster.PerformClick()
+        Assert.Equal("hrk_chstd9", F.frm_report3.C1R.ReportName)
+        Assert.StartsWith("islemtur ='Borç Fişi' and tarih >'", F.frm_report3.C1R.DataSource.Filter)
+        F.frm_report3.Close()
+    End Sub
+
+    <Fact>
+    Public Sub OdenmemisFislerVeListeRaporlari()
+        AkrKartYap("CRAKR1", "CR MOTORİN", "40")
+        ChKartYap("CR111", "CR ÖDENMEMİŞ MÜŞTERİ", "CRODEME", "CRODSNF")
+        ChKartYap("CR112", "CR BAKİYESİZ MÜŞTERİ", "CRODEME", "CRODSNF")
+        BorcFisiYap("CR ÖDENMEMİŞ MÜŞTERİ", "06CR111", "CR MOTORİN", "3")
+        F.MDI1.cmmchrpg7.PerformClick()
+        Dim bf = F.frm_zzchbekleyenfis
+        bf.cmbgrup.Text = "CRODEME"
+        bf.btnyenile.PerformClick()
+        Assert.Equal("CR111", bf.lv1.Items.Cast(Of ListViewItem).Single().Text)
+        Assert.Equal(120.0, CDbl(bf.lv1.Items(0).SubItems(9).Text))
+        bf.Close()
+        Dim ls = ListedeSec("CR111")
+        ' Answered Yes: accounts with a zero balance are included.
+        ls.StandartListeToolStripMenuItem.PerformClick()
+        Assert.Equal("chk_tarbak1", F.frm_report2.C1R.ReportName)
+        Assert.Equal("Select * From rpr_chhrk order by ch_ad", F.frm_report2.C1R.DataSource.RecordSource)
+        Assert.Equal(1, CInt(Deger("SELECT count(*) FROM rpr_chhrk WHERE ch_kod=@p0", "CR111")))
+        Assert.Equal(1, CInt(Deger("SELECT count(*) FROM rpr_chhrk WHERE ch_kod=@p0", "CR112")))
+        F.frm_report2.Close()
     End Sub
 End Class

@@ -685,4 +685,105 @@ Public Class CariTestleri
         Assert.Equal(1, CInt(Deger("SELECT count(*) FROM rpr_chhrk WHERE ch_kod=@p0", "CR112")))
         F.frm_report2.Close()
     End Sub
+
+    <Fact>
+    Public Sub CariAramaPenceresiSecerVeYeniCariEkler()
+        ChKartYap("CR120", "CR ARA BİR")
+        F.MDI1.cmms_i_mahsup.PerformClick()
+        Dim fr = F.frm_chmahsup
+        fr.btnxc1.PerformClick()
+        Dim ara = F.frm_aracari
+        ara.txtne.Text = "CR ARA B"
+        ara.lv1.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "CR120").Selected = True
+        Olay(ara, "lv1_DoubleClick")
+        Assert.Equal("CR120", fr.lblkod1.Text)
+        Assert.Equal("CR ARA BİR", fr.cmbkart1.Text)
+        fr.btnxc2.PerformClick()
+        ara = F.frm_aracari
+        ara.btnekle.PerformClick()
+        ara.cmbgrp.Text = "CRGRUP" : Olay(ara, "cmbgrp_LostFocus")
+        ara.cmbsnf.Text = "CRSINIF" : Olay(ara, "cmbsnf_LostFocus")
+        ara.txtkod.Text = "CR121" : ara.txtad.Text = "CR ARA BİR"
+        Mesajlar.Clear()
+        ara.btnkaydet.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("daha önce kullanılmış"))
+        ara.Close()
+        fr.btnxc2.PerformClick()
+        ara = F.frm_aracari
+        ara.btnekle.PerformClick()
+        ara.cmbgrp.Text = "CRGRUP" : Olay(ara, "cmbgrp_LostFocus")
+        ara.cmbsnf.Text = "CRSINIF" : Olay(ara, "cmbsnf_LostFocus")
+        ara.txtkod.Text = "CR121" : ara.txtad.Text = "CR ARA YENİ"
+        ara.btnkaydet.PerformClick()
+        Assert.Equal("CRGRUP", Deger("SELECT ch_grp FROM tbl_chmst WHERE ch_kod=@p0", "CR121"))
+        Assert.Equal("CR121", fr.lblkod2.Text)
+        fr.txttutar.Text = "50"
+        fr.btnkaydet.PerformClick()
+        Assert.Equal(-50.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR121")))
+        fr.Close()
+    End Sub
+
+    <Fact>
+    Public Sub KartDetayindanPlakaDuzeltmeVeSilmeKurallari()
+        AkrKartYap("CRAKR1", "CR MOTORİN", "40")
+        ChKartYap("CR130", "CR DETAY MÜŞTERİ")
+        ChKartYap("CR131", "CR SİLİNECEK MÜŞTERİ")
+        ListedeSec("CR130").btnkadetay.PerformClick()
+        Dim fr = F.frm_chyeni
+        Assert.Equal("05321112233", fr.txtgsm.Text)
+        fr.TabControl1.SelectedIndex = 1
+        fr.btnyeniplaka.PerformClick()
+        F.frm_tanplaka.txtplaka.Text = "06CR130"
+        F.frm_tanplaka.btnkaydet.PerformClick()
+        Assert.Equal("CR130", Deger("SELECT ch_kod FROM tbl_chplaka WHERE ch_plaka=@p0", "06CR130"))
+        Assert.Equal(1, fr.lvplaka.Items.Count)
+        F.frm_tanplaka.Close()
+        fr.cmm_duzelt.PerformClick()
+        fr.txtyetkili.Text = "CR YENİ YETKİLİ"
+        fr.btnkaydet.PerformClick()
+        Assert.Equal("CR YENİ YETKİLİ", Deger("SELECT yetkili FROM tbl_chmst WHERE ch_kod=@p0", "CR130"))
+        fr.Close()
+        ListedeSec("CR131").btnkadetay.PerformClick()
+        fr = F.frm_chyeni
+        fr.TabControl1.SelectedIndex = 1
+        fr.btnyeniplaka.PerformClick()
+        F.frm_tanplaka.txtplaka.Text = "06CR130"
+        Mesajlar.Clear()
+        F.frm_tanplaka.btnkaydet.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Bu Plaka Daha Önce"))
+        F.frm_tanplaka.txtplaka.Text = "06CR131"
+        F.frm_tanplaka.btnkaydet.PerformClick()
+        F.frm_tanplaka.Close()
+        fr.cmm_sil.PerformClick()
+        Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_chmst WHERE ch_kod=@p0", "CR131")))
+        Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_chplaka WHERE ch_kod=@p0", "CR131")))
+        BorcFisiYap("CR DETAY MÜŞTERİ", "06CR130", "CR MOTORİN", "1")
+        ListedeSec("CR130").btnkadetay.PerformClick()
+        Mesajlar.Clear()
+        F.frm_chyeni.cmm_sil.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Adet Hareket mevcut"))
+        Assert.Equal(1, CInt(Deger("SELECT count(*) FROM tbl_chmst WHERE ch_kod=@p0", "CR130")))
+        F.frm_chyeni.Close()
+    End Sub
+
+    <Fact>
+    Public Sub KartliGrupSilinmezBosGrupSilinir()
+        ChKartYap("CR140", "CR GRUP SİLME", "CRGRPSIL", "CRGRPSNF")
+        F.MDI1.cmch_tanmsgrp.PerformClick()
+        Dim fr = F.frm_tanchgrp
+        fr.btnyeni.PerformClick()
+        fr.txtad.Text = "CRBOSGRP" : fr.txtlmtvfis.Text = "1" : fr.txtlmtch.Text = "1" : fr.txtislmvfis.Text = "1" : fr.txtislmch.Text = "1"
+        fr.btnkaydet.PerformClick()
+        For Each g In {"CRGRPSIL", "CRBOSGRP"}
+            For Each i As ListViewItem In fr.lv1.Items
+                i.Selected = (i.SubItems(1).Text = g)
+            Next
+            Olay(fr, "lv1_Click")
+            Mesajlar.Clear()
+            fr.cmmsil.PerformClick()
+        Next
+        Assert.Equal(1, CInt(Deger("SELECT count(*) FROM tbl_chgrp WHERE ch_grp=@p0", "CRGRPSIL")))
+        Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_chgrp WHERE ch_grp=@p0", "CRBOSGRP")))
+        fr.Close()
+    End Sub
 End Class

@@ -174,6 +174,19 @@ Public Class CariTestleri
         F.MDI1.lblsms_user.Text = "crkullanici" : F.MDI1.lblsms_pass.Text = "crsifre" : F.MDI1.lblsms_server.Text = "CRBASLIK"
     End Sub
 
+    ''' <summary>A till made in frm_tankasa, made the company's default till as the login does.</summary>
+    Friend Shared Sub KasaTanimla()
+        If CInt(Deger("SELECT count(*) FROM tbl_ksatan WHERE ksa_kod=@p0", "CRKASA")) = 0 Then
+            F.MDI1.cmks_tkasa.PerformClick()
+            Dim k = F.frm_tankasa
+            k.btnyeni.PerformClick()
+            k.txtad.Text = "CRKASA" : k.cmbdoviz.Text = "TL"
+            k.btnkaydet.PerformClick()
+            k.Close()
+        End If
+        F.MDI1.Labelakkasa.Text = "CRKASA"
+    End Sub
+
     ''' <summary>Opens the account list and selects the account's row.</summary>
     Friend Shared Function ListedeSec(kod As String) As frm_chliste
         ' Reopened, as its group tree is read only when it opens.
@@ -337,15 +350,7 @@ Public Class CariTestleri
     <Fact>
     Public Sub ListedenNakitTahsilatKasayaVeCariyeIslenir()
         ChKartYap("CR040", "CR KASA MÜŞTERİ")
-        If CInt(Deger("SELECT count(*) FROM tbl_ksatan WHERE ksa_kod=@p0", "CRKASA")) = 0 Then
-            F.MDI1.cmks_tkasa.PerformClick()
-            Dim k = F.frm_tankasa
-            k.btnyeni.PerformClick()
-            k.txtad.Text = "CRKASA" : k.cmbdoviz.Text = "TL"
-            k.btnkaydet.PerformClick()
-            k.Close()
-        End If
-        F.MDI1.Labelakkasa.Text = "CRKASA"
+        KasaTanimla()
         ListedeSec("CR040").cmmnaktah.PerformClick()
         Dim fr = F.frm_kasaislem
         Assert.Equal("CR KASA MÜŞTERİ", fr.cmbkart.Text)
@@ -784,6 +789,47 @@ Public Class CariTestleri
         Next
         Assert.Equal(1, CInt(Deger("SELECT count(*) FROM tbl_chgrp WHERE ch_grp=@p0", "CRGRPSIL")))
         Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_chgrp WHERE ch_grp=@p0", "CRBOSGRP")))
+        fr.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FisOdemeDuzenlemesiTahsilatiFislereDagitir()
+        AkrKartYap("CRAKR1", "CR MOTORİN", "40")
+        ChKartYap("CR160", "CR ÖDEME DÜZEN MÜŞTERİ")
+        BorcFisiYap("CR ÖDEME DÜZEN MÜŞTERİ", "06CR160", "CR MOTORİN", "2,5")
+        BorcFisiYap("CR ÖDEME DÜZEN MÜŞTERİ", "06CR160", "CR MOTORİN", "5")
+        KasaTanimla()
+        ListedeSec("CR160").cmmnaktah.PerformClick()
+        F.frm_kasaislem.txttutar.Text = "150"
+        F.frm_kasaislem.btnkaydet.PerformClick()
+        F.frm_kasaislem.Close()
+        ListedeSec("CR160").cmmfisodeduz.PerformClick()
+        Assert.Equal(300.0, CDbl(Deger("SELECT sum(borc) FROM tbl_chhrk WHERE ch_kod=@p0", "CR160")))
+        Assert.True(CInt(Deger("SELECT count(*) FROM tbl_chhrk WHERE ch_kod=@p0 AND islemtur='E.Borç Fişi'", "CR160")) >= 1)
+        Assert.Equal(1, CInt(Deger("SELECT count(*) FROM tbl_chhrk WHERE ch_kod=@p0 AND belgeno LIKE '%-1'", "CR160")))
+        Assert.Equal(150.0, CDbl(Deger("SELECT sum(kalan) FROM tbl_chhrk WHERE ch_kod=@p0 AND islemtur='Borç Fişi'", "CR160")))
+    End Sub
+
+    <Fact>
+    Public Sub PlakaSecimliFisListesiYazdirilir()
+        AkrKartYap("CRAKR1", "CR MOTORİN", "40")
+        ChKartYap("CR150", "CR PLAKA LİSTE MÜŞTERİ")
+        BorcFisiYap("CR PLAKA LİSTE MÜŞTERİ", "06CR150", "CR MOTORİN", "2")
+        ListedeSec("CR150").cmmplaksecfiliste.PerformClick()
+        Dim fr = F.frm_chplaksecfliste
+        Mesajlar.Clear()
+        fr.btngoster.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Seçim Yapınız"))
+        fr.lvplk.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "06CR150").Checked = True
+        fr.dt2.Value = Date.Today.AddDays(1)
+        fr.btngoster.PerformClick()
+        Assert.Equal(1, fr.lv1.Items.Count)
+        Assert.Equal("CR MOTORİN", fr.lvdetay.Items(0).Text)
+        fr.btnyazdir.PerformClick()
+        Assert.Equal("CHPLKDKM", F.frm_report2.C1R.ReportName)
+        Assert.Equal("Select * From rpr_chplksec order by ch_plaka,tarih", F.frm_report2.C1R.DataSource.RecordSource)
+        Assert.True(CInt(Deger("SELECT count(*) FROM rpr_chplksec")) > 0)
+        F.frm_report2.Close()
         fr.Close()
     End Sub
 End Class

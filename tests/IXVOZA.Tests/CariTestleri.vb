@@ -832,4 +832,26 @@ Public Class CariTestleri
         F.frm_report2.Close()
         fr.Close()
     End Sub
+
+    <Fact>
+    Public Sub FisKontroluFisleriListelerVeNumaralar()
+        AkrKartYap("CRAKR1", "CR MOTORİN", "40")
+        ChKartYap("CR170", "CR FİŞ KONTROL MÜŞTERİ", "CRFFK", "CRFFKSNF")
+        BorcFisiYap("CR FİŞ KONTROL MÜŞTERİ", "06CR170", "CR MOTORİN", "1")
+        Dim eski = CStr(Deger("SELECT belgeno FROM tbl_chhrk WHERE ch_kod=@p0", "CR170"))
+        F.MDI1.cmms_u_ffatura.PerformClick()
+        F.frm_chfisfat.tbtbfis.PerformClick()
+        Dim fr = F.frm_chfisfat_kontrol
+        fr.cmbgrup.Text = "CRFFK" : Olay(fr, "cmbgrup_LostFocus")
+        fr.dttarih1.Value = Date.Today.AddDays(-1) : fr.dttarih2.Value = Date.Today
+        fr.btnlistele.PerformClick()
+        Assert.Equal(eski, fr.lvf.Items.Cast(Of ListViewItem).Single().SubItems(1).Text)
+        fr.cmmsectum.PerformClick()
+        fr.cmmbelnoduz.PerformClick()
+        Dim yeni = CStr(Deger("SELECT belgeno FROM tbl_chhrk WHERE ch_kod=@p0", "CR170"))
+        Assert.NotEqual(eski, yeni)
+        Assert.EndsWith(eski & "0", yeni)
+        fr.Close()
+        F.frm_chfisfat.Close()
+    End Sub
 End Class

@@ -854,4 +854,79 @@ Public Class CariTestleri
         fr.Close()
         F.frm_chfisfat.Close()
     End Sub
+
+    <Fact>
+    Public Sub ListeAramasiTarihBakiyesiVeKisayollar()
+        AkrKartYap("CRAKR1", "CR MOTORİN", "40")
+        ChKartYap("CR180", "CR ARAMA MÜŞTERİ")
+        BorcFisiYap("CR ARAMA MÜŞTERİ", "34CR180", "CR MOTORİN", "4")
+        Dim ls = ListedeSec("CR180")
+        ls.cmbara.Text = "Plaka" : ls.txtbul.Text = "34CR180"
+        ls.btnbul.PerformClick()
+        Assert.Equal("CR180", ls.lv1.Items.Cast(Of ListViewItem).Single().SubItems(2).Text)
+        ls.cmbara.Text = "C/H Ad-Ünvan" : ls.txtbul.Text = "ARAMA MÜŞ"
+        ls.btnbul.PerformClick()
+        Assert.Equal("CR180", ls.lv1.Items.Cast(Of ListViewItem).Single().SubItems(2).Text)
+        ls.dtx.Value = Date.Today.AddDays(-1)
+        ls.btntarbak.PerformClick()
+        Assert.Equal(0.0, CDbl(ls.lv1.Items(0).SubItems(8).Text))
+        ls.dtx.Value = Date.Today
+        ls.btntarbak.PerformClick()
+        Assert.Equal(160.0, CDbl(ls.lv1.Items(0).SubItems(8).Text))
+        Dim kisayollar As New Dictionary(Of ToolStripItem, Func(Of Form)) From {
+            {ls.cmmyenich, Function() F.frm_chyeni}, {ls.cmmtvgrp, Function() F.frm_tanchgrp},
+            {ls.cmmchsnf, Function() F.frm_tanchsnf}, {ls.cmmfiyenfi, Function() F.frm_chyenifiyat},
+            {ls.cmmfifatuyg, Function() F.frm_chfisfat}, {ls.cmmvadfaru, Function() F.frm_chvadefarki}}
+        For Each k In kisayollar
+            k.Key.PerformClick()
+            Assert.True(k.Value()().Visible, k.Key.Name)
+            k.Value()().Close()
+        Next
+        ls.btnyeni.PerformClick()
+        Assert.Equal("y", F.frm_chyeni.lbldurum.Text)
+        F.frm_chyeni.Close()
+        Dim genislik = ls.lv1.Columns(0).Width
+        ls.cmmayarvarsa.PerformClick()
+        Assert.Equal(genislik + 60, ls.lv1.Columns(0).Width)
+        ls.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TanimVeKartKurallariGecersizKayitlariReddeder()
+        ChSinifYap("CRGRUP", "CRSINIF")
+        F.MDI1.cmch_tanmssnf.PerformClick()
+        Dim snf = F.frm_tanchsnf
+        Mesajlar.Clear()
+        For Each ad In {"Pompa", "ab", "CRSINIF"}
+            snf.btnyeni.PerformClick()
+            snf.cmbchgrp.Text = "CRGRUP" : snf.txtsnf.Text = ad
+            snf.btnkaydet.PerformClick()
+            snf.btnvazgec.PerformClick()
+        Next
+        Assert.Equal(3, Mesajlar.Count)
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Geçersiz Sınıf Adı"))
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Zaten Tanımlı"))
+        Assert.Equal(1, CInt(Deger("SELECT count(*) FROM tbl_chsnf WHERE ch_snf IN ('Pompa','ab','CRSINIF')")))
+        snf.Close()
+        GgKartYap("CRGG9", "CR GELİR DOKUZ", "Gelir")
+        F.MDI1.cmm_ggkyeni.PerformClick()
+        F.frm_ggkyeni.cmbgrp.Text = "Gelir" : F.frm_ggkyeni.txtkod.Text = "CRGG8" : F.frm_ggkyeni.txtad.Text = "CR GELİR DOKUZ"
+        Mesajlar.Clear()
+        F.frm_ggkyeni.btnkaydet.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Bu Kart Adı daha önce"))
+        F.frm_ggkyeni.Close()
+        PrsKartYap("CRP02", "CR PERSONEL İKİ", "0")
+        F.MDI1.cmc_yenipers.PerformClick()
+        Dim prs = F.frm_prsyeni
+        prs.cmbgrp.Text = "CRPRSGRP" : Olay(prs, "cmbgrp_LostFocus")
+        prs.txtkod.Text = "OTM" : prs.txtad.Text = "CR PERSONEL ÜÇ"
+        Mesajlar.Clear()
+        prs.btnkaydet.PerformClick()
+        prs.txtkod.Text = "CRP03" : prs.txtad.Text = "CR PERSONEL İKİ"
+        prs.btnkaydet.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Geçersiz Personel Kodu"))
+        Assert.Contains(Mesajlar, Function(m) m.Contains("daha önce kaydedilmiş"))
+        Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_prsmst WHERE prs_kod IN ('OTM','CRP03')")))
+        prs.Close()
+    End Sub
 End Class

@@ -640,6 +640,9 @@ Public Class CariTestleri
             {F.MDI1.cmmrapprs1, "lst_prsbakiye"}, {F.MDI1.cmmrapprs2, "prs_islemanaliz"},
             {F.MDI1.cmmrapprs3, "prs_islemanaliz1"}, {F.MDI1.cmmrapprs5, "prs_mvrper"},
             {F.MDI1.cmmrappch_01, "lst_pchiletisim"}, {F.MDI1.cmmrappch_02, "lst_pchpubakiye"}}
+        ' Bulk statements, dormant accounts, pump-shift staff performance and group points have no
+        ' layout or form; their items stay disabled.
+        Assert.False(F.MDI1.cmmchrpg8.Enabled Or F.MDI1.cmmchrpg9.Enabled Or F.MDI1.cmmrapprs4.Enabled Or F.MDI1.cmmgursecpuau.Enabled)
         For Each m In menuler
             m.Key.PerformClick()
             Assert.Equal(m.Value, F.frm_report3.C1R.ReportName)
@@ -688,6 +691,11 @@ Public Class CariTestleri
         Assert.Equal("Select * From rpr_chhrk order by ch_ad", F.frm_report2.C1R.DataSource.RecordSource)
         Assert.Equal(1, CInt(Deger("SELECT count(*) FROM rpr_chhrk WHERE ch_kod=@p0", "CR111")))
         Assert.Equal(1, CInt(Deger("SELECT count(*) FROM rpr_chhrk WHERE ch_kod=@p0", "CR112")))
+        F.frm_report2.Close()
+        ls.cmmsonodmee.PerformClick()
+        Assert.Equal("chk_tarbak4", F.frm_report2.C1R.ReportName)
+        Assert.Equal(1, CInt(Deger("SELECT count(*) FROM rpr_chhrk WHERE ch_kod=@p0", "CR111")))
+        Assert.Equal(0, CInt(Deger("SELECT count(*) FROM rpr_chhrk WHERE ch_kod=@p0", "CR112")))
         F.frm_report2.Close()
     End Sub
 

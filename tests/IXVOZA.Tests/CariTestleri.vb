@@ -36,9 +36,7 @@ Public Class CariTestleri
         fr.cmbgrp.Text = grp : Olay(fr, "cmbgrp_LostFocus")
         fr.cmbsnf.Text = snf : Olay(fr, "cmbsnf_LostFocus")
         fr.txtkod.Text = kod : fr.txtad.Text = ad : fr.txtgsm.Text = "05321112233"
-        Mesajlar.Clear()
         fr.btnkaydet.PerformClick()
-        Yaz("kart.txt", kod & ": " & String.Join(" / ", Mesajlar) & " | " & F.MDI1.tlmesaj.Text & " durum=" & fr.lbldurum.Text)
         fr.Close()
     End Sub
 
@@ -58,9 +56,7 @@ Public Class CariTestleri
         fr.cmbgrp.Text = "CRAKRGRP" : Olay(fr, "cmbgrp_LostFocus")
         fr.txtkod.Text = kod : fr.txtad.Text = ad : fr.txtkapasite.Text = "10000" : fr.txtskesafet.Text = "0,83"
         fr.txtkdv.Text = "20" : fr.txtsatis1.Text = fiyat
-        Mesajlar.Clear()
         fr.btnkaydet.PerformClick()
-        Yaz("kart.txt", kod & ": " & String.Join(" / ", Mesajlar) & " | " & F.MDI1.tlmesaj.Text)
         fr.Close()
     End Sub
 
@@ -79,7 +75,6 @@ Public Class CariTestleri
         fr.btnekle.PerformClick()
         Mesajlar.Clear()
         fr.btnkaydet.PerformClick()
-        Yaz("fis.txt", chad & ": " & String.Join(" / ", Mesajlar) & " | " & F.MDI1.tlmesaj.Text)
         fr.Close()
     End Sub
 
@@ -89,9 +84,7 @@ Public Class CariTestleri
         F.MDI1.cmm_ggkyeni.PerformClick()
         Dim fr = F.frm_ggkyeni
         fr.cmbgrp.Text = grp : fr.txtkod.Text = kod : fr.txtad.Text = ad : fr.txtvadefark.Text = vadefark
-        Mesajlar.Clear()
         fr.btnkaydet.PerformClick()
-        Yaz("kart.txt", kod & ": " & String.Join(" / ", Mesajlar) & " | " & F.MDI1.tlmesaj.Text)
         fr.Close()
     End Sub
 
@@ -110,9 +103,7 @@ Public Class CariTestleri
         Dim fr = F.frm_prsyeni
         fr.cmbgrp.Text = "CRPRSGRP" : Olay(fr, "cmbgrp_LostFocus")
         fr.txtkod.Text = kod : fr.txtad.Text = ad : fr.txtnetmaas.Text = netmaas : fr.txtgsm.Text = "05329998877"
-        Mesajlar.Clear()
         fr.btnkaydet.PerformClick()
-        Yaz("kart.txt", kod & ": " & String.Join(" / ", Mesajlar) & " | " & F.MDI1.tlmesaj.Text)
         fr.Close()
     End Sub
 
@@ -131,9 +122,7 @@ Public Class CariTestleri
         Dim fr = F.frm_pchyeni
         fr.cmbgrp.Text = "CRPCHGRP" : Olay(fr, "cmbgrp_LostFocus")
         fr.txtkod.Text = kod : fr.txtad.Text = ad : fr.txtgsmm.Text = "05321234567"
-        Mesajlar.Clear()
         fr.btnkaydet.PerformClick()
-        Yaz("kart.txt", kod & ": " & String.Join(" / ", Mesajlar) & " | " & F.MDI1.tlmesaj.Text)
         fr.Close()
     End Sub
 
@@ -223,9 +212,6 @@ Public Class CariTestleri
         m.Invoke(fr, New Object() {fr, If(e, EventArgs.Empty)})
     End Sub
 
-    Private Shared Sub Yaz(dosya As String, metin As String)
-        IO.File.AppendAllText("/tmp/cari/" & dosya, metin & vbLf)
-    End Sub
 
     ' --- definitions and cards ---
 
@@ -263,7 +249,6 @@ Public Class CariTestleri
         ChKartYap("CR004", "CR LİSTE DÖRT")
         Dim fr = ListedeSec("CR004")
         Dim adlar = Satirlar(fr.lv1)
-        Yaz("liste.txt", String.Join(vbLf, adlar))
         Assert.Contains(adlar, Function(a) a.Contains("CR LİSTE DÖRT"))
     End Sub
 
@@ -357,7 +342,6 @@ Public Class CariTestleri
         fr.txttutar.Text = "150"
         Mesajlar.Clear()
         fr.btnkaydet.PerformClick()
-        Yaz("kasa.txt", String.Join(" / ", Mesajlar) & " | " & F.MDI1.tlmesaj.Text)
         Assert.Equal(150.0, CDbl(Deger("SELECT giren FROM tbl_ksadet WHERE ksa_kod=@p0 AND kkod=@p1", "CRKASA", "CR040")))
         Assert.Equal(150.0, CDbl(Deger("SELECT alacak FROM tbl_chhrk WHERE ch_kod=@p0 AND islemtur='Nakit Tahsilat'", "CR040")))
         Assert.Equal(-150.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR040")))

@@ -564,6 +564,10 @@ Partial Public Class MDI1
         frm_chmahsup.Show()
         frm_chmahsup.xyeniset()
     End Sub
+    Private Sub cmms_i_cokmahsup_Click(sender As Object, e As EventArgs) Handles cmms_i_cokmahsup.Click
+        frm_chcokmahsup.Show()
+        frm_chcokmahsup.xyeniset()
+    End Sub
     Private Sub cmms_i_hrkfis_Click(sender As Object, e As EventArgs) Handles cmms_i_hrkfis.Click
         frm_chborcfisi.Show()
         frm_chborcfisi.xyeniset()

@@ -921,4 +921,40 @@ Public Class CariTestleri
         Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_prsmst WHERE prs_kod IN ('OTM','CRP03')")))
         prs.Close()
     End Sub
+
+    <Fact>
+    Public Sub CokluMahsupDengeliyseIslenirDokumdenTumuSilinir()
+        ChKartYap("CR190", "CR ÇOKLU MAHSUP MÜŞTERİ")
+        GgKartYap("CRGG7", "CR ÇOKLU MAHSUP GELİR", "Gelir")
+        PrsKartYap("CRP07", "CR ÇOKLU MAHSUP PERSONEL", "0")
+        F.MDI1.cmms_i_cokmahsup.PerformClick()
+        Dim fr = F.frm_chcokmahsup
+        Dim satirlar = {({0, "CR ÇOKLU MAHSUP MÜŞTERİ", "300", ""}), ({1, "CR ÇOKLU MAHSUP GELİR", "", "100"}), ({2, "CR ÇOKLU MAHSUP PERSONEL", "", "150"})}
+        For Each s In satirlar
+            fr.cmbtur.SelectedIndex = CInt(s(0))
+            fr.cmbkart.Text = CStr(s(1)) : fr.txtborc.Text = CStr(s(2)) : fr.txtalacak.Text = CStr(s(3))
+            fr.btnekle.PerformClick()
+        Next
+        Assert.Equal(3, fr.lv1.Items.Count)
+        Mesajlar.Clear()
+        fr.btnkaydet.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Toplamları Eşit Değil"))
+        fr.cmbtur.SelectedIndex = 2
+        fr.cmbkart.Text = "CR ÇOKLU MAHSUP PERSONEL" : fr.txtalacak.Text = "50"
+        fr.btnekle.PerformClick()
+        fr.btnkaydet.PerformClick()
+        Assert.Equal(300.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR190")))
+        Assert.Equal(100.0, CDbl(Deger("SELECT sum(alacak) FROM tbl_gghrk WHERE gg_kod=@p0 AND islemtur='Mahsup-T'", "CRGG7")))
+        Assert.Equal(200.0, CDbl(Deger("SELECT sum(alacak) FROM tbl_prshrk WHERE prs_kod=@p0 AND islemtur='Mahsup-T'", "CRP07")))
+        fr.Close()
+        ListedeSec("CR190").cmmhardok.PerformClick()
+        Dim dk = F.frm_chhardok
+        dk.lv1.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems.Count > 7 AndAlso i.SubItems(7).Text = "Mahsup-T").Selected = True
+        dk.cmmsecsil.PerformClick()
+        Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_chhrk WHERE ch_kod=@p0", "CR190")))
+        Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_gghrk WHERE gg_kod=@p0", "CRGG7")))
+        Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_prshrk WHERE prs_kod=@p0", "CRP07")))
+        Assert.Equal(0.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR190")))
+        dk.Close()
+    End Sub
 End Class

@@ -1,6 +1,6 @@
 Public Class CariTestleri
     Public Sub New()
-        Hazirla()
+        Hazirla("cari")
     End Sub
 
     ' --- helpers: preconditions made through the program's own forms ---

@@ -889,6 +889,8 @@ Partial Public Class MDI1
         For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If frm IsNot Me Then frm.Close()
         Next
+        ' The login's Load opens the master database again.
+        conAC.Close()
         frm_login.Show()
         Me.Close()
     End Sub

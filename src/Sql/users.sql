@@ -1,0 +1,3 @@
+-- Users script of a new company database (frm_tanfirma runs it as US17.txt after the tables).
+-- A new company gets no user and no password: its user groups and users are defined in the
+-- program (Diğer > Tanımlar > Kullanıcı Grupları, Kullanıcılar).

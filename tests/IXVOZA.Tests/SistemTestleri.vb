@@ -307,6 +307,35 @@ Public Class SistemTestleri
         Assert.Equal(0L, CLng(VtDeger("sis_yeni", "SELECT COUNT(*) FROM vie_ggkdonemsel1")))
         FirmaSil(fr, "SIS Yeni")
         fr.Close()
+        ' the program works on the new database as the login connects it: the lists open empty,
+        ' with no error
+        Dim m = F.MDI1
+        sqlDBstart_S(Sunucu, "sis_yeni", "sa", "sa")
+        sqlDBstart_R(Sunucu, "sis_yeni", "sa", "sa")
+        m.lblstrCN.Text = "Data Source=" & Sunucu & ";Database=sis_yeni;user=sa;password=sa;" : m.Labeldb.Text = "sis_yeni"
+        Dim hatalar As New List(Of String)
+        Try
+            For Each oge In {m.cmstok_akLST, m.cmstok_emLST, m.cmms_liste, m.cmc_ggliste, m.cmc_pliste, m.cmmb_hliste, m.cmk_kasam,
+                             m.cmcs_cslis, m.cmf_sf_lsi, m.cmv_pv_plis, m.cmgtan_doviz, m.cmgtan_kullanici, m.cmgtan_kulgrp}
+                Dim acik = Application.OpenForms.Cast(Of Form).ToList()
+                Dim onceki = Mesajlar.Count
+                oge.PerformClick()
+                Bekle()
+                For Each yeni In Application.OpenForms.Cast(Of Form).Except(acik).ToList()
+                    For Each lv In Listeler(yeni).Where(Function(l) l.Name = "lv1")
+                        If lv.Items.Count > 0 Then hatalar.Add(oge.Name & ": " & yeni.Name & " " & lv.Items.Count & " satır")
+                    Next
+                    yeni.Close()
+                Next
+                ' the customer list asks for a first customer group (its tree is empty)
+                hatalar.AddRange(Mesajlar.Skip(onceki).Where(Function(x) Not x.Contains("Müşteri Grubu Tanımlayınız")).Select(Function(x) oge.Name & ": " & x))
+            Next
+            Assert.Empty(hatalar)
+        Finally
+            sqlDBstart_S(Sunucu, Vt, "sa", "sa")
+            sqlDBstart_R(Sunucu, Vt, "sa", "sa")
+            m.lblstrCN.Text = Baglanti : m.Labeldb.Text = Vt
+        End Try
     End Sub
 #End Region
 
@@ -612,6 +641,110 @@ Public Class SistemTestleri
         F.frm_genelayar.Close()
         FirmaKaldir("SIS Devir")
         FirmaKaldir("SIS Eski")
+    End Sub
+    <Fact>
+    Public Sub GirisFirmalariListelerDestekKodsuzReddeder()
+        FirmaHazir("SIS Giriş", Vt)
+        Dim g = Giris()
+        Assert.Contains("SIS Giriş", g.cmbfirma.Items.Cast(Of String))
+        g.cmbfirma.Text = "SIS Giriş" : g.txtkullanici.Text = "sisali" : g.txtsifre.Text = "x"
+        ' the start-up support code is asked first; a wrong one ends the program (Application.Exit,
+        ' held back here so that the other tests keep their windows)
+        Dim cikis = 0
+        Dim tut As FormClosingEventHandler = Sub(s, e)
+                                                 If e.CloseReason = CloseReason.ApplicationExitCall Then e.Cancel = True : cikis += 1
+                                             End Sub
+        Dim formlar = Application.OpenForms.Cast(Of Form).ToList()
+        For Each fo In formlar
+            AddHandler fo.FormClosing, tut
+        Next
+        Dim yanit As New Threading.Thread(
+            Sub()
+                For i = 1 To 100
+                    Threading.Thread.Sleep(50)
+                    Dim kutu = Application.OpenForms.Cast(Of Form).ToList().FirstOrDefault(Function(x) x.Text = "Başlangıç Destek Kodu")
+                    If kutu IsNot Nothing Then
+                        kutu.BeginInvoke(New Action(Sub()
+                                                        kutu.Controls.OfType(Of TextBox).First().Text = "YANLIS"
+                                                        kutu.Controls.OfType(Of Button).First(Function(b) b.Text = "OK").PerformClick()
+                                                    End Sub))
+                        Exit For
+                    End If
+                Next
+            End Sub) With {.IsBackground = True}
+        yanit.Start()
+        Try
+            g.tl_devam.PerformClick()
+        Finally
+            For Each fo In formlar
+                RemoveHandler fo.FormClosing, tut
+            Next
+        End Try
+        Assert.Contains("Geçersiz Kod", SonMesaj())
+        Assert.True(cikis > 0)
+        Assert.False(F.MDI1.IsDisposed)
+        g.Close()
+        FirmaKaldir("SIS Giriş")
+    End Sub
+
+    <Fact>
+    Public Sub SuresiDolanLisansCalismaMenuleriniKapatir()
+        Dim m = F.MDI1
+        Dim ogeler = m.MenuStrip.Items.Cast(Of ToolStripItem).Concat(m.ToolStrip2.Items.Cast(Of ToolStripItem)).
+            Concat({m.UygulamalarToolStripMenuItem, m.cmgentanim}).ToList()
+        Dim durum = ogeler.Select(Function(o) o.Enabled).ToList()
+        m.Labelgrup.Text = "SISYOK"
+        Try
+            m.yasaklariuygula("01.01.2020", "123")
+            Assert.Contains("Lisans Süresi Dolmuştur", SonMesaj())
+            Assert.All(m.MenuStrip.Items.Cast(Of ToolStripItem).Where(Function(o) o IsNot m.tm_diger), Sub(o) Assert.False(o.Enabled))
+            Assert.True(m.tm_diger.Enabled)
+            Assert.False(m.cmgentanim.Enabled)
+            Assert.True(m.ToolStripButton1.Enabled)
+        Finally
+            For i = 0 To ogeler.Count - 1
+                ogeler(i).Enabled = durum(i)
+            Next
+            m.lblaktive.Visible = False
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub KullaniciDegistirGiriseDonerVeFirmalariListeler()
+        FirmaHazir("SIS Kullanıcı", Vt)
+        conAC.Close()
+        Dim eski = F.MDI1
+        Dim adlar = {"lblstrCN", "Labeldb", "Labeldb_use", "Labeldb_pas", "lb_sube", "lb_kullanici", "Labelkullid", "lblyetsifre", "Labelcon"}
+        Dim etiket = Function(pencere As MDI1, ad As String) GetType(MDI1).GetProperty(ad, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(pencere)
+        Dim degerler = adlar.Select(Function(a) CStr(CObj(etiket(eski, a)).Text)).ToList()
+        eski.ToolStripButton1.PerformClick()
+        Bekle()
+        Try
+            Assert.True(eski.IsDisposed)
+            Assert.True(F.frm_login.Visible)
+            Assert.Contains("SIS Kullanıcı", F.frm_login.cmbfirma.Items.Cast(Of String))
+        Finally
+            ' the main window as the fixture left it
+            Dim m = F.MDI1
+            For i = 0 To adlar.Length - 1
+                CObj(etiket(m, adlar(i))).Text = degerler(i)
+            Next
+            m.Show()
+        End Try
+        F.frm_login.Close()
+        FirmaKaldir("SIS Kullanıcı")
+    End Sub
+
+    <Fact>
+    Public Sub NetIsletmeSermayesiYenilenir()
+        F.MDI1.Labelnet.Text = "-"
+        F.MDI1.cmmnisyenile.PerformClick()
+        Assert.False(F.frm_netisletme.Visible)
+        ' the summary reaches the main window's status bar: net = assets - debts
+        Dim m = F.MDI1
+        Dim varlik = {m.Labelcatop, m.Labelakalistop, m.Labelemalistop, m.Labelbnkal, m.Labelksalkur, m.Labelalcek1, m.Labelprstop}.Sum(Function(l) CDbl(l.Text))
+        Dim borc = CDbl(m.Labelcbtop.Text) + CDbl(m.Labelvercek1.Text)
+        Assert.Equal(varlik - borc, CDbl(m.Labelnet.Text), 2)
     End Sub
 #End Region
 End Class

@@ -1,3 +1,3 @@
--- View script slot of a new company database (frm_tanfirma runs VI17_0 … VI17_12.txt, one batch
+-- View script slot of a new company database (frm_tanfirma runs VI17_0.txt to VI17_12.txt, one batch
 -- each, after the tables). The views that the program selects from are created with the tables
 -- in company.sql, so each slot holds none.

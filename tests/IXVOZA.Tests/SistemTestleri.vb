@@ -6,10 +6,6 @@ Imports System.Reflection
 ''' branch and user switches, and the Diğer menu's definitions.
 ''' </summary>
 Public Class SistemTestleri
-    Implements IDisposable
-    Public Sub Dispose() Implements IDisposable.Dispose
-        IO.File.AppendAllText("/tmp/sistem/mesaj.txt", String.Join(vbLf, Mesajlar) & vbLf & "----" & vbLf)
-    End Sub
     Public Sub New()
         Hazirla()
         Kurulum()
@@ -458,6 +454,13 @@ Public Class SistemTestleri
         fr.btnkaydet.PerformClick()
         Assert.Equal(34.1, CDbl(Deger("SELECT alkur_guncel FROM tbl_doviztan WHERE dovizad=@p0", "SISUSD")))
         Assert.Single(Satirlar(fr.lv1).Where(Function(s) s = "SISUSD"))
+        ' a currency that a cash register keeps is not deleted
+        save_ksatan(sidolustur(), "SISKASA", "SISUSD", "1", "0", "0", Baglanti)
+        Sec(fr.lv1, "SISUSD")
+        fr.cmmsil.PerformClick()
+        Assert.Contains("Döviz Türünü Kullanan 1 Adet Kasa veya Banka Hesabı Var", SonMesaj())
+        Assert.Equal(1L, CLng(Deger("SELECT COUNT(*) FROM tbl_doviztan WHERE dovizad=@p0", "SISUSD")))
+        delete_ksatan("SISKASA")
         Sec(fr.lv1, "SISUSD")
         fr.cmmsil.PerformClick()
         Assert.Equal(0L, CLng(Deger("SELECT COUNT(*) FROM tbl_doviztan WHERE dovizad=@p0", "SISUSD")))
@@ -570,6 +573,11 @@ Public Class SistemTestleri
     Public Sub HakkindaGosterilirGeriBildirimKapali()
         F.MDI1.cmhakkinda.PerformClick()
         Assert.StartsWith("Örnek PTW-6", SonMesaj())
+        Giris().tl_ayarlar.PerformClick()
+        F.frm_genelayar.btnhakkinda.PerformClick()
+        Assert.StartsWith("Örnek Petworks-6", SonMesaj())
+        F.frm_genelayar.btnkapat.PerformClick()
+        Assert.False(F.MDI1.SistemBilgisiToolStripMenuItem.Enabled)
         ' feedback to the vendor is switched off in the menu
         Assert.False(F.MDI1.cmmgerbilgi.Enabled)
     End Sub
@@ -637,6 +645,25 @@ Public Class SistemTestleri
         dv.btnemt.PerformClick()
         Assert.Contains("Emtia Stok Kartları Aktarıldı.", Satirlar(dv.lv1))
         Assert.Equal("SIS Devir Ürün", CStr(VtDeger("sis_devir", "SELECT stk_ad FROM tbl_emtstk WHERE stk_kod=@p0", "SISD1")))
+        ' the other carry-overs run without a warning row
+        For Each d In {dv.btnakr, dv.btnpch, dv.btnprs, dv.btnggk, dv.btnbnk, dv.btncek, dv.btnada, dv.btnvos, dv.btnkasa, dv.btnchk}
+            d.PerformClick()
+        Next
+        Assert.Empty(dv.lv1.Items.Cast(Of ListViewItem).Where(Function(x) x.SubItems(1).Text = "1").Select(Function(x) x.Text))
+        dv.ToolStripButton1.PerformClick()
+        Assert.True(dv.IsDisposed)
+        ' to a P8 database typed in by hand: the stock carry-over
+        VtDeger("sis_devir", "DELETE FROM tbl_emtstk")
+        F.frm_genelayar.btndevir.PerformClick()
+        dv = F.frm_zzdevir
+        dv.cmbfirma1.SelectedItem = "SIS Eski"
+        dv.TXTP8_SERVER.Text = Sunucu : dv.TXTP8_VTB.Text = "sis_devir" : dv.TXTP8_KUL.Text = "sa" : dv.TXTP8_SIFRE.Text = "sa"
+        dv.Button1.PerformClick()
+        Assert.Contains("P8 Bağlantısı Başarılı", Satirlar(dv.lv1))
+        dv.Button2.PerformClick()
+        dv.Button3.PerformClick()
+        Assert.Equal("SIS Devir Ürün", CStr(VtDeger("sis_devir", "SELECT stk_ad FROM tbl_emtstk WHERE stk_kod=@p0", "SISD1")))
+        Assert.Empty(dv.lv1.Items.Cast(Of ListViewItem).Where(Function(x) x.SubItems(1).Text = "1").Select(Function(x) x.Text))
         dv.Close()
         F.frm_genelayar.Close()
         FirmaKaldir("SIS Devir")

@@ -1,3 +1,3 @@
--- View script slot of a new company database (frm_tanfirma runs VI17_0.txt to VI17_12.txt, one batch
--- each, after the tables). The views that the program selects from are created with the tables
--- in company.sql, so each slot holds none.
+-- An empty view slot of a new company database: frm_tanfirma runs VI17_0.txt to VI17_12.txt, one
+-- batch each, after the tables. The views the program selects from are taken from company.sql, one
+-- to a slot from VI17_0 on; a slot with no view holds this comment.

@@ -13,9 +13,10 @@ Public Class SistemTestleri
 
 #Region "Yardımcılar"
     ''' <summary>
-    ''' What `start` installs for the program, made here for the test host, at the paths the program
-    ''' reads (Mono reads the program's "C:\x\y" as C:/x/y under the working directory): the table and user scripts of a new
-    ''' company database, the view scripts, the settings and log folders; all from src/Sql.
+    ''' What `start` installs for the program, made here for the test host at the paths the program
+    ''' reads (Mono reads the program's "C:\x\y" as C:/x/y under the working directory), from src/Sql:
+    ''' the table script (company.sql without its views and GO lines), the user script, the view
+    ''' slots (company.sql's views one to a slot, views.sql in the others); the settings and log folders.
     ''' </summary>
     Private Shared Sub Kurulum()
         Dim sql = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Sql")
@@ -26,10 +27,18 @@ Public Class SistemTestleri
         IO.Directory.CreateDirectory(yer & "/ATI/SET/FLS")
         IO.Directory.CreateDirectory(yer & "/ATI/LOG")
         IO.Directory.CreateDirectory(yer & "/Zeta/SET")
-        IO.File.WriteAllText(fls & "/TB17.txt", IO.File.ReadAllText(IO.Path.Combine(sql, "company.sql")), iso)
+        Dim tablolar As New Text.StringBuilder
+        Dim gorunumler As New List(Of Text.StringBuilder)
+        Dim gorunum As Text.StringBuilder = Nothing
+        For Each satir In IO.File.ReadAllLines(IO.Path.Combine(sql, "company.sql"))
+            If satir.TrimEnd() = "GO" Then gorunum = Nothing : Continue For
+            If satir.StartsWith("CREATE VIEW ") Then gorunum = New Text.StringBuilder : gorunumler.Add(gorunum)
+            If gorunum Is Nothing Then tablolar.AppendLine(satir) Else gorunum.AppendLine(satir)
+        Next
+        IO.File.WriteAllText(fls & "/TB17.txt", tablolar.ToString, iso)
         IO.File.WriteAllText(fls & "/US17.txt", IO.File.ReadAllText(IO.Path.Combine(sql, "users.sql")), iso)
         For i = 0 To 12
-            IO.File.WriteAllText(yer & "/ATI/SET/FLS/VI17_" & i & ".txt", IO.File.ReadAllText(IO.Path.Combine(sql, "views.sql")), iso)
+            IO.File.WriteAllText(yer & "/ATI/SET/FLS/VI17_" & i & ".txt", If(i < gorunumler.Count, gorunumler(i).ToString, IO.File.ReadAllText(IO.Path.Combine(sql, "views.sql"))), iso)
         Next
     End Sub
 

@@ -366,6 +366,10 @@ Public Class SistemTestleri
         Sec(fr.lv1, "SISGRP1", 1)
         fr.cmgrpokod.PerformClick()
         fr.cmbkodtur.SelectedIndex = 0 : fr.txtbbaslangic.Text = "E" : fr.txtbguncel.Text = "5"
+        fr.txtbbaslangic.Text = "EMTIA" : fr.txtbguncel.Text = "12"
+        fr.btnekle.PerformClick()
+        Assert.Contains("Geçersiz Kodlama Parametreleri", SonMesaj())
+        fr.cmbkodtur.SelectedIndex = 0 : fr.txtbbaslangic.Text = "E" : fr.txtbguncel.Text = "5"
         fr.btnekle.PerformClick()
         Assert.Equal("E00005", fr.Labelilkkod.Text)
         fr.btnkaydet.PerformClick()
@@ -413,6 +417,13 @@ Public Class SistemTestleri
         Sec(fr.lv1, "sisali", 2)
         Assert.Equal("abc1", fr.txtsifreA.Text)
         Assert.True(fr.lvyetki.Items(4).Checked)
+        ' change: the right to delete is given, the password changes
+        fr.cmmduzelt.PerformClick()
+        fr.lvyetki.Items(1).Checked = True : fr.txtsifreA.Text = "abc2"
+        fr.btnkaydet.PerformClick()
+        Assert.Equal(1, CInt(Deger("SELECT uyrposslip FROM tbl_kullanici WHERE kul_ad=@p0", "sisali")))
+        Sec(fr.lv1, "sisali", 2)
+        Assert.Equal("abc2", fr.txtsifreA.Text)
         ' quick menu
         fr.cmmhizlibas.PerformClick()
         For Each s As ListViewItem In fr.lvm.Items

@@ -7,7 +7,7 @@ Imports System.Reflection
 ''' </summary>
 Public Class SistemTestleri
     Public Sub New()
-        Hazirla()
+        Hazirla("sistem")
         Kurulum()
     End Sub
 

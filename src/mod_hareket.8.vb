@@ -462,9 +462,10 @@ Partial Module mod_hareket
     End Sub
 
     ''' <summary>
-    ''' Rebuilds a meter card's indexes (tbl_vrdsyctan.elkendeks, mekendeks) from all of its
-    ''' movements in tbl_vrdsychrk: increases minus decreases. frm_povardislem calls it after a
-    ''' shift's meter movements were taken back.
+    ''' Rebuilds a meter card's indexes (tbl_vrdsyctan.elkendeks, mekendeks) as savehrk_sayac
+    ''' keeps them: the opening index typed on the card (ilkelkendeks, ilkmekendeks, written by
+    ''' save_syctanim) plus all of its movements in tbl_vrdsychrk, increases minus decreases.
+    ''' frm_povardislem calls it after a shift's meter movements were taken back.
     ''' </summary>
     Public Sub push_sayac(ByVal sayackod_ As String)
         Dim elk As Double = 0
@@ -473,7 +474,7 @@ Partial Module mod_hareket
             ps8_ac()
             elk = ps8_toplam("select sum(elkart - elkaz) from tbl_vrdsychrk where sayackod = @sayackod", "@sayackod", sayackod_)
             mek = ps8_toplam("select sum(mekart - mekaz) from tbl_vrdsychrk where sayackod = @sayackod", "@sayackod", sayackod_)
-            ps8_komut("UPDATE tbl_vrdsyctan SET elkendeks = @elk, mekendeks = @mek WHERE sayackod = @sayackod", "@elk", elk, "@mek", mek, "@sayackod", sayackod_)
+            ps8_komut("UPDATE tbl_vrdsyctan SET elkendeks = ilkelkendeks + @elk, mekendeks = ilkmekendeks + @mek WHERE sayackod = @sayackod", "@elk", elk, "@mek", mek, "@sayackod", sayackod_)
             cmdPS8.ExecuteNonQuery()
             DBPS8.Close()
         Catch ex As Exception

@@ -2034,7 +2034,9 @@ CREATE TABLE [tbl_vrdsyctan] (
     [stokad] nvarchar(100) NULL,
     [stokkod] nvarchar(100) NULL,
     [syctakip] nvarchar(100) NULL,
-    [tabanca] nvarchar(100) NULL
+    [tabanca] nvarchar(100) NULL,
+    [ilkelkendeks] decimal(18,4) NULL DEFAULT 0,
+    [ilkmekendeks] decimal(18,4) NULL DEFAULT 0
 );
 
 CREATE TABLE [tbl_ycekdet] (

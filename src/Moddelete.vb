@@ -163,10 +163,10 @@ Module Moddelete
     End Sub
     ''' <summary>
     ''' Till rows booked for another record: karsikod_ is that record's id (cheque or shift) and
-    ''' karsitur_ the type the posting gave ("CEK", "Vardiya").
+    ''' karsitur_ the type the posting gave ("CEK", "Vardiya"), which tbl_ksadet keeps in karsitip.
     ''' </summary>
     Public Sub delete_kasaislemKarsiKod(ByVal karsikod_ As String, ByVal karsitur_ As String)
-        hareketsil("tbl_ksadet", "ksa_kod", "karsikod", karsikod_, "*", karsitur_, "")
+        dl_komut("tbl_ksadet", "delete from tbl_ksadet where karsikod =@karsikod and karsitip =@karsitip", "@karsikod", karsikod_, "@karsitip", karsitur_)
     End Sub
 #End Region
 

@@ -2029,6 +2029,8 @@ CREATE TABLE [tbl_vrdsyctan] (
     [ada_t] nvarchar(100) NULL,
     [elkendeks] decimal(18,4) NULL DEFAULT 0,
     [endtakip] nvarchar(100) NULL,
+    [ilkelkendeks] decimal(18,4) NULL DEFAULT 0,
+    [ilkmekendeks] decimal(18,4) NULL DEFAULT 0,
     [iskontoyzde] decimal(18,4) NULL DEFAULT 0,
     [mekendeks] decimal(18,4) NULL DEFAULT 0,
     [ozelkod1] nvarchar(100) NULL,
@@ -2040,9 +2042,7 @@ CREATE TABLE [tbl_vrdsyctan] (
     [stokad] nvarchar(100) NULL,
     [stokkod] nvarchar(100) NULL,
     [syctakip] nvarchar(100) NULL,
-    [tabanca] nvarchar(100) NULL,
-    [ilkelkendeks] decimal(18,4) NULL DEFAULT 0,
-    [ilkmekendeks] decimal(18,4) NULL DEFAULT 0
+    [tabanca] nvarchar(100) NULL
 );
 
 CREATE TABLE [tbl_ycekdet] (

@@ -31,29 +31,7 @@ Public Class KartTestleri
                     Date.Today.ToShortDateString, Date.Today.ToShortDateString, "Aktif", 0, 1, 0, 0, 0, 1, "-", "0")
         save_PCHmst("KRTM1", "KRT", "KRTM1", "KRT Müşteri", "34KRT02", "-", "-", "0", "-", "-", "-", "-", "-", "-", "-", "-", "-", "-",
                     "01.01.1980", "-", "-", 1, "Standart", "Aktif", "111133334444", "111133334444", 0, "-")
-        Dim izleyici As New Threading.Thread(AddressOf InputBoxYanitla) With {.IsBackground = True}
-        izleyici.Start()
         hazirlandi = True
-    End Sub
-
-    ' The answer typed into the next InputBox (a plain Form with a TextBox and an OK button).
-    Private Shared Girdi As String = ""
-    Private Shared Sub InputBoxYanitla()
-        Do
-            Threading.Thread.Sleep(100)
-            Try
-                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If f.GetType() Is GetType(Form) AndAlso f.Controls.OfType(Of TextBox).Any() Then
-                        f.BeginInvoke(New Action(Sub()
-                                                     If Not f.Visible Then Exit Sub
-                                                     f.Controls.OfType(Of TextBox).First().Text = Girdi
-                                                     f.Controls.OfType(Of Button).First(Function(b) b.DialogResult = DialogResult.OK).PerformClick()
-                                                 End Sub))
-                    End If
-                Next
-            Catch
-            End Try
-        Loop
     End Sub
 
     ' A mouse click on a control whose Click event the form handles.
@@ -201,10 +179,10 @@ Public Class KartTestleri
         v.kartsorgula()
         v.btnpukullan.PerformClick()
         v.lvk1.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "KRT Çikolata").Selected = True
-        Girdi = CStr(bakiye + 1)
+        Girdiler.Enqueue(CStr(bakiye + 1))
         v.btnekle.PerformClick()
         Assert.Contains(Mesajlar, Function(m) m.Contains("Yeterli Puan Yok"))
-        Girdi = "10"
+        Girdiler.Enqueue("10")
         v.btnekle.PerformClick()
         v.btnkaydet_5.PerformClick()
         Dim belge = CStr(Deger("SELECT belgeno FROM tbl_pchhrk WHERE pch_kod='KRTM1' AND islemtur='Puan Kullanma'"))
@@ -410,7 +388,7 @@ Public Class KartTestleri
         F.MDI1.cmvos_yeniis.PerformClick()
         Dim v = F.frm_vosislem
         ' the card is found by its user's name
-        Girdi = "KRT Sürücü"
+        Girdiler.Enqueue("KRT Sürücü")
         v.btnmusteriara.PerformClick()
         Assert.Equal(Cari, v.Labelfirmaad.Text)
         v.btn_k1_online.PerformClick()

@@ -20,6 +20,9 @@ Friend Module Ortam
     Public Cevap As DialogResult = DialogResult.Yes
     ''' <summary>Titles and texts of the message boxes seen.</summary>
     Public Mesajlar As New List(Of String)
+    ''' <summary>The texts typed into the next input boxes (InputBox), in order.</summary>
+    Public Girdiler As New Queue(Of String)
+    Private gorulenGirdi As Form
     Private hazir As Boolean
 
     ''' <summary>The program's default form instances (My.Forms).</summary>
@@ -36,6 +39,9 @@ Friend Module Ortam
     End Property
 
     Public Sub Hazirla(alan As String)
+        Cevap = DialogResult.Yes
+        Mesajlar.Clear()
+        Girdiler.Clear()
         If Vt = VtKok & "_" & alan Then Exit Sub
         Vt = VtKok & "_" & alan
         Dim kok = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../.."))
@@ -79,7 +85,8 @@ Friend Module Ortam
             Thread.Sleep(100)
             Try
                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If f.GetType().Name = "MessageBoxForm" OrElse TypeOf f Is Dialog1 Then
+                    If f.GetType().Name = "MessageBoxForm" OrElse TypeOf f Is Dialog1 OrElse
+                       (f.GetType() Is GetType(Form) AndAlso f.Controls.OfType(Of TextBox).Any() AndAlso Girdiler.Count > 0) Then
                         f.BeginInvoke(New Action(Sub() Yanitla(f)))
                     End If
                 Next
@@ -90,6 +97,14 @@ Friend Module Ortam
 
     Private Sub Yanitla(f As Form)
         If Not f.Visible Then Exit Sub
+        If f.GetType() Is GetType(Form) Then
+            ' An InputBox (a plain form under Mono) is answered on the round after it shows, once
+            ' it has set its own default text.
+            If f IsNot gorulenGirdi Then gorulenGirdi = f : Exit Sub
+            f.Controls.OfType(Of TextBox).First().Text = Girdiler.Dequeue()
+            f.Controls.OfType(Of Button).First(Function(b) b.DialogResult = DialogResult.OK).PerformClick()
+            Exit Sub
+        End If
         If TypeOf f Is Dialog1 Then
             CType(f, Dialog1).txtsifre.Text = YetkiSifresi
             CType(f, Dialog1).OK_Button.PerformClick()

@@ -26,7 +26,9 @@ Partial Public Class frm_zzdevir
         CmdSQL.Connection = DB
         DB.Open()
         Try
-            CmdSQL.CommandText = "Select * From tbl_chgrp where sbid =" & Trim(Str(txtsubeno.Text * 1)) & " order by ch_grp"
+            CmdSQL.CommandText = "Select * From tbl_chgrp where sbid =@sbid order by ch_grp"
+            CmdSQL.Parameters.Clear()
+            CmdSQL.Parameters.AddWithValue("@sbid", txtsubeno.Text * 1)
             ReadSQL = CmdSQL.ExecuteReader
             While ReadSQL.Read = True
                 save_chgrp(ReadSQL.Item("chgrp_id").ToString, ReadSQL.Item("ch_grp").ToString, rakamver(ReadSQL.Item("vfisvade")), rakamver(ReadSQL.Item("ftravade")), rakamver(ReadSQL.Item("vfisiskyz")), rakamver(ReadSQL.Item("ftraiskyz")), rakamver(ReadSQL.Item("vfislimit")), rakamver(ReadSQL.Item("chlimit")), rakamver(ReadSQL.Item("tkvfslmt")), rakamver(ReadSQL.Item("tkchmlmt")), txtsubeno.Text * 1, lblstrcn2.Text)
@@ -47,7 +49,9 @@ Partial Public Class frm_zzdevir
         CmdSQL.Connection = DB
         DB.Open()
         Try
-            CmdSQL.CommandText = "Select * From tbl_chsnf where sbid =" & Trim(Str(txtsubeno.Text * 1)) & " order by ch_grp, ch_snf"
+            CmdSQL.CommandText = "Select * From tbl_chsnf where sbid =@sbid order by ch_grp, ch_snf"
+            CmdSQL.Parameters.Clear()
+            CmdSQL.Parameters.AddWithValue("@sbid", txtsubeno.Text * 1)
             ReadSQL = CmdSQL.ExecuteReader
             While ReadSQL.Read = True
                 save_chsnf(ReadSQL.Item("chsnf_id").ToString, ReadSQL.Item("ch_grp").ToString, ReadSQL.Item("ch_snf").ToString, ReadSQL.Item("ilce").ToString, ReadSQL.Item("il").ToString, txtsubeno.Text * 1, lblstrcn2.Text)
@@ -68,7 +72,9 @@ Partial Public Class frm_zzdevir
         CmdSQL.Connection = DB
         DB.Open()
         Try
-            CmdSQL.CommandText = "Select * From tbl_chplaka where sbid =" & Trim(Str(txtsubeno.Text * 1)) & " order by ch_kod"
+            CmdSQL.CommandText = "Select * From tbl_chplaka where sbid =@sbid order by ch_kod"
+            CmdSQL.Parameters.Clear()
+            CmdSQL.Parameters.AddWithValue("@sbid", txtsubeno.Text * 1)
             ReadSQL = CmdSQL.ExecuteReader
             While ReadSQL.Read = True
                 save_chplaka(ReadSQL.Item("plk_id").ToString, ReadSQL.Item("ch_kod").ToString, ReadSQL.Item("ch_ad").ToString, ReadSQL.Item("ch_plaka").ToString, ReadSQL.Item("surucuad").ToString, ReadSQL.Item("suadres").ToString,
@@ -91,7 +97,9 @@ Partial Public Class frm_zzdevir
         CmdSQL.Connection = DB
         DB.Open()
         Try
-            CmdSQL.CommandText = "Select * From tbl_chmst where sbid =" & Trim(Str(txtsubeno.Text * 1)) & " order by ch_kod"
+            CmdSQL.CommandText = "Select * From tbl_chmst where sbid =@sbid order by ch_kod"
+            CmdSQL.Parameters.Clear()
+            CmdSQL.Parameters.AddWithValue("@sbid", txtsubeno.Text * 1)
             ReadSQL = CmdSQL.ExecuteReader
             While ReadSQL.Read = True
                 gelchbak = rakamver(ReadSQL.Item("bakiyech"))
@@ -122,7 +130,9 @@ Partial Public Class frm_zzdevir
         CmdSQL.Connection = DB
         DB.Open()
         Try
-            CmdSQL.CommandText = "Select * From tbl_chmst where sbid =" & Trim(Str(txtsubeno.Text * 1)) & " order by ch_kod"
+            CmdSQL.CommandText = "Select * From tbl_chmst where sbid =@sbid order by ch_kod"
+            CmdSQL.Parameters.Clear()
+            CmdSQL.Parameters.AddWithValue("@sbid", txtsubeno.Text * 1)
             ReadSQL = CmdSQL.ExecuteReader
             While ReadSQL.Read = True
                 cmdKA = New SqlCommand("UPDATE tbl_chmst SET fat_baslik = @fat_baslik, fat_adres = @fat_adres, fat_ilce = @fat_ilce, fat_il = @fat_il, yetkilimail = @yetkilimail, ceksenetlimit = @ceksenetlimit, tkceksntlmt = @tkceksntlmt where ch_kod = @ch_kod", conyeni1)
@@ -154,7 +164,9 @@ Partial Public Class frm_zzdevir
         CmdSQL.Connection = DB
         DB.Open()
         Try
-            CmdSQL.CommandText = "Select * From tbl_chmst where sbid =" & Trim(Str(txtsubeno.Text * 1)) & " order by ch_kod"
+            CmdSQL.CommandText = "Select * From tbl_chmst where sbid =@sbid order by ch_kod"
+            CmdSQL.Parameters.Clear()
+            CmdSQL.Parameters.AddWithValue("@sbid", txtsubeno.Text * 1)
             ReadSQL = CmdSQL.ExecuteReader
             While ReadSQL.Read = True
                 gelchbak = rakamver(ReadSQL.Item("bakiyech"))

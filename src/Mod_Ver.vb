@@ -376,11 +376,7 @@ Module Mod_Ver
     Public Function get_chsonodemetarih(ByVal kod_ As String) As String
         Dim gelen As String = vr_deger("Select max(tarih) From tbl_chhrk where ch_kod = @ch_kod and alacak > 0", "", "@ch_kod", kod_)
         If gelen = "" Then Return ""
-        Try
-            Return CDate(gelen).ToShortDateString
-        Catch ex As Exception
-            Return ""
-        End Try
+        Return CDate(gelen).ToShortDateString
     End Function
 
     ''' <summary>
@@ -408,11 +404,7 @@ Module Mod_Ver
     ''' dated that day).
     ''' </summary>
     Public Function get_pchkartkullanimsayi(ByVal kartno_ As String, ByVal tarih_ As String) As String
-        Try
-            Return vr_deger("Select count(*) From tbl_pchhrk where kartno = @kartno and islemtur = 'Puan Kazanma' and tarih >= convert(datetime,@tarih1,103) and tarih <= convert(datetime,@tarih2,103)", "0", "@kartno", kartno_, "@tarih1", CDate(tarih_).ToShortDateString, "@tarih2", vr_gunsonu(tarih_))
-        Catch ex As Exception
-            Return "0"
-        End Try
+        Return vr_deger("Select count(*) From tbl_pchhrk where kartno = @kartno and islemtur = 'Puan Kazanma' and tarih >= convert(datetime,@tarih1,103) and tarih <= convert(datetime,@tarih2,103)", "0", "@kartno", kartno_, "@tarih1", CDate(tarih_).ToShortDateString, "@tarih2", vr_gunsonu(tarih_))
     End Function
 
 #End Region
@@ -568,29 +560,17 @@ Module Mod_Ver
 
     ''' <summary>A customer's balance (debit minus credit) up to the end of the given day.</summary>
     Public Function ver_chk_tarihbakiye(ByVal kod_ As String, ByVal tarih_ As String) As String
-        Try
-            Return vr_fark("select sum(borc), sum(alacak) from tbl_chhrk where ch_kod = @kod and tarih <= convert(datetime,@tarih,103)", "@kod", kod_, "@tarih", vr_gunsonu(tarih_))
-        Catch ex As Exception
-            Return "0"
-        End Try
+        Return vr_fark("select sum(borc), sum(alacak) from tbl_chhrk where ch_kod = @kod and tarih <= convert(datetime,@tarih,103)", "@kod", kod_, "@tarih", vr_gunsonu(tarih_))
     End Function
 
     ''' <summary>A staff card's balance up to the end of the given day (tbl_prshrk).</summary>
     Public Function ver_prsmst_tarihbakiye(ByVal kod_ As String, ByVal tarih_ As String) As String
-        Try
-            Return vr_fark("select sum(borc), sum(alacak) from tbl_prshrk where prs_kod = @kod and tarih <= convert(datetime,@tarih,103)", "@kod", kod_, "@tarih", vr_gunsonu(tarih_))
-        Catch ex As Exception
-            Return "0"
-        End Try
+        Return vr_fark("select sum(borc), sum(alacak) from tbl_prshrk where prs_kod = @kod and tarih <= convert(datetime,@tarih,103)", "@kod", kod_, "@tarih", vr_gunsonu(tarih_))
     End Function
 
     ''' <summary>An income/expense card's balance up to the end of the given day (tbl_gghrk).</summary>
     Public Function ver_ggkart_tarihbakiye(ByVal kod_ As String, ByVal tarih_ As String) As String
-        Try
-            Return vr_fark("select sum(borc), sum(alacak) from tbl_gghrk where gg_kod = @kod and tarih <= convert(datetime,@tarih,103)", "@kod", kod_, "@tarih", vr_gunsonu(tarih_))
-        Catch ex As Exception
-            Return "0"
-        End Try
+        Return vr_fark("select sum(borc), sum(alacak) from tbl_gghrk where gg_kod = @kod and tarih <= convert(datetime,@tarih,103)", "@kod", kod_, "@tarih", vr_gunsonu(tarih_))
     End Function
 
     ''' <summary>
@@ -598,11 +578,7 @@ Module Mod_Ver
     ''' 0), as push_bnkkart keeps hsp_bakiye.
     ''' </summary>
     Public Function ver_bnkhsp_tarihbakiye(ByVal kod_ As String, ByVal tarih_ As String) As String
-        Try
-            Return vr_fark("select sum(borc), sum(alacak) from tbl_bnkdet where hsp_kod = @kod and poshrk = 0 and tarih <= convert(datetime,@tarih,103)", "@kod", kod_, "@tarih", vr_gunsonu(tarih_))
-        Catch ex As Exception
-            Return "0"
-        End Try
+        Return vr_fark("select sum(borc), sum(alacak) from tbl_bnkdet where hsp_kod = @kod and poshrk = 0 and tarih <= convert(datetime,@tarih,103)", "@kod", kod_, "@tarih", vr_gunsonu(tarih_))
     End Function
 
     ''' <summary>
@@ -610,11 +586,7 @@ Module Mod_Ver
     ''' minus points used (borc), as push_vproPCH keeps pcpubakiye.
     ''' </summary>
     Public Function ver_pchkart_tarihbakiye(ByVal kod_ As String, ByVal tarih_ As String) As String
-        Try
-            Return vr_fark("select sum(alacak), sum(borc) from tbl_pchhrk where pch_kod = @kod and tarih <= convert(datetime,@tarih,103)", "@kod", kod_, "@tarih", vr_gunsonu(tarih_))
-        Catch ex As Exception
-            Return "0"
-        End Try
+        Return vr_fark("select sum(alacak), sum(borc) from tbl_pchhrk where pch_kod = @kod and tarih <= convert(datetime,@tarih,103)", "@kod", kod_, "@tarih", vr_gunsonu(tarih_))
     End Function
 
     ''' <summary>
@@ -622,11 +594,7 @@ Module Mod_Ver
     ''' figure push_emtkart keeps as vitrinmiktar).
     ''' </summary>
     Public Function ver_emtstok_V_tarihbakiye(ByVal kod_ As String, ByVal tarih_ As String) As String
-        Try
-            Return vr_fark("select sum(giren), sum(cikan) from tbl_emthrk where stk_kod = @kod and tarih <= convert(datetime,@tarih,103)", "@kod", kod_, "@tarih", vr_gunsonu(tarih_))
-        Catch ex As Exception
-            Return "0"
-        End Try
+        Return vr_fark("select sum(giren), sum(cikan) from tbl_emthrk where stk_kod = @kod and tarih <= convert(datetime,@tarih,103)", "@kod", kod_, "@tarih", vr_gunsonu(tarih_))
     End Function
 
     ''' <summary>
@@ -634,11 +602,7 @@ Module Mod_Ver
     ''' before that day (ksi_crt, the day frm_kasa lists them under).
     ''' </summary>
     Public Function ver_kasadevirrakam(ByVal ksa_kod_ As String, ByVal tarih_ As String) As String
-        Try
-            Return vr_fark("select sum(giren), sum(cikan) from tbl_ksadet where ksa_kod = @ksa_kod and ksi_crt < convert(datetime,@tarih,103)", "@ksa_kod", ksa_kod_, "@tarih", CDate(tarih_).ToShortDateString)
-        Catch ex As Exception
-            Return "0"
-        End Try
+        Return vr_fark("select sum(giren), sum(cikan) from tbl_ksadet where ksa_kod = @ksa_kod and ksi_crt < convert(datetime,@tarih,103)", "@ksa_kod", ksa_kod_, "@tarih", CDate(tarih_).ToShortDateString)
     End Function
 
     ''' <summary>

@@ -18,19 +18,15 @@ Module Mod_enc
         Return aesx
     End Function
     ''' <summary>
-    ''' Encrypts the text; on an error the result is empty.
+    ''' Encrypts the text.
     ''' </summary>
     Public Function AES_Encrypt(ByVal input As String, ByVal pass As String) As String
-        Try
-            Using aesx As Aes = aesnesnesi(pass)
-                Dim veri() As Byte = Encoding.UTF8.GetBytes(If(input, ""))
-                Using sifrele As ICryptoTransform = aesx.CreateEncryptor()
-                    Return Convert.ToBase64String(sifrele.TransformFinalBlock(veri, 0, veri.Length))
-                End Using
+        Using aesx As Aes = aesnesnesi(pass)
+            Dim veri() As Byte = Encoding.UTF8.GetBytes(If(input, ""))
+            Using sifrele As ICryptoTransform = aesx.CreateEncryptor()
+                Return Convert.ToBase64String(sifrele.TransformFinalBlock(veri, 0, veri.Length))
             End Using
-        Catch ex As Exception
-            Return ""
-        End Try
+        End Using
     End Function
     ''' <summary>
     ''' Decrypts text made by AES_Encrypt with the same key text; text that is not such a value

@@ -94,13 +94,9 @@ Partial Module Modgenel
     ''' </summary>
     Public Function rakamkontrol(ByVal deger_ As String, Optional ByVal mesaj_ As Boolean = False) As Integer
         rakamkontrol = 0
-        Try
-            If IsNumeric(deger_) Then
-                If CDbl(deger_) > 0 Then rakamkontrol = 1
-            End If
-        Catch ex As Exception
-            rakamkontrol = 0
-        End Try
+        If IsNumeric(deger_) Then
+            If CDbl(deger_) > 0 Then rakamkontrol = 1
+        End If
         If rakamkontrol = 0 And mesaj_ = True Then MsgBox("Geçersiz Rakam !", MsgBoxStyle.Exclamation)
     End Function
     ''' <summary>
@@ -109,13 +105,9 @@ Partial Module Modgenel
     ''' </summary>
     Public Function rakamkontrol_NEg_olabilir(ByVal deger_ As String, Optional ByVal mesaj_ As Boolean = False) As Integer
         rakamkontrol_NEg_olabilir = 0
-        Try
-            If IsNumeric(deger_) Then
-                If CDbl(deger_) <> 0 Then rakamkontrol_NEg_olabilir = 1
-            End If
-        Catch ex As Exception
-            rakamkontrol_NEg_olabilir = 0
-        End Try
+        If IsNumeric(deger_) Then
+            If CDbl(deger_) <> 0 Then rakamkontrol_NEg_olabilir = 1
+        End If
         If rakamkontrol_NEg_olabilir = 0 And mesaj_ = True Then MsgBox("Geçersiz Rakam !", MsgBoxStyle.Exclamation)
     End Function
 

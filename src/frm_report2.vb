@@ -412,7 +412,6 @@ Public Class frm_report2
     ''' Doubles each apostrophe so a value can stand inside a single-quoted filter literal.
     ''' </summary>
     Private Function filtremetin(ByVal deger_ As String) As String
-        If deger_ Is Nothing Then Return ""
         Return deger_.Replace("'", "''")
     End Function
 End Class

@@ -13,7 +13,6 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbConnection
         Private m_baglanti As DbConnection
-        Private m_jet As Boolean
 
         Public Property ConnectionString As String
 
@@ -34,11 +33,6 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
-        Friend ReadOnly Property Jet As Boolean
-            Get
-                Return m_jet
-            End Get
-        End Property
 
         Public Sub Open()
             If m_baglanti IsNot Nothing AndAlso m_baglanti.State = ConnectionState.Open Then
@@ -47,10 +41,8 @@ Namespace Global.System.Data.OleDb
             Dim deger As Dictionary(Of String, String) = parcala(ConnectionString)
             Dim saglayici As String = bul(deger, "provider")
             If saglayici.StartsWith("Microsoft.Jet.OLEDB", StringComparison.OrdinalIgnoreCase) Then
-                m_jet = True
                 m_baglanti = jetac(bul(deger, "data source"))
             ElseIf saglayici.StartsWith("SQLOLEDB", StringComparison.OrdinalIgnoreCase) Then
-                m_jet = False
                 Dim sb As New SqlConnectionStringBuilder()
                 sb.DataSource = bul(deger, "data source", "server", "address")
                 Dim katalog As String = bul(deger, "initial catalog", "database")

@@ -32,8 +32,9 @@ Partial Module mod_hareket
     End Sub
 
     ''' <summary>
-    ''' Sets the SQL of cmdPS8 and its parameters, given as name, value pairs. Numbers go in as
-    ''' Double, text as text, and Nothing as "".
+    ''' Sets the SQL of cmdPS8 and its parameters, given as name, value pairs. Each value goes in
+    ''' with the type the caller gives it (a Double stays a Double, an Integer an Integer), and
+    ''' Nothing as "".
     ''' </summary>
     Private Sub ps8_komut(ByVal sql_ As String, ByVal ParamArray prm_() As Object)
         cmdPS8.CommandText = sql_
@@ -100,6 +101,7 @@ Partial Module mod_hareket
             ps8_toplamlar("select sum(giren), sum(cikan) from tbl_emthrk where stk_kod = @stk_kod and dprint = @dprint", dgiren, dcikan, "@stk_kod", kod_, "@dprint", depo_)
             DBPS8.Close()
         Catch ex As Exception
+            xmesaj("SEL emthrk PUSH bakiye", Err.Description, False)
             giren = 0 : cikan = 0 : dgiren = 0 : dcikan = 0
             If dreadPS8 IsNot Nothing Then dreadPS8.Close()
             DBPS8.Close()

@@ -41,7 +41,7 @@ Namespace Global.C1.Win.C1Report
         End Property
         Public Property Text As String
         ''' <summary>The subreport held in this field; made on first use.</summary>
-        Public Property Subreport As C1Report
+        Public ReadOnly Property Subreport As C1Report
             Get
                 If alt Is Nothing Then
                     alt = New C1Report()
@@ -49,9 +49,6 @@ Namespace Global.C1.Win.C1Report
                 End If
                 Return alt
             End Get
-            Set(ByVal value As C1Report)
-                alt = value
-            End Set
         End Property
         Friend ReadOnly Property HasSubreport As Boolean
             Get
@@ -72,11 +69,6 @@ Namespace Global.C1.Win.C1Report
                 Dim yeni As New Field(name)
                 liste.Add(yeni)
                 Return yeni
-            End Get
-        End Property
-        Public ReadOnly Property Count As Integer
-            Get
-                Return liste.Count
             End Get
         End Property
         Public Sub Clear()
@@ -131,11 +123,6 @@ Namespace Global.C1.Win.C1Report
             metin = text
             DocumentName = name
         End Sub
-        Public ReadOnly Property Text As String
-            Get
-                Return metin
-            End Get
-        End Property
         Public Overrides Function ToString() As String
             Return metin
         End Function

@@ -65,7 +65,7 @@ Namespace Global.ComStandIn
         Private ReadOnly kilit As New Object
         ''' <summary>Path of the last CSV file written by any workbook.</summary>
         Public Shared Property SonDosya As String
-        Public ReadOnly Property FullName As String
+        Private ReadOnly FullName As String
 
         Friend Sub New(ByVal app_ As ExcelApplication)
             app = app_

@@ -35,7 +35,7 @@ Namespace Global.ComStandIn
         Private Shared Function statfs(ByVal path As String, ByVal buf As Byte()) As Integer
         End Function
 
-        Public ReadOnly Property Path As String
+        Private ReadOnly Path As String
 
         Friend Sub New(ByVal driveSpec As String)
             Path = driveSpec

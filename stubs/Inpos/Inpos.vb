@@ -57,7 +57,7 @@ Namespace Global.Inpos
         Public count As Integer
         Public items() As InposEcrSaleItem
         Public Sub New(ByVal size As Integer)
-            ReDim items(Math.Max(size, 1) - 1)
+            ReDim items(size - 1)
         End Sub
     End Class
 

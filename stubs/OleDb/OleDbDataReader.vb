@@ -24,11 +24,6 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(ByVal ordinal As Integer) As Object
-            Get
-                Return GetValue(ordinal)
-            End Get
-        End Property
 
         Public Function GetValue(ByVal ordinal As Integer) As Object
             If Not m_satir Then Throw New InvalidOperationException("No data exists for the row/column.")

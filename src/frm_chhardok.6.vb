@@ -44,15 +44,11 @@ Partial Public Class frm_chhardok
         Dim i As Integer = 0
         Do While i < lv1.Items.Count
             If lv1.Items(i).Text = "" Then Exit Do
-            If lv1.Items(i).SubItems.Count > 6 Then
-                lv1.Items(i).SubItems(6).Text = paraformat(CDbl(lv1.Items(i).SubItems(6).Text) + devir, "2", True)
-            End If
+            lv1.Items(i).SubItems(6).Text = paraformat(CDbl(lv1.Items(i).SubItems(6).Text) + devir, "2", True)
             i += 1
         Loop
         If i + 1 < lv1.Items.Count Then
-            If lv1.Items(i + 1).SubItems.Count > 6 Then
-                lv1.Items(i + 1).SubItems(6).Text = paraformat(CDbl(lv1.Items(i + 1).SubItems(6).Text) + devir, "2", False)
-            End If
+            lv1.Items(i + 1).SubItems(6).Text = paraformat(CDbl(lv1.Items(i + 1).SubItems(6).Text) + devir, "2", False)
         End If
 
         Dim li As New ListViewItem(lblkod.Text, 0)

@@ -247,7 +247,7 @@ CREATE TABLE [rpr_nislmst] (
     [emtstok] decimal(18,4) NULL DEFAULT 0,
     [kasalar] decimal(18,4) NULL DEFAULT 0,
     [prstoplam] decimal(18,4) NULL DEFAULT 0,
-    [rprno] decimal(18,4) NULL DEFAULT 0,
+    [rprno] nvarchar(100) NULL,
     [tarih] datetime NULL,
     [vercekler] decimal(18,4) NULL DEFAULT 0
 );

@@ -249,10 +249,10 @@ Module Moddelete
     ''' xemt_tedarikci, keyed by the invoice id).
     ''' </summary>
     Public Sub delete_akrted(ByVal ftr_ids_ As String)
-        dl_komut("tbl_akrted", "delete from tbl_akrted where ftr_ids =@ftr_ids", "@ftr_ids", ftr_ids_)
+        dl_komut("tbl_akrted", "delete from tbl_akrted where belgeid =@ftr_ids", "@ftr_ids", ftr_ids_)
     End Sub
     Public Sub delete_emtted(ByVal ftr_ids_ As String)
-        dl_komut("tbl_emtted", "delete from tbl_emtted where ftr_ids =@ftr_ids", "@ftr_ids", ftr_ids_)
+        dl_komut("tbl_emtted", "delete from tbl_emtted where belgeid =@ftr_ids", "@ftr_ids", ftr_ids_)
     End Sub
     ''' <summary>
     ''' Standard sales invoice: lines first, then the master.

@@ -394,7 +394,6 @@ CREATE TABLE [tbl_akrstk] (
 
 CREATE TABLE [tbl_akrted] (
     [belgeid] nvarchar(100) NULL,
-    [ftr_ids] nvarchar(100) NULL,
     [sahip] nvarchar(100) NULL,
     [sbid] int NULL DEFAULT 0,
     [stk_kod] nvarchar(100) NULL,
@@ -903,7 +902,6 @@ CREATE TABLE [tbl_emtsymmst] (
 
 CREATE TABLE [tbl_emtted] (
     [belgeid] nvarchar(100) NULL,
-    [ftr_ids] nvarchar(100) NULL,
     [sahip] nvarchar(100) NULL,
     [sbid] int NULL DEFAULT 0,
     [stk_kod] nvarchar(100) NULL,

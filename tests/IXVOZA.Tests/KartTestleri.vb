@@ -34,11 +34,6 @@ Public Class KartTestleri
         hazirlandi = True
     End Sub
 
-    ' A mouse click on a control whose Click event the form handles.
-    Private Shared Sub Tikla(c As Control)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     Private Shared Sub Sec(lv As ListView, metin As String)
         lv.SelectedItems.Clear()
         lv.Items.Cast(Of ListViewItem).First(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem).Any(Function(x) x.Text = metin)).Selected = True

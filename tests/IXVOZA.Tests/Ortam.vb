@@ -129,6 +129,17 @@ Friend Module Ortam
         End Using
     End Function
 
+    ''' <summary>The first value of a query as a number, 0 where there is none.</summary>
+    Public Function Sayi(sql As String, ParamArray p() As Object) As Double
+        Dim d = Deger(sql, p)
+        Return If(d Is Nothing OrElse IsDBNull(d), 0, CDbl(d))
+    End Function
+
+    ''' <summary>Raises a control's Click, as a mouse click does (a list view has no PerformClick).</summary>
+    Public Sub Tikla(c As Control)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Lets the forms handle their pending messages (loads, timers).</summary>
     Public Sub Bekle(Optional ms As Integer = 200)
         Dim bitis = Now.AddMilliseconds(ms)

@@ -42,11 +42,6 @@ Public Class SistemTestleri
         Next
     End Sub
 
-    ''' <summary>A user's click on a control that has no PerformClick (a list view).</summary>
-    Private Shared Sub Tikla(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
-    End Sub
-
     ''' <summary>Selects the row whose column kolon reads metin and clicks it.</summary>
     Private Shared Sub Sec(lv As ListView, metin As String, Optional kolon As Integer = 0)
         For Each s As ListViewItem In lv.Items

@@ -14,11 +14,6 @@ Public Class StokTestleri
         c.GetType().GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    Private Function Sayi(sql As String, ParamArray p() As Object) As Double
-        Dim d = Deger(sql, p)
-        Return If(d Is Nothing OrElse IsDBNull(d), 0, CDbl(d))
-    End Function
-
     Private Function Satir(lv As ListView, kolon As Integer, metin As String) As ListViewItem
         Return lv.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(i) i.SubItems.Count > kolon AndAlso i.SubItems(kolon).Text = metin)
     End Function

@@ -603,6 +603,7 @@ Public Class SistemTestleri
         save_esayim_master("SISSAY1", Date.Today.ToShortDateString, "SIS sayım", "0", 1, "1")
         save_esayim_detay("SISSAY1", "GENEL", "SISM1", "SIS Mobil Ürün", "869SIS1", "10", "25")
         Dim cihaz = "/tmp/sistem/AtiMobil.sdf"
+        IO.Directory.CreateDirectory("/tmp/sistem")
         IO.File.WriteAllBytes(cihaz, {})
         Dim kok = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../.."))
         Dim c As New System.Data.SqlServerCe.SqlCeConnection("Data Source=" & cihaz)

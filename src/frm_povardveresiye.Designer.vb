@@ -53,6 +53,7 @@ Partial Class frm_povardveresiye
         Me.txtiskonto = New System.Windows.Forms.TextBox()
         Me.lbltutar = New System.Windows.Forms.Label()
         Me.btnekle = New System.Windows.Forms.Button()
+        Me.btnvoshavuz = New System.Windows.Forms.Button()
         Me.lblstktur = New System.Windows.Forms.Label()
         Me.lblguncelal = New System.Windows.Forms.Label()
         Me.lblguncelsat = New System.Windows.Forms.Label()
@@ -120,6 +121,7 @@ Partial Class frm_povardveresiye
         Me.GroupIS.Controls.Add(Me.txtiskonto)
         Me.GroupIS.Controls.Add(Me.lbltutar)
         Me.GroupIS.Controls.Add(Me.btnekle)
+        Me.GroupIS.Controls.Add(Me.btnvoshavuz)
         Me.GroupIS.Controls.Add(Me.lblstktur)
         Me.GroupIS.Controls.Add(Me.lblguncelal)
         Me.GroupIS.Controls.Add(Me.lblguncelsat)
@@ -359,6 +361,14 @@ Partial Class frm_povardveresiye
         Me.btnekle.Size = New System.Drawing.Size(125, 30)
         Me.btnekle.Text = "Fiş Ekle"
         Me.btnekle.TabIndex = 29
+        '
+        'btnvoshavuz
+        '
+        Me.btnvoshavuz.Location = New System.Drawing.Point(765, 100)
+        Me.btnvoshavuz.Name = "btnvoshavuz"
+        Me.btnvoshavuz.Size = New System.Drawing.Size(130, 30)
+        Me.btnvoshavuz.Text = "VOS Havuzu"
+        Me.btnvoshavuz.TabIndex = 62
         '
         'lblstktur
         '
@@ -663,6 +673,7 @@ Partial Class frm_povardveresiye
     Friend WithEvents txtiskonto As System.Windows.Forms.TextBox
     Friend WithEvents lbltutar As System.Windows.Forms.Label
     Friend WithEvents btnekle As System.Windows.Forms.Button
+    Friend WithEvents btnvoshavuz As System.Windows.Forms.Button
     Friend WithEvents lblstktur As System.Windows.Forms.Label
     Friend WithEvents lblguncelal As System.Windows.Forms.Label
     Friend WithEvents lblguncelsat As System.Windows.Forms.Label

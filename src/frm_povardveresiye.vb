@@ -270,6 +270,10 @@ Public Class frm_povardveresiye
         Catch ex As Exception
         End Try
     End Sub
+    Private Sub btnvoshavuz_Click(sender As Object, e As EventArgs) Handles btnvoshavuz.Click
+        frm_voshavuz.Show()
+        frm_voshavuz.belirle("VRD", lblvrdid.Text, lblada.Text)
+    End Sub
     Private Sub lv1_DoubleClick(sender As Object, e As EventArgs) Handles lv1.DoubleClick
         secsatsil()
     End Sub

@@ -1048,7 +1048,7 @@ Public Class frm_povsayacli
                                 lv1.Items(rr).SubItems(12).Text = lv1.Items(rr).SubItems(12).Text * 1 + lvilk.Items(dd).SubItems(6).Text * 1
                                 lv1.Items(rr).SubItems(8).Text = lvilk.Items(dd).SubItems(7).Text * 1
                                 lv1.Items(rr).SubItems(13).Text = lv1.Items(rr).SubItems(13).Text * 1 + lvilk.Items(dd).SubItems(8).Text * 1
-                                lv1.Items(rr).SubItems(16).Text = lv1.Items(rr).SubItems(13).Text * 1 + lvilk.Items(dd).SubItems(8).Text * 1
+                                lv1.Items(rr).SubItems(16).Text = lv1.Items(rr).SubItems(16).Text * 1 + lvilk.Items(dd).SubItems(8).Text * 1
                             End If
                         End If
                     End If

@@ -387,7 +387,7 @@ Partial Public Class frm_fatal_akr
                                islemtarih, _
                                Me.txtfatno.Text, _
                                "Fat.Masrafı :" & Me.lblaciklama.Text, _
-                                .SubItems(2).Text * 1 + .SubItems(4).Text * 1, _
+                                .SubItems(2).Text * 1, _
                                "0", "Fatura Masraf", "0", "AFT", Me.lblfatid.Text, _
                                sidolustur, Me.cmbch.Text, 0, MDI1.lb_sube.Text * 1, _
                                MDI1.lblstrCN.Text, True)

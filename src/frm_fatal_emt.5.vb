@@ -63,9 +63,9 @@ Partial Public Class frm_fatal_emt
             For i = 0 To lvmasraf.Items.Count - 1
 
                 X = lvmasraf.Items(i)
-                ' The posted expense is column 2 plus column 4, e.g. 100 + 18 = 118. The "* 1"
+                ' The posted expense is column 2, the amount with VAT (100 at 18 is 118). The "* 1"
                 ' converts text to a number and throws on text that is not numeric.
-                Call xgelgithrk(X.SubItems(3).Text, islemtarih, txtfatno.Text, "Fat.Masrafı :" & lblaciklama.Text, X.SubItems(2).Text * 1 + X.SubItems(4).Text * 1, "0", "Fatura Masraf", "0", "EFA", lblfatid.Text, sidolustur, cmbch.Text, 0, MDI1.lb_sube.Text * 1, MDI1.lblstrCN.Text, True)
+                Call xgelgithrk(X.SubItems(3).Text, islemtarih, txtfatno.Text, "Fat.Masrafı :" & lblaciklama.Text, X.SubItems(2).Text * 1, "0", "Fatura Masraf", "0", "EFA", lblfatid.Text, sidolustur, cmbch.Text, 0, MDI1.lb_sube.Text * 1, MDI1.lblstrCN.Text, True)
                 System.Windows.Forms.Application.DoEvents()
                 Call xfat_masraf_emt(lblfatid.Text, txtfatno.Text, X.SubItems(3).Text, X.Text, X.SubItems(1).Text, X.SubItems(2).Text, X.SubItems(4).Text)
                 X = Nothing

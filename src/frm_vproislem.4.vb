@@ -237,7 +237,7 @@ Partial Public Class frm_vproislem
             ' Reset before every call so a success on an earlier row is not read as a success for
             ' this one. The stock movement below is written only when this row was saved.
             intsave_vpro_islem = 0
-            save_vpro_islem(lblPCHKOD.Text, LabelASKART.Text, Labelkrkullanici.Text, Labeltarih2.Text, Labelbelgeno2.Text, "Puan Kullanımı (" & biladi & ") " & Microsoft.VisualBasic.Right(txtkartno.Text, 4), lvk2.Items(j).SubItems(2).Text, "0", "Puan Kullanma", lvk2.Items(j).SubItems(2).Text, lvk2.Items(j).Text, lvk2.Items(j).SubItems(3).Text, "1", (lvk2.Items(j).SubItems(3).Text) * (lvk2.Items(j).SubItems(4).Text), lblKMPno.Text, lb_kampad2.Text, "Plakasız", 0, biladi, "0", "0", MDI1.lb_sube.Text * 1, MDI1.lblstrCN.Text)
+            save_vpro_islem(lblPCHKOD.Text, LabelASKART.Text, Labelkrkullanici.Text, Labeltarih2.Text, Labelbelgeno2.Text, "Puan Kullanımı (" & biladi & ") " & Microsoft.VisualBasic.Right(txtkartno.Text, 4), lvk2.Items(j).SubItems(2).Text, "0", "Puan Kullanma", lvk2.Items(j).SubItems(1).Text, lvk2.Items(j).Text, lvk2.Items(j).SubItems(3).Text, "1", (lvk2.Items(j).SubItems(3).Text) * (lvk2.Items(j).SubItems(4).Text), lblKMPno.Text, lb_kampad2.Text, "Plakasız", 0, biladi, "0", "0", MDI1.lb_sube.Text * 1, MDI1.lblstrCN.Text)
             If intsave_vpro_islem = 1 Then
                 ' The row index is added to the document number so each stock movement gets its
                 ' own number, such as the same number ending in "0" and then "1".

@@ -115,6 +115,7 @@ Public Class KartTestleri
 
     <Fact>
     Public Sub VproPuanKazanmaKaydedilirFisiBasilirHavuzdaGorunur()
+        Dim bakiye = CDbl(Deger("SELECT pcpubakiye FROM tbl_pchmst WHERE pch_kod='KRTM1'"))
         ' an amount above the campaign's maximum is refused
         Dim v = PuanKazan("5000")
         Assert.Equal("KRTM1", v.lblPCHKOD.Text)
@@ -132,6 +133,8 @@ Public Class KartTestleri
         v.btnkaydet1.PerformClick()
         Dim belge = CStr(Deger("SELECT belgeno FROM tbl_pchhrk WHERE pch_kod='KRTM1' AND islemtur='Puan Kazanma' AND tutar=500"))
         Assert.Equal(10.0, CDbl(Deger("SELECT alacak FROM tbl_pchhrk WHERE belgeno=@p0", belge)))
+        ' the points earned are on the card's balance at once
+        Assert.Equal(bakiye + 10, CDbl(Deger("SELECT pcpubakiye FROM tbl_pchmst WHERE pch_kod='KRTM1'")))
         Assert.Equal("fis_vpropuan", F.frm_report2.C1R.ReportName)
         Assert.Contains(belge, F.frm_report2.C1R.DataSource.Filter)
         ' the form's own list of the latest transactions, where a slip is printed again
@@ -166,7 +169,7 @@ Public Class KartTestleri
     <Fact>
     Public Sub VproPuanKullanilirUrunCikarFisiBasilirFazlaPuanReddedilir()
         PuanKazan("500").Close()
-        push_vproPCH("KRTM1", "*")   ' the balance as frm_pchliste recalculates it
+        ' the points just earned are offered for spending, with no "bakiye düzenle" in between
         Dim bakiye = CDbl(Deger("SELECT pcpubakiye FROM tbl_pchmst WHERE pch_kod='KRTM1'"))
         F.MDI1.cmksis_yenvprois.PerformClick()
         Dim v = F.frm_vproislem
@@ -182,6 +185,8 @@ Public Class KartTestleri
         v.btnkaydet_5.PerformClick()
         Dim belge = CStr(Deger("SELECT belgeno FROM tbl_pchhrk WHERE pch_kod='KRTM1' AND islemtur='Puan Kullanma'"))
         Assert.Equal(10.0, CDbl(Deger("SELECT borc FROM tbl_pchhrk WHERE belgeno=@p0 AND islemtur='Puan Kullanma'", belge)))
+        Assert.Equal("KRTE1", Deger("SELECT stkod FROM tbl_pchhrk WHERE belgeno=@p0 AND islemtur='Puan Kullanma'", belge))
+        Assert.Equal(bakiye - 10, CDbl(Deger("SELECT pcpubakiye FROM tbl_pchmst WHERE pch_kod='KRTM1'")))
         Assert.Equal(2.0, CDbl(Deger("SELECT SUM(cikan) FROM tbl_emthrk WHERE stk_kod='KRTE1' AND islemtur='Promosyon'")))
         Assert.Equal("fis_vpropuankln", F.frm_report2.C1R.ReportName)
         Assert.Contains(belge, F.frm_report2.C1R.DataSource.Filter)

@@ -2,7 +2,7 @@
 ' and the parts of it that the forms' Designer code sets (preview pane, outline and thumbnail
 ' views, text search panel, tool bars, export options and enums). The control shows, as plain
 ' text in its preview pane, the document it is given (a C1Report's Document: report name,
-' layout file, filter and fields). Only the members the program calls are here.
+' layout file, filter, fields and the report's rows). Only the members the program calls are here.
 Imports System.ComponentModel
 
 Namespace Global.C1.Win.C1Preview

@@ -1,8 +1,12 @@
 ' Stand-in for the ComponentOne report component (C1.Win.C1Report.C1Report).
-' There is no layout engine: the report keeps what the program gives it (layout file and report
-' name from Load, field texts, data source connection/record source/filter, subreports) and its
-' Document describes that as plain text, which the preview control (C1Preview.vb) shows and
-' which Print sends to the printer as text. Only the members the program calls are here.
+' There is no layout engine: Load reads from the layout file (src/REP/*.XML, copied by the build to
+' where the code reads them) only the named report's record source and those of its subreport
+' fields; the report keeps what the program gives it (field texts, data source connection/record
+' source/filter, subreports) and its Document describes that as plain text, then runs the record
+' source on the connection through the program's OleDb stand-in, applies the filter as a DataView
+' RowFilter and lists the rows (column names, then one line a row; the error text if the source
+' fails). The preview control (C1Preview.vb) shows that text and Print sends it to the printer as
+' text. Only the members the program calls are here.
 Imports System.ComponentModel
 Imports System.Drawing.Printing
 
@@ -166,12 +170,38 @@ Namespace Global.C1.Win.C1Report
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
 
-        ''' <summary>Takes the layout file and report name; what was set before is dropped, as a new definition replaces the old one.</summary>
+        ''' <summary>Takes the layout file and report name and reads the report's record source and its subreports'
+        ''' from the file; what was set before is dropped, as a new definition replaces the old one.</summary>
         Public Sub Load(ByVal fileName As String, ByVal reportName As String)
             Clear()
             Me.FileName = fileName
             Me.ReportName = reportName
+            Dim yol As String = duzenyolu(fileName)
+            If yol = "" Then Return
+            For Each rapor As XElement In XDocument.Load(yol).Root.Elements("Report")
+                If Not String.Equals(rapor.Element("Name").Value, reportName, StringComparison.OrdinalIgnoreCase) Then Continue For
+                DataSource.RecordSource = rapor.Element("DataSource").Element("RecordSource").Value
+                For Each alan As XElement In rapor.Elements("Fields").Elements("Field")
+                    Sections(CInt(alan.Element("Section").Value)).Fields(alan.Element("Name").Value).Subreport.DataSource.RecordSource =
+                        alan.Element("Subreport").Element("DataSource").Element("RecordSource").Value
+                Next
+                Return
+            Next
         End Sub
+
+        ' The layout file on this machine: the code's Windows path with backslashes read as "/", the
+        ' file name matched without case ("Extre1.XML" finds EXTRE1.XML); "" when there is none.
+        Private Shared Function duzenyolu(ByVal fileName As String) As String
+            Dim yol As String = If(fileName, "").Replace("\"c, "/"c)
+            If yol = "" Then Return ""
+            Dim klasor As String = IO.Path.GetDirectoryName(yol)
+            If klasor = "" Then klasor = "."
+            If Not IO.Directory.Exists(klasor) Then Return ""
+            For Each dosya As String In IO.Directory.GetFiles(klasor)
+                If String.Equals(IO.Path.GetFileName(dosya), IO.Path.GetFileName(yol), StringComparison.OrdinalIgnoreCase) Then Return dosya
+            Next
+            Return ""
+        End Function
 
         Public Sub Clear()
             FileName = ""
@@ -197,12 +227,13 @@ Namespace Global.C1.Win.C1Report
         Private Function Metin() As String
             Dim sb As New System.Text.StringBuilder
             sb.AppendLine("Rapor: " & ReportName)
-            If FileName <> "" Then sb.AppendLine("Düzen: " & FileName & If(IO.File.Exists(FileName), "", " (bulunamadı)"))
+            If FileName <> "" Then sb.AppendLine("Düzen: " & FileName & If(duzenyolu(FileName) <> "", "", " (bulunamadı)"))
             If DataSource.RecordSource <> "" Then sb.AppendLine("Kaynak: " & DataSource.RecordSource)
             If DataSource.Filter <> "" Then sb.AppendLine("Filtre: " & DataSource.Filter)
             For Each f In Fields
                 If f.Text IsNot Nothing Then sb.AppendLine(f.Name & ": " & f.Text)
             Next
+            If DataSource.RecordSource <> "" Then sb.Append(Satirlar())
             Dim tum As New List(Of Field)(Fields)
             For Each s In Sections
                 tum.AddRange(s.Fields)
@@ -216,6 +247,31 @@ Namespace Global.C1.Win.C1Report
                 End If
             Next
             Return sb.ToString()
+        End Function
+
+        ' The record source's rows, run on the connection through the OleDb stand-in and narrowed by the
+        ' filter: the column names, then one line a row, the values joined by " | "; the error text
+        ' ("Hata: ...") instead when the source or the filter fails.
+        Private Function Satirlar() As String
+            Dim bag As New System.Data.OleDb.OleDbConnection(DataSource.ConnectionString)
+            Try
+                bag.Open()
+                Dim ds As New DataSet
+                Dim da As New System.Data.OleDb.OleDbDataAdapter(New System.Data.OleDb.OleDbCommand(DataSource.RecordSource, bag))
+                da.Fill(ds, "rapor")
+                Dim gorunum As New DataView(ds.Tables("rapor"))
+                gorunum.RowFilter = DataSource.Filter
+                Dim sb As New System.Text.StringBuilder
+                sb.AppendLine(String.Join(" | ", ds.Tables("rapor").Columns.Cast(Of DataColumn)().Select(Function(k) k.ColumnName)))
+                For Each satir As DataRowView In gorunum
+                    sb.AppendLine(String.Join(" | ", satir.Row.ItemArray.Select(Function(d) Convert.ToString(d))))
+                Next
+                Return sb.ToString()
+            Catch ex As Exception
+                Return "Hata: " & ex.Message & Environment.NewLine
+            Finally
+                bag.Close()
+            End Try
         End Function
     End Class
 

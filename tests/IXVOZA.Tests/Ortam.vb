@@ -59,6 +59,7 @@ Friend Module Ortam
         sqlDBstart_S(Sunucu, Vt, "sa", "sa")
         sqlDBstart_R(Sunucu, Vt, "sa", "sa")
         F.MDI1.lblstrCN.Text = Baglanti
+        F.MDI1.Labelcon.Text = "Provider=SQLOLEDB.1;Data Source=" & Sunucu & ";initial catalog=" & Vt & ";User ID =sa;Password =sa"
         F.MDI1.Labeldb.Text = Vt
         F.MDI1.Labeldb_use.Text = "sa"
         F.MDI1.Labeldb_pas.Text = "sa"

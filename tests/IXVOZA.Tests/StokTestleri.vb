@@ -10,7 +10,7 @@ Public Class StokTestleri
 
 #Region "Helpers"
     ''' <summary>Leaves a control as the user does with Tab (its LostFocus handler runs).</summary>
-    Private Sub Birak(c As Control)
+    Private Shared Sub Birak(c As Control)
         c.GetType().GetMethod("OnLostFocus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
@@ -19,7 +19,7 @@ Public Class StokTestleri
     End Function
 
     ''' <summary>Defines a merchandise group through "Stok > Tanımlar > Emtia Stok Grupları".</summary>
-    Private Sub EmtGrupTanimla(ad As String)
+    Friend Shared Sub EmtGrupTanimla(ad As String)
         If Sayi("SELECT count(*) FROM tbl_emtgrp WHERE emt_grp=@p0", ad) > 0 Then Exit Sub
         F.MDI1.cmstoktan_emgrp.PerformClick()
         Dim g = F.frm_tanemtgrp
@@ -29,8 +29,8 @@ Public Class StokTestleri
         g.Close()
     End Sub
 
-    ''' <summary>Makes a merchandise card through "Stok > Emtia Stokları > Yeni Stok Kartı".</summary>
-    Private Sub EmtKartAc(grup As String, kod As String, ad As String, barkod As String, fiyat As String)
+    ''' <summary>Makes a merchandise card through "Stok > Emtia Stokları > Yeni Stok Kartı" (with its minimum quantity when one is given).</summary>
+    Friend Shared Sub EmtKartAc(grup As String, kod As String, ad As String, barkod As String, fiyat As String, Optional minimum As String = Nothing)
         EmtGrupTanimla(grup)
         If Sayi("SELECT count(*) FROM tbl_emtstk WHERE stk_kod=@p0", kod) > 0 Then Exit Sub
         F.frm_emtyeni.Close()
@@ -38,11 +38,12 @@ Public Class StokTestleri
         Dim fr = F.frm_emtyeni
         fr.cmbgrp.Text = grup : Birak(fr.cmbgrp)
         fr.txtkod.Text = kod : fr.txtad.Text = ad : fr.cmbbirim.Text = "Adet" : fr.txtbarkod.Text = barkod : fr.txtsatis1.Text = fiyat
+        If minimum IsNot Nothing Then fr.txtminmik.Text = minimum
         fr.btnkaydet.PerformClick()
     End Sub
 
     ''' <summary>Defines a fuel group through "Stok > Tanımlar > Akaryakıt Stok Grupları".</summary>
-    Private Sub AkrGrupTanimla(ad As String)
+    Friend Shared Sub AkrGrupTanimla(ad As String)
         If Sayi("SELECT count(*) FROM tbl_akrgrp WHERE akr_grp=@p0", ad) > 0 Then Exit Sub
         F.MDI1.cmstoktan_akgrp.PerformClick()
         Dim g = F.frm_tanaktgrp
@@ -53,7 +54,7 @@ Public Class StokTestleri
     End Sub
 
     ''' <summary>Makes a fuel card through "Stok > Akaryakıt Stokları > Yeni Stok Kartı".</summary>
-    Private Sub AkrKartAc(grup As String, kod As String, ad As String, fiyat As String)
+    Friend Shared Sub AkrKartAc(grup As String, kod As String, ad As String, fiyat As String)
         AkrGrupTanimla(grup)
         If Sayi("SELECT count(*) FROM tbl_akrstk WHERE stk_kod=@p0", kod) > 0 Then Exit Sub
         F.frm_akryeni.Close()

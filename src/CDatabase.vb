@@ -39,6 +39,8 @@ Public Class CDatabase
         ' Failures are written to the console rather than thrown. The caller only sees the
         ' returned flag.
         Try
+            If myConnection IsNot Nothing Then myConnection.Close()
+            myConnectFlag = False
             'Create a new instance of our connection object
             myConnection = New OleDbConnection(m_strConnect)
             'Open the connection to the data source 
@@ -131,7 +133,7 @@ Public Class CDatabase
                 End If
                 'Set our dataset to the passed one and set the flaga
                 myTableDataSet = objTableDataSet
-                bolFlag = True
+                bolFlag = bolCheck
             End If
         Catch ex As Exception
             Console.WriteLine(ex.ToString)
@@ -213,7 +215,7 @@ Public Class CDatabase
                 End If
                 'Set our dataset to the passed one and set the flaga
                 myTableDataSet = objTableDataSet
-                bolFlag = True
+                bolFlag = bolCheck
             End If
         Catch ex As Exception
             Console.WriteLine(ex.ToString)
@@ -292,7 +294,7 @@ Public Class CDatabase
                 End If
                 'Set our dataset to the passed one and set the flaga
                 myTableDataSet = objTableDataSet
-                bolFlag = True
+                bolFlag = bolCheck
             End If
         Catch ex As Exception
             Console.WriteLine(ex.ToString)

@@ -404,6 +404,7 @@ Public Class frm_aracari
         gelenkod = get_chkod_addan(txtad.Text)
         If Len(gelenkod) > 1 Then
             MsgBox("Bu C/H Adı daha önce kullanılmış !", MsgBoxStyle.Exclamation)
+            btnkaydet.Enabled = True
             Exit Sub
         End If
 
@@ -414,6 +415,7 @@ Public Class frm_aracari
         ' int_chkkayit1 at 0 means the save failed.
         If int_chkkayit1 = 0 Then
             MsgBox("Kayıt Başarısız !" & vbNewLine & "Hata Log Dosyasını İnceleyebilirsiniz.", MsgBoxStyle.Exclamation)
+            btnkaydet.Enabled = True
             Exit Sub
         Else
             MsgBox("Kayıt Başarılı !", MsgBoxStyle.Information)

@@ -259,7 +259,7 @@ Public Class frm_chvadefarki
             End If
         Else
             If cmbsnf.Text = "Tüm Sınıflar" Then
-                STRSQL = "SELECT * FROM tbl_chhrk where borc > 0 and kalan > 0 and grpint =" & gelgrpint & " and vadetarih Between convert(datetime,'" & dtvade.Value.ToShortDateString & "',103) and convert(datetime,'" & dtyenivade.Value & "',103) ORDER BY ch_kod ASC"
+                STRSQL = "SELECT * FROM tbl_chhrk where borc > 0 and kalan > 0 and grpint =" & gelgrpint & " and vadetarih Between convert(datetime,'" & dtvade.Value.ToShortDateString & "',103) and convert(datetime,'" & dtyenivade.Value.ToShortDateString & "',103) ORDER BY ch_kod ASC"
             Else
                 STRSQL = "SELECT * FROM tbl_chhrk where borc > 0 and kalan > 0 and grpint =" & gelgrpint & " and snfint =" & gelsnfint & " and vadetarih Between convert(datetime,'" & dtvade.Value.ToShortDateString & "',103) and convert(datetime,'" & dtyenivade.Value.ToShortDateString & "',103) ORDER BY ch_kod ASC"
             End If
@@ -329,10 +329,12 @@ Public Class frm_chvadefarki
                 ingFount += 1
             End While
             dread2S.Close()
-            cmd2S.Dispose()
+            cmdR1.Dispose()
         Catch ex As Exception
             dread2S.Close()
-            cmd2S.Dispose()
+            cmdR1.Dispose()
+            btnkaydet.Enabled = False
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
         lblfissayi.Text = lv1.Items.Count

@@ -667,8 +667,8 @@ Public Class frm_irsalyeni
         satiralfilitre = txtbfiyat.Text
 
         ' Index 0 means litres for fuel, or the single unit of a goods item. Any other index means
-        ' kilograms, so quantity and price are divided by density. For example, 1000 kg at 0,835
-        ' gives 1197,6 L, and 30,000 per kg gives 35,928 per litre. The litre quantity goes to
+        ' kilograms, so quantity is divided by density and price is multiplied by it. For example,
+        ' 1000 kg at 0,835 gives 1197,6 L, and 30,000 per kg gives 25,050 per litre. The litre quantity goes to
         ' column 7, which is what gets saved, and the per-litre price goes to column 9, which the
         ' stock movement receives.
         If (cmbbirim.SelectedIndex = 0) Then
@@ -677,7 +677,7 @@ Public Class frm_irsalyeni
             'miktar litre cinsine çevriliyor 
             satirasillitre = txtmiktar.Text * 1 / txtkesafet.Text * 1
             'fiyat litre fiyat esasına göre oluşturuluyor
-            satiralfilitre = satiralfilitre * 1 / txtkesafet.Text * 1
+            satiralfilitre = satiralfilitre * 1 * txtkesafet.Text * 1
         End If
 
         lblsatiraLFiyatLitre.Text = satiralfilitre
@@ -743,10 +743,10 @@ Public Class frm_irsalyeni
         toptoplam = "0"
 
         For i = 0 To lv1.Items.Count - 1
-            ' The total adds column 2, which is the quantity as typed in the chosen unit, not an
-            ' amount. For example, rows of 500 and 250 give 750,00. Rows loaded by irsdetayyukle
-            ' carry litres in this column.
-            toptoplam = ((toptoplam * 1) + lv1.Items(i).SubItems.Item(2).Text * 1)
+            ' The total adds column 7, which is the quantity converted to litres (or the goods
+            ' unit), not an amount. For example, rows of 500 and 250 give 750,00. Rows loaded by
+            ' irsdetayyukle carry litres in this column.
+            toptoplam = ((toptoplam * 1) + lv1.Items(i).SubItems.Item(7).Text * 1)
         Next
         lblalttoplam.Text = paraformat(toptoplam, "2", True)
     End Sub
@@ -818,11 +818,10 @@ Public Class frm_irsalyeni
                 End If
                 irsdetaykaydet(True)
             ElseIf (lbldurum.Text = "d") Then
-                ' When editing, the old detail rows and stock movements are deleted first, and the
-                ' note is then written again under the same lblirsid. If the master call below
-                ' fails, the method exits with the old rows already deleted.
-                siliverirs(True)
-                Application.DoEvents()
+                ' When editing, the note header is written again under the same lblirsid first.
+                ' Only when that succeeds are the old header, detail rows and stock movements
+                ' deleted (siliverirs removes every header row of lblirsid), and the note is
+                ' written again.
                 xirs_akaryakit_M(lblchkod.Text, cmbch.Text, txtirsno.Text, _
                          txtozelkod.Text, dttarih.Value.ToShortDateString, lblirsid.Text, _
                          txtaciklama.Text, cmbtur.Text, lblalttoplam.Text)
@@ -834,6 +833,11 @@ Public Class frm_irsalyeni
                     GroupSet2.Enabled = True
                     Exit Sub
                 End If
+                siliverirs(True)
+                Application.DoEvents()
+                xirs_akaryakit_M(lblchkod.Text, cmbch.Text, txtirsno.Text, _
+                         txtozelkod.Text, dttarih.Value.ToShortDateString, lblirsid.Text, _
+                         txtaciklama.Text, cmbtur.Text, lblalttoplam.Text)
                 irsdetaykaydet(True)
             End If
         Else
@@ -852,9 +856,7 @@ Public Class frm_irsalyeni
                 End If
                 irsdetaykaydet(False)
             ElseIf (lbldurum.Text = "d") Then
-                ' Same delete-then-rewrite order as the fuel branch.
-                siliverirs(True)
-                Application.DoEvents()
+                ' Same order as the fuel branch.
                 xirs_emtia_M(lblchkod.Text, cmbch.Text, txtirsno.Text, _
                                txtozelkod.Text, dttarih.Value.ToShortDateString, lblirsid.Text, _
                                txtaciklama.Text, cmbtur.Text, lblalttoplam.Text)
@@ -866,6 +868,11 @@ Public Class frm_irsalyeni
                     GroupSet2.Enabled = True
                     Exit Sub
                 End If
+                siliverirs(True)
+                Application.DoEvents()
+                xirs_emtia_M(lblchkod.Text, cmbch.Text, txtirsno.Text, _
+                         txtozelkod.Text, dttarih.Value.ToShortDateString, lblirsid.Text, _
+                         txtaciklama.Text, cmbtur.Text, lblalttoplam.Text)
                 irsdetaykaydet(False)
             End If
         End If

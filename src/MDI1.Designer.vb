@@ -1659,7 +1659,8 @@ Partial Class MDI1
         '
         Me.cmcs_cslis.Image = CType(resources.GetObject("cmcs_cslis.Image"), System.Drawing.Image)
         Me.cmcs_cslis.Name = "cmcs_cslis"
-        Me.cmcs_cslis.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
+        Me.cmcs_cslis.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+            Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
         Me.cmcs_cslis.Size = New System.Drawing.Size(205, 22)
         Me.cmcs_cslis.Text = "Çek-Senet Listesi"
         '
@@ -2080,7 +2081,8 @@ Partial Class MDI1
         '
         Me.cmvos_krtliste.Image = CType(resources.GetObject("cmvos_krtliste.Image"), System.Drawing.Image)
         Me.cmvos_krtliste.Name = "cmvos_krtliste"
-        Me.cmvos_krtliste.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
+        Me.cmvos_krtliste.ShortcutKeys = CType(((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.Shift) _
+            Or System.Windows.Forms.Keys.V), System.Windows.Forms.Keys)
         Me.cmvos_krtliste.Size = New System.Drawing.Size(196, 22)
         Me.cmvos_krtliste.Text = "VOS Kart Listesi"
         '

@@ -234,8 +234,9 @@ Partial Module Modgenel
 
             ' Built inside the Try, so bad numeric text sets the flag to 0 and is shown to the
             ' user.
-            cmdR2 = New SqlCommand("Update tbl_ggmst SET gg_grp = @gg_grp, gg_ad =@gg_ad,aciklama =@aciklama,ozelkod1 =@ozelkod1,ozelkod2 =@ozelkod2 ,vadefarkyzd =" & Trim(Str(vadefarkyzd_ * 1)) & ",kdvyzde =" & Trim(Str(kdvyzde_ * 1)) & ",birimfiyat =" & Trim(Str(birimfiyat_ * 1)) & ",uyarilimit =" & Trim(Str(uyarilimit_ * 1)) & ",gdrdag =@gdrdag,maracikfazla =" & Imaracikfazla & ",odmhtr =" & Iodmhtr & ",webary=" & Iwebary & ",sahiplk=" & Isahiplk & ",grpint=" & Igrpint & ",gdrm =" & Idurum & "  WHERE gg_kod =@gg_kod", conR)
+            cmdR2 = New SqlCommand("Update tbl_ggmst SET gg_grp = @gg_grp, gg_ad =@gg_ad,aciklama =@aciklama,ozelkod1 =@ozelkod1,ozelkod2 =@ozelkod2 ,vadefarkyzd =" & Trim(Str(vadefarkyzd_ * 1)) & ",kdvyzde =" & Trim(Str(kdvyzde_ * 1)) & ",birimfiyat =" & Trim(Str(birimfiyat_ * 1)) & ",uyarilimit =" & Trim(Str(uyarilimit_ * 1)) & ",gdrdag =@gdrdag,maracikfazla =" & Imaracikfazla & ",odmhtr =" & Iodmhtr & ",webary=" & Iwebary & ",sahiplk=" & Isahiplk & ",grpint=" & Igrpint & ",gdrm =" & Idurum & ",prjkod=@prjkod  WHERE gg_kod =@gg_kod", conR)
             prmEkle(cmdR2, "@gg_grp", gg_grp_)
+            prmEkle(cmdR2, "@prjkod", prjkod_)
             prmEkle(cmdR2, "@gg_ad", gg_ad_)
             prmEkle(cmdR2, "@aciklama", aciklama_)
             prmEkle(cmdR2, "@ozelkod1", ozelkod1_)

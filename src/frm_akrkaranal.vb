@@ -41,6 +41,10 @@ Public Class frm_akrkaranal
 
     Private Sub btnhazirla_Click(sender As Object, e As EventArgs) Handles btnhazirla.Click
 
+        btnhazirla.Enabled = False
+        cmbgrp.Enabled = False
+        cmbdonem.Enabled = False
+        Try
         lv1.Items.Clear()
         grpinteger = get_akrgrp_int_addan(cmbgrp.Text)
 
@@ -111,6 +115,11 @@ Public Class frm_akrkaranal
             lvyeekle("t", "Satışlar", paraformat(satlitre * 1, "2", True), paraformat(satorta * 1 - alorta * 1, "3"), paraformat(satlitre * (satorta * 1 - alorta * 1), "2", True), False)
         End If
 
+        Finally
+            btnhazirla.Enabled = True
+            cmbgrp.Enabled = True
+            cmbdonem.Enabled = True
+        End Try
     End Sub
 
     ''' <summary>
@@ -253,6 +262,7 @@ Public Class frm_akrkaranal
         Catch ex As Exception
             dread2S.Close()
             cmd2S.Dispose()
+            xmesaj(Me.Text, "Alışlar Eksik Yüklendi ! " & ex.Message, True)
         End Try
 
         ' A tiny amount is added to both totals so the divisions below never divide by zero. With

@@ -140,6 +140,8 @@ atla:
         Catch ex As Exception
             dread2S.Close()
             cmd2S.Dispose()
+            lvs.Items.Clear()
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Public Sub satislardoldur()
@@ -176,6 +178,8 @@ ata:
         Catch ex As Exception
             dread2S.Close()
             cmd2S.Dispose()
+            lvs.Items.Clear()
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -204,6 +208,8 @@ ata:
         Catch ex As Exception
             dread2S.Close()
             cmd2S.Dispose()
+            lva.Items.Clear()
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 
@@ -229,6 +235,8 @@ ata:
         Catch ex As Exception
             dread2S.Close()
             cmd2S.Dispose()
+            lva.Items.Clear()
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
 

@@ -118,6 +118,8 @@ Public Class frm_akrstoktrans
         ' gives "14:05".
         islemtarih = str1 & str2 & dtsaat.Value.TimeOfDay.ToString.Substring(0, 5)
         texttrim(Me)
+        If cmbgonstok.Text <> "" Then stokbilgial(cmbgonstok.Text, True)
+        If cmbalstok.Text <> "" Then stokbilgial(cmbalstok.Text, False)
         If txtbelgeno.Text = "" Then txtbelgeno.Text = belgenoolustur()
         If txtaciklama.Text = "" Then txtaciklama.Text = "Stok Transferi"
         ' The stock codes live in hidden labels that the LostFocus lookups fill. A failed lookup
@@ -134,9 +136,14 @@ Public Class frm_akrstoktrans
             MsgBox("Gönderen ve alan Stok Kartı Aynı !", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
+        Dim miktar_ As Decimal
+        If Not Decimal.TryParse(txtmiktar.Text, Globalization.NumberStyles.AllowDecimalPoint, New Globalization.NumberFormatInfo With {.NumberDecimalSeparator = ","}, miktar_) Then
+            MsgBox("Miktar Giriniz !", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         ' Different groups only ask for confirmation. They do not block the transfer.
         If lblgongrup.Text <> lblalgrup.Text Then
-            ans = MsgBox("Gönderen ve Alan Stok Grupları Farklı." & vbNewLine & "Yine de İşleme Devam Edilsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.Critical, "Onay")
+            ans = MsgBox("Gönderen ve Alan Stok Grupları Farklı." & vbNewLine & "Yine de İşleme Devam Edilsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
             If ans = vbNo Then
                 Exit Sub
             End If

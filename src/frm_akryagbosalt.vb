@@ -134,6 +134,7 @@ Public Class frm_akryagbosalt
             ' The product's unit list is reloaded each time the product box loses focus with text
             ' in it.
             Comboebirim.Items.Clear() : cmb_yukleemtbrmSTKDAN(Comboebirim, Combostok.Text)
+            estokbilgial()
         End If
     End Sub
 
@@ -334,8 +335,8 @@ Public Class frm_akryagbosalt
 
         mm = Modgenel.rakamkontrol(lblakstokkapasite.Text, False) : If mm = 0 Then lblakstokkapasite.Text = "0"
 
-        ' Saving is blocked when free capacity is zero or negative.
-        If lblakstokkapasite.Text * 1 = 0 Or lblakstokkapasite.Text * 1 < 0 Then MsgBox("Haznede Yeterli Kapasite Yok !") : Exit Sub
+        ' Saving is blocked when free capacity is zero, negative or less than the real quantity.
+        If lblakstokkapasite.Text * 1 = 0 Or lblakstokkapasite.Text * 1 < 0 Or lblakstokkapasite.Text * 1 < txtereel.Text * 1 Then MsgBox("Haznede Yeterli Kapasite Yok !") : Exit Sub
 
         txtbelgeno.Text = Trim(txtbelgeno.Text)
         txtaciklama.Text = Trim(txtaciklama.Text)
@@ -391,8 +392,8 @@ Public Class frm_akryagbosalt
         ' This lets the UI process pending messages between the two postings.
         Application.DoEvents()
 
-        ' The tank movement amount is product litres times the multiplier.
-        xakarhrk(lblakstokkod.Text, islemtarih, txtbelgeno.Text, txtaciklama.Text, txtemttutar.Text * txtcarpa.Text, "0", "Yağ Boşaltma", lblembrf.Text, "0", "0", lblembrf.Text, lblembrf.Text, "0", "SYC", ssid1, ssid2, "0", 0, True, conS)
+        ' The tank movement amount is the real quantity, product litres divided by the multiplier.
+        xakarhrk(lblakstokkod.Text, islemtarih, txtbelgeno.Text, txtaciklama.Text, txtereel.Text, "0", "Yağ Boşaltma", lblembrf.Text, "0", "0", lblembrf.Text, lblembrf.Text, "0", "SYC", ssid1, ssid2, "0", 0, True, conS)
 
         MsgBox("Kayıt Başarılı !")
         Me.Close()

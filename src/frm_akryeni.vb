@@ -478,7 +478,7 @@ Public Class frm_akryeni
       DBFA2.ConnectionString = MDI1.lblstrCN.Text
       CmdFA2.Connection = DBFA2
       DBFA2.Open()
-      CmdFA2.CommandText = "Select * From tbl_ftrakrald WHERE sbid =" + MDI1.lb_sube.Text * 1 + " and stokkod = @stokkod order by faturatarih"
+      CmdFA2.CommandText = "Select * From tbl_ftrakrald WHERE sbid =" & MDI1.lb_sube.Text * 1 & " and stokkod = @stokkod order by faturatarih"
       CmdFA2.Parameters.Clear()
       CmdFA2.Parameters.AddWithValue("@stokkod", txtkod.Text)
       ReadFA2 = CmdFA2.ExecuteReader
@@ -501,7 +501,7 @@ Public Class frm_akryeni
       DBFA3.ConnectionString = MDI1.lblstrCN.Text
       CmdFA3.Connection = DBFA3
       DBFA3.Open()
-      CmdFA3.CommandText = "Select * From tbl_akrted WHERE sbid =" + MDI1.lb_sube.Text * 1 + " and stk_kod = @stk_kod"
+      CmdFA3.CommandText = "Select * From tbl_akrted WHERE sbid =" & MDI1.lb_sube.Text * 1 & " and stk_kod = @stk_kod"
       CmdFA3.Parameters.Clear()
       CmdFA3.Parameters.AddWithValue("@stk_kod", txtkod.Text)
       ReadFA3 = CmdFA3.ExecuteReader
@@ -529,7 +529,7 @@ Public Class frm_akryeni
       DBFA5.ConnectionString = MDI1.lblstrCN.Text
       CmdFA5.Connection = DBFA5
       DBFA5.Open()
-      CmdFA5.CommandText = "Select * From tbl_akrftarih WHERE sbid =" + MDI1.lb_sube.Text * 1 + " and kod = @kod order by tarih"
+      CmdFA5.CommandText = "Select * From tbl_akrftarih WHERE sbid =" & MDI1.lb_sube.Text * 1 & " and kod = @kod order by tarih"
       CmdFA5.Parameters.Clear()
       CmdFA5.Parameters.AddWithValue("@kod", txtkod.Text)
       ReadFA5 = CmdFA5.ExecuteReader

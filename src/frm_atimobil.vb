@@ -8,6 +8,7 @@ Public Class frm_atimobil
     Dim sira, strsql, b2sql As String
     Dim ingCount As Integer
     Dim cmdMR3 As SqlClient.SqlCommand
+    Dim satirhata As Boolean
 
     Private Sub frm_atimobil_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Width = 438
@@ -17,6 +18,10 @@ Public Class frm_atimobil
         GroupISL2.Enabled = False
 
         Mod_combo.cmb_emtsayimyukle(cmbsayim)
+    End Sub
+
+    Private Sub frm_atimobil_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Conce.Close()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -274,7 +279,7 @@ Public Class frm_atimobil
             tsmesaj.Text = lv1.Items.Count & " Sayım Detayı Okundu"
         Catch Hata As Exception
             tsmesaj.Text = Err.Description
-            dreadCE1.Close()
+            If dreadCE1 IsNot Nothing Then dreadCE1.Close()
             cmdCE3.Dispose()
         End Try
     End Sub
@@ -298,6 +303,7 @@ Public Class frm_atimobil
         btnsayaktar.Enabled = False
         Dim sayc As Integer = lv1.Items.Count - 1
 
+        satirhata = False
         For ms As Integer = 0 To sayc
             tbar.Value = ms
 
@@ -314,9 +320,18 @@ Public Class frm_atimobil
             cmdMR3.ExecuteNonQuery()
         Catch Hata As Exception
             xmesaj("UPT MOBTRNS tbl_emtsymdet Toplam", Err.Description, False)
-
+            MsgBox(Err.Description)
+            btnsayaktar.Enabled = True
+            Exit Sub
         End Try
         tbar.Value = tbar.Maximum
+        ' A row that failed to update is reported instead of the success message; the totals
+        ' above still run for the rows that were written.
+        If satirhata Then
+            MsgBox("Aktarım Sırasında Hata !", vbExclamation)
+            btnsayaktar.Enabled = True
+            Exit Sub
+        End If
 
         MsgBox("Aktarım Başarılı !")
 
@@ -337,6 +352,7 @@ Public Class frm_atimobil
             cmdMR3.ExecuteNonQuery()
         Catch Hata As Exception
             xmesaj("UPT MOBTRNS tbl_emtsymdet Trans", Err.Description, False)
+            satirhata = True
         End Try
     End Sub
 End Class

@@ -161,8 +161,10 @@ Public Class frm_bnkhardokum
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
-            dread2.Close()
-            cmd2.Dispose()
+            If dread2 IsNot Nothing Then dread2.Close()
+            If cmd2 IsNot Nothing Then cmd2.Dispose()
+            If lv1.Items.Count > ingCount Then lv1.Items.RemoveAt(ingCount)
+            xmesaj(Me.Text, "Liste Yüklenemedi ! " & ex.Message, True)
         End Try
         ' The count is taken before the spacer and totals rows are added, so it shows only data
         ' rows.
@@ -398,7 +400,7 @@ Public Class frm_bnkhardokum
         If My.Computer.Keyboard.ShiftKeyDown Then
             ' Shift-click shows the admin menu only for groups starting with YÖNET or YONET. A
             ' plain click hides it again.
-            If MDI1.Labelgrup.Text.Substring(0, 5) = "YÖNET" Or MDI1.Labelgrup.Text.Substring(0, 5) = "YONET" Then
+            If MDI1.Labelgrup.Text.StartsWith("YÖNET", StringComparison.Ordinal) Or MDI1.Labelgrup.Text.StartsWith("YONET", StringComparison.Ordinal) Then
                 cmmyonetici.Visible = True
             End If
         Else

@@ -263,6 +263,7 @@ devam:
         ElseIf cmbislem.Text = "Hvl-Eft Giden" Then
             gidenkaydet()
         End If
+        If btnkaydet.Enabled Then GoTo devam9
 
         xacilisset()
 
@@ -450,24 +451,28 @@ devam5:
                 cmbkart.Items.Clear()
                 cmb_yuklechkmst(cmbkart)
                 lblse1.Text = "0"
+                lblkod.Text = "" : lblbakiye.Text = "" : lblchgrpint.Text = "0"
             End If
         ElseIf cmbtur.SelectedIndex = 1 Then
             If lblse1.Text <> "1" Then
                 cmbkart.Items.Clear()
                 cmb_ggyukle_gelirgider(cmbkart)
                 lblse1.Text = "1"
+                lblkod.Text = "" : lblbakiye.Text = "" : lblchgrpint.Text = "0"
             End If
         ElseIf cmbtur.SelectedIndex = 2 Then
             If lblse1.Text <> "2" Then
                 cmbkart.Items.Clear()
                 cmb_yukleprsmst(cmbkart)
                 lblse1.Text = "2"
+                lblkod.Text = "" : lblbakiye.Text = "" : lblchgrpint.Text = "0"
             End If
         ElseIf cmbtur.SelectedIndex = 3 Then
             If lblse1.Text <> "3" Then
                 cmbkart.Items.Clear()
                 cmb_yuklebnkhesap(cmbkart)
                 lblse1.Text = "3"
+                lblkod.Text = "" : lblbakiye.Text = "" : lblchgrpint.Text = "0"
             End If
         End If
     End Sub

@@ -183,12 +183,18 @@ Public Class frm_bnkkktislem
                 cmbkart.Items.Clear()
                 cmb_yuklechkmst(cmbkart)
                 lblse1.Text = "0"
+                lblkod.Text = ""
+                lblbakiye.Text = ""
+                lblchgrpint.Text = "0"
             End If
         ElseIf cmbtur.SelectedIndex = 1 Then
             If lblse1.Text <> "1" Then
                 cmbkart.Items.Clear()
                 cmb_yukleprsmst(cmbkart)
                 lblse1.Text = "1"
+                lblkod.Text = ""
+                lblbakiye.Text = ""
+                lblchgrpint.Text = "0"
             End If
         End If
 

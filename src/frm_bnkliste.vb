@@ -142,6 +142,7 @@ Public Class frm_bnkliste
 
             dread3.Close() : cmd3.Dispose()
         Catch ex As Exception
+            xmesaj(Me.Text, "Hesap Grupları Yüklenemedi !", True)
             Try
                 dread3.Close() : cmd3.Dispose()
             Catch ex1 As Exception
@@ -251,6 +252,7 @@ Public Class frm_bnkliste
             Loop
             dread2.Close() : cmd2.Dispose()
         Catch ex As Exception
+            xmesaj(Me.Text, "Liste Tam Yüklenemedi !", True)
             dread2.Close() : cmd2.Dispose()
         End Try
         tlli_mesaj.Text = lv1.Items.Count & " Hesap Listelendi."
@@ -334,6 +336,7 @@ Public Class frm_bnkliste
             lv1.Items(det).SubItems(9).Text = Modgenel.paraformat(gelenbakiye, "2", True)
             toplihspbak = toplihspbak * 1 + gelenbakiye * 1
         Next
+        lvtoplam.Items.Clear()
         tlli_mesaj.Text = lv1.Items.Count & " Hesap Listelendi."
         toplamliekle("Kart Sayısı", lv1.Items.Count, False)
         toplamliekle("Güncel Bakiye", toplihspbak, True)

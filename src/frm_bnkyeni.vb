@@ -62,10 +62,11 @@ Public Class frm_bnkyeni
         tl_mesaj.Text = "Kart Bilgileri Gösterimde."
 
         kartbilgigoster()
-        ' If assigning the group throws, the user is warned and the first group is selected
+        ' If the group is not in the list, the user is warned and the first group is selected
         ' instead.
         Try
             cmbgrp.Text = grp_
+            If cmbgrp.FindStringExact(grp_) < 0 Then Throw New ArgumentException(grp_)
         Catch ex As Exception
             MsgBox("Grup : " & grp_ & ", Artık Geçersiz !", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
             Try
@@ -104,6 +105,8 @@ Public Class frm_bnkyeni
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            cmm_duzelt.Enabled = False
+            MsgBox(Err.Description)
             dread2S.Close()
             cmd2S.Dispose()
         End Try
@@ -426,6 +429,8 @@ Public Class frm_bnkyeni
                     ' master row failed, and then no criteria are written.
                     If int_bnkkayit1 = 0 Then
                         MsgBox("Kayıt Başarısız !" & vbNewLine & "Hata Log Dosyasını İnceleyebilirsiniz.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+                        btnkaydet.Enabled = True
+                        cmm_kaydet.Enabled = True
                     Else
                         If lvkr.Items.Count > 0 Then
                             posd_krit_kaydet()
@@ -447,6 +452,8 @@ Public Class frm_bnkyeni
 
                 If int_bnkkayit1 = 0 Then
                     MsgBox("Kayıt Başarısız !" & vbNewLine & "Hata Log Dosyasını İnceleyebilirsiniz.", MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
+                    btnkaydet.Enabled = True
+                    cmm_kaydet.Enabled = True
                 Else
                     ' On edit, all stored criteria for this code are deleted and the list is
                     ' written again in full. The list view is the only source of truth, so an

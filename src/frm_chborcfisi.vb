@@ -236,6 +236,10 @@ Public Class frm_chborcfisi
         lblaratoplam.Text = "0"
         lbliskonto.Text = "0"
         txtmasraf.Text = "0"
+        cmbmasraf.Items.Clear()
+        cmbmasraf.Items.Add("Seçiniz..")
+        cmb_ggyukle_gider(cmbmasraf)
+        cmbmasraf.SelectedIndex = 0
     End Sub
     ''' <summary>
     ''' Enter moves focus along a fixed chain through the header, counter side and line fields down
@@ -506,6 +510,11 @@ Public Class frm_chborcfisi
                 End Try
                 Exit Sub
             End If
+            masrafkodu = get_GGKkod_addan(cmbmasraf.Text)
+            If masrafkodu = "0" Then
+                MsgBox("Masraf Kartı Bilgisi Okunamadı !", MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
         End If
         mm = rakamkontrol(lblaratoplam.Text)
         If mm = 0 Then
@@ -535,17 +544,12 @@ Public Class frm_chborcfisi
             Exit Sub
         End If
         If CDbl(txtmasraf.Text) * 1 > 0 Then
-            masrafkodu = get_GGKkod_addan(cmbmasraf.Text)
-            If masrafkodu = "0" Then
-                MsgBox("Masraf Kartı Bilgisi Okunamadı !", MsgBoxStyle.Exclamation)
-                Exit Sub
-            End If
             xgelgithrk(masrafkodu, islemtarih, txtbelgeno.Text, cmbfistur.Text & " Masraf:" & txtaciklama.Text, txtmasraf.Text, "0", cmbfistur.Text, "0", "CHK", lblfisid.Text, sidolustur, lblchkod.Text & "-" & cmbfiyatsec.Text, 0, CDbl(MDI1.lb_sube.Text) * 1, MDI1.lblstrCN.Text, True)
         End If
         ' Every row is stored under the new voucher id with code, name, quantity, unit price and
         ' amount, from columns 1 to 5.
         For v = 0 To lv1.Items.Count - 1
-            save_chfisdetay(lblfisid.Text, lv1.Items(v).SubItems(1).Text, lv1.Items(v).SubItems(2).Text, lv1.Items(v).SubItems(3).Text, lv1.Items(v).SubItems(4).Text, lv1.Items(v).SubItems(5).Text, cmbsttur.SelectedIndex)
+            save_chfisdetay(lblfisid.Text, lv1.Items(v).SubItems(1).Text, lv1.Items(v).SubItems(2).Text, lv1.Items(v).SubItems(3).Text, lv1.Items(v).SubItems(4).Text, lv1.Items(v).SubItems(5).Text, If(lv1.Items(v).Text = "EMT", 1, 0))
         Next
         dst2kod = "-"
         dst2bf = "0"
@@ -667,11 +671,11 @@ Public Class frm_chborcfisi
             Next
         End If
     End Sub
-    Private Sub cmbfistur_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbfistur.LostFocus
+    Private Sub cmbfistur_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbfistur.SelectionChangeCommitted
         If cmbfistur.SelectedIndex = 0 Then
             cmbfiyatsec.SelectedIndex = 0
         Else
-            cmbfiyatsec.SelectedIndex = 0
+            cmbfiyatsec.SelectedIndex = 2
         End If
     End Sub
     Private Sub cmbch_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbch.LostFocus
@@ -752,14 +756,13 @@ Public Class frm_chborcfisi
             Catch ex As Exception
             End Try
         ElseIf CDbl(lblvadeturu.Text) * 1 = 2 Then
-            aravadegun = CDbl(lblvadegunu.Text) * 1
+            aravadegun = Math.Min(CDbl(lblvadegunu.Text) * 1, Date.DaysInMonth(dttarih.Value.AddMonths(1).Year, dttarih.Value.AddMonths(1).Month))
             If Len(aravadegun) < 2 Then aravadegun = "0" & aravadegun
             biraysonrasi = dttarih.Value.AddMonths(1)
             aravadeay = biraysonrasi.Month.ToString
             If Len(aravadeay) < 2 Then aravadeay = "0" & aravadeay
             ' The due date is built as day.month.year text and parsed by CDate in the current
-            ' culture. A day that does not exist in that month makes CDate throw, and dtvade keeps
-            ' its previous value.
+            ' culture. A payment day the month lacks was already limited to its last day.
             sonvade = aravadegun & "." & aravadeay & "." & biraysonrasi.Year.ToString
             Try
                 dtvade.Value = CDate(sonvade)
@@ -1100,7 +1103,7 @@ Public Class frm_chborcfisi
                 push_akrkart(lv1.Items(v).SubItems(1).Text, "*")
             ElseIf lv1.Items(v).Text = "EMT" Then
                 'hareket az
-                push_emtkart(lv1.Items(v).SubItems(1).Text, "*", CDbl(MDI1.lb_sube.Text) * 1)
+                push_emtkart(lv1.Items(v).SubItems(1).Text, "*", CDbl(cmbdepo.Text) * 1)
             End If
         Next
     End Sub

@@ -27,9 +27,9 @@ Public Class frm_chfisfat
         If cmbdonem2.Text = "Tüm Dönemler" Then
             sqlex = "Select * From TBL_CHFFABMST order by fffattarih"
         Else
-            ' Only the month number is compared, so in March any batch with ffext3 = 3 is listed,
-            ' whatever its year.
-            sqlex = "Select * From TBL_CHFFABMST where ffext3 =" & CInt(DateTime.Today.Month.ToString * 1) & " order by fffattarih"
+            ' The month number and the year of fffattarih are compared, so only this month's
+            ' batches are listed.
+            sqlex = "Select * From TBL_CHFFABMST where ffext3 =" & CInt(DateTime.Today.Month.ToString * 1) & " and YEAR(fffattarih) =" & DateTime.Today.Year & " order by fffattarih"
         End If
         ingCount = 0
         Try

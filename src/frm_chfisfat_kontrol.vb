@@ -112,6 +112,7 @@ Public Class frm_chfisfat_kontrol
                     tprgbar.Value = tty
                 Next
             Else
+                inFCount = 0
                 Call chfisleriekle2(lblchkod.Text, lblchad.Text)
             End If
             ToolStripStatusLabel1.Text = lvf.Items.Count & " Fiş Listelendi.."
@@ -220,6 +221,7 @@ Public Class frm_chfisfat_kontrol
             dread4.Close()
             cmd4.Dispose()
         Catch ex As Exception
+            If lvf.Items.Count > CInt(inFCount) Then lvf.Items.RemoveAt(CInt(inFCount))
             If File.Exists("C:\Ati\IXVOZA\ATI\test.txt") Then
                 MsgBox(Err.Description)
             End If
@@ -248,8 +250,9 @@ Public Class frm_chfisfat_kontrol
             dread2.Close()
             cmd2.Dispose()
         Catch ex As System.Exception
-            dread2.Close()
-            cmd2.Dispose()
+            MsgBox(Err.Description)
+            If dread2 IsNot Nothing Then dread2.Close()
+            If cmd2 IsNot Nothing Then cmd2.Dispose()
         End Try
     End Sub
 
@@ -287,6 +290,8 @@ Public Class frm_chfisfat_kontrol
                 Next
                 ToolStripStatusLabel1.Text = lvf.Items.Count & " Kayıt Listelendi.."
             Else
+                inFCount = 0
+                lvf.Items.Clear()
                 Call chfisleriekle3(lblchkod.Text, lblchad.Text)
             End If
         End If

@@ -42,6 +42,8 @@ Public Class frm_chfiszimmet
             cmd2S.Dispose()
             tl_mesaj.Text = lv1.Items.Count & " Zimmetleme Listelendi."
         Catch ex As Exception
+            tl_mesaj.Text = lv1.Items.Count & " Zimmetleme Listelendi."
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly)
             dread2S.Close()
             cmd2S.Dispose()
         End Try

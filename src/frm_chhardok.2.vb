@@ -147,10 +147,11 @@ Partial Public Class frm_chhardok
                     sqlex = "Select * From tbl_chhrk where ch_kod ='" & sqlmetin(lblkod.Text) & "' and ch_plaka ='" & sqlmetin(cmbplaka.Text) & "' and islemtur ='" & sqlmetin(cmbhartur.Text) & "' order by tarih"
                 End If
             End If
-            ' Any error while building or loading the list is ignored without a message.
+            ' Any error while building or loading the list shows a message.
             listedoldur(False, sqlex)
 
         Catch ex As Exception
+            xmesaj(Me.Text, "Hareket Listesi Yüklenemedi !", True)
         End Try
     End Sub
 

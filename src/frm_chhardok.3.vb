@@ -182,9 +182,9 @@ Partial Public Class frm_chhardok
 
                     lv1.Items(ingCount).SubItems.Add(lvidetay.Items(s).Text)
 
-                    ' A positive litre quantity goes under debit and a negative one under credit,
-                    ' matching the money columns.
-                    If lvidetay.Items(s).SubItems(2).Text * 1 > 0 Then
+                    ' A zero or positive litre quantity goes under debit and a negative one under
+                    ' credit, matching the money columns.
+                    If lvidetay.Items(s).SubItems(2).Text * 1 >= 0 Then
                         lv1.Items(ingCount).SubItems.Add(paraformat(lvidetay.Items(s).SubItems(2).Text, "2", True))
                         lv1.Items(ingCount).SubItems.Add("0")
                     ElseIf lvidetay.Items(s).SubItems(2).Text * 1 < 0 Then
@@ -226,13 +226,13 @@ Partial Public Class frm_chhardok
 
 
         ' Style 103 parses dd/mm/yyyy, so the machine's short date format must give that order.
-        ' The range runs from 00:01 on dt1 to 23:59 on dt2, with both ends included.
+        ' The range runs from 00:00 on dt1 up to, but not including, 00:00 on the day after dt2.
         If cmbplaka.Text = "Tüm Plakalar" Then
             mysql = "SELECT stkod1,SUM(stmik1) AS mik1toplam , avg(stbrf1) as ortbifi " & _
-                               "From tbl_chhrk WHERE tarih Between convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) and convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103) and ch_kod = @chkod GROUP BY stkod1"
+                               "From tbl_chhrk WHERE tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) and tarih < convert(datetime,'" & dt2.Value.AddDays(1).ToShortDateString & " 00:00',103) and ch_kod = @chkod GROUP BY stkod1"
         Else
             mysql = "SELECT stkod1,SUM(stmik1) AS mik1toplam, avg(stbrf1) as ortbifi " & _
-                             "From tbl_chhrk WHERE tarih Between convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) and convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103) and ch_kod = @chkod and ch_plaka =@plaka GROUP BY stkod1"
+                             "From tbl_chhrk WHERE tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) and tarih < convert(datetime,'" & dt2.Value.AddDays(1).ToShortDateString & " 00:00',103) and ch_kod = @chkod and ch_plaka =@plaka GROUP BY stkod1"
         End If
 
         Try
@@ -269,10 +269,10 @@ Partial Public Class frm_chhardok
 
         If cmbplaka.Text = "Tüm Plakalar" Then
             mysql = "SELECT stkod2,SUM(stmik2) AS mik2toplam , avg(stbrf2) as ortbifi " & _
-                               "From tbl_chhrk WHERE tarih Between convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) and convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103) and ch_kod = @chkod GROUP BY stkod2"
+                               "From tbl_chhrk WHERE tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) and tarih < convert(datetime,'" & dt2.Value.AddDays(1).ToShortDateString & " 00:00',103) and ch_kod = @chkod GROUP BY stkod2"
         Else
             mysql = "SELECT stkod2,SUM(stmik2) AS mik2toplam, avg(stbrf2) as ortbifi " & _
-                             "From tbl_chhrk WHERE tarih Between convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) and convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103) and ch_kod = @chkod and ch_plaka =@plaka GROUP BY stkod2"
+                             "From tbl_chhrk WHERE tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) and tarih < convert(datetime,'" & dt2.Value.AddDays(1).ToShortDateString & " 00:00',103) and ch_kod = @chkod and ch_plaka =@plaka GROUP BY stkod2"
         End If
 
         Try

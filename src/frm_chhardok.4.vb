@@ -213,10 +213,10 @@ Partial Public Class frm_chhardok
 
     Private Sub lv1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lv1.MouseClick
         ' Shift+click shows the admin menu only for a group whose name starts with YÖNET or YONET
-        ' (both spellings). Labelgrup must hold at least five characters here. A click without
+        ' (both spellings). A shorter group name does not match. A click without
         ' Shift hides it again.
         If My.Computer.Keyboard.ShiftKeyDown Then
-            If MDI1.Labelgrup.Text.Substring(0, 5) = "YÖNET" Or MDI1.Labelgrup.Text.Substring(0, 5) = "YONET" Then cmmyonetici.Visible = True
+            If MDI1.Labelgrup.Text.StartsWith("YÖNET", StringComparison.Ordinal) Or MDI1.Labelgrup.Text.StartsWith("YONET", StringComparison.Ordinal) Then cmmyonetici.Visible = True
         Else : cmmyonetici.Visible = False
         End If
     End Sub
@@ -363,17 +363,22 @@ Partial Public Class frm_chhardok
         Try
             For CurrentRecord = 1 To ItemCount
                 ColumnPosition = 0
-                For RowPosition = 1 To ColumnCount
+                For RowPosition = 0 To ColumnCount
                     ColPos = RowPosition - 1
                     If lv1.Columns(RowPosition).Width > 40 Then
                         ColumnPosition = ColumnPosition + 1
                         ' CurrentRecord starts at 1, so the item index is CurrentRecord - 1 and
-                        ' the sheet row is CurrentRecord + 2, below the two header rows.
-                        xlWorkSheet1.Cells(CurrentRecord + 2, ColumnPosition).Value = listview.Items(CurrentRecord - 1).SubItems(RowPosition).Text
+                        ' the sheet row is CurrentRecord + 2, below the two header rows. The
+                        ' spacer and footer rows have fewer cells; their missing cells stay empty.
+                        If RowPosition < listview.Items(CurrentRecord - 1).SubItems.Count Then
+                            xlWorkSheet1.Cells(CurrentRecord + 2, ColumnPosition).Value = listview.Items(CurrentRecord - 1).SubItems(RowPosition).Text
+                        End If
                     End If
                 Next
             Next
         Catch Ex As Exception
+            xmesaj(Me.Text, "HTA AKTARXLS " & Ex.Message, False)
+            Exit Sub
         End Try
 
         ' Row 1 spans every column, so this autofits all columns of the sheet.

@@ -155,7 +155,7 @@ Partial Public Class frm_chhardok
         End If
         Dialog1.Dispose()
 
-        If strnumber <> "ati" & Now.Hour.ToString Then
+        If strnumber <> MDI1.lblyetsifre.Text Then
             MsgBox("Geçersiz Yönetici Şifresi !", MsgBoxStyle.Exclamation) : Exit Sub
         End If
         delete_chhrk_blgID(lv1.SelectedItems(0).SubItems(11).Text, lblkod.Text)
@@ -168,23 +168,23 @@ Partial Public Class frm_chhardok
     Private Sub btntarihdokum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btntarihdokum.Click
         If cmbplaka.Text = "Tüm Plakalar" Then
             If cmbhartur.SelectedIndex = 0 Then
-                sqlex = "Select * From tbl_chhrk where ch_kod ='" & lblkod.Text.Replace("'", "''") & "' and tarih Between convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) and convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103) order by tarih"
+                sqlex = "Select * From tbl_chhrk where ch_kod ='" & lblkod.Text.Replace("'", "''") & "' and tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) and tarih < convert(datetime,'" & dt2.Value.AddDays(1).ToShortDateString & " 00:00',103) order by tarih"
 
             ElseIf cmbhartur.SelectedIndex = 1 Then
-                sqlex = "Select * From tbl_chhrk where ch_kod ='" & lblkod.Text.Replace("'", "''") & "' and tarih Between  convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) and convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103) and right(islemtur,4) ='Fişi' order by tarih"
+                sqlex = "Select * From tbl_chhrk where ch_kod ='" & lblkod.Text.Replace("'", "''") & "' and tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) and tarih < convert(datetime,'" & dt2.Value.AddDays(1).ToShortDateString & " 00:00',103) and right(islemtur,4) ='Fişi' order by tarih"
 
             Else
-                sqlex = "Select * From tbl_chhrk where ch_kod ='" & lblkod.Text.Replace("'", "''") & "' and tarih Between  convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) and convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103) and islemtur ='" & cmbhartur.Text.Replace("'", "''") & "' order by tarih"
+                sqlex = "Select * From tbl_chhrk where ch_kod ='" & lblkod.Text.Replace("'", "''") & "' and tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) and tarih < convert(datetime,'" & dt2.Value.AddDays(1).ToShortDateString & " 00:00',103) and islemtur ='" & cmbhartur.Text.Replace("'", "''") & "' order by tarih"
             End If
         Else
             If cmbhartur.SelectedIndex = 0 Then
-                sqlex = "Select * From tbl_chhrk where ch_kod ='" & lblkod.Text.Replace("'", "''") & "' and tarih Between  convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) and convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103)  and ch_plaka ='" & cmbplaka.Text.Replace("'", "''") & "'  order by tarih"
+                sqlex = "Select * From tbl_chhrk where ch_kod ='" & lblkod.Text.Replace("'", "''") & "' and tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) and tarih < convert(datetime,'" & dt2.Value.AddDays(1).ToShortDateString & " 00:00',103)  and ch_plaka ='" & cmbplaka.Text.Replace("'", "''") & "'  order by tarih"
 
             ElseIf cmbhartur.SelectedIndex = 1 Then
-                sqlex = "Select * From tbl_chhrk where ch_kod ='" & lblkod.Text.Replace("'", "''") & "' and tarih Between  convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) and convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103)  and ch_plaka ='" & cmbplaka.Text.Replace("'", "''") & "' and right(islemtur,4) ='Fişi' order by tarih"
+                sqlex = "Select * From tbl_chhrk where ch_kod ='" & lblkod.Text.Replace("'", "''") & "' and tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) and tarih < convert(datetime,'" & dt2.Value.AddDays(1).ToShortDateString & " 00:00',103)  and ch_plaka ='" & cmbplaka.Text.Replace("'", "''") & "' and right(islemtur,4) ='Fişi' order by tarih"
 
             Else
-                sqlex = "Select * From tbl_chhrk where ch_kod ='" & lblkod.Text.Replace("'", "''") & "' and tarih Between  convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) and convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103)  and ch_plaka ='" & cmbplaka.Text.Replace("'", "''") & "' and islemtur ='" & cmbhartur.Text.Replace("'", "''") & "' order by tarih"
+                sqlex = "Select * From tbl_chhrk where ch_kod ='" & lblkod.Text.Replace("'", "''") & "' and tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) and tarih < convert(datetime,'" & dt2.Value.AddDays(1).ToShortDateString & " 00:00',103)  and ch_plaka ='" & cmbplaka.Text.Replace("'", "''") & "' and islemtur ='" & cmbhartur.Text.Replace("'", "''") & "' order by tarih"
             End If
         End If
         listedoldur(True, sqlex)

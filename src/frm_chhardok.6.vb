@@ -21,7 +21,7 @@ Partial Public Class frm_chhardok
             konnekt.Open()
             cmdOT = New SqlCommand(mysql, konnekt)
             cmdOT.Parameters.AddWithValue("@ch_kod", lblkod.Text)
-            cmdOT.Parameters.AddWithValue("@tarih", dt1.Value.ToShortDateString & " 00:01")
+            cmdOT.Parameters.AddWithValue("@tarih", dt1.Value.ToShortDateString & " 00:00")
             cmdOT.Parameters.AddWithValue("@ch_plaka", cmbplaka.Text)
             dreadOT = cmdOT.ExecuteReader
             If dreadOT.Read Then

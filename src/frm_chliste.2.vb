@@ -90,14 +90,14 @@ Partial Public Class frm_chliste
         jsira = 1
         gruplaryukle()
         If tv1.Nodes.Count > 0 Then
-            Try
-                For q = 0 To (tv1.Nodes.Count - 1)
-                    ' A group with no classes throws here. The Try covers the whole loop, so
-                    ' expansion stops at that group.
+            For q = 0 To (tv1.Nodes.Count - 1)
+                ' A group with no classes throws here. Each group has its own Try, so
+                ' expansion goes on with the later groups.
+                Try
                     tv1.Nodes(q).Nodes(0).EnsureVisible()
-                Next
-            Catch ex As Exception
-            End Try
+                Catch ex As Exception
+                End Try
+            Next
         End If
 
         Try
@@ -131,6 +131,7 @@ Partial Public Class frm_chliste
             dread3.Close()
             cmd3.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             Try
                 dread3.Close()
                 cmd3.Dispose()
@@ -204,9 +205,12 @@ Partial Public Class frm_chliste
                 Exit Sub
             End If
             ' The found code replaces the search text, so it stays in the box. It is then matched
-            ' with LIKE '%code%', which also matches longer codes that contain it.
+            ' exactly against ch_kod.
             txtbul.Text = lblgekod.Text
             ArananNe = " ch_kod "
+            sqlex = AramaTerimi + " where sbid <> 999  and " + ArananNe + " = '" + txtbul.Text.Replace("'", "''") + "' order by ch_ad"
+            listedoldur(True)
+            Exit Sub
         End If
 
         ' Rows with sbid 999 are always left out of search results.

@@ -66,7 +66,13 @@ Partial Public Class frm_chliste
 
         'şimdi devrreden borçları da yeni borclara ekleyelim
         '--------------------------------------
-        fidetayarama(lv1.SelectedItems(0).SubItems(2).Text)
+        ' A slip whose item lines cannot be read stops the run before that slip is rewritten.
+        Try
+            fidetayarama(lv1.SelectedItems(0).SubItems(2).Text)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+            Exit Sub
+        End Try
         MsgBox("İşlemler Başarılı !")
     End Sub
     ''' <summary>
@@ -135,8 +141,8 @@ Partial Public Class frm_chliste
     End Sub
     ''' <summary>
     ''' Loads the slip's item lines into lvcd with the paid share in columns 14 (amount) and 15
-    ''' (quantity) and the rest in columns 16 and 17. Errors are swallowed, leaving whatever lines
-    ''' were read.
+    ''' (quantity) and the rest in columns 16 and 17. Errors are passed on to the caller after the
+    ''' reader is closed.
     ''' </summary>
     Sub fisdetaylarigoster(ByVal chkod_ As String, ByVal belgeid_ As String, ByVal odemeyuzdesi_ As String, ByVal odenentutar_ As String)
         ' ingC2ount indexes the rows just added, so it must restart at 0 together with the cleared
@@ -182,6 +188,7 @@ Partial Public Class frm_chliste
         Catch ex As Exception
             dread2S.Close()
             cmd2S.Dispose()
+            Throw
         End Try
     End Sub
     Sub fistididetaydegis4(ByVal yenimiktar_ As String, ByVal yenitutar_ As String, ByVal chkod_ As String, ByVal belgeid_ As String)
@@ -264,7 +271,7 @@ Partial Public Class frm_chliste
             ElseIf CDbl(lisborcu) * 1 < CDbl(ualacak) * 1 Then
                 lvchh.Items(i).SubItems(16).Text = CDbl(lisborcu) * 1
                 lvchh.Items(i).SubItems(17).Text = "0"
-                ualacak = CDbl(ualacak) * 1 - CDbl(lisborcu) * 1
+                ualacak = Math.Round(CDbl(ualacak) * 1 - CDbl(lisborcu) * 1, 2)
             End If
         Next
     End Sub

@@ -19,8 +19,8 @@ Public Class frm_chplaksecfliste
         Catch ex As Exception
         End Try
         Try
-            ' dt2 is today at midnight, so dt1 falls at 23:59 on the day 31 days back. With
-            ' Between, that day's last minute and all of today's midnight entries are included.
+            ' dt2 is today at midnight, so dt1 falls at 23:59 on the day 31 days back. The range
+            ' includes that day's last minute and all of the end day.
             dt1.Value = dt2.Value.AddDays(-30).AddMinutes(-1)
         Catch ex As Exception
         End Try
@@ -138,15 +138,15 @@ Public Class frm_chplaksecfliste
     ''' </summary>
     Sub fisekle(ByVal isturscr As String, ByVal plaka_ As String)
         Try
-            cmd2S = New SqlClient.SqlCommand("Select * from tbl_chhrk " & isturscr & " and ch_kod = @chkod and ch_plaka = @plaka and tarih Between @tarih1 and @tarih2 ORDER BY tarih ASC", conS)
+            cmd2S = New SqlClient.SqlCommand("Select * from tbl_chhrk " & isturscr & " and ch_kod = @chkod and ch_plaka = @plaka and tarih >= @tarih1 and tarih < @tarih2 ORDER BY tarih ASC", conS)
             cmd2S.Parameters.AddWithValue("@chkod", lblchkod.Text)
             cmd2S.Parameters.AddWithValue("@plaka", plaka_)
             cmd2S.Parameters.AddWithValue("@tarih1", dt1.Value)
-            cmd2S.Parameters.AddWithValue("@tarih2", dt2.Value)
+            cmd2S.Parameters.AddWithValue("@tarih2", dt2.Value.Date.AddDays(1))
             dread2S = cmd2S.ExecuteReader
             Do While dread2S.Read
                 ' If the text is shorter than 16 characters, Substring throws and the catch drops
-                ' the rest of this plate's rows. The due date at column 11 needs 10.
+                ' the rest of this plate's rows. The due date at column 11 takes at most 10.
                 lv1.Items.Add(dread2S("tarih").ToString.Substring(0, 16), 0)
                 lv1.Items(ingCount).SubItems.Add(dread2S("belgeno").ToString)
                 lv1.Items(ingCount).SubItems.Add(dread2S("aciklama").ToString)
@@ -158,12 +158,13 @@ Public Class frm_chplaksecfliste
                 lv1.Items(ingCount).SubItems.Add(dread2S("karsikod").ToString)
                 lv1.Items(ingCount).SubItems.Add(dread2S("belgeid").ToString)
                 lv1.Items(ingCount).SubItems.Add(dread2S("ftrno").ToString)
-                lv1.Items(ingCount).SubItems.Add(dread2S("vadetarih").ToString.Substring(0, 10))
+                lv1.Items(ingCount).SubItems.Add(Strings.Left(dread2S("vadetarih").ToString, 10))
                 lv1.Items(ingCount).SubItems.Add(dread2S("ch_kod").ToString)
                 ingCount = ingCount + 1
             Loop
             dread2S.Close() : cmd2S.Dispose()
         Catch ex As Exception
+            ingCount = lv1.Items.Count
             dread2S.Close() : cmd2S.Dispose()
         End Try
     End Sub

@@ -135,6 +135,7 @@ Partial Public Class frm_chyeni
         chk_sms.Checked = False
         chk_veresiye.Checked = False
         chk_yonkilit.Checked = False
+        gelenvadeduzeni = "0"
         Try
             cmd2S = New SqlClient.SqlCommand("Select * From tbl_chmst where ch_kod = @ch_kod", conS)
             cmd2S.Parameters.AddWithValue("@ch_kod", txtkod.Text)
@@ -197,19 +198,19 @@ Partial Public Class frm_chyeni
         End Try
 
 
-        ' The text is multiplied by 1 to turn it into a number: 1 is the standard terms layout, 2
+        ' Val turns the text into a number: 1 is the standard terms layout, 2
         ' is "Takip Eden Ayın .. Günü" and 3 is "Ayın Son Günü".
-        If gelenvadeduzeni * 1 = 1 Then
+        If Val(gelenvadeduzeni) = 1 Then
             rdstd.Checked = True
             Call vade_standart()
-        ElseIf gelenvadeduzeni * 1 = 2 Then
+        ElseIf Val(gelenvadeduzeni) = 2 Then
             Call vade_ozel()
             rdozl.Checked = True
             ' This text must match an item added in the Load handler exactly, or the combo keeps
             ' its previous choice.
             cmb_vad.Text = "Takip Eden Ayın .. Günü"
 
-        ElseIf gelenvadeduzeni * 1 = 3 Then
+        ElseIf Val(gelenvadeduzeni) = 3 Then
             rdozl.Checked = True
             cmb_vad.Text = "Ayın Son Günü"
         End If
@@ -235,7 +236,7 @@ Partial Public Class frm_chyeni
         Catch ex As Exception
             MsgBox("Sınıf Bilgisi Artık Geçersiz !", MsgBoxStyle.Exclamation, gelengrup)
             Try
-                cmbgrp.SelectedIndex = 0
+                cmbsnf.SelectedIndex = 0
             Catch ex2 As Exception
 
             End Try
@@ -248,6 +249,9 @@ Partial Public Class frm_chyeni
     Public Sub resimgoster()
         Try
             PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
+            Dim eskiResim As Image = PictureBox1.Image
+            PictureBox1.Image = Nothing
+            If eskiResim IsNot Nothing Then eskiResim.Dispose()
             PictureBox1.Image = Image.FromFile(lblresimyol.Text)
         Catch ex As Exception
             PictureBox1.Image = Nothing

@@ -236,12 +236,14 @@ Partial Public Class frm_chyeni
             ' character means the name already belongs to a card.
             If Len(gelenkod) > 1 Then
                 MsgBox("Bu C/H Adı daha önce kullanılmış !", MsgBoxStyle.Exclamation)
+                btnkaydet.Enabled = True
             Else
                 ' A new card always starts with the default picture path. Editing saves the path
                 ' in lblresimyol instead.
                 save_chmst(cmbgrp.Text, cmbsnf.Text, txtkod.Text, txtotokod.Text, txtad.Text, txtozelkod.Text, txtmuhkod.Text, txtvade_vfis.Text, txtvade_fat.Text, txtisk_vfis.Text, txtisk_fat.Text, txtlmt_vgenel.Text, txtlmt_dgenel.Text, txtuetakip.Text, txtlmt_vislem.Text, txtlmt_dislem.Text, "0", avadetur, avadegun, xsatici, xveresiye, xsms, xwebary, xsahplk, lblgrpint.Text * 1, lblsnfint.Text * 1, txtadres.Text, txtilce.Text, txtill.Text, txttel1.Text, txttel2.Text, txtfax.Text, txtweb.Text, txtmail.Text, txtyetkili.Text, txtgsm.Text, txtvd.Text, txtvn.Text, txttc.Text, Application.StartupPath & "\ATI\IMG\Ryok.Jpg", txtprjkod.Text)
                 If int_chkkayit1 = 0 Then
                     MsgBox("Kayıt Başarısız !" & vbNewLine & "Hata Log Dosyasını İnceleyebilirsiniz.", MsgBoxStyle.Exclamation)
+                    btnkaydet.Enabled = True
                 Else
                     MsgBox("Kayıt Başarılı !", MsgBoxStyle.Information)
                     ' Setting "-" means a further click on save matches neither branch until a
@@ -261,6 +263,7 @@ Partial Public Class frm_chyeni
             edit_chmst(cmbgrp.Text, cmbsnf.Text, txtkod.Text, txtotokod.Text, txtad.Text, txtozelkod.Text, txtmuhkod.Text, txtvade_vfis.Text, txtvade_fat.Text, txtisk_vfis.Text, txtisk_fat.Text, txtlmt_vgenel.Text, txtlmt_dgenel.Text, txtuetakip.Text, txtlmt_vislem.Text, txtlmt_dislem.Text, "0", avadetur, avadegun, xsatici, xveresiye, xsms, xwebary, xsahplk, lblgrpint.Text * 1, lblsnfint.Text * 1, txtadres.Text, txtilce.Text, txtill.Text, txttel1.Text, txttel2.Text, txtfax.Text, txtweb.Text, txtmail.Text, txtyetkili.Text, txtgsm.Text, txtvd.Text, txtvn.Text, txttc.Text, lblresimyol.Text, txtprjkod.Text)
             If int_chkkayit1 = 0 Then
                 MsgBox("Kayıt Başarısız !" & vbNewLine & "Hata Log Dosyasını İnceleyebilirsiniz.", MsgBoxStyle.Exclamation)
+                btnkaydet.Enabled = True
             Else
                 MsgBox("Kayıt Başarılı !", MsgBoxStyle.Information)
                 lbldurum.Text = "-"
@@ -360,8 +363,10 @@ Partial Public Class frm_chyeni
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            tl_mesaj.Text = "İşlem Grupları Okunamadı: " & ex.Message
             dread2S.Close()
             cmd2S.Dispose()
+            Exit Sub
         End Try
 
         tl_mesaj.Text = lvanal.Items.Count & " İşlem Grubu Listelendi.."
@@ -399,8 +404,7 @@ Partial Public Class frm_chyeni
 
         OpenFileDialog1.FileName = "Petworks 6 Resim Ekle"
         OpenFileDialog1.Filter = "Resim dosyaları (*.JPG)|*.JPG"
-        OpenFileDialog1.ShowDialog()
-        If OpenFileDialog1.FileName <> "" Then
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK AndAlso OpenFileDialog1.FileName <> "" Then
             Try
                 lblresimyol.Text = OpenFileDialog1.FileName
             Catch ex As Exception

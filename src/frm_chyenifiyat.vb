@@ -436,8 +436,10 @@ Public Class frm_chyenifiyat
             dread3S.Close()
             cmd3S.Dispose()
         Catch ex As Exception
-            ' A read failure marks the slip pink and unchecked. Lines already added to lvdetay for
-            ' it stay in the list, and detay_update writes every lvdetay row.
+            ' A read failure marks the slip pink and unchecked. A half-filled line is removed, full
+            ' lines already added to lvdetay for it stay in the list, and detay_update writes every
+            ' lvdetay row.
+            If lvdetay.Items.Count > ingDount Then lvdetay.Items.RemoveAt(ingDount)
             lv1.Items(sira_).SubItems(12).Text = "0"
             lv1.Items(sira_).Checked = False
             lv1.Items(sira_).BackColor = Color.LightPink
@@ -467,15 +469,15 @@ Public Class frm_chyenifiyat
                 ' With chkvade checked, only slips whose vadetarih is today or later are kept.
                 ' With chkodeme checked, kalan > 0 is added. Style 103 reads day/month/year, so
                 ' the date text built here must come out in that order under the current culture.
-                cmdR1 = New SqlCommand("Select * from tbl_chhrk where ch_kod = @chkod and vadetarih >= convert(datetime,'" & Date.Today.ToShortDateString & "',103) and islemtur = @islemtur and tarih Between convert(datetime,'" & dttarih1.Value & "',103) and convert(datetime,'" & dttarih2.Value & "',103) ORDER BY tarih ASC", conR)
+                cmdR1 = New SqlCommand("Select * from tbl_chhrk where ch_kod = @chkod and vadetarih >= convert(datetime,'" & Date.Today.ToShortDateString & "',103) and islemtur = @islemtur and tarih >= convert(datetime,'" & dttarih1.Value & "',103) and tarih < convert(datetime,'" & dttarih2.Value.Date.AddDays(1) & "',103) ORDER BY tarih ASC", conR)
             Else
-                cmdR1 = New SqlCommand("Select * from tbl_chhrk where ch_kod = @chkod and islemtur = @islemtur and tarih Between convert(datetime,'" & dttarih1.Value & "',103) and convert(datetime,'" & dttarih2.Value & "',103) ORDER BY tarih ASC", conR)
+                cmdR1 = New SqlCommand("Select * from tbl_chhrk where ch_kod = @chkod and islemtur = @islemtur and tarih >= convert(datetime,'" & dttarih1.Value & "',103) and tarih < convert(datetime,'" & dttarih2.Value.Date.AddDays(1) & "',103) ORDER BY tarih ASC", conR)
             End If
         Else
             If chkvade.Checked = True Then
-                cmdR1 = New SqlCommand("Select * from tbl_chhrk where kalan > 0 and ch_kod = @chkod and vadetarih >= convert(datetime,'" & Date.Today.ToShortDateString & "',103) and islemtur = @islemtur and tarih Between convert(datetime,'" & dttarih1.Value & "',103) and convert(datetime,'" & dttarih2.Value & "',103) ORDER BY tarih ASC", conR)
+                cmdR1 = New SqlCommand("Select * from tbl_chhrk where kalan > 0 and ch_kod = @chkod and vadetarih >= convert(datetime,'" & Date.Today.ToShortDateString & "',103) and islemtur = @islemtur and tarih >= convert(datetime,'" & dttarih1.Value & "',103) and tarih < convert(datetime,'" & dttarih2.Value.Date.AddDays(1) & "',103) ORDER BY tarih ASC", conR)
             Else
-                cmdR1 = New SqlCommand("Select * from tbl_chhrk where kalan > 0 and ch_kod = @chkod and islemtur = @islemtur and tarih Between convert(datetime,'" & dttarih1.Value & "',103) and convert(datetime,'" & dttarih2.Value & "',103) ORDER BY tarih ASC", conR)
+                cmdR1 = New SqlCommand("Select * from tbl_chhrk where kalan > 0 and ch_kod = @chkod and islemtur = @islemtur and tarih >= convert(datetime,'" & dttarih1.Value & "',103) and tarih < convert(datetime,'" & dttarih2.Value.Date.AddDays(1) & "',103) ORDER BY tarih ASC", conR)
             End If
         End If
         cmdR1.Parameters.AddWithValue("@chkod", chkod_)
@@ -510,10 +512,12 @@ Public Class frm_chyenifiyat
                 ingFount = ingFount + 1
             End While
             dread2S.Close()
-            cmd2S.Dispose()
+            cmdR1.Dispose()
         Catch ex As Exception
+            If lv1.Items.Count > ingFount Then lv1.Items.RemoveAt(ingFount)
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation)
             dread2S.Close()
-            cmd2S.Dispose()
+            cmdR1.Dispose()
         End Try
     End Sub
 
@@ -545,9 +549,14 @@ Public Class frm_chyenifiyat
         ' difference labels.
         GroupBox1.Enabled = False
         btnkaydet.Enabled = False
-        detay_update()
-        master_update()
-        gelir_gideryaz()
+        Try
+            detay_update()
+            master_update()
+            gelir_gideryaz()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical)
+            Exit Sub
+        End Try
         MsgBox("Uygulama Tamamlandı !", MsgBoxStyle.OkOnly + MsgBoxStyle.Information)
     End Sub
 
@@ -607,6 +616,7 @@ Public Class frm_chyenifiyat
             cmdR1.Parameters.AddWithValue("@chkod", chkod_)
             cmdR1.ExecuteNonQuery()
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -635,6 +645,7 @@ Public Class frm_chyenifiyat
             cmdR1.Parameters.AddWithValue("@chkod", chkod_)
             cmdR1.ExecuteNonQuery()
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 

@@ -117,6 +117,10 @@ Public Class frm_cksn_islem
             ' lblmasrafkod keeps its earlier value.
             lblmasrafkod.Text = get_GGKkod_addan(cmbgider.Text)
         End If
+        If cmbkasa.Text = "" Then
+            MsgBox("Kasa Seçiniz !", MsgBoxStyle.Exclamation, Nothing)
+            Exit Sub
+        End If
         Try
             ' dtsaat is hidden and only holds the clock. Refreshing it here stamps the moment of
             ' saving rather than the moment the form loaded.
@@ -298,6 +302,10 @@ Public Class frm_cksn_islem
         If mm = 0 Then
             txttakmasraf.Text = "0"
         End If
+        If txttakmasraf.Text * 1 >= lbltutar.Text * 1 Then
+            MsgBox("Geçersiz Masraf Girişi !", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         If txttakmasraf.Text * 1 > 0 Then
             If cmbgidertak.Text = "" Then
                 MsgBox("Masraf Gider Kartı Seçimi !", MsgBoxStyle.Exclamation, Nothing)
@@ -313,7 +321,7 @@ Public Class frm_cksn_islem
         btnkaydettaktahsil.Enabled = False
         lbltahsiltutar.Text = lbltutar.Text * 1 - txttakmasraf.Text * 1
         ' The net amount goes to the clearing account whose code came in through belirle.
-        xbnkhrk(lbltkshesapkod.Text, yenitarih, belgenoolustur, lblcekno.Text & " Nolu Çek Tahsilatı (" & lblchad.Text & ")", lbltahsiltutar.Text, "0", "Çek Tahsilatı", "TL", "0", "CEK", lblcekid.Text, sidolustur, lblchkod.Text, "0", "0", 1, "0", 0, dttarih.Value.ToShortDateString, MDI1.lb_sube.Text * 1, True, MDI1.lblstrCN.Text)
+        xbnkhrk(lbltkshesapkod.Text, yenitarih, belgenoolustur, lblcekno.Text & " Nolu Çek Tahsilatı (" & lblchad.Text & ")", lbltahsiltutar.Text, "0", "Çek Tahsilatı", "TL", "0", "CEK", lblcekid.Text, sidolustur, lblchkod.Text, "0", "0", 1, "0", 0, dttahtak.Value.ToShortDateString, MDI1.lb_sube.Text * 1, True, MDI1.lblstrCN.Text)
 
         xceksnt_detay(lblcekid.Text, lblcekno.Text, dttahtak.Value.ToShortDateString, "T.Tahsilat", lblchad.Text, lblchkod.Text, "Tahsil Edildi.", "-", "0", "-", txttakmasraf.Text, lblmasrafkod.Text, "-", "-", "0", lbltahsiltutar.Text, sidolustur, False, MDI1.lblstrCN.Text)
         push_chk_cekislem(lblcekid.Text, "Cek-TSHL", lbltutar.Text, "0", lblchkod.Text)
@@ -450,6 +458,10 @@ Public Class frm_cksn_islem
     Dim odemekod As String
 
     Private Sub btnkaydetodeme_Click(sender As System.Object, e As System.EventArgs) Handles btnkaydetodeme.Click
+        If cmbodeyer.Text = "" Then
+            MsgBox("Ödeme Yeri Seçiniz !", MsgBoxStyle.Exclamation, Nothing)
+            Exit Sub
+        End If
         ' Payment asks for confirmation first; answering No writes nothing.
         ans = CInt(MsgBox(lbltutar.Text & " Tutarındaki Çek " & cmbodeyer.Text & " İle Ödemesi Tamamlanıyor.." & Chr(13) & Chr(10) & "İşleme Devam Edilsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay"))
         If ans = vbNo Then

@@ -276,6 +276,7 @@ Public Class frm_cksntliste
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
+            xmesaj(Me.Text, "Liste Eksik Yüklendi ! " & ex.Message, True)
             dread2.Close()
             cmd2.Dispose()
         End Try

@@ -278,6 +278,13 @@ Public Class frm_cksntyeni
         btnhardok.Visible = False
         cmmuygula.Enabled = False
 
+        cmbtur.Items.Clear()
+        cmbtur.Items.Add("Portföy")
+        cmbtur.Items.Add("Verilen Yeni")
+        cmbtur.SelectedIndex = 0
+        cmbtur.Enabled = True
+        cmbceksenet.Enabled = True
+
         Try
             dtsaat.Value = Now
         Catch ex As Exception

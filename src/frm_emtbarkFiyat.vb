@@ -94,9 +94,11 @@ Public Class frm_emtbarkFiyat
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
-            lblstkkod.Text = "" : txtfiyat1.Text = "0" : txtfiyat2.Text = "0"
+            lblstkkod.Text = "" : lblurunad.Text = "" : txtfiyat1.Text = "0" : txtfiyat2.Text = "0"
             lblalfiyat.Text = "0" : lblkdv.Text = "0"
-            dread2S.Close() : cmd2S.Dispose()
+            If dread2S IsNot Nothing Then dread2S.Close()
+            If cmd2S IsNot Nothing Then cmd2S.Dispose()
+            MsgBox("Stok Bulunamadı !" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, Me.Text)
         End Try
     End Sub
     Private Sub txtfiyat1_LostFocus(sender As Object, e As EventArgs) Handles txtfiyat1.LostFocus

@@ -15,9 +15,9 @@ Public Class frm_emtdepotrlist
             dread2S = cmd2S.ExecuteReader
             Do While dread2S.Read
 
-                ' This keeps the first 10 characters of the date text; a shorter value throws and
-                ' ends the listing.
-                lv1.Items.Add(dread2S("tarih").ToString.Substring(0, 10), 0)
+                ' This keeps the first 10 characters of the date text; a shorter value is kept
+                ' whole.
+                lv1.Items.Add(Strings.Left(dread2S("tarih").ToString, 10), 0)
                 ' ingCount points at the item just added, which holds only because the list was
                 ' cleared and the counter reset.
                 lv1.Items(CInt(ingCount)).SubItems.Add(dread2S("belgeno").ToString)
@@ -93,8 +93,12 @@ Public Class frm_emtdepotrlist
                 lvidetay.Items.Add(dread2S("stk_kod").ToString)
                 lvidetay.Items(CInt(infCount)).SubItems.Add(dread2S("stk_kod").ToString)
                 ' Net quantity is giren minus cikan; for example, giren 0 and cikan 5 shows -5. A
-                ' value that does not convert throws, and the Catch skips the remaining rows.
-                lvidetay.Items(CInt(infCount)).SubItems.Add(CDbl(dread2S("giren").ToString) * 1 - CDbl(dread2S("cikan").ToString) * 1)
+                ' value that does not convert leaves the quantity blank for that row.
+                Try
+                    lvidetay.Items(CInt(infCount)).SubItems.Add(CDbl(dread2S("giren").ToString) * 1 - CDbl(dread2S("cikan").ToString) * 1)
+                Catch
+                    lvidetay.Items(CInt(infCount)).SubItems.Add("")
+                End Try
                 infCount = infCount + 1
             Loop
             dread2S.Close()

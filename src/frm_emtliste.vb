@@ -137,6 +137,7 @@ Public Class frm_emtliste
             dread3.Close()
             cmd3.Dispose()
         Catch ex As Exception
+            xmesaj(Me.Text, "Gruplar Yüklenemedi !", True)
             Try
                 dread3.Close()
                 cmd3.Dispose()
@@ -243,8 +244,8 @@ Public Class frm_emtliste
                 lv1.Items(ingCount).SubItems.Add(dread2("ozelkod1").ToString)
                 lv1.Items(ingCount).SubItems.Add(dread2("prjkod").ToString)
                 ' Keeps the first 10 characters of the date text. An empty or shorter value
-                ' throws, and the Catch ends the fill with only the rows read so far.
-                lv1.Items(ingCount).SubItems.Add(dread2("stk_crt").ToString.Substring(0, 10))
+                ' is shown as it is.
+                lv1.Items(ingCount).SubItems.Add(Strings.Left(dread2("stk_crt").ToString, 10))
                 lv1.Items(ingCount).SubItems.Add(paraformat(dread2("depo1").ToString, "3", False))
                 lv1.Items(ingCount).SubItems.Add(paraformat(dread2("depo2").ToString, "3", False))
                 lv1.Items(ingCount).SubItems.Add(paraformat(dread2("depo3").ToString, "3", False))
@@ -254,8 +255,8 @@ Public Class frm_emtliste
                 ' dep_miktar stays "0" in this form, so only the shown quantity counts. For
                 ' example, 4 units at purchase 2.5 and sale 3 add 10 and 12.
                 If ev_miktar * 1 + dep_miktar * 1 > 0 Then
-                    araalistoplam = (ev_miktar * 1 + dep_miktar * 1) * dread2("alisfiyat").ToString
-                    arasatistoplam = (ev_miktar * 1 + dep_miktar * 1) * dread2("satisfiyat1").ToString
+                    araalistoplam = (ev_miktar * 1 + dep_miktar * 1) * If(dread2("alisfiyat").ToString = "", "0", dread2("alisfiyat").ToString)
+                    arasatistoplam = (ev_miktar * 1 + dep_miktar * 1) * If(dread2("satisfiyat1").ToString = "", "0", dread2("satisfiyat1").ToString)
                 End If
                 liAldegerTop = liAldegerTop * 1 + araalistoplam * 1
                 liSatDegerTop = liSatDegerTop * 1 + arasatistoplam * 1
@@ -267,8 +268,10 @@ Public Class frm_emtliste
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
-            dread2.Close()
+            If lv1.Items.Count > ingCount Then lv1.Items.RemoveAt(ingCount)
+            If dread2 IsNot Nothing Then dread2.Close()
             cmd2.Dispose()
+            xmesaj(Me.Text, "Liste Yüklenemedi !", True)
         End Try
         likaroran = "0"
         If liAldegerTop * 1 <> 0 And liSatDegerTop * 1 <> 0 Then

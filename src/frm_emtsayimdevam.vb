@@ -190,6 +190,7 @@ Public Class frm_emtsayimdevam
         lblfarktutar.Text = paraformat(lblmikfark.Text * lblbfiyat.Text, "2", True)
     End Sub
     Private Sub btnekle_Click(sender As Object, e As EventArgs) Handles btnekle.Click
+        If lv2.Items.Count = 0 Then Exit Sub
         If lblsdurum.Text = "Bitti" Then
             MsgBox("Kapalı Sayımda İşlem Yapılamaz !", vbInformation)
             Exit Sub
@@ -446,7 +447,7 @@ Public Class frm_emtsayimdevam
         ' Str always writes a period as the decimal separator, whatever the culture, so the
         ' literal is valid SQL. Trim drops the leading space Str puts before non-negative numbers:
         ' 3 gives " 3", which becomes "3".
-        b2sql = "UPDATE tbl_emtsymdet SET vsayim =" & Trim(Str(txtbasimdi.Text * 1)) & " ,fark =" & Trim(Str(lbl_bamikfark.Text * 1)) & ",toplam =" & Trim(Str(lbl_bafarktutar.Text * 1)) & " where sayimno =@sayimno and kod =@kod"
+        b2sql = "UPDATE tbl_emtsymdet SET vsayim =" & Trim(Str(txtbasimdi.Text * 1)) & " ,fark =" & Trim(Str(lbl_bamikfark.Text * 1)) & ",toplam =" & Trim(Str(lbl_bafarktutar.Text * 1)) & ",dsayim =1 where sayimno =@sayimno and kod =@kod"
         Try
             cmdMR3 = New SqlCommand(b2sql, conS)
             cmdMR3.Parameters.AddWithValue("@sayimno", lblsayimno.Text)
@@ -456,10 +457,19 @@ Public Class frm_emtsayimdevam
             xmesaj("UPT Barkodlu Sayım tbl_emtsymdet", Err.Description, False)
         End Try
 
-        ' The list is reloaded only when the scanned item belongs to the shown group. Reloading
-        ' replaces every row with database values, so counts entered in the list but not yet saved
-        ' are lost.
-        If lblbastgrup.Text = lblgrup.Text Then detaydoldur()
+        ' The list is updated only when the scanned item belongs to the shown group. Only the
+        ' scanned row is changed, so counts entered in the list but not yet saved are kept.
+        If lblbastgrup.Text = lblgrup.Text Then
+            For i = 0 To lv2.Items.Count - 1
+                If lv2.Items(i).Text = lblbastokkod.Text Then
+                    lv2.Items(i).SubItems(4).Text = paraformat(txtbasimdi.Text, "2", False)
+                    lv2.Items(i).SubItems(5).Text = paraformat(lbl_bamikfark.Text, "2", False)
+                    lv2.Items(i).SubItems(7).Text = paraformat(lbl_bafarktutar.Text, "2", True)
+                    lv2.Items(i).SubItems(8).Text = "2"
+                    lv2.Items(i).BackColor = Color.LightYellow
+                End If
+            Next
+        End If
         babaryeni()
     End Sub
 

@@ -87,8 +87,8 @@ Public Class frm_emtsayimliste
             dread2 = cmd2.ExecuteReader
             While dread2.Read
                 lv1.Items.Add(dread2("sayimno").ToString, 0)
-                ' A tarih text shorter than 16 characters throws, and the Catch ends the listing
-                ' with only the rows read so far.
+                ' A tarih text shorter than 16 characters throws, and the Catch keeps the rows read
+                ' so far and reports that the listing is incomplete.
                 lv1.Items(CInt(ingCount)).SubItems.Add(dread2("tarih").ToString.Substring(0, 16))
                 lv1.Items(CInt(ingCount)).SubItems.Add(dread2("aciklama").ToString)
                 lv1.Items(CInt(ingCount)).SubItems.Add(paraformat(dread2("sayimacikmk").ToString, "2", False))
@@ -107,8 +107,9 @@ Public Class frm_emtsayimliste
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
-            dread2.Close()
-            cmd2.Dispose()
+            If dread2 IsNot Nothing AndAlso Not dread2.IsClosed Then dread2.Close()
+            If cmd2 IsNot Nothing Then cmd2.Dispose()
+            MsgBox("Sayım listesi tam yüklenemedi: " & ex.Message, vbExclamation)
         End Try
         tlli_mesaj.Text = lv1.Items.Count & " Fatura Listelendi."
         toplamliekle("Sayım Sayısı", lv1.Items.Count, False)

@@ -251,8 +251,8 @@ Public Class frm_emtsayimyeni
                 lvs.Items.Add(CStr(dread2S("kod").ToString))
                 lvs.Items(CInt(ingCount)).SubItems.Add(dread2S("barkod").ToString)
                 lvs.Items(CInt(ingCount)).SubItems.Add(dread2S("stokad").ToString)
-                ' The `* 1` conversions throw on non-numeric text. The catch then leaves the list
-                ' partly filled, and the settlement reads columns 3 and 4 of it.
+                ' The `* 1` conversions throw on non-numeric text. The catch then empties the list,
+                ' so the settlement, which reads columns 3 and 4 of it, finds no rows and stops.
                 lvs.Items(CInt(ingCount)).SubItems.Add(dread2S("fark").ToString * 1)
                 lvs.Items(CInt(ingCount)).SubItems.Add(dread2S("bfiyat").ToString * 1)
                 lvs.Items(CInt(ingCount)).SubItems.Add(dread2S("toplam").ToString * 1)
@@ -261,6 +261,7 @@ Public Class frm_emtsayimyeni
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            lvs.Items.Clear()
             dread2S.Close()
             cmd2S.Dispose()
         End Try

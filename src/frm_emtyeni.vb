@@ -146,7 +146,7 @@ Public Class frm_emtyeni
             cmbbirim.Text = gelenbirim
         Catch ex As Exception
             MsgBox("Birim Bilgisi Artık Geçersiz !", MsgBoxStyle.Exclamation, gelenbirim)
-            Try : cmbgrp.SelectedIndex = 0 : Catch : End Try
+            Try : cmbbirim.SelectedIndex = 0 : Catch : End Try
         End Try
     End Sub
     Public Sub belirle_gosterim()
@@ -165,7 +165,7 @@ Public Class frm_emtyeni
         Me.Label2.ForeColor = Me.Label17.ForeColor : Me.Label4.ForeColor = Me.Label17.ForeColor
         Me.Label20.ForeColor = Me.Label17.ForeColor : Me.Label8.ForeColor = Me.Label17.ForeColor
         Me.Label7.ForeColor = Me.Label17.ForeColor : Me.Label13.ForeColor = Me.Label17.ForeColor
-        Me.Label21.ForeColor = Me.Label17.ForeColor
+        Me.Label21.ForeColor = Me.Label17.ForeColor : Me.Label9.ForeColor = Me.Label17.ForeColor
         GroupSet1.Enabled = True
         btnyeni.Enabled = False : cmm_yeni.Enabled = False
         btnkaydet.Enabled = True : cmm_kaydet.Enabled = True
@@ -352,6 +352,7 @@ Public Class frm_emtyeni
             If frm_emtliste.Visible Then frm_emtliste.listeyukle()
 
         ElseIf lbldurum.Text = "d" Then
+            grpintoku()
             edit_emtistok(cmbgrp.Text, txtkod.Text, txtad.Text, txtaciklama.Text, txtkdv.Text, txtminmik.Text, txtdepartman.Text, txtozelkod.Text, txtmuhkod.Text, xpromou, xnegsev, xpmpv, xtrzi, xbrmfdg, xwebary, xbrmfdg, xsahplk, cmbbirim.Text, txtbarkod.Text, txtpuan.Text, lblgrpint.Text, txtprjkod.Text)
             If int_emtkayit1 = 0 Then
                 MsgBox("Kayıt Başarısız !" & vbNewLine & "Hata Log Dosyasını İnceleyebilirsiniz.", MsgBoxStyle.Exclamation)
@@ -387,6 +388,16 @@ Public Class frm_emtyeni
             txtdepartman.Text = dread2S("departman").ToString * 1
             txtminmik.Text = dread2S("minmik").ToString * 1
             txtkdv.Text = dread2S("kdv").ToString * 1
+            lblgrpint.Text = dread2S("grpint").ToString
+            dread2S.Close() : cmd2S.Dispose()
+        Catch ex As Exception : lblgrpint.Text = "0" : dread2S.Close() : cmd2S.Dispose() : End Try
+    End Sub
+    Private Sub grpintoku()
+        Try
+            cmd2S = New SqlCommand("Select grpint From tbl_emtgrp where emt_grp =@grp", conS)
+            cmd2S.Parameters.AddWithValue("@grp", cmbgrp.Text)
+            dread2S = cmd2S.ExecuteReader
+            dread2S.Read()
             lblgrpint.Text = dread2S("grpint").ToString
             dread2S.Close() : cmd2S.Dispose()
         Catch ex As Exception : lblgrpint.Text = "0" : dread2S.Close() : cmd2S.Dispose() : End Try
@@ -459,9 +470,9 @@ Public Class frm_emtyeni
             cmd2S.Parameters.AddWithValue("@kod", txtkod.Text)
             dread2S = cmd2S.ExecuteReader
             Do While dread2S.Read
-                lvted.Items.Add(dread2S("tedtel").ToString.Substring(0, 10), 1)
+                lvted.Items.Add(dread2S("tedtel").ToString, 1)
                 lvted.Items(ingCount).SubItems.Add(dread2S("tedad").ToString)
-                lvted.Items(ingCount).SubItems.Add((paraformat(dread2S("tedgsm").ToString * 1, "3", False)))
+                lvted.Items(ingCount).SubItems.Add(dread2S("tedgsm").ToString)
 
                 ingCount += 1
 

@@ -58,6 +58,7 @@ Partial Public Class frm_fatal_akr
         ' this order.
         lvtoplam.Items(0).SubItems(1).Text = "0,00"
         lvtoplam.Items(1).SubItems(1).Text = "0,00"
+        lvtoplam.Items(2).SubItems(1).Text = "0,00"
         lvtoplam.Items(3).SubItems(1).Text = "0,00"
         lvtoplam.Items(4).SubItems(1).Text = "0,00"
         lvtoplam.Items(5).SubItems(1).Text = "0,00"
@@ -219,7 +220,7 @@ Partial Public Class frm_fatal_akr
             End Try
 
             txtozelkod.Text = dread2S("ftr_ozelkod").ToString
-            txtiskonto.Text = CDbl(dread2S("alt_iskyuzde").ToString * 1)
+            txtiskonto.Text = If(dread2S("alt_iskyuzde").ToString = "", "0", CDbl(dread2S("alt_iskyuzde").ToString * 1).ToString)
             lblaciklama.Text = dread2S("aciklama").ToString
             lblekirsno.Text = dread2S("irs_no").ToString
 

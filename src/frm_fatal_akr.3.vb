@@ -216,7 +216,7 @@ cikiyoruz:
         Else
             'KG İse
             satirasillitre = txtmiktar.Text * 1 / txtkesafet.Text * 1
-            satiralfilitre = satiralfilitre * 1 / txtkesafet.Text * 1
+            satiralfilitre = satiralfilitre * 1 * txtkesafet.Text * 1
         End If
 
         lblsatiraLFiyatLitre.Text = satiralfilitre
@@ -297,7 +297,7 @@ cikiyoruz:
             topkdv = (topkdv * 1) - (((topkdv * 1) / 100) * txtiskonto.Text)
         End If
 
-        topiskontolu = (topara * 1) + (topotv * 1) - (topiskonto * 1)
+        topiskontolu = (topara * 1) - (topiskonto * 1)
 
         lvtoplam.Items(0).SubItems(1).Text = paraformat(topara, "2", True)
         lvtoplam.Items(1).SubItems(1).Text = paraformat(topotv, "2", True)
@@ -465,7 +465,7 @@ cikiyoruz:
     End Sub
 
     ''' <summary>
-    ''' Re-enables exactly the controls that modmasraf disabled and hides the expense panel.
+    ''' Re-enables the controls that modmasraf disabled, keeping GroupSet1 locked while lines exist, and hides the expense panel.
     ''' btnmasrafekle is left as it is.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -476,7 +476,7 @@ cikiyoruz:
         GroupSet3.Enabled = True
         GroupMasraf.Visible = False
         lv1.Enabled = True
-        GroupSet1.Enabled = True    'masraf..
+        GroupSet1.Enabled = (lv1.Items.Count = 0)    'masraf..
         GroupSet4.Enabled = True    'toplam..
 
         Try

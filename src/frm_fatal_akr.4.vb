@@ -104,7 +104,7 @@ Partial Public Class frm_fatal_akr
         Me.GroupSet3.Enabled = True
         Me.GroupMasraf.Visible = False
         Me.lv1.Enabled = True
-        Me.GroupSet1.Enabled = True
+        Me.GroupSet1.Enabled = (Me.lv1.Items.Count = 0)
         Me.GroupSet4.Enabled = True
         Try
             Me.lvtoplam.Focus()

@@ -95,7 +95,7 @@ Partial Public Class frm_fatal_akr
         ElseIf (lblvadeturu.Text * 1) = 2 Then ' 0-6 bir sonraki ayın 6sı
 
             ' Zero-padded to two digits so the string reads as dd.MM.yyyy; day 6 becomes "06".
-            aravadegun = (lblvadegunu.Text * 1)
+            aravadegun = Math.Min(lblvadegunu.Text * 1, Date.DaysInMonth(dttarih.Value.AddMonths(1).Year, dttarih.Value.AddMonths(1).Month))
 
             If Len(aravadegun) < 2 Then
                 aravadegun = "0" + aravadegun
@@ -115,9 +115,8 @@ Partial Public Class frm_fatal_akr
             sonvade = aravadegun + "." + aravadeay + "." + biraysonrasi.Year.ToString
 
             Try
-                ' The string is converted to a date using the current culture. A day the month
-                ' lacks, such as 31 in a 30-day month, throws and is swallowed, leaving dtvade at
-                ' its previous value.
+                ' The string is converted to a date using the current culture. A payment day the
+                ' month lacks, such as 31 in a 30-day month, was already limited to its last day.
                 dtvade.Value = sonvade
             Catch ex As Exception
 
@@ -223,9 +222,9 @@ Partial Public Class frm_fatal_akr
         lblstguncelsat.Text = lv1.SelectedItems.Item(0).SubItems(14).Text
         lblsatirotvtutar.Text = lv1.SelectedItems.Item(0).SubItems(15).Text
         lblirno.Text = lv1.SelectedItems.Item(0).SubItems(16).Text
-        ' Column 16 goes into lblekirsno as well, so a row carrying a delivery-note number blocks
-        ' attaching another one.
-        lblekirsno.Text = lv1.SelectedItems.Item(0).SubItems(16).Text
+        ' Column 16 goes into lblekirsno as well when it carries a delivery-note number, which
+        ' blocks attaching another one; a line without one ("0") keeps the invoice's number.
+        If lv1.SelectedItems.Item(0).SubItems(16).Text <> "0" Then lblekirsno.Text = lv1.SelectedItems.Item(0).SubItems(16).Text
         ' The row is taken out of the list while it is being edited, and the totals are recomputed
         ' without it.
         lv1.Items.Remove(lv1.SelectedItems(0))

@@ -168,10 +168,13 @@ Partial Public Class frm_fatal_emt
             End Try
 
             txtozelkod.Text = dread2S("ftr_ozelkod").ToString
-            ' CDbl throws on an empty or non-numeric alt_iskyuzde and jumps to the outer catch.
-            ' The fields and totals after this line then keep their old values, and lblchkod is
-            ' reset to "0" even though the header row was found.
-            txtiskonto.Text = CDbl(dread2S("alt_iskyuzde").ToString) * 1
+            ' An empty or non-numeric alt_iskyuzde is shown as "0" so the rest of the header
+            ' still loads.
+            Try
+                txtiskonto.Text = CDbl(dread2S("alt_iskyuzde").ToString) * 1
+            Catch ex As Exception
+                txtiskonto.Text = "0"
+            End Try
             lblaciklama.Text = dread2S("aciklama").ToString
             lblekirsno.Text = dread2S("irs_no").ToString
 
@@ -270,6 +273,7 @@ Partial Public Class frm_fatal_emt
         ' Totals use a comma decimal separator, matching the comma the number boxes accept.
         lvtoplam.Items(0).SubItems(1).Text = "0,00"
         lvtoplam.Items(1).SubItems(1).Text = "0,00"
+        lvtoplam.Items(2).SubItems(1).Text = "0,00"
         lvtoplam.Items(3).SubItems(1).Text = "0,00"
         lvtoplam.Items(4).SubItems(1).Text = "0,00"
         lvtoplam.Items(5).SubItems(1).Text = "0,00"

@@ -149,7 +149,8 @@ Partial Public Class frm_fatal_emt
 
     Private Sub txtbarkod_LostFocus(sender As Object, e As System.EventArgs) Handles txtbarkod.LostFocus
         If txtbarkod.Text <> "" Then
-            Call emt_bilgial(False)
+            cmbstok.Text = txtbarkod.Text
+            Call emt_bilgial(True)
         End If
     End Sub
 
@@ -384,6 +385,7 @@ Partial Public Class frm_fatal_emt
 
             lvtoplam.Items(0).SubItems(1).Text = "0,00"
             lvtoplam.Items(1).SubItems(1).Text = "0,00"
+            lvtoplam.Items(2).SubItems(1).Text = "0,00"
             lvtoplam.Items(3).SubItems(1).Text = "0,00"
             lvtoplam.Items(4).SubItems(1).Text = "0,00"
             lvtoplam.Items(5).SubItems(1).Text = "0,00"
@@ -419,7 +421,7 @@ Partial Public Class frm_fatal_emt
             topiskonto = CDbl(topara) * 1 / 100 * CDbl(txtiskonto.Text) * 1
             topkdv = CDbl(topkdv) * 1 - (CDbl(topkdv) * 1 / 100 * CDbl(txtiskonto.Text))
         End If
-        topiskontolu = CDbl(topara) * 1 + CDbl(topotv) * 1 - CDbl(topiskonto) * 1
+        topiskontolu = CDbl(topara) * 1 - CDbl(topiskonto) * 1
 
         lvtoplam.Items(0).SubItems(1).Text = paraformat(topara, "2", True)
         lvtoplam.Items(1).SubItems(1).Text = paraformat(topotv, "2", True)

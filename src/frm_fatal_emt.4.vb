@@ -67,9 +67,9 @@ Partial Public Class frm_fatal_emt
 
         End If
 
-        ' Excise is added before the discount is taken off. VAT stays out here and is added to the
-        ' grand total separately.
-        topiskontolu = ((CDbl(topara)) * 1) + ((CDbl(topotv)) * 1) - ((CDbl(topiskonto)) * 1) 'iskontolu tutar(iskontolu toplam)
+        ' The line amounts in column 10 already hold the excise, so only the discount is taken
+        ' off. VAT stays out here and is added to the grand total separately.
+        topiskontolu = ((CDbl(topara)) * 1) - ((CDbl(topiskonto)) * 1) 'iskontolu tutar(iskontolu toplam)
 
         lvtoplam.Items(0).SubItems(1).Text = Modgenel.paraformat(topara, 2, True)
         lvtoplam.Items(1).SubItems(1).Text = Modgenel.paraformat(topotv, 2, True)
@@ -122,7 +122,7 @@ Partial Public Class frm_fatal_emt
         End If
 
         ' These controls stay disabled while the expense panel is open. btnmasrafekle_Click
-        ' enables the same set again, so the two lists must match.
+        ' enables the same set again, except GroupSet1, which stays locked while lines exist.
         cmmekk.Enabled = False
         cmkaismenu.Enabled = False
 
@@ -257,6 +257,9 @@ Partial Public Class frm_fatal_emt
         ElseIf txtmasrafkdv.Text * 1 = 20 Then
             yenimasraftutar = txtmasraftutar.Text * 1.2
             lmas_kdv = "0"
+        Else
+            yenimasraftutar = txtmasraftutar.Text * (1 + ((txtmasrafkdv.Text * 1) / 100))
+            lmas_kdv = "0"
         End If
         '
         '
@@ -277,7 +280,7 @@ Partial Public Class frm_fatal_emt
         GroupSet3.Enabled = True
         GroupMasraf.Visible = False
         lv1.Enabled = True
-        GroupSet1.Enabled = True
+        GroupSet1.Enabled = (lv1.Items.Count = 0)
         GroupSet4.Enabled = True
         '
         Try

@@ -291,7 +291,7 @@ Partial Public Class frm_fatal_emt
         lblstguncelsat.Text = lv1.SelectedItems(0).SubItems(14).Text
         lblsatirotvtutar.Text = lv1.SelectedItems(0).SubItems(15).Text
         lblirno.Text = lv1.SelectedItems(0).SubItems(16).Text
-        lblekirsno.Text = lv1.SelectedItems(0).SubItems(16).Text
+        If lv1.SelectedItems(0).SubItems(16).Text <> "0" Then lblekirsno.Text = lv1.SelectedItems(0).SubItems(16).Text
         lblcarpan.Text = lv1.SelectedItems(0).SubItems(17).Text
         ' The row is removed from lv1 and its values stay only in the entry fields. It must be
         ' added again, or the line is lost when the invoice is saved.

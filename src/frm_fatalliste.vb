@@ -339,6 +339,7 @@ Public Class frm_fatalliste
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
+            xmesaj(Text, "Fatura Listesi Okunamadı, Liste Eksik Olabilir ! " + ex.Message, True)
             dread2.Close()
             cmd2.Dispose()
         End Try

@@ -195,7 +195,9 @@ Public Class frm_fatekirsaliye
             ' The note id and its special code are set after every line is added, and listehesapla
             ' runs last so it sees all of them.
             frm_fatal_akr.lblekirsno.Text = lblsecirsid.Text
-            frm_fatal_akr.lblirsozelkod.Text = lvir.SelectedItems(0).SubItems.Item(3).Text '// Özel Kod
+            For Each irsitem As ListViewItem In lvir.Items
+                If irsitem.Text = lblsecirsid.Text Then frm_fatal_akr.lblirsozelkod.Text = irsitem.SubItems.Item(3).Text '// Özel Kod
+            Next
             frm_fatal_akr.listehesapla()
         ElseIf lblirstip.Text.Substring(0, 1) = "E" Then
             For i = 0 To lvdet.Items.Count - 1
@@ -211,7 +213,9 @@ Public Class frm_fatekirsaliye
             Next
             Application.DoEvents()
             frm_fatal_emt.lblekirsno.Text = lblsecirsid.Text
-            frm_fatal_emt.lblirsozelkod.Text = lvir.SelectedItems(0).SubItems.Item(3).Text '// Özel Kod
+            For Each irsitem As ListViewItem In lvir.Items
+                If irsitem.Text = lblsecirsid.Text Then frm_fatal_emt.lblirsozelkod.Text = irsitem.SubItems.Item(3).Text '// Özel Kod
+            Next
             frm_fatal_emt.listehesapla()
         End If
         Me.Close()

@@ -120,12 +120,12 @@ Partial Public Class frm_fatsat_std
             txtchtc.Text = dread2S("tckimlik").ToString
 
             txtozelkod.Text = dread2S("ftr_ozelkod").ToString
-            ' Multiplying by 1 turns the text into a number. A null discount arrives as an empty
-            ' string, and that conversion throws into the Catch.
-            txtiskonto.Text = dread2S("alt_iskyuzde").ToString * 1
+            ' Multiplying by 1 turns the text into a number. A null discount is shown as 0.
+            txtiskonto.Text = If(IsDBNull(dread2S("alt_iskyuzde")), 0, dread2S("alt_iskyuzde").ToString * 1)
 
-            ' The stored plate is appended without clearing the list, and then made the selected
+            ' The list is cleared, the stored plate is added, and then made the selected
             ' entry.
+            cmbplaka.Items.Clear()
             cmbplaka.Items.Add(dread2S("plaka").ToString)
             Try
                 cmbplaka.SelectedIndex = cmbplaka.Items.Count - 1
@@ -448,6 +448,7 @@ Partial Public Class frm_fatsat_std
             txtiskonto.Text = "0"
             lblvadeturu.Text = "1"
             txtchtc.Text = "" : txtchvd.Text = "" : txtchvn.Text = "" : txtchil.Text = "" : txtchilce.Text = ""
+            txtchadres.Text = ""
             dread2S.Close() : cmd2S.Dispose()
         End Try
         ' This runs after either branch, so the info list shows the fallback values when the
@@ -504,7 +505,7 @@ Partial Public Class frm_fatsat_std
             ' Type 2 is a fixed day in the month after the invoice. Day 5 with a January invoice
             ' gives "05.02" of the same year. A December invoice gives "05.01" of the next year,
             ' because AddMonths carries the year.
-            aravadegun = lblvadegunu.Text * 1
+            aravadegun = Math.Min(lblvadegunu.Text * 1, Date.DaysInMonth(dttarih.Value.AddMonths(1).Year, dttarih.Value.AddMonths(1).Month))
             ' Pads to two digits so the string keeps the dd.MM.yyyy shape, for example 5 becomes
             ' 05.
             If Len(aravadegun) < 2 Then aravadegun = "0" & aravadegun
@@ -512,8 +513,8 @@ Partial Public Class frm_fatsat_std
             aravadeay = biraysonrasi.Month.ToString
             If Len(aravadeay) < 2 Then aravadeay = "0" & aravadeay
             sonvade = aravadegun & "." & aravadeay & "." & biraysonrasi.Year.ToString
-            ' The due date is built as a day.month.year string. A day the month lacks, such as 31
-            ' in February, fails here, and the Catch leaves dtvade unchanged.
+            ' The due date is built as a day.month.year string. A payment day the month lacks,
+            ' such as 31 in February, was already limited to its last day.
             Try : dtvade.Value = sonvade : Catch ex As Exception : End Try
         ElseIf lblvadeturu.Text * 1 = 3 Then
             ' Type 3 is the end of the invoice's own month. Day 0 of the next month rolls back one

@@ -380,7 +380,7 @@ Partial Public Class frm_fatsat_std
             ' litres.
             satirasillitre = txtmiktar.Text * 1 / txtkesafet.Text * 1
 
-            satirfiyatLitre = satirfiyatLitre * 1 / txtkesafet.Text * 1
+            satirfiyatLitre = satirfiyatLitre * 1 * txtkesafet.Text * 1
         End If
 
         lblsatirFiyatLitre.Text = satirfiyatLitre

@@ -11,11 +11,10 @@ Partial Public Class frm_fatsat_std
             GroupSet1.Enabled = True
             lvtoplam.Items(0).SubItems(1).Text = "0,00"
             lvtoplam.Items(1).SubItems(1).Text = "0,00"
+            lvtoplam.Items(2).SubItems(1).Text = "0,00"
             lvtoplam.Items(3).SubItems(1).Text = "0,00"
             lvtoplam.Items(4).SubItems(1).Text = "0,00"
             lvtoplam.Items(5).SubItems(1).Text = "0,00"
-            lvtoplam.Items(6).SubItems(1).Text = "0,00"
-            lvtoplam.Items(7).SubItems(1).Text = "0,00"
             Exit Sub
         Else
             btnyeniden.Visible = True
@@ -172,6 +171,7 @@ Partial Public Class frm_fatsat_std
             Application.DoEvents()
             fatkaydet()
         End If
+        If int_fatmst = 0 Then Exit Sub
         MsgBox("Kayıt Başarılı !", MsgBoxStyle.OkOnly)
         xacilisset()
         If frm_fatsatliste.Visible = True Then frm_fatsatliste.listeyukle()
@@ -245,7 +245,7 @@ Partial Public Class frm_fatsat_std
                     xakarhrk(xx.SubItems(1).Text, islemtarih, txtfatno.Text, txtaciklama.Text, "0", xx.SubItems(11).Text, "Std.Satış Faturası", xx.SubItems(12).Text, "0", lblfatid.Text, xx.SubItems(14).Text, xx.SubItems(12).Text, xx.SubItems(8).Text, "STF", lblfatid.Text, sidolustur(), "0", 0, True, conS)
                     If MDI1.chk_xr.Checked = True Then
                         kakakod = get_akrprojkod(xx.Text)
-                        If kakakod = "0" Then Exit Sub
+                        If kakakod = "0" Then Continue For
                         xakarhrk(kakakod, islemtarih, txtfatno.Text, txtaciklama.Text, "0", xx.SubItems(11).Text, "Std.Satış Faturası", xx.SubItems(12).Text, "0", lblfatid.Text, xx.SubItems(14).Text, xx.SubItems(12).Text, xx.SubItems(8).Text, "STF", lblfatid.Text, sidolustur(), "0", 0, True, conS)
                     End If
                 ElseIf xx.Text.Substring(0, 1) = "E" Then

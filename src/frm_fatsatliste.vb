@@ -263,6 +263,7 @@ Public Class frm_fatsatliste
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
+            MsgBox("Fatura Listesi Tam Yüklenemedi !" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
             dread2.Close()
             cmd2.Dispose()
         End Try
@@ -555,8 +556,8 @@ Public Class frm_fatsatliste
             Exit Sub
         End If
 
-        ' Passes the length of the start number, not its value.
-        fatrasec(Len(sbasla))
+        ' Passes the length of the longer of the two numbers, not a value.
+        fatrasec(Math.Max(Len(sbasla), Len(sbitir)))
         If secilenfat * 1 = 0 Then
             MsgBox("Belirtilen Fat. Aralığı Tesbit Edilemedi !", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -611,7 +612,7 @@ Public Class frm_fatsatliste
         Try
             For sira As Integer = 0 To lv1.Items.Count - 1
                 ' Only the last N characters of each invoice number are compared, where N is the
-                ' length of the typed start number. With start "100" and end "105", invoice
+                ' longer length of the typed start and end numbers. With start "100" and end "105", invoice
                 ' "FT000103" gives "103" and is checked; "FT000099" gives "099" (99) and is
                 ' skipped.
                 gelenfatno = Strings.Right(lv1.Items(sira).SubItems(3).Text, KARAKTERsayisi * 1)

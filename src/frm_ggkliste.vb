@@ -208,16 +208,16 @@ es:     listedoldur(True)
                 lv1.Items(CInt(ingCount)).SubItems.Add(paraformat(dread2("birimfiyat").ToString, "2", True))                                                           'birimfiyat
                 lv1.Items(CInt(ingCount)).SubItems.Add(paraformat(dread2("uyarilimit").ToString, "2", True))                                                          'uyarı limit
                 ' With bakiyevar_ False every row shows a zero balance and the total stays "0".
-                ' btntarbak then fills the per-row balances, but lvtoplam keeps 0.
+                ' btntarbak then fills the per-row balances and the balance total.
                 If bakiyevar_ = True Then
                     libakiye = dread2("ggbakiye").ToString
+                    If libakiye = "" Then libakiye = "0"
                 Else
                     libakiye = "0"
                 End If
                 lv1.Items(CInt(ingCount)).SubItems.Add(paraformat(libakiye, "2", True))                                                                               'bakiye
-                ' An empty sonislemtar makes Substring throw. The Catch ends the loop, so only the
-                ' rows read before it are listed and totalled.
-                lv1.Items(CInt(ingCount)).SubItems.Add(dread2("sonislemtar").ToString.Substring(0, 10))                                                               'son islem
+                ' Only the first 10 characters of sonislemtar are shown; an empty value stays empty.
+                lv1.Items(CInt(ingCount)).SubItems.Add(Strings.Left(dread2("sonislemtar").ToString, 10))                                                               'son islem
                 lv1.Items(CInt(ingCount)).SubItems.Add(dread2("prjkod").ToString)                                                                                     'project kodu 
                 ' ggbaktop is kept as a string and converted back by *1 each time. For example,
                 ' "0" + "120.5" gives 120.5, and the next row adds to that.
@@ -272,7 +272,8 @@ es:     listedoldur(True)
     Private Sub btntarbak_Click(sender As Object, e As EventArgs) Handles btntarbak.Click
         If cmbxgrp.Text = "" Then Exit Sub
         ' This query has no gdrm filter, so passive cards of the group are listed too.
-        sqlex = "Select * From tbl_ggmst where sbid =" & CInt(MDI1.lb_sube.Text * 1) & " and gg_grp ='" & cmbxgrp.Text & "' order by gg_ad"
+        arananmetin = cmbxgrp.Text
+        sqlex = "Select * From tbl_ggmst where sbid =" & CInt(MDI1.lb_sube.Text * 1) & " and gg_grp = @aranan order by gg_ad"
         listedoldur(False)
         If lv1.Items.Count = 0 Then Exit Sub
         For xx As Integer = 0 To lv1.Items.Count - 1
@@ -280,7 +281,9 @@ es:     listedoldur(True)
             ' edit calls. SubItems(9) is the Bakiye column.
             gelenbakiye = ver_ggkart_tarihbakiye(lv1.Items(xx).SubItems(1).Text, dtx.Value.ToShortDateString)
             lv1.Items(xx).SubItems(9).Text = paraformat(gelenbakiye, "2", True)
+            ggbaktop = ggbaktop * 1 + gelenbakiye * 1
         Next
+        lvtoplam.Items(1).SubItems(1).Text = paraformat(ggbaktop, "2", True)
     End Sub
     Private Sub txtbul_LostFocus(sender As Object, e As EventArgs) Handles txtbul.LostFocus
         txtbul.BackColor = Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))

@@ -91,8 +91,8 @@ Public Class frm_ggprhardokum
             cmd2 = New SqlCommand(sqlex, conS)
             cmd2.Parameters.AddWithValue("@kod", lblkod.Text)
             cmd2.Parameters.AddWithValue("@islemtur", cmbhartur.Text)
-            cmd2.Parameters.AddWithValue("@tarih1", dt1.Value.Date.AddMinutes(1))
-            cmd2.Parameters.AddWithValue("@tarih2", dt2.Value.Date.AddHours(23).AddMinutes(59))
+            cmd2.Parameters.AddWithValue("@tarih1", dt1.Value.Date)
+            cmd2.Parameters.AddWithValue("@tarih2", dt2.Value.Date.AddDays(1).AddMilliseconds(-3))
             dread2 = cmd2.ExecuteReader
             Do While dread2.Read
                 listborc = "0"
@@ -126,8 +126,9 @@ Public Class frm_ggprhardokum
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
-            dread2.Close()
-            cmd2.Dispose()
+            If dread2 IsNot Nothing Then dread2.Close()
+            If cmd2 IsNot Nothing Then cmd2.Dispose()
+            MsgBox("Liste eksik yüklendi, toplamlar geçersiz olabilir !" + vbNewLine + ex.Message, MsgBoxStyle.Exclamation)
         End Try
         tlli_mesaj.Text = lv1.Items.Count & " Kayıt Listelendi.."
         lv1.Items.Add("")
@@ -151,8 +152,8 @@ Public Class frm_ggprhardokum
             cmd2 = New SqlCommand(sqlex, conS)
             cmd2.Parameters.AddWithValue("@kod", lblkod.Text)
             cmd2.Parameters.AddWithValue("@islemtur", cmbhartur.Text)
-            cmd2.Parameters.AddWithValue("@tarih1", dt1.Value.Date.AddMinutes(1))
-            cmd2.Parameters.AddWithValue("@tarih2", dt2.Value.Date.AddHours(23).AddMinutes(59))
+            cmd2.Parameters.AddWithValue("@tarih1", dt1.Value.Date)
+            cmd2.Parameters.AddWithValue("@tarih2", dt2.Value.Date.AddDays(1).AddMilliseconds(-3))
             dread2 = cmd2.ExecuteReader
             Do While dread2.Read
                 listborc = "0"
@@ -186,8 +187,9 @@ Public Class frm_ggprhardokum
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
-            dread2.Close()
-            cmd2.Dispose()
+            If dread2 IsNot Nothing Then dread2.Close()
+            If cmd2 IsNot Nothing Then cmd2.Dispose()
+            MsgBox("Liste eksik yüklendi, toplamlar geçersiz olabilir !" + vbNewLine + ex.Message, MsgBoxStyle.Exclamation)
         End Try
         tlli_mesaj.Text = lv1.Items.Count & " Kayıt Listelendi.."
         lv1.Items.Add("")
@@ -463,7 +465,7 @@ Public Class frm_ggprhardokum
 
     Private Sub lv1_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lv1.MouseClick
         If My.Computer.Keyboard.ShiftKeyDown Then
-            If MDI1.Labelgrup.Text.Substring(0, 5) = "YÖNET" Or MDI1.Labelgrup.Text.Substring(0, 5) = "YONET" Then
+            If MDI1.Labelgrup.Text.StartsWith("YÖNET", StringComparison.Ordinal) Or MDI1.Labelgrup.Text.StartsWith("YONET", StringComparison.Ordinal) Then
                 cmmyonetici.Visible = True
             End If
         Else

@@ -252,12 +252,13 @@ Public Class frm_irsalliste
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
-            dread2.Close()
-            cmd2.Dispose()
+            If dread2 IsNot Nothing AndAlso Not dread2.IsClosed Then dread2.Close()
+            If cmd2 IsNot Nothing Then cmd2.Dispose()
+            xmesaj(Me.Text, "İrsaliye Listesi Yüklenemedi !", True)
+            Exit Sub
         End Try
 
-        ' The count and totals are written even when the query failed, covering whatever rows were
-        ' loaded.
+        ' The count and totals are written only when the whole list was loaded.
         tlli_mesaj.Text = lv1.Items.Count & " İrsaliye Listelendi."
         toplamliekle("İrsaliye Sayısı", lv1.Items.Count, False)
         toplamliekle("Miktar Toplam", toptopgenel, True)

@@ -26,7 +26,7 @@ Public Class frm_kampanLst
                 lv1.Items(ingCount).SubItems.Add(dread2S("prom_ad").ToString) '2
                 lv1.Items(ingCount).SubItems.Add(dread2S("puanlama").ToString) '3
                 ' A date shorter than 10 characters, such as a DBNull read as empty text, makes
-                ' Substring throw, and the Catch keeps only the rows already added.
+                ' Substring throw, and the Catch keeps only the rows already added and shows the error.
                 lv1.Items(ingCount).SubItems.Add(dread2S("baslamatrh").ToString.Substring(0, 10)) '4
                 lv1.Items(ingCount).SubItems.Add(dread2S("bitistrh").ToString.Substring(0, 10)) '5
                 lv1.Items(ingCount).SubItems.Add(dread2S("aktivite").ToString) '6
@@ -38,7 +38,8 @@ Public Class frm_kampanLst
         Catch ex As Exception
             dread2S.Close()
             cmd2S.Dispose()
-
+            tl_mesaj.Text = lv1.Items.Count & " Tanım "
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
     End Sub

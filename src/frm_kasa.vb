@@ -26,6 +26,8 @@ Public Class frm_kasa
     Dim secbelgeid As String
     Dim seckarsikod As String
     Dim seckarsitur As String
+    Dim seckasakod As String
+    Dim devirkasa As String
     Private Sub frm_kasa_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' Window size, position and column widths are saved on every close. The question is asked
         ' only after the default widths were applied.
@@ -267,9 +269,11 @@ Public Class frm_kasa
         topgirisler = "0"
         topcikislar = "0"
         dundendevir = "0"
+        devirkasa = ""
         ' Carry-over is fetched only for a till-date view. Search results start from zero.
         If normalkasagoruntu_ = True Then
             dundendevir = ver_kasadevirrakam(sclianahtar, dtx.Value.ToShortDateString)
+            devirkasa = sclianahtar
         End If
 
 
@@ -277,12 +281,11 @@ Public Class frm_kasa
             cmd2 = New SqlCommand(sqlex, conS)
             dread2 = cmd2.ExecuteReader
             Do While dread2.Read
-                ' An islemtur shorter than four characters throws here. The read then stops,
-                ' keeping the rows added so far.
-                If dread2("islemtur").ToString.Substring(0, 4) = "Pers" Then
+                ' The first four characters of islemtur pick the image.
+                If Strings.Left(dread2("islemtur").ToString, 4) = "Pers" Then
                     ' Image index 5 and 6 in img24 mark personnel and bank entries, 0 the rest.
                     lv1.Items.Add(dread2("ksa_recno").ToString, 5)
-                ElseIf dread2("islemtur").ToString.Substring(0, 4) = "Bank" Then
+                ElseIf Strings.Left(dread2("islemtur").ToString, 4) = "Bank" Then
                     lv1.Items.Add(dread2("ksa_recno").ToString, 6)
                 Else
                     lv1.Items.Add(dread2("ksa_recno").ToString, 0)
@@ -290,7 +293,7 @@ Public Class frm_kasa
                 ' Subitem order must follow the column order in the designer. cmmsill and
                 ' cmmsecdekontyaz read giren (5), cikan (6), islemtur (8), karsitip (11), karsikod
                 ' (12) and belgeid (13) by position.
-                lv1.Items(ingCount).SubItems.Add(dread2("tarih").ToString.Substring(0, 16))
+                lv1.Items(ingCount).SubItems.Add(Strings.Left(dread2("tarih").ToString, 16))
                 lv1.Items(ingCount).SubItems.Add(dread2("belgeno").ToString)
                 lv1.Items(ingCount).SubItems.Add(dread2("kkod").ToString)
                 lv1.Items(ingCount).SubItems.Add(dread2("kadi").ToString)
@@ -308,10 +311,10 @@ Public Class frm_kasa
                 lv1.Items(ingCount).SubItems.Add(paraformat(dread2("tlrdger").ToString, "2", True))
                 lv1.Items(ingCount).SubItems.Add(dread2("islemozelkod").ToString)
                 lv1.Items(ingCount).SubItems.Add(paraformat(dread2("krtgncbky").ToString, "2", True))
-                topgirisler = topgirisler * 1 + dread2("giren").ToString * 1
-                topcikislar = topcikislar * 1 + dread2("cikan").ToString * 1
+                topgirisler = topgirisler * 1 + tutarvey(dread2("giren")) * 1
+                topcikislar = topcikislar * 1 + tutarvey(dread2("cikan")) * 1
                 ' Rows with money out get a pale red background.
-                If dread2("cikan").ToString * 1 > 0 Then
+                If tutarvey(dread2("cikan")) * 1 > 0 Then
                     lv1.Items(ingCount).BackColor = Color.FromArgb(250, 230, 230)
                 End If
                 ingCount += 1
@@ -320,8 +323,9 @@ Public Class frm_kasa
             cmd2.Dispose()
 
         Catch ex As Exception
-            dread2.Close()
-            cmd2.Dispose()
+            If dread2 IsNot Nothing Then dread2.Close()
+            If cmd2 IsNot Nothing Then cmd2.Dispose()
+            xmesaj(Me.Text, "Liste Yüklenemedi !", True)
         End Try
 
         tlli_mesaj.Text = lv1.Items.Count & " İşlem Listelendi."
@@ -349,6 +353,11 @@ Public Class frm_kasa
         ' Each call adds one row: caption, then the formatted amount.
         lvtoplam.Items.Item(lvtoplam.Items.Count - 1).SubItems.Add(paraformat(tutar_, "2", parami_))
     End Sub
+
+    Private Function tutarvey(deger_ As Object) As String
+        If IsDBNull(deger_) OrElse Trim(deger_.ToString) = "" Then Return "0"
+        Return deger_.ToString
+    End Function
 
     Private Sub tv1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tv1.KeyPress
         If e.KeyChar = Chr(27) Then
@@ -498,6 +507,7 @@ Public Class frm_kasa
         secbelgeid = lv1.SelectedItems(0).SubItems(13).Text
         seckarsikod = lv1.SelectedItems(0).SubItems(12).Text
         seckarsitur = lv1.SelectedItems(0).SubItems(11).Text
+        seckasakod = lv1.SelectedItems(0).SubItems(14).Text
 
         ' Dialog1 is disposed after each use, so the next call shows a fresh instance with an
         ' empty password box.
@@ -515,9 +525,8 @@ Public Class frm_kasa
             Exit Sub
         End If
         If secislemturu = "Mahsup-T" Then
-            ' The till passed is lblseckasa, the last till picked in the tree, not the row's own
-            ' till code column.
-            delete_kasaislemBelgeID(secbelgeid, lblseckasa.Text)
+            ' The till passed is the row's own till code column.
+            delete_kasaislemBelgeID(secbelgeid, seckasakod)
             Application.DoEvents()
             delete_ggislemkarsikod(secbelgeid, "*")
             delete_prshrkkarsikod(secbelgeid, "*")
@@ -550,7 +559,7 @@ Public Class frm_kasa
         ElseIf karsitur_ = "Personel" Then
             delete_prshrkkarsikod(belgeid_, "*")
         End If
-        delete_kasaislemBelgeID(belgeid_, lblseckasa.Text)
+        delete_kasaislemBelgeID(belgeid_, seckasakod)
         MsgBox("Silme Başarılı !", MsgBoxStyle.Information)
         listeyukle()
     End Sub
@@ -585,6 +594,10 @@ Public Class frm_kasa
 
     Private Sub cmmdonemselkasaiss_Click(sender As Object, e As EventArgs) Handles cmmdonemselkasaiss.Click
         ' Passes the carry-over labels set by the last listing, not recomputed values.
+        If devirkasa <> lblseckasa.Text Then
+            xmesaj(Me.Text, "Kasa Seçiniz..", True)
+            Exit Sub
+        End If
         frm_report2.Show()
         frm_report2.rpkasagunson(lblseckasa.Text, dtx.Value.ToShortDateString, lbldunden.Text, lblyarina.Text)
     End Sub

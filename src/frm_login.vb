@@ -666,11 +666,11 @@ Public Class frm_login
             frm_netisletme.start()
         End If
 
-        If User_gecmis * 1 = 1 Then MDI1.Checkgecmis.Checked = True
-        If User_yenikayit * 1 = 1 Then MDI1.Checkyenikayit.Checked = True
-        If User_duzeltme * 1 = 1 Then MDI1.Checkduzeltme.Checked = True
-        If User_silme * 1 = 1 Then MDI1.Checksil.Checked = True
-        If User_vrdipt * 1 = 1 Then MDI1.chkvrdip.Checked = True
+        If Val(User_gecmis) = 1 Then MDI1.Checkgecmis.Checked = True
+        If Val(User_yenikayit) = 1 Then MDI1.Checkyenikayit.Checked = True
+        If Val(User_duzeltme) = 1 Then MDI1.Checkduzeltme.Checked = True
+        If Val(User_silme) = 1 Then MDI1.Checksil.Checked = True
+        If Val(User_vrdipt) = 1 Then MDI1.chkvrdip.Checked = True
         MDI1.Labelposak.Text = User_poss
         If User_poss = "1" Then
             tlmesaj.Text = "Pos Slipleri Kontrol Ediliyor.."
@@ -700,7 +700,7 @@ Public Class frm_login
             System.IO.Directory.CreateDirectory("C:\Zeta\IXVOZA\ENT\" & DateTime.Today.Year.ToString & DateTime.Today.Month.ToString)
         End If
         If Not System.IO.File.Exists("C:\Zeta\IXVOZA\ENT\" & DateTime.Today.Year.ToString & DateTime.Today.Month.ToString & "\V2S.zeta") Then
-            System.IO.File.CreateText("C:\Zeta\IXVOZA\ENT\" & DateTime.Today.Year.ToString & DateTime.Today.Month.ToString & "\V2S.zeta")
+            System.IO.File.CreateText("C:\Zeta\IXVOZA\ENT\" & DateTime.Today.Year.ToString & DateTime.Today.Month.ToString & "\V2S.zeta").Dispose()
         End If
     End Sub
     Sub AUposslipaktar(ByVal kod_ As String)
@@ -760,7 +760,7 @@ Public Class frm_login
         End If
     End Sub
     Sub yedekkontrolu(ByVal yedeklkasoru_ As String, ByVal vtadi_ As String, ByVal server_ As String, ByVal kullanici_ As String, ByVal sifre_ As String)
-        yeddosya = yedeklkasoru_ & "\" & vtadi_ & "_" & DateTime.Today.Year.ToString & DateTime.Today.Month.ToString & DateTime.Today.Day.ToString & ".bak"
+        yeddosya = yedeklkasoru_ & "\" & vtadi_ & "_" & DateTime.Today.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & ".bak"
         ysatir1 = "OSQL -S " & server_ & " -U " & kullanici_ & " -P " & sifre_
 
         ysatir2 = "DECLARE @FleName varchar(1000)"

@@ -60,8 +60,8 @@ Partial Public Class frm_mavardislem
                 lvsi.Items(ingSount).SubItems.Add(dread2.Item("detkod").ToString)
                 lvsi.Items(ingSount).SubItems.Add(dread2.Item("detad").ToString)
                 ' The "* 1" turns the text into a number. A null column gives "", which fails to
-                ' convert and jumps to the Catch. Rows read before that stay in the list, and
-                ' later rows are not loaded.
+                ' convert and jumps to the Catch, which shows the error. Rows read before that stay
+                ' in the list, and later rows are not loaded.
                 lvsi.Items(ingSount).SubItems.Add(dread2.Item("detmiktar").ToString * 1)
                 lvsi.Items(ingSount).SubItems.Add(dread2.Item("detbirimfiyat").ToString * 1)
                 lvsi.Items(ingSount).SubItems.Add(dread2.Item("dettutar").ToString * 1)
@@ -72,8 +72,9 @@ Partial Public Class frm_mavardislem
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
-            dread2.Close()
-            cmd2.Dispose()
+            If dread2 IsNot Nothing Then dread2.Close()
+            If cmd2 IsNot Nothing Then cmd2.Dispose()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Me.Text)
         End Try
         lvvs.Items.Clear()
         ' Grouping lists each sold code once, no matter how many sale rows it has.

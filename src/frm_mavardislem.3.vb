@@ -7,7 +7,8 @@ Partial Public Class frm_mavardislem
         ingCount = 0
         ' Rows from three queries are appended in sequence: non-sale transactions, then card
         ' sales, then credit sales. ingCount is reset only here, so it must keep counting across
-        ' all three loops to address each new row.
+        ' all three loops to address each new row; a query that fails midway sets it back to the
+        ' item count.
         sqlex = "SELECT *  From tbl_mrkdet where islemtur <> 'İade İşlemi' and islemtur <> 'Standart Satış' and sbid =" & CInt(MDI1.lb_sube.Text * 1) & " and mvrksaid = @mvrksaid order by islemtur,tarih"
         Try
             cmd2 = New SqlCommand(sqlex, conS)
@@ -36,6 +37,7 @@ Partial Public Class frm_mavardislem
         Catch ex As Exception
             dread2.Close()
             cmd2.Dispose()
+            ingCount = lvtah.Items.Count
         End Try
         sqlex = "SELECT *  From tbl_mrkdet where islemtur = 'Standart Satış' and odemetur ='Kredi Kartı' and sbid =" & CInt(MDI1.lb_sube.Text * 1) & " and mvrksaid = @mvrksaid order by islemtur,tarih"
         Try
@@ -61,6 +63,7 @@ Partial Public Class frm_mavardislem
         Catch ex As Exception
             dread2.Close()
             cmd2.Dispose()
+            ingCount = lvtah.Items.Count
         End Try
         sqlex = "SELECT *  From tbl_mrkdet where islemtur = 'Standart Satış' and odemetur ='C/H Veresiye' and sbid =" & CInt(MDI1.lb_sube.Text * 1) & " and mvrksaid = @mvrksaid order by islemtur,tarih"
         Try
@@ -143,6 +146,7 @@ Partial Public Class frm_mavardislem
             lblacikfazla.BackColor = Color.Green
         ElseIf lblacikfazla.Text * 1 = 0 Then
             Label34.Text = "Hesap Durumu :"
+            lblacikfazla.ResetBackColor()
         End If
 
     End Sub
@@ -150,7 +154,7 @@ Partial Public Class frm_mavardislem
 
         Try
             ' One row per cash point and shift id is expected. If there is none, the first Item
-            ' call throws and every label keeps its previous value.
+            ' call throws, every label keeps its previous value and the error is shown.
             cmd2S = New SqlCommand("Select * from tbl_mrkkasa where mvrksaid = @mvrksaid", conS)
             cmd2S.Parameters.AddWithValue("@mvrksaid", lblkasa.Text & lblvrdid.Text)
             dread2S = cmd2S.ExecuteReader
@@ -182,6 +186,7 @@ Partial Public Class frm_mavardislem
         Catch ex As Exception
             dread2S.Close()
             cmd2S.Dispose()
+            MsgBox(ex.Message, vbExclamation)
         End Try
 
         ' The status must hold at least one character here. Anything not starting with "A" is

@@ -28,6 +28,7 @@ Public Class frm_mavardliste
     Private Sub frm_mavardliste_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         filtreyukle()
         aramakrityukle()
+        listeyukle()
     End Sub
 
     Private Sub btnkapat_Click(sender As Object, e As EventArgs) Handles btnkapat.Click
@@ -328,8 +329,9 @@ Public Class frm_mavardliste
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
-            dread2.Close()
-            cmd2.Dispose()
+            If dread2 IsNot Nothing Then dread2.Close()
+            If cmd2 IsNot Nothing Then cmd2.Dispose()
+            xmesaj(Me.Text, "Liste Tam Yüklenemedi ! " & ex.Message, True)
         End Try
 
         tlli_mesaj.Text = lv1.Items.Count & " Vardiya Listelendi."
@@ -372,8 +374,8 @@ Public Class frm_mavardliste
     End Sub
 
     Private Sub tv1_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles tv1.AfterSelect
-        ' Reloads only once lblilk is "1", and only listedoldur sets it. Until then, selections
-        ' made while filtreyukle builds the tree run no query.
+        ' Reloads only once lblilk is "1", and only listedoldur sets it (Load ends by listing). Until
+        ' then, selections made while filtreyukle builds the tree run no query.
         If Me.lblilk.Text = "1" Then listeyukle()
 
     End Sub

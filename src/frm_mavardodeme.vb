@@ -166,6 +166,7 @@ Public Class frm_mavardodeme
         End Try
     End Sub
     Sub kayitislemler()
+        cmbkart_LostFocus(cmbkart, EventArgs.Empty)
         ' lblkod starts as "0" and is reset to "0" whenever the lookup fails, so a length under 2
         ' means no account was resolved. Codes of one character are rejected as well.
         If Len(lblkod.Text) < 2 Or cmbkart.Text = "" Then

@@ -83,6 +83,7 @@ Public Class frm_mavarsatis
         ElseIf TabControl1.SelectedIndex = 2 Then
             tlli_mesaj.Text = "Satış Ekranı-3 Aktif"
         End If
+        listehesapla((TabControl1.SelectedIndex + 1).ToString())
     End Sub
 
 
@@ -437,6 +438,7 @@ Public Class frm_mavarsatis
         Try
             InvImage = Application.StartupPath & "\IMG\" & "mark_ant.jpg"
             If System.IO.File.Exists(InvImage) Then
+                If oInvImage IsNot Nothing Then oInvImage.Dispose()
                 oInvImage = New Bitmap(InvImage)
                 W = 10 + ((200 - oInvImage.Width) / 2)
                 W = oInvImage.Height
@@ -523,7 +525,7 @@ Public Class frm_mavarsatis
             ' Item objects are built with single quotes, and jsonsatiryaz turns those into double
             ' quotes. Id is the zero-based row index. Each object ends with a comma, and
             ' jsonsatiryaz closes the array straight after the last one.
-            HUekdeger = HUekdeger & "{'Id':" & gelenid & ",'Quantity':" & GEL_MIKTAR & ",'Price':" & GEL_BFIYAT & ",'Name':'" & GEL_STKAD & "','DeptId':" & GL_DEPARTMN & ",'Status':1,'Adj':null},"
+            HUekdeger = HUekdeger & "{'Id':" & gelenid & ",'Quantity':" & GEL_MIKTAR & ",'Price':" & GEL_BFIYAT & ",'Name':'" & GEL_STKAD.Replace("\", "\\").Replace("""", "\u0022").Replace("'", "\u0027") & "','DeptId':" & GL_DEPARTMN & ",'Status':1,'Adj':null},"
             ' The database write comes before the device call. A device error only shows a message
             ' and throws nothing, so the line is recorded either way.
             save_mrk_detdetay(islemid_, ls.SubItems(9).Text, ls.Text, ls.SubItems(2).Text, ls.SubItems(4).Text, ls.SubItems(3).Text, ls.SubItems(5).Text,
@@ -549,7 +551,7 @@ Public Class frm_mavarsatis
         ' Payment and EndSale are sent only for a standard sale (index 0). For a return the items
         ' reach the device, but no payment or sale end is sent from here.
         If cmbtur.SelectedIndex = 0 Then
-            If Len(MDI1.EcrSerialNoComboBox.Text) > 2 Then INPOS_ODEMEEKLE(lbltutar.Text, odemetip_)
+            If Len(MDI1.EcrSerialNoComboBox.Text) > 2 Then INPOS_ODEMEEKLE(fistop_, odemetip_)
         End If
 
         ' The JSON file and the printed slip are each switched on only by the presence of a marker
@@ -558,6 +560,8 @@ Public Class frm_mavarsatis
             jsonsatiryaz(odemetip_.Substring(0, 1), fistop_, islemid_)
         End If
         If System.IO.File.Exists("C:\Norda\IXVOZA\NORDA\prkfis.txt") Then
+            ' The slip lists this sale's list, whichever tab is shown now.
+            GL_EKRANNO = Trim(Str(ekranno_))
             PrintSATFIS()
         End If
 
@@ -725,9 +729,11 @@ Public Class frm_mavarsatis
         If ekranno_ = 2 Then TabControl1.TabPages(1).ImageIndex = 4
         If ekranno_ = 3 Then TabControl1.TabPages(2).ImageIndex = 5
 
-        lbltutar.Text = "0"
-        cmbtur.Enabled = True
-        cmbtur.SelectedIndex = 0
+        If TabControl1.SelectedIndex + 1 = ekranno_ Then
+            lbltutar.Text = "0"
+            cmbtur.Enabled = True
+            cmbtur.SelectedIndex = 0
+        End If
         Try
             txtbarkod.Focus()
         Catch ex As Exception
@@ -909,7 +915,7 @@ Public Class frm_mavarsatis
 
     ''' <summary>
     ''' Reads the barcode box for the active tab. "X5" only sets the quantity for the next line. A
-    ''' code longer than 8 characters that starts with "28" is a scale label. Anything else is
+    ''' code of at least 12 characters that starts with "28" is a scale label. Anything else is
     ''' looked up as a plain barcode.
     ''' </summary>
     Public Sub barkodanalizi()
@@ -942,7 +948,7 @@ Public Class frm_mavarsatis
             ' For example, "2801234015006" looks up "2801234" with quantity 1500 / 1000 = 1.5.
             ' Substring(7, 5) needs at least 12 characters. This path exits before the not-found
             ' message and before ESATlisteye_ekle.
-            If txtbarkod.Text.Substring(0, 2) = "28" Then
+            If txtbarkod.Text.Substring(0, 2) = "28" AndAlso Len(txtbarkod.Text) >= 12 Then
                 wstkkod = txtbarkod.Text.Substring(0, 7)
                 wkilo = txtbarkod.Text.Substring(7, 5)
                 lblmiktar.Text = ((wkilo * 1) / 1000)

@@ -160,7 +160,7 @@ Public Class frm_netisletme
         eg_aldetoplam = "0"
         eg_satdetoplam = "0"
         ' Rows with zero or negative vitrinmiktar are left out of every total.
-        mysql = "SELECT stk_ad , vitrinmiktar , alisfiyat ,  satisfiyat1 , emt_grp From tbl_emtstk where emt_grp = @grp and sbid = 1 and vitrinmiktar > 0 "
+        mysql = "SELECT stk_ad , vitrinmiktar , alisfiyat ,  satisfiyat1 , emt_grp From tbl_emtstk where emt_grp = @grp and sbid =" & Trim(Str(MDI1.lb_sube.Text * 1)) & " and vitrinmiktar > 0 "
         Try
 
             cmd2S = New SqlClient.SqlCommand(mysql, conS)

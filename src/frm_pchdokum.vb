@@ -145,6 +145,8 @@ Public Class frm_pchdokum
             dread2.Close() : cmd2.Dispose()
         Catch ex As Exception
             dread2.Close() : cmd2.Dispose()
+            If lv1.Items.Count > ingCount Then lv1.Items.RemoveAt(ingCount)
+            xmesaj(Me.Text, "Liste Yüklenemedi ! " & ex.Message, True)
         End Try
         ' The count is taken before the blank row and the totals row are added, so it shows only
         ' real movements.

@@ -273,8 +273,15 @@ Public Class frm_pchliste
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
-            dread2.Close()
-            cmd2.Dispose()
+            Try
+                dread2.Close()
+                cmd2.Dispose()
+            Catch ex2 As Exception
+            End Try
+            lv1.Items.Clear()
+            tlli_mesaj.Text = "Liste Yüklenemedi !"
+            xmesaj(Me.Text, "Liste Yüklenemedi !", True)
+            Exit Sub
         End Try
         tlli_mesaj.Text = lv1.Items.Count & " Kart Listelendi."
         toplamliekle("Kart Sayısı", lv1.Items.Count, False)

@@ -69,6 +69,7 @@ Public Class frm_povanakitode
     ''' </summary>
     Sub nakitodedoldur()
         lv1.Items.Clear()
+        ingCount = 0
         Dim xx As Integer = 0
         ' The shift key is lblada followed by lblvrdid. Deletion and closing use the same
         ' concatenation, so all three must agree.
@@ -125,8 +126,9 @@ Public Class frm_povanakitode
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
-            dread2.Close()
-            cmd2.Dispose()
+            If dread2 IsNot Nothing Then dread2.Close()
+            If cmd2 IsNot Nothing Then cmd2.Dispose()
+            MsgBox("Liste Yüklenemedi !" & vbCrLf & ex.Message, vbExclamation)
         End Try
 
         tl_mesaj.Text = lv1.Items.Count & " İşlem Listelendi."
@@ -219,6 +221,7 @@ Public Class frm_povanakitode
         satirekle()
     End Sub
     Sub satirekle()
+        If Not btnekle.Enabled Then Exit Sub
 
         ' lblchkod1 is filled by the lookup on cmbch LostFocus. A failed lookup leaves "0", which
         ' is shorter than 2 characters, so the entry is refused.

@@ -84,12 +84,11 @@ Public Class frm_povanakittah
                     lv1.Items(ingCount).SubItems.Add("E")
                     lv1.Items(ingCount).SubItems.Add(dread2.Item("voskartno").ToString)
                     lv1.Items(ingCount).SubItems.Add(dread2.Item("hvltur").ToString)
-                    ' A hvltarih shorter than 16 characters throws here. The Catch then ends the
-                    ' loop and keeps the rows listed so far.
-                    lv1.Items(ingCount).SubItems.Add(dread2.Item("hvltarih").ToString.Substring(0, 16))
+                    ' A hvltarih shorter than 16 characters is shown as it is.
+                    lv1.Items(ingCount).SubItems.Add(Strings.Left(dread2.Item("hvltarih").ToString, 16))
                     lv1.Items(ingCount).SubItems.Add(dread2.Item("hvlhesap").ToString)
-                    lv1.Items(ingCount).SubItems.Add(paraformat(dread2.Item("cekksdyr").ToString * 1, "2", True))
-                    lv1.Items(ingCount).SubItems.Add(paraformat(dread2.Item("cekshb").ToString * 1, "2", False))
+                    lv1.Items(ingCount).SubItems.Add(paraformat(If(dread2.Item("cekksdyr").ToString = "", "0", dread2.Item("cekksdyr").ToString) * 1, "2", True))
+                    lv1.Items(ingCount).SubItems.Add(paraformat(If(dread2.Item("cekshb").ToString = "", "0", dread2.Item("cekshb").ToString) * 1, "2", False))
 
                     If ageislemtur = "Pompacı Teslimatı" Then
                         lv1.Items(ingCount).BackColor = Color.LavenderBlush
@@ -187,6 +186,7 @@ Public Class frm_povanakittah
         End If
     End Sub
     Sub satirekle()
+        If Not btnekle.Enabled Then Exit Sub
         ' lblchkod1 is "**" for a pump delivery, "0" after a failed lookup and empty after a save.
         ' Both "0" and empty are rejected.
         If Len(lblchkod1.Text) < 2 Or cmbch.Text = "" Then

@@ -3,6 +3,7 @@ Public Class frm_povardgelgit
 
     Dim ingCount As Decimal
     Dim topgider, topgelir, ageislemtur, islemturux As String
+    Dim yuklemehata As Boolean
 
 #End Region
 
@@ -57,6 +58,7 @@ Public Class frm_povardgelgit
     Public Sub ggislemdoldur()
         lv1.Items.Clear()
         ingCount = 0
+        yuklemehata = False
 
         ' The key pvradaid is the two hidden labels joined, lblada then lblvrdid. kapanisislem and
         ' secsatsil build it the same way, so all three must agree.
@@ -108,10 +110,14 @@ Public Class frm_povardgelgit
             cmd2.Dispose()
 
         Catch ex As Exception
+            yuklemehata = True
+            lv1.Items.Clear()
+            tl_mesaj.Text = "İşlemler Yüklenemedi !"
+            MsgBox("İşlemler Yüklenemedi !" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation)
             dread2.Close()
             cmd2.Dispose()
         End Try
-        tl_mesaj.Text = CStr(lv1.Items.Count) & " İşlem Listelendi."
+        If Not yuklemehata Then tl_mesaj.Text = CStr(lv1.Items.Count) & " İşlem Listelendi."
 
     End Sub
     Public Sub listehesapla()
@@ -179,6 +185,7 @@ Public Class frm_povardgelgit
 
     End Sub
     Public Sub satirekle()
+        If Not btnekle.Enabled Then Exit Sub
 
         ' lblggkod is filled only by bilgial_ggk when cmbgg loses focus, and it is cleared after
         ' each save. A failed lookup sets it to "0", length 1, so the entry is rejected here too.
@@ -329,7 +336,7 @@ Public Class frm_povardgelgit
         kapanisislem()
     End Sub
     Sub kapanisislem()
-        If lblvrddurum.Text.Substring(0, 1) = "A" Then
+        If lblvrddurum.Text.Substring(0, 1) = "A" AndAlso Not yuklemehata Then
 
             If lv1.Items.Count > 0 Then
 

@@ -59,14 +59,16 @@ Partial Public Class frm_povardislem
 
         Label34.Text = "Hesap Durumu :"
 
-        ' A result of exactly zero keeps the "Hesap Durumu :" caption and leaves BackColor at
-        ' whatever an earlier call set.
+        ' A result of exactly zero keeps the "Hesap Durumu :" caption and resets BackColor to its
+        ' default.
         If (lblacikfazla.Text * 1) > 0 Then
             Label34.Text = "Hesap Fazlası :"
             lblacikfazla.BackColor = Color.LightGreen
         ElseIf (lblacikfazla.Text * 1) < 0 Then
             Label34.Text = "Hesap Açığı :"
             lblacikfazla.BackColor = Color.LightPink
+        Else
+            lblacikfazla.ResetBackColor()
         End If
 
         ' Formatting comes after the sign test so the comparisons above work on the raw sums.
@@ -371,9 +373,9 @@ Partial Public Class frm_povardislem
 
         End Try
 
-        ' This runs after every branch above, so afperkod leaves this method as "0" whatever type
-        ' was chosen.
-        afperkod = "0"
+        ' This runs after every branch above, so afperkod leaves this method as "0" unless the
+        ' shift supervisor type was chosen.
+        If lbldgttur.Text <> "ADA" Then afperkod = "0"
         btnkaydet.Enabled = True
 
         cemesajekle("Vardiya Kabul İşlemi Bekleniyor..")

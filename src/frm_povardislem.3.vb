@@ -25,8 +25,8 @@ Partial Public Class frm_povardislem
                 lvfis.Items(ingCount).SubItems.Add(dread2("aciklama").ToString)
                 lvfis.Items(ingCount).SubItems.Add(dread2("belgeno").ToString)
                 ' Needs at least 16 characters here and 10 for vadetarih. Any exception, including
-                ' a blank value in a numeric column multiplied by 1, stops filling and keeps the
-                ' rows already added.
+                ' a blank value in a numeric column multiplied by 1, stops filling, keeps the
+                ' rows already added and is shown in a message.
                 lvfis.Items(ingCount).SubItems.Add(dread2("fistarih").ToString.Substring(0, 16))
                 lvfis.Items(ingCount).SubItems.Add(dread2("vadetarih").ToString.Substring(0, 10))
                 lvfis.Items(ingCount).SubItems.Add(dread2("tutar").ToString * 1)
@@ -50,6 +50,7 @@ Partial Public Class frm_povardislem
         Catch ex As Exception
             dread2.Close()
             cmd2.Dispose()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
     End Sub
@@ -116,6 +117,7 @@ Partial Public Class frm_povardislem
         Catch ex As Exception
             dread2.Close()
             cmd2.Dispose()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -164,8 +166,6 @@ Partial Public Class frm_povardislem
                      "(Vardiya Kabul İşlemi ; Bilgisayarınızın Konfigrasyonuna ve İşlem Yoğunluğuna Bağlı Olarak 5 Saniye ile 4 Dakika Arasında Sürebilir. Bu Sürede Lütfen Bekleyiniz.)" & vbCrLf & vbCrLf & _
                      "Hesap Kabul İşlemine Şimdi Başlanılsın mı ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Vardiya Kabul İşlemi")
         If ans = vbNo Then Exit Sub
-        ' From here on, every exit leaves the button disabled.
-        btnkaydet.Enabled = False
 
         If rd3.Checked = True Then
             If cmbkart.Text = "" Then
@@ -180,6 +180,8 @@ Partial Public Class frm_povardislem
                 Exit Sub
             End If
         End If
+        ' From here on, every exit leaves the button disabled.
+        btnkaydet.Enabled = False
 
         ' All postings share this stamp: the chosen closing date plus the current hour and minute.
         ' If the clock reads 14:07:33.52, TimeOfDay gives "14:07:33.5200000" and this keeps

@@ -128,8 +128,10 @@ Partial Public Class frm_povardislem
                         dread2a.Close()
                         cmd2a.Dispose()
                     Catch ex As Exception
-                        dread2a.Close()
-                        cmd2a.Dispose()
+                        MsgBox("Vardiya Kabul İşlemi Sırasında, Veresiye Fiş Detayı Kaydı Sırasında Hata Oluştu." & vbNewLine &
+                            "Vardiyayı İptal Edip, Tekrar Kabul Ediniz")
+                        If dread2a IsNot Nothing Then dread2a.Close()
+                        If cmd2a IsNot Nothing Then cmd2a.Dispose()
                     End Try
                     '-------PRS burada
                 ElseIf .SubItems(2).Text = "PRS" Then
@@ -171,8 +173,10 @@ Partial Public Class frm_povardislem
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
-            dread2.Close()
-            cmd2.Dispose()
+            MsgBox("Vardiya Kabul İşlemi Sırasında, Gelir/Gider Kaydı Sırasında Hata Oluştu." & vbNewLine &
+                "Vardiyayı İptal Edip, Tekrar Kabul Ediniz")
+            If dread2 IsNot Nothing Then dread2.Close()
+            If cmd2 IsNot Nothing Then cmd2.Dispose()
         End Try
     End Sub
 

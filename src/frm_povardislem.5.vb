@@ -46,7 +46,7 @@ Partial Public Class frm_povardislem
                     xprshrk(dread2!chkod.ToString, islemtarih, dread2!belgeno.ToString, dread2!aciklama.ToString, dread2!tutar.ToString, "0", "Avans", lblada.Text & lblvrdid.Text, "Vardiya", lblada.Text & lblvrdid.Text, sidolustur, "Vardiyadan Avans", MDI1.lb_sube.Text * 1, True, MDI1.lblstrCN.Text)
                 ElseIf gelen_islemtur = "C/H KKT.Tahsilat" Then
                     cemesajekle("Kredi Kartlı Tahsilat : " & dread2!chkod.ToString & "  " & dread2!tutar.ToString & " TL.")
-                    xcarihrk(dread2!chkod.ToString, islemtarih, dread2!belgeno.ToString, dread2!aciklama.ToString, "0", dread2!tutar.ToString, "Krd.Krt.Tahsilat", "Plakasız", "Vardiya", lblada.Text & lblvrdid.Text, sidolustur, lblada.Text & lblvrdid.Text, "0", dread2!posvade.ToString, "0", "0", "Vardiyadan Tahsilat", "0", "0", "0", 0, 0, 0, 0, yanstok, yanmiktar, yanbfiyat, "-", "0", "1", "-", "0", "1", "P.Vardiya")
+                    xcarihrk(dread2!chkod.ToString, islemtarih, dread2!belgeno.ToString, dread2!aciklama.ToString, "0", dread2!tutar.ToString, "Krd.Krt.Tahsilat", "Plakasız", "Vardiya", lblada.Text & lblvrdid.Text, sidolustur, lblada.Text & lblvrdid.Text, "0", dread2!posvade.ToString, "0", "0", "Vardiyadan Tahsilat", "0", "0", "0", 0, 0, 0, 0, yanstok, (CDbl(yanmiktar) * -1), yanbfiyat, "-", "0", "1", "-", "0", "1", "P.Vardiya")
                     ' The bank side of a card collection is posted only when chkkkt is ticked. The
                     ' POS commission is posted as an expense only when it is above zero.
                     If chkkkt.Checked = True Then
@@ -97,6 +97,8 @@ Partial Public Class frm_povardislem
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
+            MsgBox("Vardiya Kabul İşlemi Sırasında, Emtia Satış Kaydı Sırasında Hata Oluştu." & vbNewLine &
+                "Vardiyayı İptal Edip, Tekrar Kabul Ediniz")
             dread2.Close()
             cmd2.Dispose()
         End Try
@@ -117,8 +119,8 @@ Partial Public Class frm_povardislem
                 ' With miktar 100 and aktarma 20, the meter moves 120 and the sale is 100.
                 sayachrkmiktar = dread2!miktar.ToString * 1 + dread2!aktarma.ToString * 1
                 If sayachrkmiktar * 1 > 0 Then
-                    ' A syctur shorter than three characters throws here. The Catch below swallows
-                    ' it, which silently ends the loop for the remaining meters.
+                    ' A syctur shorter than three characters throws here. The Catch below reports
+                    ' it, and the loop ends for the remaining meters.
                     If artmiazmi.Substring(0, 3) = "Art" Then
                         ' "Art" types fill the increase columns. Every other type fills the
                         ' decrease columns with the same amount.
@@ -136,6 +138,8 @@ Partial Public Class frm_povardislem
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
+            MsgBox("Vardiya Kabul İşlemi Sırasında, Sayaçlı Satış Kaydı Sırasında Hata Oluştu." & vbNewLine &
+                "Vardiyayı İptal Edip, Tekrar Kabul Ediniz")
             dread2.Close()
             cmd2.Dispose()
         End Try

@@ -26,6 +26,7 @@ Partial Public Class frm_povardislem
             cmd2.Dispose()
 
         Catch ex As Exception
+            xmesaj("SEL tbl_pvrdsyc", Err.Description, False)
             dread2.Close()
             cmd2.Dispose()
 

@@ -184,6 +184,7 @@ Public Class frm_povardkkt
         satirekle()
     End Sub
     Public Sub satirekle()
+        If Not btnekle.Enabled Then Exit Sub
         If Len(lblhesapkod.Text) < 2 Or cmbpos.Text = "" Or cmbkarttip.Text = "" Then
             MsgBox("Pos Seçimi !", MsgBoxStyle.Exclamation) : Exit Sub
         End If
@@ -240,7 +241,7 @@ Public Class frm_povardkkt
         '----------------------------------------------------------------------------------------
         lv1.Items.Add(lblprskod.Text, 0)
         lv1.Items(lv1.Items.Count - 1).SubItems.Add(cmbpers.Text)
-        lv1.Items(lv1.Items.Count - 1).SubItems.Add(cmbpos.Text)
+        lv1.Items(lv1.Items.Count - 1).SubItems.Add(lblhesapkod.Text)
         lv1.Items(lv1.Items.Count - 1).SubItems.Add(cmbkarttip.Text)
         lv1.Items(lv1.Items.Count - 1).SubItems.Add(dttarih.Value.ToShortDateString)
         lv1.Items(lv1.Items.Count - 1).SubItems.Add(lblchkod1.Text)

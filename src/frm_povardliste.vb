@@ -41,6 +41,7 @@ Public Class frm_povardliste
         ' the search criteria are loaded after that.
         Call filtreyukle()
         Call aramakrityukle()
+        lblilk.Text = "1"
     End Sub
 
     Private Sub btnkapat_Click(sender As Object, e As EventArgs) Handles btnkapat.Click
@@ -302,10 +303,10 @@ Public Class frm_povardliste
                 lv1.Items(ingCount).SubItems.Add(dread2.Item("pvrada").ToString)
                 lv1.Items(ingCount).SubItems.Add(dread2.Item("sprskod").ToString)
                 lv1.Items(ingCount).SubItems.Add(dread2.Item("sprsad").ToString)
-                ' If a date string is shorter than 16 characters, Substring throws. The Catch
+                ' If the opening date string is shorter than 16 characters, Substring throws. The Catch
                 ' below then ends the load at that row and keeps the partly filled item.
                 lv1.Items(ingCount).SubItems.Add(dread2.Item("actarih").ToString.Substring(0, 16))
-                lv1.Items(ingCount).SubItems.Add(dread2.Item("kaptarih").ToString.Substring(0, 16))
+                lv1.Items(ingCount).SubItems.Add(Strings.Left(dread2.Item("kaptarih").ToString, 16))
                 lv1.Items(ingCount).SubItems.Add(dread2.Item("pvdurum").ToString)
                 lv1.Items(ingCount).SubItems.Add(paraformat(dread2.Item("sayacli").ToString, "2", True))
                 lv1.Items(ingCount).SubItems.Add(paraformat(dread2.Item("emtia").ToString, "2", True))
@@ -414,8 +415,8 @@ Public Class frm_povardliste
     End Sub
 
     Private Sub tv1_AfterSelect(sender As Object, e As TreeViewEventArgs) Handles tv1.AfterSelect
-        ' Nothing loads here until lblilk reads "1", and only listedoldur sets it. So the month
-        ' node that filtreyukle selects during Load runs no query.
+        ' Nothing loads here until lblilk reads "1", which is set at the end of Load or by
+        ' listedoldur. So the month node that filtreyukle selects during Load runs no query.
         If lblilk.Text <> "1" Then Exit Sub
         Call listeyukle()
     End Sub

@@ -36,8 +36,10 @@ Public Class frm_povardpersatdag
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
-            dread2.Close()
-            cmd2.Dispose()
+            If dread2 IsNot Nothing Then dread2.Close()
+            If cmd2 IsNot Nothing Then cmd2.Dispose()
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Exit Sub
         End Try
         lihesapla()
         tl_mesaj.Text = lv1.Items.Count & " Vardiya Personeli Listelendi."
@@ -93,8 +95,8 @@ Public Class frm_povardpersatdag
         End If
         btnekle.Enabled = False
         For i = 0 To lv1.Items.Count - 1
-            ' Rows are matched by name, so every row sharing that name gets the amount.
-            If lv1.Items(i).SubItems(1).Text = cmbpers.Text Then
+            ' Rows are matched by the selected position, or by name when nothing is selected.
+            If i = cmbpers.SelectedIndex OrElse (cmbpers.SelectedIndex < 0 AndAlso lv1.Items(i).SubItems(1).Text = cmbpers.Text) Then
                 lv1.Items(i).SubItems(2).Text = paraformat(txttutar.Text, "2", False)
             End If
         Next
@@ -128,7 +130,7 @@ Public Class frm_povardpersatdag
             MsgBox("Liste Boş !", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
-        If lblkalan.Text * 1 <> 0 Then
+        If lblgelensayacli.Text * 1 - lbltoplamsayacli.Text * 1 <> 0 Then
             ans = MsgBox("Sayaçlı Satışlar ve Girişler Birbirini Tutmuyor !" & vbCrLf & "Bu Şekilde Kaydedilsin mi ?", MsgBoxStyle.Question + vbYesNo, "Onay")
             ' 7 is the No answer.
             If ans = 7 Then Exit Sub

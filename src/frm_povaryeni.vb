@@ -2,6 +2,7 @@ Imports System.Data.SqlClient
 Public Class frm_povaryeni
     Dim ingCount As Decimal
     Dim ada_acikdeger As String
+    Dim kayit_suruyor As Boolean
     Private Sub frm_povaryeni_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The meter and stock lists sit at x=579, beyond this width, so they stay off-screen as
         ' working tables.
@@ -107,6 +108,7 @@ Public Class frm_povaryeni
         Next
     End Sub
     Sub kayitislemler()
+        If kayit_suruyor Then Exit Sub
         lblsecada.Text = "-"
         lblsecprsad.Text = "-"
 
@@ -129,8 +131,8 @@ Public Class frm_povaryeni
         End If
         '--Seçilen Ada Ait Açık Vardiya Var Mı
         ada_acikdeger = ""
-        ' No open row makes the read throw, and the catch leaves the value empty. A failed query
-        ' also leaves it empty.
+        ' No open row leaves the value empty. A failed query fills it, so no shift is opened
+        ' then.
         adavrdsi_acikmi()
         If ada_acikdeger <> "" Then
             MsgBox("Seçilen Adaya Ait Açık Vardiya Mevcut !", MsgBoxStyle.Exclamation, "Vardiya Açılamadı")
@@ -151,7 +153,9 @@ Public Class frm_povaryeni
         ' The meter query filters on lblsecada, so meters load only after the island check.
         ada_sayacdoldur()
 
+        kayit_suruyor = True
         Application.DoEvents()
+        kayit_suruyor = False
         If lvstok.Items.Count = 0 Then
             MsgBox("Sayaç Karşılaştırması İçin Stok Kartı Bulunamadı !", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -292,12 +296,13 @@ Public Class frm_povaryeni
             Modgenel.cmd2S = New SqlClient.SqlCommand("Select pvradaid From tbl_pvrdada where left(pvdurum,1)='A' and pvrada=@ada", Modgenel.conS)
             Modgenel.cmd2S.Parameters.AddWithValue("@ada", lblsecada.Text)
             Modgenel.dread2S = Modgenel.cmd2S.ExecuteReader
-            Modgenel.dread2S.Read()
-            ada_acikdeger = Modgenel.dread2S("pvradaid").ToString
+            If Modgenel.dread2S.Read() Then
+                ada_acikdeger = Modgenel.dread2S("pvradaid").ToString
+            End If
             Modgenel.dread2S.Close()
             Modgenel.cmd2S.Dispose()
         Catch ex As Exception
-            ada_acikdeger = ""
+            ada_acikdeger = ex.Message
             Try
                 Modgenel.dread2S.Close()
                 Modgenel.cmd2S.Dispose()

@@ -78,6 +78,7 @@ Public Class frm_povemtia
     End Sub
     Sub emtiasatdoldur()
         lv1.Items.Clear()
+        ingCount = 0
         ' The branch number is forced numeric before it is concatenated. The sale key goes in as a
         ' parameter.
         sqlex = "SELECT *  From tbl_pvrdemt where sbid =" & CInt(MDI1.lb_sube.Text * 1) & " and pvradaid = @pvradaid order by prskod,stkkod"
@@ -195,6 +196,7 @@ Public Class frm_povemtia
     ''' recomputed amount. Nothing is saved until all of them pass.
     ''' </summary>
     Sub ekle_satir()
+        If Not btnekle.Enabled Then Exit Sub
         mm = rakamkontrol(txtmiktar.Text, False)
         If mm = 0 Then txtmiktar.Text = "0"
         If txtmiktar.Text * 1 = 0 Then

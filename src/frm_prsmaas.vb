@@ -60,6 +60,7 @@ Public Class frm_prsmaas
             cmd2S.Dispose()
             tl_mesaj.Text = lv1.Items.Count & " Personel Listelendi."
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
             dread2S.Close()
             cmd2S.Dispose()
         End Try

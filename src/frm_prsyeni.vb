@@ -48,6 +48,9 @@ Public Class frm_prsyeni
         GroupSet1.Enabled = True
         GroupSet2.Enabled = True
 
+        cmbdurum.Enabled = True
+        dtayril.Enabled = True
+
         ' The code cannot be changed while editing. Records are looked up by prs_kod, so the code
         ' is the key.
         txtkod.Enabled = False
@@ -98,9 +101,10 @@ Public Class frm_prsyeni
         tl_mesaj.Text = "Kart Bilgileri Gösterimde."
 
         Try
-            ' If setting the group throws, the user is warned and the first group is selected
-            ' instead.
+            ' If the group is not found in the list, the user is warned and the first group is
+            ' selected instead.
             cmbgrp.Text = grp_
+            If cmbgrp.FindStringExact(grp_) < 0 Then Throw New ArgumentException(grp_)
         Catch ex As Exception
             MsgBox("Grup Bilgisi Artık Geçersiz !", MsgBoxStyle.Exclamation, "Grup : " & grp_)
             Try
@@ -167,17 +171,17 @@ Public Class frm_prsyeni
 
             txttc.Text = dread2S("tckimlik").ToString
             ' Multiplying by 1 forces a numeric conversion, so a stored "05" is shown as "5". An
-            ' empty value throws into the catch.
-            txtmaasgun.Text = dread2S("maasgunu").ToString * 1
+            ' empty value leaves the box empty.
+            If dread2S("maasgunu").ToString = "" Then txtmaasgun.Text = "" Else txtmaasgun.Text = dread2S("maasgunu").ToString * 1
 
             txtnetmaas.Text = Modgenel.paraformat(dread2S("netmaas").ToString, "2", True)
             txtagi.Text = Modgenel.paraformat(dread2S("brsaly").ToString, "2", True)
 
-            ' Only the first 10 characters of the stored date text are kept. A value shorter than
-            ' that throws, and the catch below is reached with the later fields still showing
-            ' older values.
+            ' Only the first 10 characters of the stored date text are kept. A start date shorter
+            ' than that throws, and the catch below is reached with the later fields still showing
+            ' older values. An empty leaving date is skipped.
             dtbasla.Value = dread2S("trhisbasi").ToString.Substring(0, 10)
-            dtayril.Text = dread2S("trhissonu").ToString.Substring(0, 10)
+            If dread2S("trhissonu").ToString <> "" Then dtayril.Text = dread2S("trhissonu").ToString.Substring(0, 10)
 
             txtbakiye.Text = Modgenel.paraformat(dread2S("prsbakiye").ToString, "2", True)
 
@@ -589,8 +593,8 @@ Public Class frm_prsyeni
         End If
 
 
-        ' The save button is disabled before the database work starts. Only the duplicate-name
-        ' exit below turns it back on; a successful save leaves it off through belirle_vazgec.
+        ' The save button is disabled before the database work starts. The duplicate-name exit
+        ' and a failed save turn it back on; a successful save leaves it off through belirle_vazgec.
         btnkaydet.Enabled = False
 
         ' The hidden lbldurum label holds the form mode: "y" for a new card, "d" for editing, and
@@ -620,6 +624,7 @@ Public Class frm_prsyeni
             ' int_prskayit1 is set by the save routine, and 0 means the write failed.
             If int_prskayit1 = 0 Then
                 MsgBox("Kayıt Başarısız !" & vbNewLine & "Hata Log Dosyasını İnceleyebilirsiniz.", MsgBoxStyle.Exclamation)
+                btnkaydet.Enabled = True
 
             Else
 
@@ -638,6 +643,12 @@ Public Class frm_prsyeni
 
         ElseIf lbldurum.Text = "d" Then
 
+            Dim ilce_ As String = txtilce.Text
+            Dim il_ As String = txtil.Text
+            grupbilgioku()
+            txtilce.Text = ilce_
+            txtil.Text = il_
+
             edit_prsmst(cmbgrp.Text, txtkod.Text, txtotokod.Text, txtad.Text, txtaciklama.Text, txtozelkod.Text, txtmuhkod.Text, _
                                  txtadres.Text, txtilce.Text, txtil.Text, txttelefon.Text, txtgsm.Text, _
                                  txtemail.Text, cmbhesap.Text, txtmaasgun.Text, txtnetmaas.Text, txtsigno.Text, _
@@ -647,6 +658,7 @@ Public Class frm_prsyeni
 
             If int_prskayit1 = 0 Then
                 MsgBox("Kayıt Başarısız !" & vbNewLine & "Hata Log Dosyasını İnceleyebilirsiniz.", MsgBoxStyle.Exclamation)
+                btnkaydet.Enabled = True
 
             Else
 
@@ -666,8 +678,8 @@ Public Class frm_prsyeni
     End Sub
 
     Private Sub cmbgrp_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbgrp.LostFocus
-        ' The group defaults are read only while creating a card. In edit mode, lblgrpint keeps
-        ' whatever value it last held.
+        ' The group defaults are read only while creating a card. In edit mode, lblgrpint is
+        ' read again just before saving.
         If lbldurum.Text = "y" Then
             If cmbgrp.Text <> "" Then
                 grupbilgioku()

@@ -122,6 +122,7 @@ Public Class frm_report3
                 C1R.Document.Print()
             Next
         Catch ex As Exception
+            xmesaj("Rapor-Hata", Err.Description, True)
         End Try
 
     End Sub
@@ -325,7 +326,7 @@ Public Class frm_report3
 
             ' tarih is compared with quoted text, so the bounds must be in convertarihY's
             ' fixed-width form for the comparison to follow date order.
-            C1R.DataSource.Filter = "islemtur ='" & filtremetin(islemtur_) & "' and tarih >'" & convertarihY(bastarih_, True) & "' and tarih <'" & convertarihY(bittarih_, False) & "'"
+            C1R.DataSource.Filter = "islemtur ='" & filtremetin(islemtur_) & "' and tarih >='" & convertarihY(bastarih_, True) & "' and tarih <'" & convertarihY(bittarih_, False) & "'"
             C1PrintPreviewControl1.Document = C1R.Document
         Catch ex As Exception
             xmesaj("Rapor-Hata", Err.Description, True)
@@ -576,12 +577,12 @@ Public Class frm_report3
 
                 C1R.DataSource.ConnectionString = MDI1.Labelcon.Text
 
-                C1R.DataSource.Filter = "ch_kod ='" & filtremetin(chkod_) & "' and tarih >'" & convertarihY(bastarih_, True) & "' and tarih <'" & convertarihY(bittarih_, False) & "'"
+                C1R.DataSource.Filter = "ch_kod ='" & filtremetin(chkod_) & "' and tarih >='" & convertarihY(bastarih_, True) & "' and tarih <'" & convertarihY(bittarih_, False) & "'"
             Else
                 C1R.Load("c:\Zeta\IXVOZA\REP\RPRT2.XML", "cek_secimli1")
                 C1R.Fields("Label6").Text = "ZETA PETWORKS 6 - " & MDI1.Labelfirma.Text
                 C1R.DataSource.ConnectionString = MDI1.Labelcon.Text
-                C1R.DataSource.Filter = "ch_kod ='" & filtremetin(chkod_) & "' and vadetarihi >'" & convertarihY(bastarih_, True) & "' and vadetarihi <'" & convertarihY(bittarih_, False) & "'"
+                C1R.DataSource.Filter = "ch_kod ='" & filtremetin(chkod_) & "' and vadetarihi >='" & convertarihY(bastarih_, True) & "' and vadetarihi <'" & convertarihY(bittarih_, False) & "'"
             End If
 
             C1PrintPreviewControl1.Document = C1R.Document
@@ -592,8 +593,8 @@ Public Class frm_report3
 
     ''' <summary>
     ''' Turns a date string into a filter bound of the form year-month-day hour:minute. basmi_ True
-    ''' gives the start of the day as 00:01, and False gives the end as 23:59. Month and day are
-    ''' zero-padded, so month 3 and day 5 become "03" and "05", giving "YYYY-03-05 00:01". The fixed
+    ''' gives the start of the day as 00:00, and False gives 00:00 of the following day. Month and day are
+    ''' zero-padded, so month 3 and day 5 become "03" and "05", giving "YYYY-03-05 00:00". The fixed
     ''' width keeps text order the same as date order.
     ''' </summary>
     Public Function convertarihY(ByVal tarih_ As String, ByVal basmi_ As Boolean)
@@ -604,18 +605,19 @@ Public Class frm_report3
         ' CDate parses with the current culture's date settings. Text it cannot read throws, and
         ' that ends in the calling routine's Catch.
         cevrilen = CDate(tarih_)
+        If basmi_ = False Then cevrilen = cevrilen.AddDays(1)
         y = cevrilen.Year.ToString
         a = cevrilen.Month.ToString
         g = cevrilen.Day.ToString
         If Len(xgyil) < 2 Then xgyil = "0" & xgyil
         If Len(a) < 2 Then a = "0" & a
         If Len(g) < 2 Then g = "0" & g
-        ' The callers compare with strict > and <, so the window runs from after 00:01 on the
-        ' first day to before 23:59 on the last.
+        ' The callers compare with >= and <, so the window runs from 00:00 on the first day up
+        ' to, but not including, 00:00 on the day after the last.
         If basmi_ = True Then
-            donecek = y & "-" & a & "-" & g & " 00:01"
+            donecek = y & "-" & a & "-" & g & " 00:00"
         Else
-            donecek = y & "-" & a & "-" & g & " 23:59"
+            donecek = y & "-" & a & "-" & g & " 00:00"
         End If
         Return donecek
     End Function
@@ -644,18 +646,18 @@ Public Class frm_report3
 
                 C1R.DataSource.ConnectionString = MDI1.Labelcon.Text
 
-                C1R.DataSource.Filter = "cek_tur ='" & filtremetin(cekturu_) & "' and tarih >'" & convertarihY(bastarih_, True) & "' and tarih <'" & convertarihY(bittarih_, False) & "'"
+                C1R.DataSource.Filter = "cek_tur ='" & filtremetin(cekturu_) & "' and tarih >='" & convertarihY(bastarih_, True) & "' and tarih <'" & convertarihY(bittarih_, False) & "'"
             ElseIf tarihtipi_ = "vade" Then
                 C1R.Load("c:\Zeta\IXVOZA\REP\RPRT2.XML", "cek_secimli1")
                 C1R.Fields("Label6").Text = "ZETA PETWORKS 6 - " & MDI1.Labelfirma.Text
                 C1R.DataSource.ConnectionString = MDI1.Labelcon.Text
-                C1R.DataSource.Filter = "cek_tur ='" & filtremetin(cekturu_) & "' and vadetarihi >'" & convertarihY(bastarih_, True) & "' and vadetarihi <'" & convertarihY(bittarih_, False) & "'"
+                C1R.DataSource.Filter = "cek_tur ='" & filtremetin(cekturu_) & "' and vadetarihi >='" & convertarihY(bastarih_, True) & "' and vadetarihi <'" & convertarihY(bittarih_, False) & "'"
             ElseIf tarihtipi_ = "takas" Then
                 C1R.Load("c:\Zeta\IXVOZA\REP\RPRT2.XML", "cek_secimli2")
                 C1R.Fields("Label6").Text = "ZETA PETWORKS 6 - " & MDI1.Labelfirma.Text
 
                 C1R.DataSource.ConnectionString = MDI1.Labelcon.Text
-                C1R.DataSource.Filter = "cek_tur ='" & filtremetin(cekturu_) & "' and tks_tarih >'" & convertarihY(bastarih_, True) & "' and  tks_tarih  <'" & convertarihY(bittarih_, False) & "'"
+                C1R.DataSource.Filter = "cek_tur ='" & filtremetin(cekturu_) & "' and tks_tarih >='" & convertarihY(bastarih_, True) & "' and  tks_tarih  <'" & convertarihY(bittarih_, False) & "'"
             End If
 
 

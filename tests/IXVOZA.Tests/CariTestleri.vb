@@ -651,7 +651,7 @@ Public Class CariTestleri
         an.cmbtur.Text = "Borç Fişi"
         an.btngoster.PerformClick()
         Assert.Equal("hrk_chstd9", F.frm_report3.C1R.ReportName)
-        Assert.StartsWith("islemtur ='Borç Fişi' and tarih >'", F.frm_report3.C1R.DataSource.Filter)
+        Assert.StartsWith("islemtur ='Borç Fişi' and tarih >='", F.frm_report3.C1R.DataSource.Filter)
         F.frm_report3.Close()
     End Sub
 

@@ -97,8 +97,11 @@ Public Class frm_secstok
             dread2.Close()
             cmd2.Dispose()
         Catch ex As Exception
-            dread2.Close()
-            cmd2.Dispose()
+            If dread2 IsNot Nothing Then dread2.Close()
+            If cmd2 IsNot Nothing Then cmd2.Dispose()
+            tlabel.Text = ex.Message
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Exit Sub
         End Try
         tlabel.Text = "Bulunan :" & lv1.Items.Count & " Ürün.| Seçim İçin Çift Tıklayınız.."
         Try

@@ -437,7 +437,7 @@ Partial Class frm_smsyeni
         Me.txttopmesaj_prs.Dock = System.Windows.Forms.DockStyle.Top
         Me.txttopmesaj_prs.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.txttopmesaj_prs.Location = New System.Drawing.Point(1, 19)
-        Me.txttopmesaj_prs.MaxLength = 3
+        Me.txttopmesaj_prs.MaxLength = 150
         Me.txttopmesaj_prs.Multiline = True
         Me.txttopmesaj_prs.Name = "txttopmesaj_prs"
         Me.txttopmesaj_prs.Size = New System.Drawing.Size(308, 361)
@@ -613,7 +613,7 @@ Partial Class frm_smsyeni
         Me.txttopmesaj_pch.Dock = System.Windows.Forms.DockStyle.Top
         Me.txttopmesaj_pch.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.txttopmesaj_pch.Location = New System.Drawing.Point(1, 19)
-        Me.txttopmesaj_pch.MaxLength = 3
+        Me.txttopmesaj_pch.MaxLength = 150
         Me.txttopmesaj_pch.Multiline = True
         Me.txttopmesaj_pch.Name = "txttopmesaj_pch"
         Me.txttopmesaj_pch.Size = New System.Drawing.Size(308, 361)

@@ -102,8 +102,9 @@ Public Class frm_smsyeni
             cmd2S.Dispose()
             tlmesaj.Text = lvch.Items.Count & " Kayıt Listelendi."
         Catch ex As Exception
-            dread2S.Close()
-            cmd2S.Dispose()
+            If dread2S IsNot Nothing Then dread2S.Close()
+            If cmd2S IsNot Nothing Then cmd2S.Dispose()
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub btnsecch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnsecch.Click
@@ -162,7 +163,7 @@ Public Class frm_smsyeni
             End If
         Next
         tbar1.Value = tbar1.Maximum
-        astr = "'<?xml version='1.0' encoding='utf-8'?>" & str1 & aratoplama & "</ISLEM>"
+        astr = "<?xml version='1.0' encoding='utf-8'?>" & str1 & aratoplama & "</ISLEM>"
         gelen = XMLPOST(apiurl, astr)
         gelen = Trim(gelen)
         MsgBox(gelen)

@@ -155,6 +155,7 @@ Public Class frm_stokfidegis
 
         If lv1.Items.Count = 0 Then
             tl_mesaj.Text = "Liste Boş !"
+            lblstkod.Text = ""
         Else
             ' Starts editing from the first row after each load.
             lblsecili.Text = "0"
@@ -271,8 +272,10 @@ Public Class frm_stokfidegis
             tl_mesaj.Text = lv1.Items.Count & " " & cmbtur.Text & " Stok Listelendi."
 
         Catch ex As Exception
-            dread2.Close()
-            cmd2.Dispose()
+            If dread2 IsNot Nothing Then dread2.Close()
+            If cmd2 IsNot Nothing Then cmd2.Dispose()
+            tl_mesaj.Text = ex.Message
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
     End Sub
@@ -313,8 +316,10 @@ Public Class frm_stokfidegis
             tl_mesaj.Text = lv1.Items.Count & " " & cmbtur.Text & " Stok Listelendi."
 
         Catch ex As Exception
-            dread2.Close()
-            cmd2.Dispose()
+            If dread2 IsNot Nothing Then dread2.Close()
+            If cmd2 IsNot Nothing Then cmd2.Dispose()
+            tl_mesaj.Text = ex.Message
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
     End Sub

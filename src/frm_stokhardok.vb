@@ -140,6 +140,7 @@ Public Class frm_stokhardok
             cmd2.Dispose()
 
         Catch ex As Exception
+            xmesaj(Me.Text, "Liste Eksik Yüklendi ! " & ex.Message, True)
             dread2.Close()
             cmd2.Dispose()
         End Try
@@ -208,6 +209,7 @@ Public Class frm_stokhardok
             cmd2.Dispose()
 
         Catch ex As Exception
+            xmesaj(Me.Text, "Liste Eksik Yüklendi ! " & ex.Message, True)
             dread2.Close()
             cmd2.Dispose()
         End Try
@@ -421,7 +423,7 @@ Public Class frm_stokhardok
 
     Private Sub lv1_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lv1.MouseClick
         If My.Computer.Keyboard.ShiftKeyDown Then
-            If MDI1.Labelgrup.Text.Substring(0, 5) = "YÖNET" Or MDI1.Labelgrup.Text.Substring(0, 5) = "YONET" Then
+            If MDI1.Labelgrup.Text.StartsWith("YÖNET", StringComparison.Ordinal) Or MDI1.Labelgrup.Text.StartsWith("YONET", StringComparison.Ordinal) Then
                 cmmyonetici.Visible = True
             End If
 
@@ -448,7 +450,7 @@ Public Class frm_stokhardok
             strnumber = ""
         End If
         Dialog1.Dispose()
-        If strnumber <> "adm" & Now.Hour.ToString Then
+        If strnumber <> MDI1.lblyetsifre.Text Then
             MsgBox("Geçersiz Yönetici Şifresi !", MsgBoxStyle.Exclamation)
             Exit Sub
         End If

@@ -44,8 +44,10 @@ Public Class frm_subedeg
 
         Catch ex As Exception
 
-            DreadAC2.Close()
+            If DreadAC2 IsNot Nothing Then DreadAC2.Close()
             CmdAc2.Dispose()
+            tl_mesaj.Text = ex.Message
+            Return
         End Try
         tl_mesaj.Text = lv1.Items.Count & " Şube Listelendi."
     End Sub

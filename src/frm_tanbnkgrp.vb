@@ -32,6 +32,8 @@ Public Class frm_tanbnkgrp
             cmd2S.Dispose()
             tl_mesaj.Text = lv1.Items.Count & " Grup "
         Catch ex As Exception
+            tl_mesaj.Text = lv1.Items.Count & " Grup "
+            MsgBox("Liste Yüklenemedi !" & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, "Hata")
             dread2S.Close()
             cmd2S.Dispose()
         End Try

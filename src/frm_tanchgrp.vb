@@ -49,6 +49,7 @@ Public Class frm_tanchgrp
             cmd2S.Dispose()
             tl_mesaj.Text = lv1.Items.Count & " Grup "
         Catch ex As Exception
+            MsgBox("Liste Yüklenemedi !" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Hata")
             dread2S.Close()
             cmd2S.Dispose()
         End Try

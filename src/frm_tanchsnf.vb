@@ -40,9 +40,10 @@ Public Class frm_tanchsnf
             cmd2S.Dispose()
             tl_mesaj.Text = lv1.Items.Count & " Sınıf "
         Catch ex As Exception
-            ' On a read error the list keeps the rows added so far, and no message is shown.
-            dread2S.Close()
-            cmd2S.Dispose()
+            ' On a read error the list keeps the rows added so far, and the error is shown.
+            If dread2S IsNot Nothing Then dread2S.Close()
+            If cmd2S IsNot Nothing Then cmd2S.Dispose()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hata")
 
         End Try
 

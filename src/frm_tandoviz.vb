@@ -61,8 +61,8 @@ Public Class frm_tandoviz
                 ' cleared at the start and items are added in order.
                 lv1.Items.Add(dread2S("dovizad").ToString, 0)
                 ' Substring(0, 10) needs the date text to be at least 10 characters. A shorter
-                ' value throws, the catch closes the reader, and the list stays partly filled with
-                ' the status text unchanged.
+                ' value throws; the catch closes the reader, shows the error and sets the status
+                ' text to the count of the partly filled list.
                 lv1.Items(ingCount).SubItems.Add(dread2S("sonkurtarihi").ToString.Substring(0, 10))
                 lv1.Items(ingCount).SubItems.Add(paraformat(dread2S("alkur_guncel").ToString, "2", False))
                 lv1.Items(ingCount).SubItems.Add(paraformat(dread2S("satkur_guncel").ToString, "2", False))
@@ -74,6 +74,8 @@ Public Class frm_tandoviz
         Catch ex As Exception
             dread2S.Close()
             cmd2S.Dispose()
+            tl_mesaj.Text = lv1.Items.Count & " Tanım "
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hata")
         End Try
 
     End Sub

@@ -27,10 +27,12 @@ Public Class frm_tanfirma
             Dim sr1 As StreamReader = New StreamReader(viewroot, System.Text.Encoding.GetEncoding("iso-8859-9"))
             txt2.Text = sr1.ReadToEnd()
             sr1.Close()
-            ' The catch swallows read errors. A missing view file leaves txt2 holding the previous
-            ' file's text, and that text then runs again.
+            ' Read errors are passed on to the caller, and txt2 is cleared so that no earlier
+            ' file's text remains.
             txt2.DeselectAll()
         Catch ex As Exception
+            txt2.Text = ""
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -47,13 +49,13 @@ Public Class frm_tanfirma
             ' ISO-8859-9 is the Turkish Latin encoding, so the script files must be saved in it
             ' for Turkish characters to survive.
             Dim sr1 As StreamReader = New StreamReader(tabloroot, System.Text.Encoding.GetEncoding("iso-8859-9"))
-            Dim sr3 As StreamReader = New StreamReader(usrroot, System.Text.Encoding.GetEncoding("iso-8859-9"))
 
 
             txt1.Text = sr1.ReadToEnd()
             sr1.Close()
             txt1.DeselectAll()
 
+            Dim sr3 As StreamReader = New StreamReader(usrroot, System.Text.Encoding.GetEncoding("iso-8859-9"))
             txt3.Text = sr3.ReadToEnd()
             sr3.Close()
             txt3.DeselectAll()
@@ -117,7 +119,7 @@ Public Class frm_tanfirma
             DreadAC2.Close()
             CmdAc2.Dispose()
         Catch ex As Exception
-            DreadAC2.Close()
+            If DreadAC2 IsNot Nothing Then DreadAC2.Close()
             CmdAc2.Dispose()
         End Try
     End Sub
@@ -445,7 +447,9 @@ Public Class frm_tanfirma
                 simdikaydet()
 
             Catch ex As Exception
-
+                MsgBox("Kayıt Başarısız !" & vbNewLine & Err.Description, MsgBoxStyle.Exclamation, "Hata !")
+                btnkaydet.Enabled = True
+                cmm_kaydet.Enabled = True
             End Try
         End If
     End Sub
@@ -542,7 +546,7 @@ Public Class frm_tanfirma
         End If
 
         Try
-            Dim myComSqlc As SqlConnection = New SqlConnection(konstr)
+            Using myComSqlc As SqlConnection = New SqlConnection(konstr)
             myComSqlc.Open()
 
             ' Each script file runs as one SqlCommand batch. GO is a client-tool separator, not
@@ -565,6 +569,7 @@ Public Class frm_tanfirma
                 Dim vad1 As New SqlCommand(txt2.Text, myComSqlc)
                 vad1.ExecuteNonQuery()
             Next
+            End Using
 
 
             MsgBox("Veritabanı Oluşturuldu !")
@@ -603,7 +608,7 @@ Public Class frm_tanfirma
             cmdACDEL.ExecuteNonQuery()
             MsgBox("Silme Başarılı !", MsgBoxStyle.OkOnly)
         Catch ex As Exception
-
+            MsgBox("Silme Başarısız !" & vbNewLine & Err.Description, MsgBoxStyle.Exclamation, "Hata !")
         End Try
         texttemizle()
         listeyukle()

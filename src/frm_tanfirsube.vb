@@ -132,8 +132,8 @@ Public Class frm_tanfirsube
             DreadAC2.Close()
             CmdAc2.Dispose()
         Catch ex As Exception
-            DreadAC2.Close()
-            CmdAc2.Dispose()
+            If DreadAC2 IsNot Nothing Then DreadAC2.Close()
+            If CmdAc2 IsNot Nothing Then CmdAc2.Dispose()
         End Try
         tl_mesaj.Text = lv1.Items.Count & " Tanım Listelendi."
     End Sub
@@ -207,6 +207,7 @@ Public Class frm_tanfirsube
             cmdACDEL.ExecuteNonQuery()
             MsgBox("Silme Başarılı !", MsgBoxStyle.OkOnly)
         Catch ex As Exception
+            MsgBox("Silme Başarısız !" & vbCrLf & Err.Description, MsgBoxStyle.Exclamation, "Hata !")
         End Try
         texttemizle()
         listeyukle()

@@ -86,6 +86,8 @@ Public Class frm_tankasa
         Catch ex As Exception
             dread2S.Close()
             cmd2S.Dispose()
+            tl_mesaj.Text = lv1.Items.Count & " Tanım "
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hata")
         End Try
 
     End Sub

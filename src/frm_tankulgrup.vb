@@ -132,6 +132,7 @@ Public Class frm_tankulgrup
             dread2S.Close() : cmd2S.Dispose()
             tl_mesaj.Text = lv1.Items.Count & " Grup "
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hata")
             dread2S.Close() : cmd2S.Dispose()
         End Try
     End Sub
@@ -276,8 +277,8 @@ Public Class frm_tankulgrup
         Call texttrim(Me) : If txtad.Text = "" Then MsgBox("Bilgileri Tam Doldurunuz !", MsgBoxStyle.Exclamation) : Exit Sub
         ' The default description uses the current culture's short date format.
         If txtack.Text = "" Then txtack.Text = Date.Today.ToShortDateString & " Tarihli Kullanıcı Grubu Tanımı"
-        ' Disabled against a second click while saving. Only the failed "y" path turns it back on;
-        ' the other paths rely on set_acilis.
+        ' Disabled against a second click while saving. The failed "y" path and the refused empty
+        ' "o" path turn it back on; the other paths rely on set_acilis.
         btnkaydet.Enabled = False
         If lbldurum.Text = "y" Then
             Call save_kulgrp(sidolustur(), txtad.Text, txtack.Text)
@@ -297,7 +298,7 @@ Public Class frm_tankulgrup
         ElseIf lbldurum.Text = "o" Then
             ' Refused when empty because the delete that follows would otherwise leave the group
             ' with no coding rows.
-            If lvAu.Items.Count = 0 Then MsgBox("Kodlama Listesi Boş !", MsgBoxStyle.Exclamation) : Exit Sub
+            If lvAu.Items.Count = 0 Then MsgBox("Kodlama Listesi Boş !", MsgBoxStyle.Exclamation) : btnkaydet.Enabled = True : Exit Sub
             delete_kulgrpkodlama(txtad.Text) : otokodlamakaydet_grp()
             MsgBox("Grup Otomatik Kodlama Bilgileri Kaydedildi !", MsgBoxStyle.Information) : Call set_acilis()
 
@@ -345,9 +346,8 @@ Public Class frm_tankulgrup
         ' start "AB" and current "15" give 6 - 4 = 2 zeros, so the first code is "AB0015". A total
         ' length over 6 is rejected.
         kalankod = 6 - ((Len(txtbguncel.Text) * 1) + (Len(txtbbaslangic.Text) * 1)) : If kalankod * 1 < 0 Then MsgBox("Geçersiz Kodlama Parametreleri !", MsgBoxStyle.Exclamation) : Labelilkkod.Text = "" : Exit Sub
-        ' When the lengths add up to exactly 6 no zeros are needed, and Labelilkkod keeps its
-        ' previous text.
-        If kalankod > 0 Then Labelilkkod.Text = txtbbaslangic.Text & (StrDup(CInt(kalankod * 1), "0") & txtbguncel.Text)
+        ' When the lengths add up to exactly 6 no zeros are needed.
+        If kalankod >= 0 Then Labelilkkod.Text = txtbbaslangic.Text & (StrDup(CInt(kalankod * 1), "0") & txtbguncel.Text)
         listeKodekle(cmbkodtur.Text, txtbbaslangic.Text, txtbguncel.Text)
         txtbbaslangic.Text = "" : txtbguncel.Text = ""
         ' Moves to the next code type. Past the last entry the assignment throws and is ignored,

@@ -143,8 +143,9 @@ Public Class frm_tankullanici
 
 
         Catch ex As Exception
-            dread2S.Close()
-            cmd2S.Dispose()
+            If dread2S IsNot Nothing Then dread2S.Close()
+            If cmd2S IsNot Nothing Then cmd2S.Dispose()
+            MsgBox("Kullanıcı Listesi Yüklenemedi !" & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, "Hata")
 
         End Try
     End Sub
@@ -286,7 +287,7 @@ Public Class frm_tankullanici
         kulmenu_listele()
 
         cmmduzelt.Enabled = True
-        cmmhizlibas.Enabled = True
+        cmmhizlibas.Enabled = menuyuklendi
         cmmsil.Enabled = True
 
     End Sub
@@ -302,8 +303,10 @@ Public Class frm_tankullanici
     End Sub
     Dim aadegermenu As String
     Dim aamenuad As String
+    Dim menuyuklendi As Boolean
 
     Public Sub kulmenu_listele()
+        menuyuklendi = False
 
         For nm = 0 To lvm.Items.Count - 1 Step 1
             lvm.Items(nm).Checked = False
@@ -320,11 +323,13 @@ Public Class frm_tankullanici
             Loop
             dread2S.Close()
             cmd2S.Dispose()
+            menuyuklendi = True
 
 
         Catch ex As Exception
-            dread2S.Close()
-            cmd2S.Dispose()
+            If dread2S IsNot Nothing Then dread2S.Close()
+            If cmd2S IsNot Nothing Then cmd2S.Dispose()
+            MsgBox("Hızlı Menü Yüklenemedi !" & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, "Hata")
 
         End Try
     End Sub

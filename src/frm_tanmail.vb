@@ -138,6 +138,7 @@ Public Class frm_tanmail
             MsgBox("Kayıt Başarılı !", vbInformation)
             Me.Close()
         Catch ex As Exception
+            btnkaydet.Enabled = True
             MsgBox(Err.Description)
         End Try
 

@@ -6,6 +6,7 @@ Public Class frm_tanmarkasa
     Dim DreadAC2 As OleDbDataReader
     Dim h1sql As String
     Dim gelenpostur As String
+    Dim trnAC As OleDbTransaction
     Private Sub frm_tanmarkasa_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Width = 422
         Me.Height = 274
@@ -44,7 +45,7 @@ Public Class frm_tanmarkasa
             CmdAc2.Dispose()
 
         Catch ex As Exception
-            DreadAC2.Close()
+            If DreadAC2 IsNot Nothing Then DreadAC2.Close()
 
             CmdAc2.Dispose()
         End Try
@@ -120,7 +121,8 @@ Public Class frm_tanmarkasa
         Me.cmm_kaydet.Enabled = False
 
         ' Deletes the company's existing rows before the insert, so saving replaces its settings.
-        ' A failed delete is swallowed and the insert still runs.
+        ' A failed delete is swallowed and the insert still runs. Both run in one transaction, so
+        ' a failed insert rolls the delete back.
         sil_eskikayit()
         Application.DoEvents()
         GroupSet.Enabled = False
@@ -141,7 +143,7 @@ Public Class frm_tanmarkasa
                     "?)"
 
         Try
-            CmdAc2 = New OleDbCommand(h1sql, Modgenel.conAC)
+            CmdAc2 = New OleDbCommand(h1sql, Modgenel.conAC, trnAC)
             ' OLE DB binds parameters by position, so keep the order of the ? marks: brand, stock
             ' target, transaction target, company.
             CmdAc2.Parameters.AddWithValue("?", cmbmarka.Text)
@@ -150,10 +152,13 @@ Public Class frm_tanmarkasa
             CmdAc2.Parameters.AddWithValue("?", cmbfirno.Text)
 
             CmdAc2.ExecuteNonQuery()
+            If trnAC IsNot Nothing Then trnAC.Commit()
             MsgBox("Kayıt Başarılı !", vbOKOnly + vbInformation)
 
             Me.Close()
         Catch ex As Exception
+            ' The delete of sil_eskikayit is taken back, so the company keeps its old settings.
+            If trnAC IsNot Nothing AndAlso trnAC.Connection IsNot Nothing Then trnAC.Rollback()
             MsgBox("Kayıt Başarısız !" & vbCrLf & Err.Description, vbOKOnly + vbExclamation, "Hata !")
             btnkaydet.Enabled = True
             Me.cmm_kaydet.Enabled = True
@@ -168,9 +173,11 @@ Public Class frm_tanmarkasa
 
     Sub sil_eskikayit()
 
+        trnAC = Nothing
         Try
 
-            cmdACDEL = New System.Data.OleDb.OleDbCommand("delete from TBL_MRKKSA where fids =?", Modgenel.conAC)
+            trnAC = Modgenel.conAC.BeginTransaction()
+            cmdACDEL = New System.Data.OleDb.OleDbCommand("delete from TBL_MRKKSA where fids =?", Modgenel.conAC, trnAC)
             cmdACDEL.Parameters.AddWithValue("?", Me.cmbfirno.Text)
             cmdACDEL.ExecuteNonQuery()
         Catch ex As Exception
@@ -197,6 +204,7 @@ Public Class frm_tanmarkasa
             CmdAc2.Dispose()
 
         Catch ex As Exception
+            gelenpostur = cmbmarka.Items(0).ToString
             txtstkhedef.Text = ""
             txthrkhedef.Text = ""
             DreadAC2.Close()

@@ -20,6 +20,13 @@ Namespace Global.System.Data.OleDb
             m_baglanti = connection
         End Sub
 
+        Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection, ByVal transaction As OleDbTransaction)
+            Me.New(cmdText, connection)
+            Me.Transaction = transaction
+        End Sub
+
+        Public Property Transaction As OleDbTransaction
+
         Public ReadOnly Property Parameters As OleDbParameterCollection
             Get
                 Return m_parametreler
@@ -60,6 +67,7 @@ Namespace Global.System.Data.OleDb
         Friend Function iccommand() As DbCommand
             Dim ic As DbCommand = m_baglanti.IcBaglanti.CreateCommand()
             ic.CommandText = soruisaret(m_metin)
+            If Transaction IsNot Nothing AndAlso Transaction.IcIslem IsNot Nothing Then ic.Transaction = Transaction.IcIslem
             For i As Integer = 0 To m_parametreler.Count - 1
                 Dim p As DbParameter = ic.CreateParameter()
                 p.ParameterName = "@p" & i

@@ -66,6 +66,10 @@ Namespace Global.System.Data.OleDb
             If m_baglanti IsNot Nothing Then m_baglanti.Close()
         End Sub
 
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction(Me, IcBaglanti.BeginTransaction())
+        End Function
+
         ' Opens the SQLite file that stands for the Jet database; a missing file is made from the schema.
         Private Shared Function jetac(ByVal kaynak As String) As DbConnection
             Dim yol As String = kaynak.Replace("\"c, "/"c)

@@ -3,6 +3,7 @@ Public Class frm_tanotomas
     Dim CmdAc2 As OleDbCommand
     Dim cmdACDEL As OleDbCommand
     Dim DreadAC2 As OleDbDataReader
+    Dim trnAC As OleDbTransaction
     Private h1sql, gelenototur As String
 
 
@@ -72,7 +73,7 @@ Public Class frm_tanotomas
             DreadAC2.Close()
             CmdAc2.Dispose()
         Catch ex As Exception
-            DreadAC2.Close()
+            If DreadAC2 IsNot Nothing Then DreadAC2.Close()
             CmdAc2.Dispose()
         End Try
         Try
@@ -208,6 +209,11 @@ Public Class frm_tanotomas
         cmm_kaydet.Enabled = False
         ' The old row for this company is deleted first, so the insert leaves one row per fids. A
         ' failing delete is swallowed and the insert still runs.
+        Try
+            trnAC = conAC.BeginTransaction()
+        Catch ex As Exception
+            trnAC = Nothing
+        End Try
         sil_eskikayit()
         ' This lets pending window messages run, including the repaint of the disabled controls,
         ' before the insert.
@@ -226,6 +232,7 @@ Public Class frm_tanotomas
         h1sql = "INSERT INTO [TBL_OTMTAN] ([OTOTIP],[BELLEK],[VRDSRC],[AKTFYT],[CRPBFY],[CRPTTR],[CRPLTR],[TTSCHK],[fids]) VALUES (?,'00',?,'True',?,?,?,?,?)"
         Try
             CmdAc2 = New OleDbCommand(h1sql, conAC)
+            CmdAc2.Transaction = trnAC
             CmdAc2.Parameters.AddWithValue("@OTOTIP", cmbototur.Text)
             CmdAc2.Parameters.AddWithValue("@VRDSRC", txtveriyol.Text)
             CmdAc2.Parameters.AddWithValue("@CRPBFY", txtcarpan_bf.Text * 1)
@@ -234,10 +241,14 @@ Public Class frm_tanotomas
             CmdAc2.Parameters.AddWithValue("@TTSCHK", txtttskod.Text)
             CmdAc2.Parameters.AddWithValue("@fids", cmbfirno.Text)
             CmdAc2.ExecuteNonQuery()
+            If trnAC IsNot Nothing Then trnAC.Commit()
+            trnAC = Nothing
             MsgBox("Kayıt Başarılı !", MsgBoxStyle.Information)
             Me.Close()
         Catch ex As Exception
             MsgBox("Kayıt Başarısız !" & vbNewLine & Err.Description, MsgBoxStyle.Exclamation, "Hata !")
+            If trnAC IsNot Nothing Then trnAC.Rollback()
+            trnAC = Nothing
             btnkaydet.Enabled = True
             cmm_kaydet.Enabled = True
             GroupSet.Enabled = True
@@ -249,6 +260,7 @@ Public Class frm_tanotomas
     Sub sil_eskikayit()
         Try
             cmdACDEL = New OleDbCommand("delete from TBL_OTMTAN where fids = ?", conAC)
+            cmdACDEL.Transaction = trnAC
             cmdACDEL.Parameters.AddWithValue("@fids", cmbfirno.Text)
             cmdACDEL.ExecuteNonQuery()
         Catch ex As Exception

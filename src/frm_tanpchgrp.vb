@@ -68,6 +68,8 @@ Public Class frm_tanpchgrp
             cmd2S.Dispose()
             tl_mesaj.Text = lv1.Items.Count & " Grup "
         Catch ex As Exception
+            tl_mesaj.Text = lv1.Items.Count & " Grup "
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hata")
             dread2S.Close()
             cmd2S.Dispose()
         End Try

@@ -75,9 +75,9 @@ Public Class frm_tanplaka
             txtvdd.Text = dread2S.Item("suvd").ToString
             txtvnn.Text = dread2S.Item("suvn").ToString
             txttcc.Text = dread2S.Item("sutc").ToString
-            ' The stored value is coerced to a number. If it is not numeric, or no row was read,
-            ' this throws, the catch runs, and alttCH stays 0.
-            alttCH = dread2S.Item("altcari").ToString * 1
+            ' The stored value is parsed as a number. If it is not numeric, alttCH is set to 0.
+            ' If no row was read, the reads above throw and the catch runs.
+            Integer.TryParse(dread2S.Item("altcari").ToString, alttCH)
 
             dread2S.Close()
             cmd2S.Dispose()
@@ -204,9 +204,9 @@ Public Class frm_tanplaka
         End If
 
         gelenchad = get_chad_plakadan(txtplaka.Text)
-        ' A returned name longer than two characters counts as the plate already being registered,
-        ' and the save stops. A shorter or empty result lets the save go on.
-        If Len(gelenchad) > 2 Then
+        ' When not editing, a returned name longer than two characters counts as the plate already
+        ' being registered, and the save stops. A shorter or empty result lets the save go on.
+        If Len(gelenchad) > 2 AndAlso lbldurum.Text <> "d" Then
             MsgBox("Bu Plaka Daha Önce," + vbCrLf + gelenchad + vbCrLf + "Adına Kaydedilmiş !", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
@@ -222,7 +222,7 @@ Public Class frm_tanplaka
             ' int_chkkayit2 is read as the save result, and 0 means the write failed.
             If int_chkkayit2 = 0 Then
                 MsgBox("Kayıt Başarısız !" + vbCrLf + "Hata Açıklaması İçin Log Dosyasını Okuyunuz.", MsgBoxStyle.Exclamation)
-                btnkaydet.Enabled = False
+                btnkaydet.Enabled = True
             Else
                 tl_mesaj.Text = "Kayıt Başarılı !"
                 ' This refreshes the plate list on frm_chyeni only while that form is open.
@@ -238,7 +238,7 @@ Public Class frm_tanplaka
             edit_chplaka(lblplkid.Text, lblchkod.Text, lblchad.Text, txtplaka.Text, txtsurucu.Text, txtadres.Text, txtilce.Text, txtill.Text, txtvdd.Text, txtvnn.Text, txttcc.Text, DateTime.Today.ToShortDateString, altcari)
             If int_chkkayit2 = 0 Then
                 MsgBox("Düzeltme Başarısız !" + vbCrLf + "Hata Açıklaması İçin Log Dosyasını Okuyunuz.", MsgBoxStyle.Exclamation)
-                btnkaydet.Enabled = False
+                btnkaydet.Enabled = True
             Else
                 tl_mesaj.Text = "Kayıt Başarılı !"
                 If frm_chyeni.Visible = True Then

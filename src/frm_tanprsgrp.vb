@@ -35,8 +35,9 @@ Public Class frm_tanprsgrp
             cmd2S.Dispose()
             tl_mesaj.Text = lv1.Items.Count & " Grup "
         Catch ex As Exception
-            dread2S.Close()
-            cmd2S.Dispose()
+            If dread2S IsNot Nothing AndAlso Not dread2S.IsClosed Then dread2S.Close()
+            If cmd2S IsNot Nothing Then cmd2S.Dispose()
+            MsgBox("Liste Yüklenemedi !" & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, "Hata")
         End Try
     End Sub
     Public Sub set_yeni()

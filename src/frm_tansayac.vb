@@ -78,7 +78,9 @@ Public Class frm_tansayac
             dread2S.Close() : cmd2S.Dispose()
             tl_mesaj.Text = lv1.Items.Count & " Tanım "
         Catch ex As Exception
-            dread2S.Close() : cmd2S.Dispose()
+            If dread2S IsNot Nothing Then dread2S.Close()
+            If cmd2S IsNot Nothing Then cmd2S.Dispose()
+            MsgBox("Liste Yüklenemedi !" & vbNewLine & ex.Message, MsgBoxStyle.Exclamation, "Hata")
         End Try
     End Sub
     ''' <summary>

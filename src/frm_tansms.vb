@@ -39,9 +39,12 @@ Public Class frm_tansms
             cmd2S.Parameters.AddWithValue("@operator", MDI1.lb_sube.Text)
 
             dread2S = cmd2S.ExecuteReader
-            ' The result of Read is not checked; with no row, Item throws and the catch below
-            ' runs.
-            dread2S.Read()
+            ' With no row the reader is released and the cleared fields stay empty.
+            If Not dread2S.Read() Then
+                dread2S.Close()
+                cmd2S.Dispose()
+                Exit Sub
+            End If
             txtdestekkod.Text = dread2S.Item("sahip").ToString
 
             txtgsm.Text = dread2S.Item("yetkigsm").ToString
@@ -56,6 +59,7 @@ Public Class frm_tansms
             ' The reader and command are released on the failure path as well.
             dread2S.Close()
             cmd2S.Dispose()
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
 

@@ -55,6 +55,7 @@ Public Class frm_tanvosterm
 
             tl_mesaj.Text = lv1.Items.Count & " Tanım "
         Catch ex As Exception
+            MsgBox("Liste Yüklenemedi !" & vbCrLf & ex.Message, MsgBoxStyle.Exclamation, "Hata")
             dread2S.Close()
             cmd2S.Dispose()
         End Try
@@ -325,10 +326,15 @@ Public Class frm_tanvosterm
 
         If lbldurum.Text = "y" Then
 
-            ' The new terminal number is the current row count plus one, e.g. with 3 terminals
-            ' listed it becomes 4. It comes from the list, not the table, so the list must be
-            ' freshly loaded before a new entry is saved.
-            lbltermno.Text = lv1.Items.Count * 1 + 1
+            ' The new terminal number is the highest listed terminal number plus one, e.g. with
+            ' numbers 1, 2 and 4 listed it becomes 5. The list is reloaded first so it matches
+            ' the table.
+            listeyukle()
+            Dim maxno As Double = 0
+            For Each itm As ListViewItem In lv1.Items
+                If Val(itm.SubItems(9).Text) > maxno Then maxno = Val(itm.SubItems(9).Text)
+            Next
+            lbltermno.Text = (maxno + 1).ToString
 
             save_vosterm(txtad.Text, txtsub.Text, cmbtur.Text,
                          txtserver.Text, txtvt.Text, txtkul.Text, txtsifre.Text,

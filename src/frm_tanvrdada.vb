@@ -44,8 +44,9 @@ Public Class frm_tanvrdada
 
             tl_mesaj.Text = lv1.Items.Count & " Tanım "
         Catch ex As Exception
-            dread2S.Close()
-            cmd2S.Dispose()
+            If dread2S IsNot Nothing Then dread2S.Close()
+            If cmd2S IsNot Nothing Then cmd2S.Dispose()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Hata")
         End Try
     End Sub
 

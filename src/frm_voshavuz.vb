@@ -199,6 +199,7 @@ Public Class frm_voshavuz
 
         ' Value stops at Count - 1, so the bar never shows full; the form closes right after.
         prbar.Maximum = lv1.Items.Count
+        Dim hataVar As Boolean = False
         btnsecfisvrd.Enabled = False
         cmm_vardaktar.Enabled = False
 
@@ -230,6 +231,7 @@ Public Class frm_voshavuz
 
                     If int_vrd_vrsfisMST = 0 Then
                         MsgBox("Fiş Kaydı Başarısız :" & gelfisno & vbNewLine & "Daha Fazla Bilgi İçin Log Dosyalarını Kontrol Edebilirsiniz.", MsgBoxStyle.Exclamation)
+                        hataVar = True
                     Else
                         'SATIR YAZMA ISLEMI YAP
                         save_vrd_vrsdetay(lblvrdid.Text, lblada.Text, gelfisno, .SubItems(9).Text, .SubItems(10).Text, .SubItems(11).Text, .SubItems(12).Text, .SubItems(13).Text, .SubItems(12).Text, .SubItems(12).Text, "0", gelfisno, "A")
@@ -244,7 +246,11 @@ Public Class frm_voshavuz
             End With
         Next k
 
-        MsgBox("Aktarım Başarılı !", MsgBoxStyle.Exclamation)
+        If hataVar Then
+            MsgBox("Bazı Fişler Aktarılamadı !", MsgBoxStyle.Exclamation)
+        Else
+            MsgBox("Aktarım Başarılı !", MsgBoxStyle.Exclamation)
+        End If
 
         ' Only an open shift credit screen is refreshed.
         If frm_povardveresiye.Visible = True Then

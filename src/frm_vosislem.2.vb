@@ -105,11 +105,11 @@ Partial Public Class frm_vosislem
             ' above guarantees they exist. For 1234567890123456 this gives 5678.
             kartsub = txtkartno.Text.Substring(4, 4)
             If System.IO.File.Exists(Application.StartupPath & "\ATI\nosubs.ati") = False Then
-                ' A number of 15 or more characters keeps its first 4 and the 8 characters from
+                ' A number of 15 or more characters keeps its first 4 and up to 8 characters from
                 ' position 9, so the 16-digit example becomes 123490123456. Shorter numbers keep
                 ' their first 4 and last 4 characters.
                 If Len(txtkartno.Text) > 14 Then
-                    txtkartno.Text = txtkartno.Text.Substring(0, 4) & txtkartno.Text.Substring(8, 8)
+                    txtkartno.Text = txtkartno.Text.Substring(0, 4) & Mid(txtkartno.Text, 9, 8)
                 Else
                     'len=12
                     txtkartno.Text = txtkartno.Text.Substring(0, 4) & Microsoft.VisualBasic.Right(txtkartno.Text, 4)
@@ -212,16 +212,20 @@ Partial Public Class frm_vosislem
 
     Public Sub musteriresimgoster()
         PanPic2.Visible = False
+        Dim eskiresim As Image = PictureBox1.Image
 
         Try
             PictureBox1.SizeMode = PictureBoxSizeMode.StretchImage
             ' Any failure, such as an empty or missing path, clears the picture and shows the
             ' placeholder panel instead.
-            PictureBox1.Image = Image.FromFile(Labelresimyol.Text)
+            Using img As Image = Image.FromFile(Labelresimyol.Text)
+                PictureBox1.Image = New Bitmap(img)
+            End Using
         Catch
             PictureBox1.Image = Nothing
             PanPic2.Visible = True
         End Try
+        If eskiresim IsNot Nothing Then eskiresim.Dispose()
     End Sub
 
 End Class

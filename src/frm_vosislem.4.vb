@@ -46,15 +46,20 @@ Partial Public Class frm_vosislem
         gelenkartno = "0000"
         Try
             cmdRF = New SqlCommand("Select kartno  from tbl_voskart where kartno like @kartno", conS)
-            ' Matches the text anywhere in the card number, and only the first row the reader
-            ' returns is used. The query has no ORDER BY, so with several matches which card is
-            ' picked is not fixed.
+            ' Matches the text anywhere in the card number. A card is taken only when exactly
+            ' one row matches; with several matches the user is asked for a longer number.
             cmdRF.Parameters.AddWithValue("@kartno", "%" & ggkartno_ & "%")
             dreadKS = cmdRF.ExecuteReader
             ' When nothing matches, reading the item throws, and the Catch turns that into the
             ' "0000" not-found value.
             dreadKS.Read()
             gelenkartno = dreadKS.Item("kartno").ToString
+            If dreadKS.Read() Then
+                dreadKS.Close()
+                cmdRF.Dispose()
+                MsgBox("Birden Fazla Kart Bulundu !" & vbNewLine & "Daha Uzun Kart Numarası Giriniz.", vbExclamation)
+                Exit Sub
+            End If
             dreadKS.Close()
             cmdRF.Dispose()
 
@@ -126,6 +131,7 @@ Partial Public Class frm_vosislem
             cmd2S.Dispose()
             tlmesaj.Text = lv1.Items.Count & " İşlem Listelendi."
         Catch ex As Exception
+            MsgBox("Bekleyen İşlemler Listelenemedi !" & vbNewLine & ex.Message, vbExclamation)
             dread2S.Close()
             cmd2S.Dispose()
         End Try

@@ -274,6 +274,7 @@ Public Class frm_voskartliste
         Catch ex As Exception
             dread2.Close()
             cmd2.Dispose()
+            xmesaj(Me.Text, "Liste Tam Yüklenemedi ! " & ex.Message, True)
         End Try
         ' Cleared after every load, so a later tree-filter query does not carry the last search
         ' value.

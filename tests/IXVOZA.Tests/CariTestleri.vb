@@ -273,6 +273,30 @@ Public Class CariTestleri
     End Sub
 
     <Fact>
+    Public Sub BorcFisiAkrVeEmtSatirlariKendiTuruyleKaydedilir()
+        AkrKartYap("CRAKR1", "CR MOTORİN", "40")
+        StokTestleri.EmtKartAc("CREMTGRP", "CREMT1", "CR YAĞ", "869CR00001", "100")
+        ChKartYap("CR015", "CR KARMA FİŞ MÜŞTERİ")
+        F.MDI1.cmms_i_hrkfis.PerformClick()
+        Dim fr = F.frm_chborcfisi
+        fr.cmbch.Text = "CR KARMA FİŞ MÜŞTERİ" : Olay(fr, "cmbch_LostFocus")
+        fr.cmbplaka.Text = "06CR015"
+        fr.cmbkarsitur.SelectedIndex = 0 : Olay(fr, "cmbkarsitur_LostFocus")
+        fr.cmbsttur.SelectedIndex = 0
+        fr.cmbstok.Text = "CR MOTORİN" : Olay(fr, "cmbstok_LostFocus")
+        fr.txtmiktar.Text = "10" : Olay(fr, "txtmiktar_LostFocus")
+        fr.btnekle.PerformClick()
+        fr.cmbsttur.SelectedIndex = 1 : Olay(fr, "cmbsttur_LostFocus")
+        fr.cmbstok.Text = "CR YAĞ" : Olay(fr, "cmbstok_LostFocus")
+        fr.txtmiktar.Text = "2" : Olay(fr, "txtmiktar_LostFocus")
+        fr.btnekle.PerformClick()
+        fr.btnkaydet.PerformClick()
+        fr.Close()
+        Assert.Equal(0, CInt(Deger("SELECT ext6 FROM tbl_ychfisdet WHERE stkkod=@p0", "CRAKR1")))
+        Assert.Equal(1, CInt(Deger("SELECT ext6 FROM tbl_ychfisdet WHERE stkkod=@p0", "CREMT1")))
+    End Sub
+
+    <Fact>
     Public Sub HareketDokumuYazdirilirFisAcilipSilinir()
         AkrKartYap("CRAKR1", "CR MOTORİN", "40")
         ChKartYap("CR020", "CR DÖKÜM MÜŞTERİ")
@@ -502,6 +526,41 @@ Public Class CariTestleri
         Assert.Contains(Mesajlar, Function(m) m.Contains("Bu Bölümden Silinemez"))
         dk.Close()
         ls.Close()
+    End Sub
+
+    <Fact>
+    Public Sub GelirGiderKartiDuzeltilinceProjeKoduKaydedilir()
+        GgKartYap("CRPRJ1", "CR PROJE GELİR", "Gelir")
+        Dim ls = GgListedeSec("CRPRJ1", "Gelir")
+        ls.cmmkartdetay.PerformClick()
+        Dim fr = F.frm_ggkyeni
+        fr.cmm_duzelt.PerformClick()
+        fr.txtprjkodd.Text = "PRJ7"
+        fr.btnkaydet.PerformClick()
+        Assert.Equal("PRJ7", Deger("SELECT prjkod FROM tbl_ggmst WHERE gg_kod=@p0", "CRPRJ1"))
+        fr.Close()
+        ls.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PersonelKartiDuzeltilinceGrubununNumarasiKalir()
+        PrsKartYap("CRP05", "CR PERSONEL BEŞ", "1000")
+        Dim grpint = CInt(Deger("SELECT grpint FROM tbl_prsgrp WHERE prs_grp=@p0", "CRPRSGRP"))
+        Assert.Equal(grpint, CInt(Deger("SELECT grpint FROM tbl_prsmst WHERE prs_kod=@p0", "CRP05")))
+        F.MDI1.cmc_pliste.PerformClick()
+        Dim pl = F.frm_prsliste
+        For Each i As ListViewItem In pl.lv1.Items
+            i.Selected = (i.SubItems(1).Text = "CRP05")
+        Next
+        pl.cmmkartdetay.PerformClick()
+        Dim fr = F.frm_prsyeni
+        fr.cmm_duzelt.PerformClick()
+        fr.txtaciklama.Text = "CR DÜZELTİLDİ"
+        fr.btnkaydet.PerformClick()
+        Assert.Equal("CR DÜZELTİLDİ", Deger("SELECT aciklama FROM tbl_prsmst WHERE prs_kod=@p0", "CRP05"))
+        Assert.Equal(grpint, CInt(Deger("SELECT grpint FROM tbl_prsmst WHERE prs_kod=@p0", "CRP05")))
+        fr.Close()
+        pl.Close()
     End Sub
 
     <Fact>
@@ -761,6 +820,25 @@ Public Class CariTestleri
         Assert.Contains(Mesajlar, Function(m) m.Contains("Adet Hareket mevcut"))
         Assert.Equal(1, CInt(Deger("SELECT count(*) FROM tbl_chmst WHERE ch_kod=@p0", "CR130")))
         F.frm_chyeni.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PlakaDetayiDuzeltilipKaydedilir()
+        ChKartYap("CR135", "CR PLAKA DÜZELTME MÜŞTERİ")
+        ListedeSec("CR135").btnkadetay.PerformClick()
+        Dim fr = F.frm_chyeni
+        fr.TabControl1.SelectedIndex = 1
+        fr.btnyeniplaka.PerformClick()
+        F.frm_tanplaka.txtplaka.Text = "06CR135" : F.frm_tanplaka.txtsurucu.Text = "CR ESKİ SÜRÜCÜ"
+        F.frm_tanplaka.btnkaydet.PerformClick()
+        F.frm_tanplaka.Close()
+        fr.lvplaka.Items(0).Selected = True
+        fr.cmmplkadetay.PerformClick()
+        F.frm_tanplaka.txtsurucu.Text = "CR YENİ SÜRÜCÜ"
+        F.frm_tanplaka.btnkaydet.PerformClick()
+        Assert.Equal("CR YENİ SÜRÜCÜ", Deger("SELECT surucuad FROM tbl_chplaka WHERE ch_plaka=@p0", "06CR135"))
+        F.frm_tanplaka.Close()
+        fr.Close()
     End Sub
 
     <Fact>

@@ -370,6 +370,32 @@ Public Class KartTestleri
     End Sub
 
     <Fact>
+    Public Sub VosKartNumarasiBirdenFazlaKartaUyarsaKartSecilmez()
+        VosTerminalVarsa()
+        VosKartVarsa()
+        FirmaVarsa()
+        ' a second card whose number holds the same eight digits as the first
+        F.MDI1.cmmvosyenikart.PerformClick()
+        Dim k = F.frm_voskartyeni
+        k.cmbCH.Text = Cari : k.chbilgisial()
+        k.cmbplaka.Text = Plaka : k.plakabilgisial()
+        k.txtkullanici.Text = "KRT Sürücü 3" : k.txtkartno.Text = "567812345678" : k.txtislemlimit.Text = "500"
+        k.btnkaydet.PerformClick()
+        k.Close()
+        F.MDI1.Labelfirma.Text = "KRT Firma"
+        F.MDI1.cmvos_yeniis.PerformClick()
+        Girdiler.Enqueue("12345678")
+        F.frm_vosislem.btnkartnogir.PerformClick()
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Birden Fazla Kart"))
+        F.frm_vosislem.Close()
+        F.MDI1.cmvos_krtliste.PerformClick()
+        Sec(F.frm_voskartliste.lv1, "567812345678")
+        F.frm_voskartliste.btnkadetay.PerformClick()
+        F.frm_voskartyeni.cmm_sil.PerformClick()
+        F.frm_voskartliste.Close()
+    End Sub
+
+    <Fact>
     Public Sub VosOnlinePompaSatisiSecilipFiseAktarilir()
         VosTerminalVarsa()
         VosKartVarsa()

@@ -217,6 +217,26 @@ Public Class StokTestleri
     End Sub
 
     <Fact>
+    Public Sub AkaryakitStokTransferiMenudenKaydedilinceGorunenStogaYazilir()
+        AkrKartAc("STK MOTORİN", "STK-A004", "STK Motorin Tank 3", "44,00")
+        AkrKartAc("STK MOTORİN", "STK-A005", "STK Motorin Tank 4", "44,00")
+        AkrKartAc("STK MOTORİN", "STK-A006", "STK Motorin Tank 5", "44,00")
+        F.frm_akrstoktrans.Close()
+        F.MDI1.cmmsttransfer.PerformClick()
+        Dim t = F.frm_akrstoktrans
+        t.txtbelgeno.Text = "STK-TR2"
+        t.cmbgonstok.Text = "STK Motorin Tank 3" : Birak(t.cmbgonstok)
+        t.cmbalstok.Text = "STK Motorin Tank 4" : Birak(t.cmbalstok)
+        ' the receiver is changed and the menu item saves while the box still has the focus
+        t.cmbalstok.Text = "STK Motorin Tank 5"
+        t.txtmiktar.Text = "40"
+        t.cmm_kaydet.PerformClick()
+        Assert.Equal(40.0, Sayi("SELECT giren FROM tbl_akrhrk WHERE stk_kod=@p0 AND belgeno=@p1", "STK-A006", "STK-TR2"))
+        Assert.Equal(0.0, Sayi("SELECT miktar_lt FROM tbl_akrstk WHERE stk_kod=@p0", "STK-A005"))
+        t.Close()
+    End Sub
+
+    <Fact>
     Public Sub StokHareketFisiGirisVeCikis()
         EmtKartAc("STK GENEL", "STK-E020", "STK Silecek Suyu", "8690020", "25")
         CariAc("STK-C01", "STK Tedarikçi")
@@ -422,6 +442,44 @@ Public Class StokTestleri
         Assert.Equal("Devam", Deger("SELECT durum FROM tbl_emtsymmst WHERE sayimno=@p0", no))
         Assert.Equal(0.0, Sayi("SELECT count(*) FROM tbl_prshrk WHERE karsikod=@p0", no))
         l.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SayimdaBarkodlaSayilanSatirIsaretlenir_ListedeGirilenSayimKorunur()
+        EmtKartAc("STK SAYIM2", "STK-E071", "STK Akü Suyu", "8690071", "60")
+        EmtKartAc("STK SAYIM2", "STK-E072", "STK Zincir", "8690072", "90")
+        F.MDI1.cmmemtsay.PerformClick()
+        Dim l = F.frm_emtsayimliste
+        l.btnyeni.PerformClick()
+        Dim y = F.frm_emtsayimyeni
+        For Each i As ListViewItem In y.lvgrp.Items
+            i.Checked = (i.Text = "STK SAYIM2")
+        Next
+        y.txtaciklama.Text = "STK iki kalem sayımı"
+        y.btnkaydet.PerformClick()
+        Dim no = CStr(Deger("SELECT sayimno FROM tbl_emtsymmst WHERE aciklama=@p0", "STK iki kalem sayımı"))
+        Satir(l.lv1, 2, "STK iki kalem sayımı").Selected = True
+        l.btndetay.PerformClick()
+        y = F.frm_emtsayimyeni
+        y.lvgrp.Items(0).Selected = True
+        y.btnyeni.PerformClick()
+        Dim d = F.frm_emtsayimdevam
+        ' Akü Suyu counted in the list (not saved yet), Zincir by barcode.
+        Assert.Equal("STK-E071", d.lblstokkod.Text)
+        d.txtsayilan.Text = "7" : Birak(d.txtsayilan)
+        d.btnekle.PerformClick()
+        d.btnbarkoku.PerformClick()
+        d.txtbabarkod.Text = "8690072" : d.txtbabul.PerformClick()
+        d.txtbasimdi.Text = "4" : Birak(d.txtbasimdi)
+        d.btn_bakaydet.PerformClick()
+        d.btnba_gizle.PerformClick()
+        d.btnkaydet.PerformClick()
+        Assert.Equal(7.0, Sayi("SELECT vsayim FROM tbl_emtsymdet WHERE sayimno=@p0 AND kod=@p1", no, "STK-E071"))
+        Assert.Equal(4.0, Sayi("SELECT vsayim FROM tbl_emtsymdet WHERE sayimno=@p0 AND kod=@p1", no, "STK-E072"))
+        ' The barcode count is stored as counted, so a reopened group shows it counted too.
+        Assert.Equal(1.0, Sayi("SELECT dsayim FROM tbl_emtsymdet WHERE sayimno=@p0 AND kod=@p1", no, "STK-E072"))
+        Assert.Equal("Tamamlandı", y.lvgrp.Items(0).SubItems(3).Text)
+        d.Close() : y.Close() : l.Close()
     End Sub
 
     ''' <summary>Each report menu loads its layout into frm_report3 with the filter the job needs; the record

@@ -134,6 +134,21 @@ Module Mod_Ver
         Return vr_deger("Select top 1 grpint From tbl_chgrp where ch_grp = @ch_grp", "0", "@ch_grp", grp_)
     End Function
 
+    ''' <summary>The goods group's number (grpint) from its name (tbl_emtgrp), or "0".</summary>
+    Public Function get_emtgrupint(ByVal grp_ As String) As String
+        Return vr_deger("Select top 1 grpint From tbl_emtgrp where emt_grp = @emt_grp", "0", "@emt_grp", grp_)
+    End Function
+
+    ''' <summary>The loyalty card group's number (grpint) from its name (tbl_pchgrp), or "0".</summary>
+    Public Function get_pchgrupint(ByVal grp_ As String) As String
+        Return vr_deger("Select top 1 grpint From tbl_pchgrp where pch_grp = @pch_grp", "0", "@pch_grp", grp_)
+    End Function
+
+    ''' <summary>The staff group's number (grpint) from its name (tbl_prsgrp), or "0".</summary>
+    Public Function get_prsgrupint(ByVal grp_ As String) As String
+        Return vr_deger("Select top 1 grpint From tbl_prsgrp where prs_grp = @prs_grp", "0", "@prs_grp", grp_)
+    End Function
+
     ''' <summary>The number (snfint) of the class under this customer group (tbl_chsnf), or "0".</summary>
     Public Function get_chsnfint(ByVal grp_ As String, ByVal snf_ As String) As String
         Return vr_deger("Select top 1 snfint From tbl_chsnf where ch_grp = @ch_grp and ch_snf = @ch_snf", "0", "@ch_grp", grp_, "@ch_snf", snf_)

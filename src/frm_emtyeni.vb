@@ -352,7 +352,7 @@ Public Class frm_emtyeni
             If frm_emtliste.Visible Then frm_emtliste.listeyukle()
 
         ElseIf lbldurum.Text = "d" Then
-            grpintoku()
+            lblgrpint.Text = get_emtgrupint(cmbgrp.Text)
             edit_emtistok(cmbgrp.Text, txtkod.Text, txtad.Text, txtaciklama.Text, txtkdv.Text, txtminmik.Text, txtdepartman.Text, txtozelkod.Text, txtmuhkod.Text, xpromou, xnegsev, xpmpv, xtrzi, xbrmfdg, xwebary, xbrmfdg, xsahplk, cmbbirim.Text, txtbarkod.Text, txtpuan.Text, lblgrpint.Text, txtprjkod.Text)
             If int_emtkayit1 = 0 Then
                 MsgBox("Kayıt Başarısız !" & vbNewLine & "Hata Log Dosyasını İnceleyebilirsiniz.", MsgBoxStyle.Exclamation)
@@ -388,16 +388,6 @@ Public Class frm_emtyeni
             txtdepartman.Text = dread2S("departman").ToString * 1
             txtminmik.Text = dread2S("minmik").ToString * 1
             txtkdv.Text = dread2S("kdv").ToString * 1
-            lblgrpint.Text = dread2S("grpint").ToString
-            dread2S.Close() : cmd2S.Dispose()
-        Catch ex As Exception : lblgrpint.Text = "0" : dread2S.Close() : cmd2S.Dispose() : End Try
-    End Sub
-    Private Sub grpintoku()
-        Try
-            cmd2S = New SqlCommand("Select grpint From tbl_emtgrp where emt_grp =@grp", conS)
-            cmd2S.Parameters.AddWithValue("@grp", cmbgrp.Text)
-            dread2S = cmd2S.ExecuteReader
-            dread2S.Read()
             lblgrpint.Text = dread2S("grpint").ToString
             dread2S.Close() : cmd2S.Dispose()
         Catch ex As Exception : lblgrpint.Text = "0" : dread2S.Close() : cmd2S.Dispose() : End Try

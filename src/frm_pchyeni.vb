@@ -563,7 +563,7 @@ Public Class frm_pchyeni
         End If
 
         If lbldurum.Text = "d" Then
-            grupnooku()
+            lblgrpint.Text = get_pchgrupint(cmbgrp.Text)
             edit_PCHmst(cmbgrp.Text, txtkod.Text, txtad.Text, txtplaka.Text, txtaciklama.Text, txtozelkod.Text, txtsabityzd.Text, txtadres.Text, txtilce.Text, txtil.Text, txtvd.Text, txtvn.Text, txttel1.Text, "0", "0", txtgsmm.Text, txtemaill.Text, dtdogum.Value.ToShortDateString, txtdyer.Text, txtmeslek.Text, lblgrpint.Text * 1.0, cmbktip.Text, cmbkdurum.Text, txtkartno.Text, txtasilkart.Text, txtkextra.Text * 1.0, txtprjkod.Text)
             If int_pchkayit1 = 0 Then
                 MsgBox("Kayıt Başarısız !" & vbNewLine & "Hata Log Dosyasını İnceleyebilirsiniz.", MsgBoxStyle.Exclamation)
@@ -613,25 +613,6 @@ Public Class frm_pchyeni
         Catch ex As Exception
             lblgrpint.Text = "0"
             txtkextra.Text = "0"
-            dread2S.Close()
-            cmd2S.Dispose()
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' Reads only the group number of the selected group from tbl_pchgrp, falling back to 0.
-    ''' </summary>
-    Private Sub grupnooku()
-        Try
-            cmd2S = New SqlClient.SqlCommand("Select grpint From tbl_pchgrp where pch_grp = @grp", conS)
-            cmd2S.Parameters.AddWithValue("@grp", cmbgrp.Text)
-            dread2S = cmd2S.ExecuteReader
-            dread2S.Read()
-            lblgrpint.Text = dread2S.Item("grpint").ToString
-            dread2S.Close()
-            cmd2S.Dispose()
-        Catch ex As Exception
-            lblgrpint.Text = "0"
             dread2S.Close()
             cmd2S.Dispose()
         End Try

@@ -643,11 +643,7 @@ Public Class frm_prsyeni
 
         ElseIf lbldurum.Text = "d" Then
 
-            Dim ilce_ As String = txtilce.Text
-            Dim il_ As String = txtil.Text
-            grupbilgioku()
-            txtilce.Text = ilce_
-            txtil.Text = il_
+            lblgrpint.Text = get_prsgrupint(cmbgrp.Text)
 
             edit_prsmst(cmbgrp.Text, txtkod.Text, txtotokod.Text, txtad.Text, txtaciklama.Text, txtozelkod.Text, txtmuhkod.Text, _
                                  txtadres.Text, txtilce.Text, txtil.Text, txttelefon.Text, txtgsm.Text, _

@@ -531,8 +531,8 @@ Public Class frm_pchyeni
         mm = rakamkontrol(txtkextra.Text, False)
         If mm = 0 Then txtkextra.Text = "0"
 
-        ' Disabled so a second click cannot save twice. Only the duplicate-name path turns it back
-        ' on.
+        ' Disabled so a second click cannot save twice. The duplicate-name path and a failed save
+        ' turn it back on.
         btnkaydet.Enabled = False
         If lbldurum.Text = "y" Then
             'yeni kayıt : kayıt yapmadan önce isim var mı bir kontrol yapalım : 
@@ -549,6 +549,7 @@ Public Class frm_pchyeni
             save_PCHmst(sidolustur(), cmbgrp.Text, txtkod.Text, txtad.Text, txtplaka.Text, txtaciklama.Text, txtozelkod.Text, txtsabityzd.Text, txtadres.Text, txtilce.Text, txtil.Text, txtvd.Text, txtvn.Text, txttel1.Text, "0", "0", txtgsmm.Text, txtemaill.Text, dtdogum.Value.ToShortDateString, txtdyer.Text, txtmeslek.Text, lblgrpint.Text * 1.0, cmbktip.Text, cmbkdurum.Text, txtkartno.Text, txtasilkart.Text, txtkextra.Text * 1.0, txtprjkod.Text)
             If int_prskayit1 = 0 Then
                 MsgBox("Kayıt Başarısız !" & vbNewLine & "Hata Log Dosyasını İnceleyebilirsiniz.", MsgBoxStyle.Exclamation)
+                btnkaydet.Enabled = True
                 Exit Sub
             End If
             ' The auto-code for "PRK" is recorded only after the insert passed its check, so a
@@ -567,6 +568,7 @@ Public Class frm_pchyeni
             edit_PCHmst(cmbgrp.Text, txtkod.Text, txtad.Text, txtplaka.Text, txtaciklama.Text, txtozelkod.Text, txtsabityzd.Text, txtadres.Text, txtilce.Text, txtil.Text, txtvd.Text, txtvn.Text, txttel1.Text, "0", "0", txtgsmm.Text, txtemaill.Text, dtdogum.Value.ToShortDateString, txtdyer.Text, txtmeslek.Text, lblgrpint.Text * 1.0, cmbktip.Text, cmbkdurum.Text, txtkartno.Text, txtasilkart.Text, txtkextra.Text * 1.0, txtprjkod.Text)
             If int_pchkayit1 = 0 Then
                 MsgBox("Kayıt Başarısız !" & vbNewLine & "Hata Log Dosyasını İnceleyebilirsiniz.", MsgBoxStyle.Exclamation)
+                btnkaydet.Enabled = True
                 Exit Sub
             End If
             MsgBox("Kayıt Başarılı !", MsgBoxStyle.Information)

@@ -32,6 +32,7 @@ Public Class frm_voskartyeni
         ' In edit mode the card number stays as loaded, because edit_voskart receives txtkartno as
         ' it stands.
         txtkartno.Enabled = False
+        cmbdurum.Enabled = True
         btn_ekleresim.Enabled = True
         ' lbldurum is a hidden mode flag read by kayitislemler: "d" is edit, "y" is new and "-" is
         ' idle.
@@ -329,6 +330,7 @@ Public Class frm_voskartyeni
 
                 If int_voskayit1 = 0 Then
                     MsgBox("Kayıt Başarısız !" & vbCrLf & "Hata Log Dosyasını İnceleyebilirsiniz.", MsgBoxStyle.Exclamation)
+                    btnkaydet.Enabled = True
                 Else
                     MsgBox("Kayıt Başarılı !", MsgBoxStyle.Information)
                     lbldurum.Text = "-"
@@ -344,6 +346,7 @@ Public Class frm_voskartyeni
 
                 If int_voskayit1 = 0 Then
                     MsgBox("Kayıt Başarısız !" & vbCrLf & "Hata Log Dosyasını İnceleyebilirsiniz.", MsgBoxStyle.Exclamation)
+                    btnkaydet.Enabled = True
                 Else
                     MsgBox("Kayıt Başarılı !", MsgBoxStyle.Information)
                     lbldurum.Text = "-"
@@ -370,6 +373,9 @@ Public Class frm_voskartyeni
     Public Sub resimgoster()
         Try
             Me.picture1.SizeMode = PictureBoxSizeMode.StretchImage
+            Dim eskiResim As Image = picture1.Image
+            picture1.Image = Nothing
+            If eskiResim IsNot Nothing Then eskiResim.Dispose()
             ' Any load failure, such as a missing file or the bare "c:\" path, leaves the picture
             ' empty. Image.FromFile keeps the file open until the image is disposed.
             picture1.Image = Image.FromFile(lblresimyol.Text)

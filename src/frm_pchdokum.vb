@@ -113,15 +113,15 @@ Public Class frm_pchdokum
                 lv1.Items.Add(dread2("pch_kod").ToString, 0)
                 lv1.Items(ingCount).SubItems.Add(dread2("kartno").ToString)
                 lv1.Items(ingCount).SubItems.Add(dread2("kullanici").ToString)
-                ' Sixteen characters are kept; a shorter date string throws, and the Catch below
-                ' stops loading but keeps the rows already added.
-                lv1.Items(ingCount).SubItems.Add(dread2("tarih").ToString.Substring(0, 16))
+                ' Sixteen characters are kept; a shorter date string is shown whole.
+                lv1.Items(ingCount).SubItems.Add(Strings.Left(dread2("tarih").ToString, 16))
                 lv1.Items(ingCount).SubItems.Add(dread2("belgeno").ToString)
                 lv1.Items(ingCount).SubItems.Add(dread2("aciklama").ToString)
-                listborc = dread2("borc").ToString * 1
-                listalacak = dread2("alacak").ToString * 1
-                BORCtop = BORCtop * 1 + dread2("borc").ToString * 1
-                ALACtop = ALACtop * 1 + dread2("alacak").ToString * 1
+                ' A null amount counts as 0.
+                listborc = tutaral(dread2("borc"))
+                listalacak = tutaral(dread2("alacak"))
+                BORCtop = BORCtop * 1 + listborc * 1
+                ALACtop = ALACtop * 1 + listalacak * 1
                 ' The balance runs in date order as total borc minus total alacak. For example,
                 ' borc 100 then alacak 30 gives 100, then 70.
                 arabakiye = BORCtop * 1 - ALACtop * 1
@@ -165,6 +165,10 @@ Public Class frm_pchdokum
         lv1.Items(ingCount + 1).SubItems.Add(paraformat(ALACtop, "2", True))
         lv1.Items(ingCount + 1).SubItems.Add(paraformat(arabakiye, "2", False))
     End Sub
+    Private Function tutaral(ByVal deger As Object) As Double
+        If IsDBNull(deger) Then Return 0
+        Return deger.ToString * 1
+    End Function
     Private Sub btnkapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnkapat.Click
         Me.Close()
     End Sub

@@ -119,10 +119,9 @@ Public Class frm_voshavuz
                 lv1.Items.Item(Convert.ToInt32(ingCount)).SubItems.Add(dread2S.Item("kartno").ToString)
                 lv1.Items.Item(Convert.ToInt32(ingCount)).SubItems.Add(dread2S.Item("plaka").ToString)
                 lv1.Items.Item(Convert.ToInt32(ingCount)).SubItems.Add(dread2S.Item("kullanici").ToString)
-                ' tarih must render to at least 16 characters and isl_crt to at least 10; a
-                ' shorter or null value throws, ends the load in the catch with earlier rows kept,
-                ' and leaves tl_mesaj unchanged.
-                lv1.Items.Item(Convert.ToInt32(ingCount)).SubItems.Add(dread2S.Item("tarih").ToString.Substring(0, 16))
+                ' tarih is cut to its first 16 characters and isl_crt to its first 10; a shorter
+                ' or null value is shown whole.
+                lv1.Items.Item(Convert.ToInt32(ingCount)).SubItems.Add(Strings.Left(dread2S.Item("tarih").ToString, 16))
                 lv1.Items.Item(Convert.ToInt32(ingCount)).SubItems.Add(dread2S.Item("fisno").ToString)
                 lv1.Items.Item(Convert.ToInt32(ingCount)).SubItems.Add(dread2S.Item("personel").ToString)
 
@@ -138,7 +137,7 @@ Public Class frm_voshavuz
                 lv1.Items.Item(Convert.ToInt32(ingCount)).SubItems.Add(dread2S.Item("durum").ToString)
                 lv1.Items.Item(Convert.ToInt32(ingCount)).SubItems.Add(paraformat(dread2S.Item("tahsilat").ToString, "2", True))
                 lv1.Items.Item(Convert.ToInt32(ingCount)).SubItems.Add(dread2S.Item("sbid").ToString)
-                lv1.Items.Item(Convert.ToInt32(ingCount)).SubItems.Add(dread2S.Item("isl_crt").ToString.Substring(0, 10))
+                lv1.Items.Item(Convert.ToInt32(ingCount)).SubItems.Add(Strings.Left(dread2S.Item("isl_crt").ToString, 10))
 
                 lv1.Items.Item(Convert.ToInt32(ingCount)).SubItems.Add(dread2S.Item("aciklama").ToString)
 

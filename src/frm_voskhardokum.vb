@@ -121,9 +121,8 @@ dongusonu:
                 lv1.Items.Add(dread2("ch_kod").ToString, 0)
                 lv1.Items(ingCount).SubItems.Add(dread2("plaka").ToString)
                 lv1.Items(ingCount).SubItems.Add(dread2("kullanici").ToString)
-                ' The date text must be at least 16 characters long; a shorter value throws, and
-                ' the catch ends the listing with only the rows read so far.
-                lv1.Items(ingCount).SubItems.Add(dread2("tarih").ToString.Substring(0, 16))
+                ' The date text is cut to its first 16 characters; a shorter value is shown whole.
+                lv1.Items(ingCount).SubItems.Add(Strings.Left(dread2("tarih").ToString, 16))
                 lv1.Items(ingCount).SubItems.Add(dread2("fisno").ToString)
                 lv1.Items(ingCount).SubItems.Add(dread2("personel").ToString)
                 lv1.Items(ingCount).SubItems.Add(dread2("aciklama").ToString)
@@ -139,13 +138,13 @@ dongusonu:
                 lv1.Items(ingCount).SubItems.Add(dread2("aktkm").ToString)
                 lv1.Items(ingCount).SubItems.Add(paraformat(dread2("tahsilat").ToString, "2", True))
 
-                ' The totals are kept as strings and converted with late-bound *1 on every row.
+                ' The totals are kept as strings and added up on every row; a null amount counts as 0.
                 ' For example, tutar values 100 and 50 give a BORCtop of 150.
-                BORCtop = BORCtop * 1 + dread2("tutar").ToString * 1
-                ALACtop = ALACtop * 1 + dread2("tahsilat").ToString * 1
+                BORCtop = BORCtop * 1 + tutaral(dread2("tutar"))
+                ALACtop = ALACtop * 1 + tutaral(dread2("tahsilat"))
 
                 ' Rows with a positive amount are highlighted.
-                If dread2("tutar").ToString * 1 > 0 Then
+                If tutaral(dread2("tutar")) > 0 Then
                     lv1.Items(ingCount).BackColor = Color.LightCyan
 
                 End If
@@ -159,6 +158,8 @@ dongusonu:
         Catch ex As Exception
             dread2.Close()
             cmd2.Dispose()
+            If lv1.Items.Count > ingCount Then lv1.Items.RemoveAt(ingCount)
+            xmesaj(Me.Text, "Liste Tam Yüklenemedi !", True)
         End Try
 
         ' The count is taken before the blank and totals rows are added, so it shows only
@@ -189,6 +190,11 @@ dongusonu:
 
 
     End Sub
+
+    Private Function tutaral(ByVal deger As Object) As Double
+        If IsDBNull(deger) Then Return 0
+        Return deger.ToString * 1
+    End Function
 
     Private Sub btnkapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnkapat.Click
         Me.Close()

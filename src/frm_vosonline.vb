@@ -99,7 +99,8 @@ Public Class frm_vosonline
             Do Until strLine Is Nothing
                 If strLine = "" Then GoTo idmm
                 ' Fixed column offsets. A line shorter than 228 characters makes Substring throw,
-                ' and the outer Catch then stops reading the rest of this file.
+                ' and that line is skipped.
+                Try
                 ctarih = strLine.Substring(0, 10)
                 csaat = strLine.Substring(13, 5)
                 cchkod = strLine.Substring(58, 5)
@@ -122,6 +123,9 @@ Public Class frm_vosonline
                 clitre = paraformat(clitre, "3", False)
                 ctutar = paraformat(ctutar, "2", True)
                 cbfiyat = paraformat(cbfiyat, "3", False)
+                Catch exs As Exception
+                    GoTo idmm
+                End Try
                 Try
                     daefis = CDate(ctarih & " " & csaat)
                 Catch ex As Exception
@@ -134,7 +138,7 @@ Public Class frm_vosonline
 
                 ' Only sales from 15 minutes ago up to 5 minutes ahead of the current time are
                 ' listed. The window is recomputed for every line.
-                If Len(ckasaf) > 1 And daefis >= daenow And daefis < daesinir Then
+                If Len(Trim(ckasaf)) > 0 And daefis >= daenow And daefis < daesinir Then
                     lv1.Items.Add(ckasaf, 0)
                     ' inotocount is the row index, so rows must only be added here, in order. The
                     ' sub-item order must match the column order, because other code reads them by

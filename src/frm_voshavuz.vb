@@ -44,7 +44,7 @@ Public Class frm_voshavuz
 
         Try
             ' With dt2 at 23:59 today, dt1 becomes 23:58:59 thirty days earlier; refresh then
-            ' searches from 00:01 of that day.
+            ' searches from the start of that day.
             dt1.Value = dt2.Value.AddDays(-30).AddSeconds(-1)
         Catch ex As Exception
 
@@ -151,8 +151,9 @@ Public Class frm_voshavuz
 
             tl_mesaj.Text = lv1.Items.Count & " İşlem "
         Catch ex As Exception
-            dread2S.Close()
+            If dread2S IsNot Nothing Then dread2S.Close()
             cmd2S.Dispose()
+            MessageBox.Show(ex.Message, Me.Text)
         End Try
 
     End Sub
@@ -305,11 +306,11 @@ Public Class frm_voshavuz
 
         If chktum.Checked = True Then
             ' Style 103 parses dd/mm/yyyy, so ToShortDateString must give a day-first date. The
-            ' bounds are 00:01 on dt1's day and 23:59 on dt2's day, so dt1's time part never
-            ' matters.
-            sqlscr1 = "Select * From tbl_vosislem where durum ='" & cmbtur.Text & "' and tarih >= convert(datetime,'" & dt1.Value.Date.ToShortDateString & " 00:01',103) and tarih <= convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103)  order by tarih"
+            ' range runs from 00:00 on dt1's day up to, but not including, 00:00 on the day after
+            ' dt2's day, so the time parts never matter.
+            sqlscr1 = "Select * From tbl_vosislem where durum ='" & cmbtur.Text & "' and tarih >= convert(datetime,'" & dt1.Value.Date.ToShortDateString & " 00:00',103) and tarih < convert(datetime,'" & dt2.Value.Date.AddDays(1).ToShortDateString & " 00:00',103)  order by tarih"
         Else
-            sqlscr1 = "Select * From tbl_vosislem where terminal ='" & Trim(Str(MDI1.lb_sube.Text * 1)) & "' and durum ='" & cmbtur.Text & "' and tarih >= convert(datetime,'" & dt1.Value.Date.ToShortDateString & " 00:01',103) and tarih <= convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103)  order by tarih"
+            sqlscr1 = "Select * From tbl_vosislem where terminal ='" & Trim(Str(MDI1.lb_sube.Text * 1)) & "' and durum ='" & cmbtur.Text & "' and tarih >= convert(datetime,'" & dt1.Value.Date.ToShortDateString & " 00:00',103) and tarih < convert(datetime,'" & dt2.Value.Date.AddDays(1).ToShortDateString & " 00:00',103)  order by tarih"
         End If
 
         listeyukle(sqlscr1)

@@ -40,23 +40,23 @@ Public Class frm_vprohavuz
         ' Index 0 must stay the all-types item. Any other index filters by the combo text, so
         ' those item texts must equal the stored islemtur values.
         If cmbtur.SelectedIndex = 0 Then
-            sqlscr1 = "Select * From tbl_pchhrk where tarih >= @tarih1 and tarih <= @tarih2  order by tarih"
+            sqlscr1 = "Select * From tbl_pchhrk where tarih >= @tarih1 and tarih < @tarih2  order by tarih"
         Else
-            sqlscr1 = "Select * From tbl_pchhrk where islemtur = @islemtur and tarih >= @tarih1 and tarih <= @tarih2  order by tarih"
+            sqlscr1 = "Select * From tbl_pchhrk where islemtur = @islemtur and tarih >= @tarih1 and tarih < @tarih2  order by tarih"
         End If
         ingCount = 0 : xtopkul = "0" : xtopkazan = "0"
         Try
             cmd2S = New SqlClient.SqlCommand(sqlscr1, conS)
-            ' Only the date parts are used, so the range runs from 00:01 on dt1's day to 23:59:00
-            ' on dt2's day.
-            cmd2S.Parameters.AddWithValue("@tarih1", dt1.Value.Date.AddMinutes(1))
-            cmd2S.Parameters.AddWithValue("@tarih2", dt2.Value.Date.AddHours(23).AddMinutes(59))
+            ' Only the date parts are used, so the range runs from the start of dt1's day up to,
+            ' but not including, the start of the day after dt2's day.
+            cmd2S.Parameters.AddWithValue("@tarih1", dt1.Value.Date)
+            cmd2S.Parameters.AddWithValue("@tarih2", dt2.Value.Date.AddDays(1))
             cmd2S.Parameters.AddWithValue("@islemtur", cmbtur.Text)
             dread2S = cmd2S.ExecuteReader()
             While dread2S.Read
                 ' The totals are strings multiplied by 1 to force numeric conversion. An empty or
                 ' non-numeric value throws, which ends the load with the rows read so far and the
-                ' old status text.
+                ' old status text, and shows the error.
                 xtopkul = xtopkul * 1 + dread2S("borc").ToString * 1
                 xtopkazan = xtopkazan * 1 + dread2S("alacak").ToString * 1
                 ' The text of tarih must be at least 16 characters long, and only the first 16 are
@@ -83,7 +83,9 @@ Public Class frm_vprohavuz
             dread2S.Close() : cmd2S.Dispose()
             tl_mesaj.Text = lv1.Items.Count & " İşlem. Kullanılan : " & paraformat(xtopkul, "2", True) & " , Kazanılan : " & paraformat(xtopkazan, "2", True)
         Catch ex As Exception
-            dread2S.Close() : cmd2S.Dispose()
+            If dread2S IsNot Nothing Then dread2S.Close()
+            cmd2S.Dispose()
+            MessageBox.Show(ex.Message, Me.Text)
         End Try
     End Sub
 

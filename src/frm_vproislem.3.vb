@@ -98,7 +98,7 @@ Partial Public Class frm_vproislem
             ' For example, 1111222233334444 gives sub 2222 and number 111133334444, shown as 1111
             ' XXXX 4444.
             lblKARTsub.Text = txtkartno.Text.Substring(4, 4)
-            txtkartno.Text = txtkartno.Text.Substring(0, 4) + txtkartno.Text.Substring(8, 4) + txtkartno.Text.Substring(12, 4)
+            txtkartno.Text = txtkartno.Text.Substring(0, 4) + txtkartno.Text.Substring(8, 4) + Mid(txtkartno.Text, 13, 4)
             Labelkrkartno.Text = txtkartno.Text.Substring(0, 4) + " XXXX " + Microsoft.VisualBasic.Right(txtkartno.Text, 4)
         Else
             ' For 8 to 13 characters, characters 5-8 become the sub code and the stored number is

@@ -298,7 +298,7 @@ Partial Public Class frm_vproislem
             Labelkrkartno.Text = (txtkartno.Text.Substring(0, 4) & " XXXX " & Microsoft.VisualBasic.Right(txtkartno.Text, 4))
         ElseIf Len(txtkartno.Text) > 14 Then
             lblKARTsub.Text = txtkartno.Text.Substring(4, 4)
-            txtkartno.Text = txtkartno.Text.Substring(0, 4) & txtkartno.Text.Substring(8, 4) & txtkartno.Text.Substring(12, 4)
+            txtkartno.Text = txtkartno.Text.Substring(0, 4) & txtkartno.Text.Substring(8, 4) & Mid(txtkartno.Text, 13, 4)
             Labelkrkartno.Text = (txtkartno.Text.Substring(0, 4) & " XXXX " & Microsoft.VisualBasic.Right(txtkartno.Text, 4))
         Else
             lblKARTsub.Text = txtkartno.Text.Substring(4, 4)

@@ -55,8 +55,9 @@ Public Class frm_yon_gunluksatanaliz
 
             ' The reader and command are closed in both paths so the shared objects can serve the
             ' next query.
-            dread2S.Close()
-            Cmd2S.Dispose()
+            If dread2S IsNot Nothing Then dread2S.Close()
+            If Cmd2S IsNot Nothing Then Cmd2S.Dispose()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
 
         End Try
 
@@ -141,6 +142,7 @@ Public Class frm_yon_gunluksatanaliz
 
             dread2S.Close()
             Cmd2S.Dispose()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
 
         End Try
 
@@ -236,7 +238,7 @@ Public Class frm_yon_gunluksatanaliz
         ' divides by a near-zero number instead of raising an error. For normal quantities the
         ' change is negligible: 5 rows totalling 100 divide by 100.000000000005.
         mysql = "SELECT grpint, SUM(cikan) AS cikan, SUM(recval) / SUM(cikan+0.000000000001) AS ortalisfiyati, SUM(selval) / SUM(cikan+0.00000000001) AS ortsatisfiyati, SUM(recval) AS alistutari,SUM(selval) AS satistutari, SUM(sepval) AS brutkar , sum(iskontotutar) as iskontot  From tbl_emthrk " &
-                "WHERE cikan > 0 and islemtur <>'Devir' and islemtur <>'Stok Transferi' and eii_crt >= convert(datetime,'" & dt1.Value & " 00:01',103) AND eii_crt <= convert(datetime,'" & dt2.Value & " 23:59',103) " &
+                "WHERE cikan > 0 and islemtur <>'Devir' and islemtur <>'Stok Transferi' and eii_crt >= convert(datetime,'" & dt1.Value & " 00:00',103) AND eii_crt < dateadd(day,1,convert(datetime,'" & dt2.Value & " 00:00',103)) " &
                 "GROUP BY grpint  "
         Try
 
@@ -273,8 +275,9 @@ Public Class frm_yon_gunluksatanaliz
             Cmd2S.Dispose()
 
         Catch ex As Exception
-            dread2S.Close()
-            Cmd2S.Dispose()
+            If dread2S IsNot Nothing Then dread2S.Close()
+            If Cmd2S IsNot Nothing Then Cmd2S.Dispose()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
 
         End Try
     End Sub
@@ -283,7 +286,7 @@ Public Class frm_yon_gunluksatanaliz
         ' The cikan <> 0 filter lets negative quantities in, so a group can sum to zero; the tiny
         ' per-row additions keep the divisor from being exactly zero.
         mysql = "SELECT grpint, SUM(cikan) AS cikan, SUM(recval) / SUM(cikan+0.000000000001) AS ortalisfiyati, SUM(selval) / SUM(cikan+0.00000000001) AS ortsatisfiyati, SUM(recval) AS alistutari,SUM(selval) AS satistutari, SUM(sepval) AS brutkar , sum(iskontotutar) as iskontot" &
-                " From tbl_akrhrk WHERE cikan <> 0 and islemtur <> 'Stok Transferi' and islemtur <>'Devir' and ai_crt >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) AND ai_crt <= convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103) " &
+                " From tbl_akrhrk WHERE cikan <> 0 and islemtur <> 'Stok Transferi' and islemtur <>'Devir' and ai_crt >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) AND ai_crt < dateadd(day,1,convert(datetime,'" & dt2.Value.ToShortDateString & " 00:00',103)) " &
                 "GROUP BY grpint"
         Try
 
@@ -315,8 +318,9 @@ Public Class frm_yon_gunluksatanaliz
             Cmd2S.Dispose()
 
         Catch ex As Exception
-            dread2S.Close()
-            Cmd2S.Dispose()
+            If dread2S IsNot Nothing Then dread2S.Close()
+            If Cmd2S IsNot Nothing Then Cmd2S.Dispose()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
 
         End Try
     End Sub

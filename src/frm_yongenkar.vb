@@ -8,6 +8,7 @@ Public Class frm_yongenkar
     Private topgider As String
     Private topgelir As String
     Private topbrtkar As String
+    Private analizhatali As Boolean
     Private Sub frm_yongenkar_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Width = 954 : Me.Height = 558
         Try
@@ -38,6 +39,7 @@ Public Class frm_yongenkar
             dread2S.Close() : cmd2S.Dispose()
         Catch ex As Exception
             dread2S.Close() : cmd2S.Dispose()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
         If lva.Items.Count = 0 Then Exit Sub
         For i = 0 To lva.Items.Count - 1
@@ -77,6 +79,7 @@ Public Class frm_yongenkar
             dread2S.Close() : cmd2S.Dispose()
         Catch ex As Exception
             dread2S.Close() : cmd2S.Dispose()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
         If lva.Items.Count = 0 Then Exit Sub
         For i = 0 To lva.Items.Count - 1
@@ -116,7 +119,7 @@ Public Class frm_yongenkar
         ingGount = 0 : ingCount = 0
         ' The button stays disabled while DoEvents runs, so a second click cannot start another
         ' analysis.
-        btnhazirla.Enabled = False
+        btnhazirla.Enabled = False : analizhatali = False
         ' Only the gross total is reset here. giderleryukle resets the income and expense totals
         ' itself.
         topbrtkar = "0"
@@ -128,6 +131,7 @@ Public Class frm_yongenkar
         End If
         tlmesaj1.Text = "Gelir-Gider Analizi Yapılıyor.." : Application.DoEvents()
         giderleryukle()
+        If analizhatali Then lv1.Items.Clear() : lvg.Items.Clear() : btnhazirla.Enabled = True : tlmesaj1.Text = "" : Exit Sub
         Application.DoEvents()
         sonekle("Brüt Kar", topbrtkar) : sonekle("Diğer Gelirler", topgelir)
         ' Karlılık = gross profit + other income - expenses. Example: 1000 + 150 - 400 = 750. The
@@ -151,8 +155,8 @@ Public Class frm_yongenkar
         mysql = "SELECT gg_kod, gg_ad, SUM(borc) AS cikan, sum(alacak) as giren From vie_ggkdonemsel1 WHERE gg_grp <>'Açılış Kayıtları' and islemtur <>'Akr.Hareket Fişi' and tarih >= convert(datetime,@tarih1,103 ) AND tarih <= convert(datetime,@tarih2,103)GROUP BY gg_kod,gg_ad order by gg_kod"
         Try
             cmd2S = New SqlCommand(mysql, conR)
-            cmd2S.Parameters.AddWithValue("@tarih1", dt1.Value.ToShortDateString & " 00:01")
-            cmd2S.Parameters.AddWithValue("@tarih2", dt2.Value.ToShortDateString & " 23:59")
+            cmd2S.Parameters.AddWithValue("@tarih1", dt1.Value.ToShortDateString & " 00:00")
+            cmd2S.Parameters.AddWithValue("@tarih2", dt2.Value.ToShortDateString & " 23:59:59")
             dread2S = cmd2S.ExecuteReader
             Do While dread2S.Read
                 ' A net debit counts as an expense and a net credit as other income, by its
@@ -180,6 +184,7 @@ Public Class frm_yongenkar
             dread2S.Close() : cmd2S.Dispose()
         Catch ex As Exception
             dread2S.Close() : cmd2S.Dispose()
+            analizhatali = True : MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Public Sub emt_hazirla()
@@ -199,8 +204,8 @@ Public Class frm_yongenkar
         End If
         Try
             cmd2S = New SqlCommand(mysql, conR)
-            cmd2S.Parameters.AddWithValue("@tarih1", dt1.Value.ToShortDateString & " 00:01")
-            cmd2S.Parameters.AddWithValue("@tarih2", dt2.Value.ToShortDateString & " 23:59")
+            cmd2S.Parameters.AddWithValue("@tarih1", dt1.Value.ToShortDateString & " 00:00")
+            cmd2S.Parameters.AddWithValue("@tarih2", dt2.Value.ToShortDateString & " 23:59:59")
             dread2S = cmd2S.ExecuteReader
             Do While dread2S.Read
                 gelengrupadi = get_emtgrpadfrongrpint(CInt(dread2S.Item("grpint").ToString * 1))
@@ -222,6 +227,7 @@ Public Class frm_yongenkar
             dread2S.Close() : cmd2S.Dispose()
         Catch ex As Exception
             dread2S.Close() : cmd2S.Dispose()
+            analizhatali = True : MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Public Sub akr_hazirla()
@@ -238,10 +244,10 @@ Public Class frm_yongenkar
         Try
             cmd2S = New SqlCommand(mysql, conR)
             ' The dates go as day-first text parsed with style 103, so ToShortDateString must give
-            ' day/month/year. The window runs from 00:01 to 23:59, so rows stamped in the first or
-            ' last minute of a day fall outside it.
-            cmd2S.Parameters.AddWithValue("@tarih1", dt1.Value.ToShortDateString & " 00:01")
-            cmd2S.Parameters.AddWithValue("@tarih2", dt2.Value.ToShortDateString & " 23:59")
+            ' day/month/year. The window runs from 00:00 to 23:59:59, so it covers each whole
+            ' day.
+            cmd2S.Parameters.AddWithValue("@tarih1", dt1.Value.ToShortDateString & " 00:00")
+            cmd2S.Parameters.AddWithValue("@tarih2", dt2.Value.ToShortDateString & " 23:59:59")
             dread2S = cmd2S.ExecuteReader
             Do While dread2S.Read
                 gelengrupadi = get_akrgrpadfrongrpint(CInt(dread2S.Item("grpint").ToString * 1))
@@ -264,6 +270,7 @@ Public Class frm_yongenkar
             dread2S.Close() : cmd2S.Dispose()
         Catch ex As Exception
             dread2S.Close() : cmd2S.Dispose()
+            analizhatali = True : MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub btnyazdir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnyazdir.Click

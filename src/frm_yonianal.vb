@@ -117,9 +117,9 @@ Public Class frm_yonianal
     End Sub
     Sub giderlerver()
         ' Style 103 parses dd/mm/yyyy, so ToShortDateString must give that day/month order in the
-        ' current culture. The window runs from 00:01 on the first day to 23:59 on the last. Rows
-        ' stamped outside those minutes are not counted.
-        mysql = "SELECT SUM(borc) AS bborc , sum(alacak) as aalacak From tbl_gghrk WHERE grpint <> 6 and islemtur <> 'Devir' and gi_crt >= convert(datetime,@tarih1 + ' 00:01',103) AND gi_crt <= convert(datetime,@tarih2 + ' 23:59',103) "
+        ' current culture. The window runs from 00:00 on the first day to 23:59 on the last, and
+        ' gi_crt holds the entry's day at midnight, so each whole day counts.
+        mysql = "SELECT SUM(borc) AS bborc , sum(alacak) as aalacak From tbl_gghrk WHERE grpint <> 6 and islemtur <> 'Devir' and gi_crt >= convert(datetime,@tarih1 + ' 00:00',103) AND gi_crt <= convert(datetime,@tarih2 + ' 23:59',103) "
         Try
             cmd2S = New SqlClient.SqlCommand(mysql, conR)
             cmd2S.Parameters.AddWithValue("@tarih1", dt1.Value.ToShortDateString)
@@ -160,7 +160,7 @@ Public Class frm_yonianal
         aaltutar = "0"
         ' Purchases leave out stock transfers, Devir rows and karsitur 'AIR', with one row per
         ' stock code.
-        mysql = "SELECT stk_kod, SUM(giren) AS giren, SUM(recval) AS alistutari From tbl_akrhrk WHERE giren > 0 and islemtur <> 'Stok Transferi' and islemtur <> 'Devir' and karsitur <> 'AIR' and tarih >= convert(datetime,@tarih1 + ' 00:01',103) AND tarih <= convert(datetime,@tarih2 + ' 23:59',103) GROUP BY stk_kod"
+        mysql = "SELECT stk_kod, SUM(giren) AS giren, SUM(recval) AS alistutari From tbl_akrhrk WHERE giren > 0 and islemtur <> 'Stok Transferi' and islemtur <> 'Devir' and karsitur <> 'AIR' and tarih >= convert(datetime,@tarih1 + ' 00:00',103) AND tarih <= convert(datetime,@tarih2 + ' 23:59:59',103) GROUP BY stk_kod"
         Try
             cmd2S = New SqlClient.SqlCommand(mysql, conR)
             cmd2S.Parameters.AddWithValue("@tarih1", dt1.Value.ToShortDateString)
@@ -196,6 +196,7 @@ Public Class frm_yonianal
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            xmesaj(Me.Text, ex.Message, False)
             dread2S.Close()
             cmd2S.Dispose()
         End Try
@@ -208,7 +209,7 @@ Public Class frm_yonianal
         lva.Items.Clear()
         ingCount = Nothing
         ' Sales use the same exclusions as purchases except karsitur, summed per stock code.
-        mysql = "SELECT stk_kod, SUM(cikan) AS cikan, SUM(selval) AS satistutari From tbl_akrhrk WHERE cikan > 0 and islemtur <> 'Stok Transferi' and islemtur <> 'Devir' and tarih >= convert(datetime,@tarih1 + ' 00:01',103) AND tarih <= convert(datetime,@tarih2 + ' 23:59',103) GROUP BY stk_kod"
+        mysql = "SELECT stk_kod, SUM(cikan) AS cikan, SUM(selval) AS satistutari From tbl_akrhrk WHERE cikan > 0 and islemtur <> 'Stok Transferi' and islemtur <> 'Devir' and tarih >= convert(datetime,@tarih1 + ' 00:00',103) AND tarih <= convert(datetime,@tarih2 + ' 23:59:59',103) GROUP BY stk_kod"
         Try
             cmd2S = New SqlClient.SqlCommand(mysql, conR)
             cmd2S.Parameters.AddWithValue("@tarih1", dt1.Value.ToShortDateString)
@@ -225,18 +226,20 @@ Public Class frm_yonianal
                     aaciktop = "0"
                 End If
                 ' With zero litres the unit price is shown as 0.
+                Dim stutar_ As String = If(IsDBNull(dread2S("satistutari")), "0", dread2S("satistutari").ToString)
                 If aaciktop * 1 <> 0 Then
-                    abirimf = dread2S("satistutari").ToString * 1 / aaciktop * 1
+                    abirimf = stutar_ * 1 / aaciktop * 1
                 Else
                     abirimf = "0"
                 End If
                 sstoplitre = sstoplitre * 1 + aaciktop * 1
-                sstoptutar = sstoptutar * 1 + dread2S("satistutari").ToString * 1
-                lvyeekle(dread2S("stk_kod").ToString & " / " & get_AKRstokad_koddan(dread2S("stk_kod").ToString), paraformat(aaciktop, "2", False), paraformat(abirimf, "3", False), paraformat(dread2S("satistutari").ToString, "2", True), False, Color.White)
+                sstoptutar = sstoptutar * 1 + stutar_ * 1
+                lvyeekle(dread2S("stk_kod").ToString & " / " & get_AKRstokad_koddan(dread2S("stk_kod").ToString), paraformat(aaciktop, "2", False), paraformat(abirimf, "3", False), paraformat(stutar_, "2", True), False, Color.White)
             Loop
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            xmesaj(Me.Text, ex.Message, False)
             dread2S.Close()
             cmd2S.Dispose()
         End Try
@@ -250,7 +253,7 @@ Public Class frm_yonianal
 
         ' Stock has no start date: it is all incoming minus all outgoing up to the end date. For
         ' example, 10000 in and 7500 out gives 2500.
-        mysql = "SELECT stk_kod, SUM(cikan) AS cikan, sum(giren) as giren From tbl_akrhrk WHERE tarih < convert(datetime,@tarih2 + ' 23:59',103) GROUP BY stk_kod"
+        mysql = "SELECT stk_kod, SUM(cikan) AS cikan, sum(giren) as giren From tbl_akrhrk WHERE tarih <= convert(datetime,@tarih2 + ' 23:59:59',103) GROUP BY stk_kod"
         Try
             cmd2S = New SqlClient.SqlCommand(mysql, conR)
             cmd2S.Parameters.AddWithValue("@tarih2", dt2.Value.ToShortDateString)
@@ -281,6 +284,7 @@ Public Class frm_yonianal
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            xmesaj(Me.Text, ex.Message, False)
             dread2S.Close()
             cmd2S.Dispose()
         End Try

@@ -166,7 +166,7 @@ Public Class frm_yonkaranal2
         ' Net per account is borc minus alacak. Borc 500 and alacak 200 gives 300, listed as
         ' expense. Borc 100 and alacak 400 gives -300, listed as income of 300. A net of zero goes
         ' to income. 'Açılış Kayıtları' is excluded.
-        mysql = "SELECT gg_kod, gg_ad, SUM(borc) AS cikan, sum(alacak) as giren From vie_ggkdonemsel1 WHERE gg_grp <>'Açılış Kayıtları' and gi_crt >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) AND gi_crt <= convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103 )GROUP BY gg_kod,gg_ad order by gg_kod"
+        mysql = "SELECT gg_kod, gg_ad, SUM(borc) AS cikan, sum(alacak) as giren From vie_ggkdonemsel1 WHERE gg_grp <>'Açılış Kayıtları' and gi_crt >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) AND gi_crt <= convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103 )GROUP BY gg_kod,gg_ad order by gg_kod"
 
         Try
             cmd2S = New SqlCommand(mysql, conS)
@@ -183,6 +183,7 @@ Public Class frm_yonkaranal2
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Text)
             dread2S.Close()
             cmd2S.Dispose()
         End Try
@@ -195,7 +196,7 @@ Public Class frm_yonkaranal2
         ' The two averages use different constants.
         mysql = "SELECT grpint, SUM(cikan) AS cikan, SUM(recval) / SUM(cikan+0.000000000001) AS ortalisfiyati, SUM(selval) / SUM(cikan+0.00000000001) AS ortsatisfiyati, " &
 "SUM(recval) AS alistutari,SUM(selval) AS satistutari, SUM(sepval) AS brutkar , sum(iskontotutar) as iskontot From tbl_emthrk WHERE islemtur <> 'Market Satış İptali' and cikan <> 0 " &
-"and eii_crt >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) " &
+"and eii_crt >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) " &
 " AND eii_crt <= convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103 )" &
 " GROUP BY grpint"
 
@@ -228,17 +229,17 @@ Public Class frm_yonkaranal2
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Text)
             dread2S.Close()
             cmd2S.Dispose()
         End Try
     End Sub
     Sub kar1toplama()
-        ' With an empty fuel list, the goods profit row is also written as 0, whatever topemtkar
-        ' holds.
+        ' With an empty fuel list, the fuel profit row is written as 0.
         If lvak.Items.Count = 0 Then
             toplanankar = "0"
             gelireekle("0000", "Akaryakıt Satış Karı", "0", "0")
-            gelireekle("0001", "Emtia Satış Karı", "0", "0")
+            gelireekle("0001", "Emtia Satış Karı", topemtkar * 1, topemtkar * 1)
         Else
             toplanankar = "0"
             For ha As Integer = 0 To lvak.Items.Count - 1
@@ -405,7 +406,7 @@ Public Class frm_yonkaranal2
     ''' </summary>
     Function ver_akrtrh_alfiyat(stkkod_ As String, tarih_ As String)
         Try
-            cmd4t = New SqlCommand("SELECT guncelalis,guncelsatis From tbl_akrhrk where stk_kod = @stkkod and tarih <= convert(datetime,'" & tarih_ & "',103) ", conR)
+            cmd4t = New SqlCommand("SELECT guncelalis,guncelsatis From tbl_akrhrk where stk_kod = @stkkod and tarih <= convert(datetime,'" & tarih_ & "',103) order by tarih desc", conR)
             cmd4t.Parameters.AddWithValue("@stkkod", stkkod_)
             dread4t = cmd4t.ExecuteReader
             dread4t.Read()
@@ -449,9 +450,9 @@ Public Class frm_yonkaranal2
         If basmi_ Then
             mysql = "SELECT      SUM(giren) - SUM(cikan) AS donmik From tbl_akrhrk WHERE stk_kod = @stkkod and tarih < convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) "
         Else
-            ' Closing stock counts only movements before 00:01 on dt2, the last day of the month.
-            ' Movements dated that day are left out.
-            mysql = "SELECT      SUM(giren) - SUM(cikan) AS donmik From tbl_akrhrk WHERE stk_kod = @stkkod and tarih < convert(datetime,'" & dt2.Value.ToShortDateString & " 00:01',103) "
+            ' Closing stock counts movements before 00:01 on the day after dt2, the last day of the month.
+            ' Movements dated on dt2 are included.
+            mysql = "SELECT      SUM(giren) - SUM(cikan) AS donmik From tbl_akrhrk WHERE stk_kod = @stkkod and tarih < convert(datetime,'" & dt2.Value.AddDays(1).ToShortDateString & " 00:01',103) "
         End If
 
         Try
@@ -505,6 +506,7 @@ Public Class frm_yonkaranal2
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Text)
             dread2S.Close()
             cmd2S.Dispose()
         End Try
@@ -519,7 +521,7 @@ Public Class frm_yonkaranal2
 
     ''' <summary>
     ''' Writes to the database on every Hazırla. Incoming rows of the month get recval = giren *
-    ''' islemfiyati, and errors are ignored.
+    ''' islemfiyati, and an error is shown in a message box.
     ''' </summary>
     Sub a1update()
         Try
@@ -527,6 +529,7 @@ Public Class frm_yonkaranal2
             cmdMR3 = New SqlCommand(h1sql, conS)
             cmdMR3.ExecuteNonQuery()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation, Text)
 
         End Try
     End Sub

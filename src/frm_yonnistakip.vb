@@ -56,6 +56,8 @@ Public Class frm_yonnistakip
     ''' </summary>
     Private Sub btnhazirla_Click(sender As Object, e As EventArgs) Handles btnhazirla.Click
         btnhazirla.Enabled = False
+        lv1.Items.Clear()
+        lvekle("s", "Pozisif Değerler", "Tutar", "s", "Negatif Değerler", "Tutar", True)
 
         ' caribakiyeler writes the first data row to lv1 and uses lvch as a scratch list.
         ' emtstokdegeri clears and refills lvch afterwards, so the customer rows do not survive in
@@ -134,6 +136,8 @@ Public Class frm_yonnistakip
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            TP_PRSBORC = "0"
+            TP_PRSALCK = "0"
             dread2S.Close()
             cmd2S.Dispose()
         End Try
@@ -151,6 +155,8 @@ Public Class frm_yonnistakip
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            TP_BNKGIRIS = "0"
+            topbnkcikis = "0"
             dread2S.Close()
             cmd2S.Dispose()
         End Try
@@ -313,7 +319,7 @@ Public Class frm_yonnistakip
     ''' </summary>
     Function ver_emtftrh_alfiyat(ByVal stkkod_ As String)
         Try
-            cmd4t = New SqlClient.SqlCommand("SELECT guncelalis,guncelsatis From tbl_emthrk where stk_kod =@stkkod and tarih <= convert(datetime,@tarih,103) ", conR)
+            cmd4t = New SqlClient.SqlCommand("SELECT top 1 guncelalis,guncelsatis From tbl_emthrk where stk_kod =@stkkod and tarih <= convert(datetime,@tarih,103) order by tarih desc", conR)
             cmd4t.Parameters.AddWithValue("@stkkod", stkkod_)
             cmd4t.Parameters.AddWithValue("@tarih", dt1.Value.ToShortDateString)
             dread4t = cmd4t.ExecuteReader

@@ -166,6 +166,8 @@ Partial Public Class frm_zzdevir
     Sub firma1baglanti()
 
         Try
+            If coneski1 IsNot Nothing Then coneski1.Close()
+            If coneski2 IsNot Nothing Then coneski2.Close()
             If fir1_dbuser = "*" Then
                 coneski1 = New SqlClient.SqlConnection("Data Source=" & fir1_server & ";Database=" & fir1_db & ";Integrated Security=SSPI;")
                 coneski1.Open()
@@ -192,7 +194,7 @@ Partial Public Class frm_zzdevir
         End Try
         ' The group copies later use this label text as their connection string, so it must stay a
         ' valid SqlClient connection string.
-        If fir1_dbpass = "*" Then
+        If fir1_dbuser = "*" Then
             Me.lblstrCN.Text = "Data Source=" & fir1_server & ";Database=" & fir1_db & ";Integrated Security=SSPI;"
         Else
             Me.lblstrCN.Text = "Data Source=" & fir1_server & ";Database=" & fir1_db & ";user=" & fir1_dbuser & ";password=" & fir1_dbpass & ";"
@@ -205,6 +207,7 @@ Partial Public Class frm_zzdevir
     Sub firma2baglanti()
 
         Try
+            If conyeni1 IsNot Nothing Then conyeni1.Close()
             If fir2_dbuser = "*" Then
                 conyeni1 = New SqlClient.SqlConnection("Data Source=" & fir2_server & ";Database=" & fir2_db & ";Integrated Security=SSPI;")
                 conyeni1.Open()
@@ -215,7 +218,7 @@ Partial Public Class frm_zzdevir
                 bagyeni = True
             End If
             ' lblstrcn2.Text is handed to every save routine as the target connection string.
-            If fir2_dbpass = "*" Then
+            If fir2_dbuser = "*" Then
                 Me.lblstrcn2.Text = "Data Source=" & fir2_server & ";Database=" & fir2_db & ";Integrated Security=SSPI;"
             Else
                 Me.lblstrcn2.Text = "Data Source=" & fir2_server & ";Database=" & fir2_db & ";user=" & fir2_dbuser & ";password=" & fir2_dbpass & ";"
@@ -287,9 +290,8 @@ Partial Public Class frm_zzdevir
             lis_siliverDVR("tbl_akrgrp", conyeni1)
             lis_siliverDVR("tbl_akrstk", conyeni1)
             lis_siliverDVR("tbl_akrhrk", conyeni1)
-
+            mesekle(False, "Önceki Akr.Aktarımlar Temizlendi..")
         End If
-        mesekle(False, "Önceki Akr.Aktarımlar Temizlendi..")
         ' Groups are copied before stock cards. Both read the branch from txtsubeno at the moment
         ' they are called.
         akrgrupaktar()

@@ -37,6 +37,7 @@ Partial Public Class frm_zzdevir
         End If
         bagyeni = False
         Try
+            If conyeni1 IsNot Nothing Then conyeni1.Close()
             conyeni1 = New SqlConnection(lblSTRCNP8.Text)
             conyeni1.Open()
             lblstrcn2.Text = lblSTRCNP8.Text

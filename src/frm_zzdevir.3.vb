@@ -329,8 +329,8 @@ Partial Public Class frm_zzdevir
         If chksud.Checked = False Then
             lis_siliverDVR("tbl_ggmst", conyeni1)
             lis_siliverDVR("tbl_gghrk", conyeni1)
+            mesekle(False, "Önceki GGK.Aktarımlar Temizlendi..")
         End If
-        mesekle(False, "Önceki GGK.Aktarımlar Temizlendi..")
 
         ggkkartaktar()
         tlme.Text = "GGK Tamamlandı."

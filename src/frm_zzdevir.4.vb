@@ -187,8 +187,9 @@ Partial Public Class frm_zzdevir
             cmdIND5.ExecuteNonQuery()
             DBIND5.Close()
         Catch ex As Exception
-            ' A failed insert only closes the connection; nothing is reported, and the caller goes
-            ' on with the next row.
+            ' A failed insert is reported and the connection closed; the caller goes on with the
+            ' next row.
+            mesekle(True, "Hata/ÇEK-SENET Hareketi :" & Err.Description)
             DBIND5.Close()
         End Try
     End Sub

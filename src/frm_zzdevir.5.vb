@@ -61,7 +61,7 @@ Partial Public Class frm_zzdevir
                 ekle_devirpersmaster(ReadSQL("prs_grp").ToString, ReadSQL("prs_kod").ToString, ReadSQL("prs_otokod").ToString, ReadSQL("prs_ad").ToString,
                                      ReadSQL("aciklama").ToString, ReadSQL("ozelkod1").ToString, ReadSQL("ozelkod2").ToString, ReadSQL("adres").ToString, ReadSQL("ilce").ToString,
                                      ReadSQL("il").ToString, ReadSQL("telefon").ToString, ReadSQL("gsm").ToString, "@", 0, "1", ReadSQL("netmaas").ToString, ReadSQL("sigortano").ToString,
-                                     ReadSQL("tckimlik").ToString, 1, 1, 0, 0, 0, 0, ReadSQL("prjkod").ToString, ReadSQL("prs_kod").ToString, "c:\ati\yok.jpg", lblSTRCNP8.Text, "Aktif", gelprsbak, 1)
+                                     ReadSQL("tckimlik").ToString, inpmrkvrd, inppvd, inpvrsye, 0, 0, 0, ReadSQL("prjkod").ToString, ReadSQL("prs_kod").ToString, "c:\ati\yok.jpg", lblSTRCNP8.Text, "Aktif", gelprsbak, 1)
                 tlme.Text = ReadSQL("prs_ad").ToString
                 ' DoEvents repaints tlme with the current name while the loop runs. Other form
                 ' events can also run between rows.
@@ -136,6 +136,7 @@ Partial Public Class frm_zzdevir
             DBIND4.Close()
         Catch ex As Exception
             DBIND4.Close()
+            Throw
         End Try
 
     End Sub
@@ -198,6 +199,7 @@ Partial Public Class frm_zzdevir
             DBINF6.Close()
         Catch ex As Exception
             DBINF6.Close()
+            Throw
         End Try
 
     End Sub
@@ -264,6 +266,7 @@ Partial Public Class frm_zzdevir
             DBINF1.Close()
         Catch ex As Exception
             DBINF1.Close()
+            Throw
         End Try
 
     End Sub
@@ -376,6 +379,7 @@ Partial Public Class frm_zzdevir
             DBR1.Close()
         Catch ex As Exception
             DBR1.Close()
+            Throw
         End Try
     End Sub
 

@@ -29,7 +29,7 @@ Partial Public Class frm_zzdevir
         ' Numbers are spliced into the SQL text, not bound. x * 1 converts the string using the
         ' current culture, and Str writes it back with a period. Under a comma-decimal culture
         ' "1234,5" becomes " 1234.5", and Trim drops the leading space. This runs before the Try,
-        ' so a non-numeric amount throws to the caller instead of being swallowed. Values are
+        ' so a non-numeric amount throws to the caller before the connection opens. Values are
         ' positional and must keep the order of the column list in strb1.
         strSql = strb1 + " (@hsp_kod, convert(datetime,@tarih,103) , @belgeno,@aciklama, " + Trim(Str(borc_ * 1)) + " , " + Trim(Str(alacak_ * 1)) + " ,@islemtur,@doviz, " + Trim(Str(dovizalkur_ * 1)) + " , " + Trim(Str(dovizsatkur_ * 1)) + " ,@vrdno,@karsitur,@karsikod,@belgeid, convert(datetime,@posvade,103), 'Devir',@referansno,@karsikisakod,'" & Date.Today.Month.ToString & "', " + Trim(Str(sbidd_ * 1)) + " , " + Trim(Str(sayisalmrs * 1)) + " , " + Trim(Str(kmsyn_ * 1)) + " , " & Trim(Str(poshareketmi_ * 1)) & ",0)"
         Try
@@ -57,6 +57,7 @@ Partial Public Class frm_zzdevir
             DBINP4.Close()
         Catch ex As Exception
             DBINP4.Close()
+            Throw
         End Try
     End Sub
 
@@ -96,6 +97,7 @@ Partial Public Class frm_zzdevir
             DBIND6.Close()
         Catch ex As Exception
             DBIND6.Close()
+            Throw
         End Try
     End Sub
 
@@ -146,6 +148,7 @@ Partial Public Class frm_zzdevir
             DBINF1.Close()
         Catch ex As Exception
             DBINF1.Close()
+            Throw
         End Try
     End Sub
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
@@ -237,6 +240,7 @@ Partial Public Class frm_zzdevir
 
         Catch ex As Exception
             DBR1.Close()
+            Throw
         End Try
 
     End Sub

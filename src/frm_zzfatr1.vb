@@ -120,7 +120,7 @@ Public Class frm_zzfatr1
             ' numeric throws here, and that loader then adds no rows.
             cmd2S = New SqlCommand("Select * from tbl_fshzmstm " &
                                  "where sbid =" & Trim(Str(MDI1.lb_sube.Text * 1)) &
-                                 " and ftr_tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) " &
+                                 " and ftr_tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) " &
                                  "and ftr_tarih <= convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103)  " &
                                  "order by ftr_tarih", conS)
             ' All loaders share conS. The reader is closed before the next loader opens its own,
@@ -157,8 +157,10 @@ Public Class frm_zzfatr1
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
-            ' Errors are swallowed. Rows read before the failure stay in the list, and the caller
+            ' The error is shown. Complete rows read before the failure stay in the list, and the caller
             ' goes on to the next loader.
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Me.Text)
+            If lv1.Items.Count > CInt(ingCount) Then lv1.Items.RemoveAt(CInt(ingCount))
             dread2S.Close()
             cmd2S.Dispose()
         End Try
@@ -168,7 +170,7 @@ Public Class frm_zzfatr1
         Try
             cmd2S = New SqlCommand("Select * from tbl_ftsstdmst " &
                                   "where sbid =" & Trim(Str(MDI1.lb_sube.Text * 1)) &
-                                  " and ftr_tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) " &
+                                  " and ftr_tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) " &
                                   "and ftr_tarih <= convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103)  " &
                                   "order by ftr_tarih", conS)
 
@@ -201,6 +203,8 @@ Public Class frm_zzfatr1
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Me.Text)
+            If lv1.Items.Count > CInt(ingCount) Then lv1.Items.RemoveAt(CInt(ingCount))
             dread2S.Close()
             cmd2S.Dispose()
         End Try
@@ -211,7 +215,7 @@ Public Class frm_zzfatr1
         Try
             cmd2S = New SqlCommand("Select * from tbl_ftrhzmalm " &
                           "where sbid =" & Trim(Str(MDI1.lb_sube.Text * 1)) &
-                          " and ftr_tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) " &
+                          " and ftr_tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) " &
                           "and ftr_tarih <= convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103)   " &
                           "order by ftr_tarih", conS)
             dread2S = cmd2S.ExecuteReader()
@@ -244,6 +248,8 @@ Public Class frm_zzfatr1
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Me.Text)
+            If lv1.Items.Count > CInt(ingCount) Then lv1.Items.RemoveAt(CInt(ingCount))
             dread2S.Close()
             cmd2S.Dispose()
         End Try
@@ -254,7 +260,7 @@ Public Class frm_zzfatr1
         Try
             cmd2S = New SqlCommand("Select * from tbl_ftremalm " &
                  "where sbid =" & Trim(Str(MDI1.lb_sube.Text * 1)) &
-                 " and ftr_tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) " &
+                 " and ftr_tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) " &
                  "and ftr_tarih <= convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103)  " &
                  "order by ftr_tarih", conS)
 
@@ -289,6 +295,8 @@ Public Class frm_zzfatr1
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Me.Text)
+            If lv1.Items.Count > CInt(ingCount) Then lv1.Items.RemoveAt(CInt(ingCount))
             dread2S.Close()
             cmd2S.Dispose()
         End Try
@@ -298,7 +306,7 @@ Public Class frm_zzfatr1
         Try
             cmd2S = New SqlCommand("Select * from tbl_ftrakralm " &
                              "where sbid =" & Trim(Str(MDI1.lb_sube.Text * 1)) &
-                             " and ftr_tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:01',103) " &
+                             " and ftr_tarih >= convert(datetime,'" & dt1.Value.ToShortDateString & " 00:00',103) " &
                              "and ftr_tarih <= convert(datetime,'" & dt2.Value.ToShortDateString & " 23:59',103) " &
                              "order by ftr_tarih", conS)
             dread2S = cmd2S.ExecuteReader()
@@ -333,6 +341,8 @@ Public Class frm_zzfatr1
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, Me.Text)
+            If lv1.Items.Count > CInt(ingCount) Then lv1.Items.RemoveAt(CInt(ingCount))
             dread2S.Close()
             cmd2S.Dispose()
         End Try

@@ -30,6 +30,7 @@ Partial Module mod_hareket
             yeuetstk = get_chuet(ch_kod_)
             If yeuetstk <> "-" Then
                 yeuetsfiyat = get_akrstok_fiyat1(yeuetstk)
+                If rakamkontrol(yeuetsfiyat, False) = 0 Then yeuetsfiyat = "1"
                 stkod1_ = yeuetstk
                 stmik1_ = (borc_ * 1 - alacak_ * 1) / yeuetsfiyat * 1
                 stbrf1_ = yeuetsfiyat * 1
@@ -119,7 +120,9 @@ Partial Module mod_hareket
             cmd2S.Parameters.AddWithValue("@ch_kod", chkodu_ & "")
             dread2S = cmd2S.ExecuteReader
             Do While dread2S.Read
-                islemtutar = dread2S("borc").ToString
+                If bortutar * 1 = 0 Then Exit Do
+                yeniislemtipi = ""
+                islemtutar = dread2S("alacak").ToString
                 islemkalan = dread2S("kalan").ToString
                 islemodenen = dread2S("odenen").ToString
                 islemtipi = dread2S("islemtur").ToString
@@ -128,8 +131,8 @@ Partial Module mod_hareket
                 ' The payment is applied in three cases. If the remaining amount is larger, the
                 ' entry is part paid: kalan 500 with a payment of 200 leaves kalan 300. If it is
                 ' equal, the entry is closed. If it is smaller, the entry is closed and the rest
-                ' carries on: 700 against 500 leaves 200. Once the payment reaches 0, later rows
-                ' take the first branch with 0 and are written back unchanged.
+                ' carries on: 700 against 500 leaves 200. Once the payment reaches 0, the loop
+                ' stops before the next open row.
                 If islemkalan * 1 > bortutar * 1 Then
                     If islemtipi = "Alacak Fişi" Then
                         yeniislemodenen = islemodenen * 1 + bortutar * 1
@@ -155,7 +158,8 @@ Partial Module mod_hareket
                         yeniislemodenen = islemtutar * 1
                         yeniislemkalan = 0
                         ' A receipt that has been fully paid is renamed "E.Alacak Fişi". Invoices
-                        ' keep their type and only leave payment tracking through odtkp = 0.
+                        ' keep their type; kalan 0 takes both out of payment tracking, and odtkp
+                        ' stays as inserted.
                         yeniislemtipi = "E.Alacak Fişi"
                         yeniodtkp = 0
                         bortutar = 0
@@ -206,11 +210,12 @@ Partial Module mod_hareket
                 ' The entry is written back only when a new type has been set.
                 If Len(yeniislemtipi) > 3 Then push_chislemodenenkalan(chkodu_, islemidsi_, yeniislemodenen, yeniislemkalan, yeniislemtipi)
             Loop
-            ' The reader is closed on both paths. Errors inside the loop are dropped without a
+            ' The reader is closed on both paths. An error inside the loop ends it with a logged
             ' message.
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            Call xmesaj("odetakipalair", chkodu_ & "/" & Err.Description, False)
             dread2S.Close()
             cmd2S.Dispose()
         End Try

@@ -21,6 +21,7 @@ Partial Module mod_hareket
     Dim strsql As String
     Dim tot_cekbak1 As String
     Dim tot_cekbak0 As String
+    Dim bakiyeokunamadi As Boolean
 
     Public Sub odetakip_irdele(ByVal chkodu_ As String,
                                altutar As String, gondrenbelgeid_ As String, ByVal subeid_ As Integer)
@@ -40,6 +41,8 @@ Partial Module mod_hareket
             dread2S = cmd2S.ExecuteReader()
 
             Do While dread2S.Read = True
+                If altutar * 1 = 0 Then Exit Do
+                yeniislemtipi = ""
                 islemtutar = dread2S.Item("borc").ToString * 1
                 islemkalan = dread2S.Item("kalan").ToString * 1
                 islemodenen = dread2S.Item("odenen").ToString * 1
@@ -57,9 +60,7 @@ Partial Module mod_hareket
                         yeniislemkalan = (islemkalan) * 1 - (altutar) * 1
                         yeniislemtipi = "Borç Fişi"
                         yeniodtkp = 1
-                        ' Once altutar is 0, every later open row still lands in the first branch
-                        ' with a zero amount. It is rewritten with unchanged values, and a
-                        ' transfer row is logged for it.
+                        ' Once altutar is 0, the loop stops before the next open row.
                         altutar = 0
                     End If
 
@@ -115,6 +116,7 @@ Partial Module mod_hareket
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            Call xmesaj("odetakip_irdele", chkodu_ & "/" & Err.Description, False)
             dread2S.Close()
             cmd2S.Dispose()
         End Try
@@ -145,6 +147,7 @@ Partial Module mod_hareket
             cmdR1.Parameters.AddWithValue("@fattip", If(fattip_, ""))
             cmdR1.ExecuteNonQuery()
         Catch ex As Exception
+            Call xmesaj("INS TBL_CUSRECEIPT", carideki_belgeid & "/" & Err.Description, False)
         End Try
     End Sub
     Public Sub ver_chFisbakiye(ByVal chkod_ As String)
@@ -158,8 +161,8 @@ Partial Module mod_hareket
             dread3 = cmd3.ExecuteReader()
             dread3.Read()
 
-            ' A failed read also falls back to "0". A caller cannot tell an empty account from an
-            ' error.
+            ' A failed read also falls back to "0" and sets bakiyeokunamadi, so push_CHKkart
+            ' stores no balance from it.
             If IsDBNull(dread3.Item("fisgirentop")) Then
                 tot_fisborc = "0"
             Else
@@ -173,6 +176,7 @@ Partial Module mod_hareket
             dread3.Close()
             cmd3.Dispose()
         Catch ex As Exception
+            bakiyeokunamadi = True
             tot_fisborc = "0"
             tot_fisalacak = "0"
             dread3.Close()
@@ -196,6 +200,7 @@ Partial Module mod_hareket
             dread3.Close()
             cmd3.Dispose()
         Catch ex As Exception
+            bakiyeokunamadi = True
             tot_cekbak0 = "0"
             dread3.Close()
             cmd3.Dispose()
@@ -216,6 +221,7 @@ Partial Module mod_hareket
             dread3.Close()
             cmd3.Dispose()
         Catch ex As Exception
+            bakiyeokunamadi = True
             tot_cekbak1 = "0"
             dread3.Close()
             cmd3.Dispose()
@@ -242,6 +248,7 @@ Partial Module mod_hareket
         topgiren = "0"
         topcikan = "0"
         toplitrebak = "0"
+        bakiyeokunamadi = False
         Try
             ' stmik1 is summed along with the money columns and stored in uet_bky.
             cmd3 = New SqlClient.SqlCommand("select SUM(borc) AS chgirentop, SUM(alacak) AS chcikantop, sum(stmik1) as uetbak from tbl_chhrk where ch_kod =@ch_kod", conS)
@@ -267,6 +274,8 @@ Partial Module mod_hareket
             dread3.Close()
             cmd3.Dispose()
         Catch ex As Exception
+            bakiyeokunamadi = True
+            Call xmesaj("SEL tbl_chhrk BAKIYE", chkod_ & "/" & Err.Description, False)
             topgiren = "0"
             topcikan = "0"
             toplitrebak = "0"
@@ -293,6 +302,7 @@ Partial Module mod_hareket
         Application.DoEvents()
         '/-------------------Bakiyeler/ş̧ĞŞsi -----------------------------
         ver_chCEKbakiye(kod_)
+        If bakiyeokunamadi Then Exit Sub
         Try
 
             ' "*" means leave son_islemtar unchanged. Otherwise @tarih is parsed with SQL Server
@@ -364,6 +374,7 @@ Partial Module mod_hareket
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            Call xmesaj("irs_detaylariekleEMT", irsno_ & "/" & Err.Description, False)
             ' An error partway through leaves the lines already posted in place. Nothing is rolled
             ' back.
             dread2S.Close()
@@ -382,6 +393,7 @@ Partial Module mod_hareket
             dread2S.Close()
             cmd2S.Dispose()
         Catch ex As Exception
+            Call xmesaj("irs_detaylariekleAKR", irsno_ & "/" & Err.Description, False)
             dread2S.Close()
             cmd2S.Dispose()
         End Try

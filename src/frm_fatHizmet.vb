@@ -247,6 +247,11 @@ Public Class frm_fatHizmet
         xacilisset()
         btnsil.Enabled = True
         If frm_fatalliste.Visible Then frm_fatalliste.listeyukle()
+        ' A failed line insert clears int_fatmst. The master is already saved.
+        If int_fatmst = 0 Then
+            MsgBox("Fatura Satırları Yazılamadı !" & vbNewLine & "Bu Faturayı Silip Tekrar Kaydediniz..", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         tl_mesaj.Text = "Kayıt Başarılı !"
         MsgBox("Kayıt Başarılı !")
     End Sub

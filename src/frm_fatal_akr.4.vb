@@ -470,6 +470,11 @@ Partial Public Class frm_fatal_akr
             End With
         Next
 
+        ' A failed expense or line insert clears int_fatmst. The master is already saved.
+        If int_fatmst = 0 Then
+            MsgBox("Fatura Satırları Yazılamadı !" & vbNewLine & "Bu Faturayı Silip Tekrar Kaydediniz..", vbExclamation)
+            Exit Sub
+        End If
         MsgBox("Kayıt Başarılı !")
 
 

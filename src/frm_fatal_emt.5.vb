@@ -103,6 +103,11 @@ Partial Public Class frm_fatal_emt
             lvt = Nothing
         Next
 
+        ' A failed expense or line insert clears int_fatmst. The master is already saved.
+        If int_fatmst = 0 Then
+            MsgBox("Fatura Satırları Yazılamadı !" & vbNewLine & "Bu Faturayı Silip Tekrar Kaydediniz..", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
         MsgBox("Kayıt Başarılı !", MsgBoxStyle.OkOnly)
 
     End Sub

@@ -35,8 +35,9 @@ Partial Module mod_hareket
             xhar_param(cmdR2, "@msrad", msrad_)
             cmdR2.ExecuteNonQuery()
         Catch ex As Exception
-            ' Err.Description holds the message of the caught exception. The row is not written
-            ' and the caller is not told, apart from the message.
+            ' Err.Description holds the message of the caught exception. The row is not written;
+            ' the message is shown and int_fatmst is cleared, so the caller can tell.
+            int_fatmst = 0
             xmesaj("INS tbl_ftremasraf", Err.Description, False)
         End Try
     End Sub
@@ -56,6 +57,7 @@ Partial Module mod_hareket
             xhar_param(cmdR2, "@msrad", msrad_)
             cmdR2.ExecuteNonQuery()
         Catch ex As Exception
+            int_fatmst = 0
             xmesaj("INS tbl_ftramasraf", Err.Description, False)
         End Try
     End Sub
@@ -90,6 +92,7 @@ Partial Module mod_hareket
 
 
         Catch ex As Exception
+            int_fatmst = 0
             xmesaj("INS tbl_ftremald", Err.Description, False)
         End Try
     End Sub
@@ -118,6 +121,7 @@ Partial Module mod_hareket
 
 
         Catch ex As Exception
+            int_fatmst = 0
             xmesaj("INS tbl_ftrhzmald", Err.Description, False)
         End Try
     End Sub
@@ -152,6 +156,7 @@ Partial Module mod_hareket
 
 
         Catch ex As Exception
+            int_fatmst = 0
             xmesaj("INS tbl_ftrakrald", Err.Description, False)
         End Try
     End Sub
@@ -204,9 +209,10 @@ Partial Module mod_hareket
             xhar_param(cmdR1, "@ftr_tur", ftr_tur_)
             xhar_param(cmdR1, "@ftr_sahip", MDI1.lb_kullanici.Text)
             cmdR1.ExecuteNonQuery()
-            ' Only the two header inserts set int_fatmst, to 1 on success and 0 on failure. Line
-            ' inserts leave it as it was. Headers go through conS and lines through conR, and
-            ' nothing here joins them into one unit, so check this flag before writing lines.
+            ' The two header inserts set int_fatmst, to 1 on success and 0 on failure. A failed
+            ' expense or line insert clears it too; a successful one leaves it as it was. Headers
+            ' go through conS and lines through conR, and nothing here joins them into one unit,
+            ' so check this flag before writing lines and again after them.
             int_fatmst = 1
         Catch ex As Exception
             int_fatmst = 0

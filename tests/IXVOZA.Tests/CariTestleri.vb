@@ -270,6 +270,9 @@ Public Class CariTestleri
         Assert.Equal(200.0, CDbl(Deger("SELECT sum(alacak) FROM tbl_chhrk WHERE ch_kod=@p0", "CR010")))
         Assert.Equal(200.0, CDbl(Deger("SELECT sum(borc) FROM tbl_chhrk WHERE ch_kod=@p0", "CR011")))
         Assert.Equal(200.0, CDbl(Deger("SELECT bakiyech FROM tbl_chmst WHERE ch_kod=@p0", "CR010")))
+        ' a later debit slip pays off the open credit slip, which keeps what was paid
+        BorcFisiYap("CR FİŞ MÜŞTERİ", "06CR010", "CR LPG", "5")
+        Assert.Equal(200.0, CDbl(Deger("SELECT odenen FROM tbl_chhrk WHERE ch_kod=@p0 AND islemtur='E.Alacak Fişi'", "CR010")))
     End Sub
 
     <Fact>

@@ -123,6 +123,10 @@ Public Class KartTestleri
         v.txtkartno.Text = "9999888877776666"
         v.kartsorgula()
         Assert.Contains(Mesajlar, Function(m) m.Contains("Hatalı / Geçersiz Kart"))
+        ' a 15-digit number is refused the same way
+        v.txtkartno.Text = "999988887777666"
+        v.kartsorgula()
+        Assert.Equal(2, Mesajlar.Where(Function(m) m.Contains("Hatalı / Geçersiz Kart")).Count())
         v.txtkartno.Text = VprKart
         v.kartsorgula()
         v.btnyenipuan.PerformClick()
@@ -286,11 +290,14 @@ Public Class KartTestleri
         k.txtkartno.Text = "123488887777" : k.txtislemlimit.Text = "500"
         k.btnkaydet.PerformClick()
         k.Close()
+        ' opened for a new card first, the form still lets the status be changed on edit
+        F.MDI1.cmmvosyenikart.PerformClick()
         F.MDI1.cmvos_krtliste.PerformClick()
         Sec(F.frm_voskartliste.lv1, "123488887777")
         F.frm_voskartliste.btnkadetay.PerformClick()
         k = F.frm_voskartyeni
         k.cmm_duzelt.PerformClick()
+        Assert.True(k.cmbdurum.Enabled)
         k.txtislemlimit.Text = "2000" : k.cmbdurum.Text = "Kayıp/Çalıntı"
         k.btnkaydet.PerformClick()
         Assert.Equal(2000.0, CDbl(Deger("SELECT kartlimit FROM tbl_voskart WHERE kartno='123488887777'")))
@@ -472,6 +479,10 @@ Public Class KartTestleri
         Assert.Equal("100,00", satir.SubItems(2).Text)
         Assert.Equal("1.000,00", satir.SubItems(7).Text)
         Assert.Contains(a.lv1.Items.Cast(Of ListViewItem), Function(i) i.Text = "Emtia")
+        ' a one-day analysis counts that day's sales
+        a.dt1.Value = a.dt2.Value
+        a.btnhazirla.PerformClick()
+        Assert.Equal("100,00", a.lv1.Items.Cast(Of ListViewItem).First(Function(i) i.Text = "Akaryakıt").SubItems(2).Text)
         a.btnyazdir.PerformClick()
         Assert.Equal("gnl_akremtcikislar", Rapor3().ReportName)
         Assert.True(CLng(Deger("SELECT COUNT(*) FROM rpr_gunluksatisanl")) > 0)

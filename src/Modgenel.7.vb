@@ -90,6 +90,14 @@ Partial Module Modgenel
     End Sub
 
     ''' <summary>
+    ''' An amount read from the database as text, where NULL or blank counts as "0".
+    ''' </summary>
+    Public Function tutarvey(deger_ As Object) As String
+        If IsDBNull(deger_) OrElse Trim(deger_.ToString) = "" Then Return "0"
+        Return deger_.ToString
+    End Function
+
+    ''' <summary>
     ''' 1 when the text is a number greater than zero, else 0. With mesaj_ the user is told.
     ''' </summary>
     Public Function rakamkontrol(ByVal deger_ As String, Optional ByVal mesaj_ As Boolean = False) As Integer

@@ -354,11 +354,6 @@ Public Class frm_kasa
         lvtoplam.Items.Item(lvtoplam.Items.Count - 1).SubItems.Add(paraformat(tutar_, "2", parami_))
     End Sub
 
-    Private Function tutarvey(deger_ As Object) As String
-        If IsDBNull(deger_) OrElse Trim(deger_.ToString) = "" Then Return "0"
-        Return deger_.ToString
-    End Function
-
     Private Sub tv1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles tv1.KeyPress
         If e.KeyChar = Chr(27) Then
             e.Handled = True

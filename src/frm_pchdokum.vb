@@ -118,8 +118,8 @@ Public Class frm_pchdokum
                 lv1.Items(ingCount).SubItems.Add(dread2("belgeno").ToString)
                 lv1.Items(ingCount).SubItems.Add(dread2("aciklama").ToString)
                 ' A null amount counts as 0.
-                listborc = tutaral(dread2("borc"))
-                listalacak = tutaral(dread2("alacak"))
+                listborc = tutarvey(dread2("borc"))
+                listalacak = tutarvey(dread2("alacak"))
                 BORCtop = BORCtop * 1 + listborc * 1
                 ALACtop = ALACtop * 1 + listalacak * 1
                 ' The balance runs in date order as total borc minus total alacak. For example,
@@ -165,10 +165,6 @@ Public Class frm_pchdokum
         lv1.Items(ingCount + 1).SubItems.Add(paraformat(ALACtop, "2", True))
         lv1.Items(ingCount + 1).SubItems.Add(paraformat(arabakiye, "2", False))
     End Sub
-    Private Function tutaral(ByVal deger As Object) As Double
-        If IsDBNull(deger) Then Return 0
-        Return deger.ToString * 1
-    End Function
     Private Sub btnkapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnkapat.Click
         Me.Close()
     End Sub

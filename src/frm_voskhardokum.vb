@@ -140,11 +140,11 @@ dongusonu:
 
                 ' The totals are kept as strings and added up on every row; a null amount counts as 0.
                 ' For example, tutar values 100 and 50 give a BORCtop of 150.
-                BORCtop = BORCtop * 1 + tutaral(dread2("tutar"))
-                ALACtop = ALACtop * 1 + tutaral(dread2("tahsilat"))
+                BORCtop = BORCtop * 1 + tutarvey(dread2("tutar")) * 1
+                ALACtop = ALACtop * 1 + tutarvey(dread2("tahsilat")) * 1
 
                 ' Rows with a positive amount are highlighted.
-                If tutaral(dread2("tutar")) > 0 Then
+                If tutarvey(dread2("tutar")) * 1 > 0 Then
                     lv1.Items(ingCount).BackColor = Color.LightCyan
 
                 End If
@@ -190,11 +190,6 @@ dongusonu:
 
 
     End Sub
-
-    Private Function tutaral(ByVal deger As Object) As Double
-        If IsDBNull(deger) Then Return 0
-        Return deger.ToString * 1
-    End Function
 
     Private Sub btnkapat_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnkapat.Click
         Me.Close()

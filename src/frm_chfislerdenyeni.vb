@@ -89,13 +89,13 @@ Public Class frm_chfislerdenyeni
     ''' "A000123" gives "A000124".
     ''' </summary>
     Function sonrakifatno(ByVal fatno_ As String) As String
-        Dim b As Integer = fatno_.Length
-        Do While b > 0 AndAlso Char.IsDigit(fatno_(b - 1))
-            b -= 1
+        Dim rakambasi As Integer = fatno_.Length
+        Do While rakambasi > 0 AndAlso Char.IsDigit(fatno_(rakambasi - 1))
+            rakambasi -= 1
         Loop
-        If b = fatno_.Length Then Return fatno_ & "1"
-        Dim rakam As String = fatno_.Substring(b)
-        Return fatno_.Substring(0, b) & (CLng(rakam) + 1).ToString.PadLeft(rakam.Length, "0"c)
+        If rakambasi = fatno_.Length Then Return fatno_ & "1"
+        Dim rakam As String = fatno_.Substring(rakambasi)
+        Return fatno_.Substring(0, rakambasi) & (CLng(rakam) + 1).ToString.PadLeft(rakam.Length, "0"c)
     End Function
     Private Sub btnolustur_Click(sender As Object, e As EventArgs) Handles btnolustur.Click
         txtbasfatno.Text = Trim(txtbasfatno.Text)

@@ -11,13 +11,13 @@ Partial Public Class frm_zzdevir
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         mm = rakamkontrol(txtsubeno.Text, False)
         If mm = 0 Then txtsubeno.Text = "1"
-        If cmbfirma1.Text = "" Then MsgBox("Firma Seçimi !", 48) : Exit Sub
-        If TXTP8_SERVER.Text = "" Or TXTP8_VTB.Text = "" Then MsgBox("P8 Bağlantı Bilgileri Eksik !", 48) : Exit Sub
+        If cmbfirma1.Text = "" Then MsgBox("Firma Seçimi !", MsgBoxStyle.Exclamation) : Exit Sub
+        If TXTP8_SERVER.Text = "" Or TXTP8_VTB.Text = "" Then MsgBox("P8 Bağlantı Bilgileri Eksik !", MsgBoxStyle.Exclamation) : Exit Sub
 
         Button1.Enabled = False
         firma1bilgial()
         If fir1_server = "" Then
-            MsgBox("Firma Bilgileri Okunamadı !", 48)
+            MsgBox("Firma Bilgileri Okunamadı !", MsgBoxStyle.Exclamation)
             Button1.Enabled = True
             Exit Sub
         End If

@@ -46,7 +46,7 @@ End Class
 
 Friend Module Ceviri
 
-    Private ReadOnly Tr As CultureInfo = CultureInfo.InvariantCulture
+    Private ReadOnly DegismezKultur As CultureInfo = CultureInfo.InvariantCulture
 
     ' ---------------------------------------------------------------- tokens
     Public Function Parcala(sql As String) As List(Of Tok)
@@ -255,7 +255,7 @@ Friend Module Ceviri
             Case TypeOf v Is String
                 Return Tok.MetinTok(CStr(v))
             Case TypeOf v Is DateTime
-                Dim t = New Tok(TokTur.Kelime, "CAST('" & CDate(v).ToString("yyyy-MM-dd HH:mm:ss.fff", Tr) & "' AS DATETIME(3))")
+                Dim t = New Tok(TokTur.Kelime, "CAST('" & CDate(v).ToString("yyyy-MM-dd HH:mm:ss.fff", DegismezKultur) & "' AS DATETIME(3))")
                 t.Tarih = True
                 Return t
             Case TypeOf v Is Boolean
@@ -266,11 +266,11 @@ Friend Module Ceviri
             Case TypeOf v Is Guid
                 Return Tok.MetinTok(v.ToString().ToUpperInvariant())
             Case TypeOf v Is Double
-                Return New Tok(TokTur.Sayi, CDbl(v).ToString("R", Tr))
+                Return New Tok(TokTur.Sayi, CDbl(v).ToString("R", DegismezKultur))
             Case TypeOf v Is Single
-                Return New Tok(TokTur.Sayi, CSng(v).ToString("R", Tr))
+                Return New Tok(TokTur.Sayi, CSng(v).ToString("R", DegismezKultur))
             Case TypeOf v Is IFormattable
-                Return New Tok(TokTur.Sayi, CType(v, IFormattable).ToString(Nothing, Tr))
+                Return New Tok(TokTur.Sayi, CType(v, IFormattable).ToString(Nothing, DegismezKultur))
         End Select
         Return Tok.MetinTok(v.ToString())
     End Function
@@ -487,7 +487,7 @@ Friend Module Ceviri
                 If tek Then
                     Dim d = TarihCoz(deger(0).Deger, stil)
                     If d Is Nothing Then Throw New TsqlHata(241, "Conversion failed when converting date and/or time from character string.")
-                    Dim t = Tok.MetinTok(CDate(d).ToString(If(tip = "date", "yyyy-MM-dd", "yyyy-MM-dd HH:mm:ss.fff"), Tr))
+                    Dim t = Tok.MetinTok(CDate(d).ToString(If(tip = "date", "yyyy-MM-dd", "yyyy-MM-dd HH:mm:ss.fff"), DegismezKultur))
                     l.Add(K("CAST")) : l.Add(Isr("(")) : l.Add(t) : l.Add(K("AS")) : l.Add(K(If(tip = "date", "DATE", "DATETIME(3)"))) : l.Add(Isr(")"))
                     Return l
                 End If
@@ -541,11 +541,11 @@ Friend Module Ceviri
         If s = "" Then Return New Date(1900, 1, 1)
         Dim bicimler = {"yyyy-MM-dd HH:mm:ss.fff", "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd HH:mm", "yyyy-MM-dd", "yyyy-MM-ddTHH:mm:ss", "yyyy-MM-ddTHH:mm:ss.fff", "yyyyMMdd", "yyyyMMdd HH:mm:ss"}
         Dim d As Date
-        If Date.TryParseExact(s, bicimler, Tr, DateTimeStyles.None, d) Then Return d
+        If Date.TryParseExact(s, bicimler, DegismezKultur, DateTimeStyles.None, d) Then Return d
         Dim n = s.Replace("."c, "/"c).Replace("-"c, "/"c)
         Dim gun = {"d/M/yyyy", "d/M/yyyy H:mm", "d/M/yyyy H:mm:ss", "d/M/yyyy H:mm:ss.fff", "d/M/yyyy H:mm:ss.ff", "d/M/yyyy H:mm:ss.f", "d/M/yy", "d/M/yyyy H:m", "d/M/yyyy H:m:s"}
         If stil = "101" Then gun = {"M/d/yyyy", "M/d/yyyy H:mm", "M/d/yyyy H:mm:ss"}
-        If Date.TryParseExact(n, gun, Tr, DateTimeStyles.None, d) Then Return d
+        If Date.TryParseExact(n, gun, DegismezKultur, DateTimeStyles.None, d) Then Return d
         Return Nothing
     End Function
 

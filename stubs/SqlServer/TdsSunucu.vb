@@ -631,7 +631,7 @@ Friend Class Okuyucu
             Case &H1F : Return Nothing
             Case &H30 : Return CByte(B())
             Case &H32 : Return B() <> 0
-            Case &H34 : Return CShort(BitConverter.ToInt16(Al(2), 0))
+            Case &H34 : Return BitConverter.ToInt16(Al(2), 0)
             Case &H38 : Return I32()
             Case &H7F : Return I64()
             Case &H3B : Return BitConverter.ToSingle(Al(4), 0)

@@ -23,7 +23,7 @@ Namespace Global.System.Data.OleDb
             Me.ConnectionString = connectionString
         End Sub
 
-        ' The open connection of the backend (SQLite or SqlClient); Nothing before Open.
+        ' The open connection of the backend (SQLite or SqlClient); throws before Open and after Close.
         Friend ReadOnly Property IcBaglanti As DbConnection
             Get
                 If m_baglanti Is Nothing OrElse m_baglanti.State <> ConnectionState.Open Then

@@ -759,7 +759,7 @@ Public Class SistemTestleri
         Dim eski = F.MDI1
         Dim adlar = {"lblstrCN", "Labeldb", "Labeldb_use", "Labeldb_pas", "lb_sube", "lb_kullanici", "Labelkullid", "lblyetsifre", "Labelcon"}
         Dim etiket = Function(pencere As MDI1, ad As String) GetType(MDI1).GetProperty(ad, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(pencere)
-        Dim degerler = adlar.Select(Function(a) CStr(CObj(etiket(eski, a)).Text)).ToList()
+        Dim degerler = adlar.Select(Function(a) CStr(etiket(eski, a).Text)).ToList()
         eski.ToolStripButton1.PerformClick()
         Bekle()
         Try
@@ -770,7 +770,7 @@ Public Class SistemTestleri
             ' the main window as the fixture left it
             Dim m = F.MDI1
             For i = 0 To adlar.Length - 1
-                CObj(etiket(m, adlar(i))).Text = degerler(i)
+                etiket(m, adlar(i)).Text = degerler(i)
             Next
             m.Show()
         End Try

@@ -141,8 +141,7 @@ Public Class CariTestleri
         End Try
         If Not dinliyor Then
             Dim kok = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../.."))
-            Dim b = Process.Start(New ProcessStartInfo("dotnet", "build " & IO.Path.Combine(kok, "stubs/Sms/SmsGateway.vbproj") & " -nologo -v q") With {.UseShellExecute = False})
-            b.WaitForExit()
+            Process.Start(New ProcessStartInfo("dotnet", "build " & IO.Path.Combine(kok, "stubs/Sms/SmsGateway.vbproj") & " -nologo -v q") With {.UseShellExecute = False}).WaitForExit()
             Dim klasor = IO.Path.Combine(IO.Path.GetTempPath(), "ixvoza-sms")
             IO.Directory.CreateDirectory(klasor)
             ' Its console goes to a file: the test host's output may close before the gateway ends.

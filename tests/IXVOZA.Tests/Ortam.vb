@@ -111,8 +111,8 @@ Friend Module Ortam
             CType(f, Dialog1).OK_Button.PerformClick()
             Exit Sub
         End If
-        Dim metin = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Mesajlar.Add(f.Text & ": " & If(metin Is Nothing, "", CStr(metin.GetValue(f))))
+        Dim metinAlani = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Mesajlar.Add(f.Text & ": " & If(metinAlani Is Nothing, "", CStr(metinAlani.GetValue(f))))
         Dim dugmeler = f.Controls.OfType(Of Button)().ToList()
         Dim d = If(dugmeler.FirstOrDefault(Function(b) b.DialogResult = Cevap OrElse b.Text.Replace("&", "") = Cevap.ToString()), dugmeler.FirstOrDefault())
         If d IsNot Nothing Then d.PerformClick()

@@ -99,7 +99,7 @@ Public Class KartTestleri
         F.frm_kampanyeni.Close()
     End Sub
 
-    ' Earns points on the VPRO card through frm_vproislem: 500 paid in cash for KRT Benzin.
+    ' Earns points on the VPRO card through frm_vproislem: tutar paid in cash for KRT Benzin.
     Private Function PuanKazan(tutar As String, Optional kart As String = VprKart) As frm_vproislem
         VproKampanyaVarsa()
         F.MDI1.cmksis_yenvprois.PerformClick()

@@ -68,10 +68,6 @@ Partial Public Class frm_chhardok
     Dim ReadCT2 As SqlDataReader
     Dim ReadCT3 As SqlDataReader
 
-    ''' <summary>
-    ''' Decimal keeps money sums exact. For example, 0.1D + 0.2D equals 0.3D, while the same sum in
-    ''' Double does not.
-    ''' </summary>
     Dim ingCount, ingDount As Integer
     ''' <summary>
     ''' These totals and balances are held as text, so convert them with CDec or Decimal.Parse

@@ -41,10 +41,6 @@ Partial Public Class frm_chliste
     ''' it is removed from its tree, so code must check it is still in the tree before using it.
     ''' </summary>
     Dim cnode As TreeNode
-    ''' <summary>
-    ''' Decimal keeps exact base-10 values. Repeated additions such as 0.1 + 0.2 give exactly 0.3,
-    ''' where Double would drift. These fields start at 0.
-    ''' </summary>
     Dim ingCount, ingC1ount, ingC2ount As Integer
     ''' <summary>
     ''' Date in Visual Basic is the same type as System.DateTime. An unset value here is 1/1/0001

@@ -44,7 +44,7 @@ Partial Public Class frm_chyeni
     ''' </summary>
     Dim glborc, glalacak, sayhrk As String
     ''' <summary>
-    ''' Decimal keeps values exact and starts at 0. Adding to it without resetting it first carries
+    ''' It starts at 0. Adding to it without resetting it first carries
     ''' the old total over from the previous record.
     ''' </summary>
     Dim ingCount As Integer

@@ -99,8 +99,7 @@ Partial Public Class frm_fatsat_std
     ''' </summary>
     Dim biraysonrasi As Date
     ''' <summary>
-    ''' ingCount starts at 0. Decimal division by zero throws DivideByZeroException rather than
-    ''' giving infinity, so any division by this value needs a nonzero check first.
+    ''' ingCount starts at 0.
     ''' </summary>
     Dim ingCount As Integer
 

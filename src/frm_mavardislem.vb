@@ -78,10 +78,6 @@ Partial Public Class frm_mavardislem
     ''' Starts as False for every new form instance.
     ''' </summary>
     Dim vkapandi As Boolean
-    ''' <summary>
-    ''' Both names are Decimal and start at 0. Decimal keeps base-10 amounts exact, so 0.1 plus 0.2
-    ''' gives exactly 0.3, with none of the binary rounding a Double would add.
-    ''' </summary>
     Dim ingCount, ingSount As Integer
 
     ''' <summary>

@@ -18,7 +18,6 @@ Partial Public Class frm_povardislem
 
     ''' <summary>
     ''' At class level Dim declares a Private field, the same as the Private declarations below.
-    ''' Decimal keeps base-ten fractions exact, with no binary rounding.
     ''' </summary>
     Dim ingCount As Integer
     ''' <summary>

@@ -104,10 +104,6 @@ Partial Public Class frm_vosislem
     ''' comparing it with another date.
     ''' </summary>
     Dim yenivade As Date
-    ''' <summary>
-    ''' As a Decimal this keeps fractional values exactly, so sums and comparisons show no
-    ''' floating-point rounding.
-    ''' </summary>
     Dim ingCount As Integer
 
 

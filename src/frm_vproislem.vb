@@ -113,7 +113,7 @@ Partial Public Class frm_vproislem
     Dim cmdRF As SqlCommand
     Dim dreadKS As SqlDataReader
     ''' <summary>
-    ''' This starts as False and this Decimal as zero for each new form instance, so a reopened form
+    ''' This starts as False and this Integer as zero for each new form instance, so a reopened form
     ''' never inherits these values from a previous one.
     ''' </summary>
     Dim ozelurunmu As Boolean

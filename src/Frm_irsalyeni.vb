@@ -289,7 +289,7 @@ Public Class frm_irsalyeni
                           "Şimdi Çıkılsın mı ?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Onay")
                 ' 7 is the No answer of a Yes/No box. Only an unsaved new note that has rows asks
                 ' before closing.
-                If (ans = 7) Then
+                If (ans = vbNo) Then
                     Exit Sub
                 End If
             End If
@@ -946,7 +946,7 @@ Public Class frm_irsalyeni
         End If
 
         ans = MsgBox("Seçili " + txtirsno.Text + " No'lu," + cmbch.Text + " İrsaliyesi Silinsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-        If (ans = 7) Then
+        If (ans = vbNo) Then
             Exit Sub
         End If
 
@@ -1063,7 +1063,7 @@ Public Class frm_irsalyeni
         If (mm = 0) Then Exit Sub
 
         ans = MsgBox("Satır Girişi Siliniyor..", MsgBoxStyle.YesNo, "Onay")
-        If (ans = 7) Then Exit Sub
+        If (ans = vbNo) Then Exit Sub
 
         lv1.Items.Remove(lv1.SelectedItems.Item(0))
         listehesapla()

@@ -207,7 +207,7 @@ Partial Public Class MDI1
         ' window opens only after the choice.
         ans = MsgBox("Detaylı Rapor Hazırlansın mı ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Rapor Tercihi")
         frm_report3.Show()
-        If ans = 6 Then
+        If ans = vbYes Then
             frm_report3.rapor_pmpvardiya(1)
         Else
             frm_report3.rapor_pmpvardiya(2)
@@ -218,7 +218,7 @@ Partial Public Class MDI1
         ' and No gives variant 4.
         ans = MsgBox("Detaylı Rapor Hazırlansın mı ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Rapor Tercihi")
         frm_report3.Show()
-        If ans = 6 Then
+        If ans = vbYes Then
             frm_report3.rapor_pmpvardiya(3)
         Else
             frm_report3.rapor_pmpvardiya(4)

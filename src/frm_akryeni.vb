@@ -685,7 +685,7 @@ Public Class frm_akryeni
     If strnumber = MDI1.lblyetsifre.Text Then
       ans = MsgBox("Stok Kartı : " + txtad.Text + " Silinsin mi ? ", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Onay")
       ' 7 is the No answer of the Yes/No box.
-      If ans = 7 Then Exit Sub
+      If ans = vbNo Then Exit Sub
       sayhrk = ver_Stokhrksayi(txtkod.Text, True)
       saysyc = ver_akrSayacSayi(txtkod.Text)
       mm = rakamkontrol(sayhrk, False)

@@ -457,7 +457,7 @@ Public Class frm_bnkkktislem
                         ' 36 asks Yes/No with a question icon, and 7 is No. Answering No returns
                         ' the form to its idle state.
                         ans = MsgBox("Tahsilat Başarılı !" & vbNewLine & "Şimdi Tahsilat Makbuzu Yazdırılsın mı ?", 36, "Onay")
-                        If ans = 7 Then
+                        If ans = vbNo Then
                             xacilisset()
                         Else
                             tahmakyazdir()

@@ -39,7 +39,7 @@ Partial Public Class frm_chliste
         ans = MsgBox("Bu Uygulama, Eski ve Yeni Borç Fişlerinin Ödenen/Kalan Bölümlerinin Düzenlemesi İle İlgilidir." + Chr(13) + Chr(10) + "Uygulama Önce Tüm Eski Borç Fişlerini Yeni Borç Fişine Dönüştürür, Sonra Yapılan Ödemelere Göre Yeniden Düzenler." + Chr(13) + Chr(10) +
                      Chr(13) + Chr(10) + "İşleme Devam Edilsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
         ' 7 is the No result of MsgBox.
-        If ans = 7 Then Exit Sub
+        If ans = vbNo Then Exit Sub
         mm = 0
         ' fislanalix commits at once, so answering No at the second prompt leaves every slip
         ' unpaid with its full debt remaining.
@@ -55,7 +55,7 @@ Partial Public Class frm_chliste
         'Eski Borç fişleri yeni borç fişine ve ödenen kalan değerler sıfırlayıp aradaki farkı véres bakiyesi olarak kaydetik.
         '-----------------------------------------------------------------------
         ans = MsgBox("Tüm Fişlerdeki Ödeme Bilgileri Temizlendi ve Borç Fişine Dönüştürüldü." + Chr(13) + Chr(10) + "Şimdi Ödeme Bilgileri Aktarılacak, İşleme Devam Edilsin mi ? ", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
-        If ans = 7 Then MsgBox("İşlemlerin İlk Bölümü Başarılı !") : Exit Sub
+        If ans = vbNo Then MsgBox("İşlemlerin İlk Bölümü Başarılı !") : Exit Sub
 
         'artık elimizd son borç Bilgileri borcu tarihe göre tekrar alalım.Odenenleri bulup tekrar yerleştirelim
         '--------------------------------------

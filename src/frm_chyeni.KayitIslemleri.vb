@@ -306,7 +306,7 @@ Partial Public Class frm_chyeni
         Else
             ans = MsgBox("Plaka : " & lvplaka.SelectedItems(0).SubItems(2).Text & " Silinsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
             ' 7 is the No answer, so the plate stays.
-            If ans = 7 Then Exit Sub
+            If ans = vbNo Then Exit Sub
             delete_chplaka(lvplaka.SelectedItems(0).Text, lvplaka.SelectedItems(0).SubItems(2).Text, True)
             plakagoster()
         End If
@@ -429,7 +429,7 @@ Partial Public Class frm_chyeni
 
         If strnumber = MDI1.lblyetsifre.Text Then
             ans = MsgBox("C/H Kartı : " & txtad.Text & " Silinsin mi ? " & vbNewLine & "Karta Bağlı Plakalar ve VOS Kartlarıda Silinecek.", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-            If ans = 7 Then Exit Sub
+            If ans = vbNo Then Exit Sub
             ' Movements are counted only after confirmation and before anything is deleted, so a
             ' card with movements loses no plates or VOS cards.
             sayhrk = ver_KartHRKsayi(txtkod.Text, "CH")

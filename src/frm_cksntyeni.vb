@@ -608,7 +608,7 @@ Public Class frm_cksntyeni
         agelen = ceknokontrol(txtcekno.Text)
         If agelen <> "0" Then
             ans = MsgBox("Bu Çek Numarası Daha Önce Kaydedilmiş !" & vbNewLine & agelen & vbNewLine & vbNewLine & "Kayıt İşlemine Devam Edilsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "Onay")
-            If ans = 7 Then
+            If ans = vbNo Then
                 Exit Sub
             End If
         End If
@@ -707,13 +707,13 @@ Public Class frm_cksntyeni
             ' DefaultButton2 makes No the default. An answer of 6 is Yes, and the last argument is
             ' True for a collection receipt and False for a payment receipt.
             ans = MsgBox("Tahsilat Makbuzu Yazdırılsın mı..?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
-            If ans = 6 Then
+            If ans = vbYes Then
                 frm_report2.Show()
                 frm_report2.rpr_cekdekont(lblcsid.Text, yaz(txttutar.Text * 1), lblchbakiye.Text, True)
             End If
         ElseIf cmbtur.Text = "Verilen Yeni" Then
             ans = MsgBox("Tediye Makbuzu Yazdırılsın mı..?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
-            If ans = 6 Then
+            If ans = vbYes Then
                 frm_report2.Show()
                 frm_report2.rpr_cekdekont(lblcsid.Text, yaz(txttutar.Text * 1), lblchbakiye.Text, False)
             End If
@@ -808,7 +808,7 @@ Public Class frm_cksntyeni
         End If
 
         ans = MsgBox(dtvade.Value.ToShortDateString & " Vadeli ," & txtcekno.Text & " Nolu, " & cmbbanka.Text & " Çeki Silinsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-        If ans = 7 Then
+        If ans = vbNo Then
             Exit Sub
         End If
         ' Account entries are removed before the instrument's detail. Both use the original
@@ -841,7 +841,7 @@ Public Class frm_cksntyeni
         End If
 
         ans = MsgBox("Seçili Çek Portföye Geri Alınıyor.." & vbNewLine & "İşlemi Onaylıyor musunuz ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-        If ans = 7 Then
+        If ans = vbNo Then
             Exit Sub
         End If
 
@@ -965,7 +965,7 @@ Public Class frm_cksntyeni
         End If
 
         ans = MsgBox("Bu çek, Karşılıksız Olarak İşaretlenecek." & vbNewLine & "Bu İşlem Geri Alınamaz, Devam Edilsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-        If ans = 7 Then
+        If ans = vbNo Then
             Exit Sub
         End If
 
@@ -1001,7 +1001,7 @@ Public Class frm_cksntyeni
         End If
 
         ans = MsgBox("Seçili Ödenmiş Evrak, Verilen Yeni olarak işaretlenecek." & vbNewLine & "Ödeme Bilgileri Geri Alınacak.İşlemi Onaylıyor musunuz ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-        If ans = 7 Then
+        If ans = vbNo Then
             Exit Sub
         End If
 

@@ -151,7 +151,7 @@ Public Class frm_emtdepotrlist
 
         ans = MsgBox("Stok Depo Transferi Silinsin mi ?", MsgBoxStyle.YesNo, "Onay")
         ' 7 is the No answer.
-        If ans = 7 Then Exit Sub
+        If ans = vbNo Then Exit Sub
         Button1.Enabled = False
         Application.DoEvents()
 

@@ -541,7 +541,7 @@ Public Class frm_emtsayimyeni
     Private Sub cmsayimgeri_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmsayimgeri.Click
         ans = MsgBox("Sayım Geri Alınıyor...", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
         ' 7 is the No answer of a Yes/No MsgBox.
-        If ans = 7 Then Exit Sub
+        If ans = vbNo Then Exit Sub
         If frm_emtsayimdevam.Visible = True Then frm_emtsayimdevam.Close()
         cmsayimgeri.Enabled = False
         ' Reloads the detail rows so that every counted stock code can be passed to push_emtkart.

@@ -283,7 +283,7 @@ Public Class frm_emtyeni
             ans = MsgBox("Barkod Alanı Boş Bırakıldı." & vbNewLine & "Otomatik Barkod Oluşturulsun mu ?", _
                     MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
             ' 7 is the No result of MsgBox.
-            If ans = 7 Then : Exit Sub : End If
+            If ans = vbNo Then : Exit Sub : End If
 
             ' The generated barcode starts with "8". The three separator characters are mapped to
             ' digits, and the result is cut to at most 10 characters.
@@ -490,7 +490,7 @@ Public Class frm_emtyeni
         Dialog1.Dispose()
         If strnumber = MDI1.lblyetsifre.Text Then
             ans = MsgBox("Stok Kartı : " & txtad.Text & " Silinsin mi ? ", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-            If ans = 7 Then : Exit Sub : End If
+            If ans = vbNo Then : Exit Sub : End If
 
             ' A card with any stock movements cannot be deleted. A count that rakamkontrol rejects
             ' becomes "0" and does not block deletion.

@@ -155,7 +155,7 @@ Partial Public Class frm_fatal_akr
 
         ans = MsgBox("Masraf Girişi Siliniyor..", MsgBoxStyle.YesNo, "Onay")
         ' 7 is the No answer.
-        If ans = 7 Then Exit Sub
+        If ans = vbNo Then Exit Sub
 
         Me.lvmasraf.Items.Remove(Me.lvmasraf.SelectedItems(0))
         maslistehesapla()
@@ -497,7 +497,7 @@ Partial Public Class frm_fatal_akr
         End If
 
         ans = MsgBox("Seçili " & Me.txtfatno.Text & " No'lu," & Me.cmbch.Text & " Faturası Silinsin mi ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Onay")
-        If ans = 7 Then Exit Sub
+        If ans = vbNo Then Exit Sub
 
         siliverfat(False)
     End Sub

@@ -364,7 +364,7 @@ Partial Public Class frm_fatal_emt
         '
         Modgenel.ans = MsgBox("Masraf Girişi Siliniyor..", MsgBoxStyle.YesNo, "Onay")
         ' 7 is vbNo.
-        If Modgenel.ans = 7 Then Exit Sub
+        If Modgenel.ans = vbNo Then Exit Sub
         lvmasraf.Items.Remove(lvmasraf.SelectedItems.Item(0))
         maslistehesapla()
         listehesapla()
@@ -397,7 +397,7 @@ Partial Public Class frm_fatal_emt
         End If
         '
         Modgenel.ans = MsgBox("Satır Girişi Siliniyor..", MsgBoxStyle.YesNo, "Onay")
-        If Modgenel.ans = 7 Then Exit Sub
+        If Modgenel.ans = vbNo Then Exit Sub
         lv1.Items.Remove(lv1.SelectedItems.Item(0))
         '
         listehesapla()

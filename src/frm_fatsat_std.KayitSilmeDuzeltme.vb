@@ -276,7 +276,7 @@ Partial Public Class frm_fatsat_std
 
         ans = MsgBox("Seçili " & txtfatno.Text & " No'lu," & cmbch.Text & " Faturası Silinsin mi ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Onay")
         ' 7 is the No answer of MsgBox.
-        If ans = 7 Then Exit Sub
+        If ans = vbNo Then Exit Sub
         siliverfat(False)
     End Sub
     ''' <summary>
@@ -341,7 +341,7 @@ Partial Public Class frm_fatsat_std
         mm = 0 : sasecilimi()
         If mm = 0 Then Exit Sub
         ans = MsgBox("Satır Girişi Siliniyor..", MsgBoxStyle.YesNo, "Onay")
-        If ans = 7 Then Exit Sub
+        If ans = vbNo Then Exit Sub
         lv1.Items.Remove(lv1.SelectedItems(0))
         listehesapla()
     End Sub

@@ -97,7 +97,7 @@ Public Class frm_fatsatliste
         ' answer, which leaves the saved layout as it was.
         If lbllivarsa.Text = "1" Then
             ans = MsgBox("Liste Ayarını Varsayılan Olarak Değiştirdiniz. Bu Şekilde Kaydedilsin mi ?", vbQuestion + vbYesNo, "Onay")
-            If ans = 7 Then
+            If ans = vbNo Then
                 Exit Sub
             End If
         End If
@@ -564,7 +564,7 @@ Public Class frm_fatsatliste
         End If
 
         ans = MsgBox("Seçilen " & Str(secilenfat) & " Adet Fatura Yazdırılsın mı ?", vbQuestion + vbYesNo)
-        If ans = 7 Then
+        If ans = vbNo Then
             Exit Sub
         End If
 

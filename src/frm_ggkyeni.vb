@@ -361,7 +361,7 @@ Public Class frm_ggkyeni
         If strnumber = MDI1.lblyetsifre.Text Then
             ans = MsgBox("GG Kartı : " + txtad.Text + " Silinsin mi ? ", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
             ' 7 is the No answer of MsgBox.
-            If ans = 7 Then Exit Sub
+            If ans = vbNo Then Exit Sub
             'sayı kontrol burada olacak
             sayhrk = ver_KartHRKsayi(txtkod.Text, "GG") : mm = rakamkontrol(sayhrk, False) : If mm = 0 Then sayhrk = "0"
             ' A card with movements is never deleted. A count that is not a number is treated as

@@ -206,7 +206,7 @@ Public Class frm_ggprhardokum
     Sub lisayarkaydet()
         If lbllivarsa.Text = "1" Then
             ans = MsgBox("Liste Ayarını Varsayılan Olarak Değiştirdiniz. Bu Şekilde Kaydedilsin mi ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Onay")
-            If ans = 7 Then Exit Sub
+            If ans = vbNo Then Exit Sub
         End If
         Try
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\Fabrikam_IXVOZA\" + MDI1.lb_kullanici.Text, "U2LSW", Me.Width)
@@ -370,7 +370,7 @@ Public Class frm_ggprhardokum
             Exit Sub
         End If
         ans = MsgBox("Seçili " + secislemturu + " Hareketi Silinsin mi ? ", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Onay")
-        If ans = 7 Then Exit Sub
+        If ans = vbNo Then Exit Sub
         If lbltur.Text = "0" Then '###################################################################################################
             If secislemturu = "Mahsup İşlemi" Then  '##########################################################################
                 Call delete_ggislembelgeid(secbelgeid, lblkod.Text)
@@ -482,7 +482,7 @@ Public Class frm_ggprhardokum
         End Try
         If secislemturu = "*" Then Exit Sub
         ans = MsgBox("İşlem Tek Taraflı Olarak Silinecek." + vbNewLine + "Yönetici Olarak Silme İşlemini Onaylıyor musunuz ? ", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Onay")
-        If ans = 7 Then Exit Sub
+        If ans = vbNo Then Exit Sub
         If Dialog1.ShowDialog() = DialogResult.OK Then
             strnumber = Dialog1.txtsifre.Text
         Else

@@ -38,7 +38,7 @@ Public Class frm_pchdokum
             ans = MsgBox("Liste Ayarını Varsayılan Olarak Değiştirdiniz. Bu Şekilde Kaydedilsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
             ' 7 is the No result. Answering No skips saving the whole layout, not just the widened
             ' columns.
-            If ans = 7 Then
+            If ans = vbNo Then
                 Exit Sub
             End If
         End If
@@ -274,7 +274,7 @@ Public Class frm_pchdokum
             Exit Sub
         Else
             ans = MsgBox("Seçili " & secislemturu & " Hareketi Silinsin mi ? ", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-            If ans = 7 Then Exit Sub
+            If ans = vbNo Then Exit Sub
             If secislemturu = "Devir" Then
                 MsgBox(secislemturu & " Bu Bölümden Silinemez !", MsgBoxStyle.Exclamation)
             Else

@@ -159,7 +159,7 @@ Public Class frm_tanfirsube
 
         ans = MsgBox("Şube Durumu Değiştirilecek..", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
         ' 7 is the No result of the Yes/No box.
-        If ans = 7 Then Exit Sub
+        If ans = vbNo Then Exit Sub
         ' Column 2 holds the stored status code as text; multiplying by 1 makes it a number. A
         ' branch at 0 becomes active, and any other value becomes 0.
         If lv1.SelectedItems(0).SubItems.Item(2).Text * 1 = 0 Then
@@ -198,7 +198,7 @@ Public Class frm_tanfirsube
         End If
 
         ans = MsgBox("Şube Silinecek..", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-        If ans = 7 Then Exit Sub
+        If ans = vbNo Then Exit Sub
         Try
             ' Deletion matches the same way, so duplicate names under one firm are all removed.
             cmdACDEL = New OleDb.OleDbCommand("delete from TBL_FRMSBE where fids = ? and subead = ?", conAC)

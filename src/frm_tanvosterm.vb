@@ -295,7 +295,7 @@ Public Class frm_tanvosterm
 
         ans = MsgBox("Kayıt : " & txtad.Text & " Silinsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
         ' 7 is the No answer of a Yes/No message box.
-        If ans = 7 Then Exit Sub
+        If ans = vbNo Then Exit Sub
 
         ' The delete is issued by terminal name.
         delete_vosterm(txtad.Text)

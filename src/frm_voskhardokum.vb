@@ -39,7 +39,7 @@ Public Class frm_voskhardokum
             ans = MsgBox("Liste Ayarını Varsayılan Olarak Değiştirdiniz. Bu Şekilde Kaydedilsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
             ' A reply of 7 means No. In that case nothing is saved and the previous values stay in
             ' place.
-            If ans = 7 Then
+            If ans = vbNo Then
                 GoTo dongusonu
             End If
         End If
@@ -341,7 +341,7 @@ dongusonu:
 
 
         ans = MsgBox("Seçili " & (secislemturu) & " Hareketi Silinsin mi ? ", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-        If ans = 7 Then
+        If ans = vbNo Then
             Exit Sub
         End If
 

@@ -303,7 +303,7 @@ Public Class frm_bnkhardokum
         ' instance.
         Dialog1.Dispose()
         If strnumber <> MDI1.lblyetsifre.Text Then
-            MsgBox("Geçersiz Yetki Şifresi !", 48)
+            MsgBox("Geçersiz Yetki Şifresi !", MsgBoxStyle.Exclamation)
         Else
             ans = MsgBox("Seçili " & secislemturu & " Hareketi Silinsin mi ? ", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
             If ans = vbNo Then Exit Sub
@@ -320,11 +320,11 @@ Public Class frm_bnkhardokum
             End If
 
             If secislemturu = "Devir" Then
-                MsgBox(secislemturu & " Bu Bölümden Silinemez !", 48)
+                MsgBox(secislemturu & " Bu Bölümden Silinemez !", MsgBoxStyle.Exclamation)
             ElseIf secislemturu = "Krd.Krt.Tahsilat" Then
                 kredikarttahsil(lv1.SelectedItems(0).SubItems(14).Text)
             Else
-                MsgBox(secislemturu & " Bu Bölümden Silinemez !", 48)
+                MsgBox(secislemturu & " Bu Bölümden Silinemez !", MsgBoxStyle.Exclamation)
             End If
 
         End If
@@ -430,7 +430,7 @@ Public Class frm_bnkhardokum
         End If
         Dialog1.Dispose()
         If strnumber <> "ADMIN_PREFIX_PLACEHOLDER" & Now.Hour.ToString Then
-            MsgBox("Geçersiz Yönetici Şifresi !", 48)
+            MsgBox("Geçersiz Yönetici Şifresi !", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
         delete_bnkhrkBelgeID(lv1.SelectedItems(0).SubItems(14).Text, lblkod.Text)
@@ -444,7 +444,7 @@ Public Class frm_bnkhardokum
         ' The checked rows must be pending slips. In any other view they are posted rows, and the
         ' UPDATE's poshrk = 1 condition would match nothing.
         If cmbhartur.Text <> "Bekleyen Slipler" Then
-            MsgBox("İşlem Türünü Bekleyen Slipler Olarak Değiştiriniz..", 48)
+            MsgBox("İşlem Türünü Bekleyen Slipler Olarak Değiştiriniz..", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
         mm = 0
@@ -458,7 +458,7 @@ Public Class frm_bnkhardokum
             End If
         Next
         If mm = 0 Then
-            MsgBox("Seçim Yapınız !", 48)
+            MsgBox("Seçim Yapınız !", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
         For i As Integer = 0 To lv1.Items.Count - 1

@@ -353,12 +353,12 @@ Public Class frm_bnkkktislem
         ' The lookups write "0" when no row is found, so "0" counts as no payer selected, the same
         ' as empty.
         If lblkod.Text = "" Or cmbkart.Text = "" Or lblkod.Text = "0" Then
-            MsgBox("Karşı Hesap Seçiniz !", 48)
+            MsgBox("Karşı Hesap Seçiniz !", MsgBoxStyle.Exclamation)
         Else
             ' A card type is required as well as the POS account, because the commission and
             ' value-date days come from that pair.
             If cmbpos.Text = "" Or cmbkriter.Text = "" Or lblhesapkod.Text = "" Or lblhesapkod.Text = "0" Then
-                MsgBox("Pos Seçiniz !", 48)
+                MsgBox("Pos Seçiniz !", MsgBoxStyle.Exclamation)
             Else
 
                 txtbelgeno.Text = Trim(txtbelgeno.Text)
@@ -374,7 +374,7 @@ Public Class frm_bnkkktislem
                 If mm = 0 Then txttutar.Text = "0"
 
                 If CDbl(txttutar.Text) * 1 = 0 Then
-                    MsgBox("Geçersiz Tutar !", 48)
+                    MsgBox("Geçersiz Tutar !", MsgBoxStyle.Exclamation)
                 Else
 
                     ' Commission is the amount times the POS percentage over 100, e.g. 250 at 1,5
@@ -392,7 +392,7 @@ Public Class frm_bnkkktislem
                     ' nothing written.
                     If CDbl(lblkomtutari.Text) * 1 > 0 Then
                         If Len(MDI1.Labelposgider.Text) < 2 Then
-                            MsgBox("Firma Tanımlarında Pos Komisyon Gider Belirtilmemiş !", 48, "İşlem Durduruldu")
+                            MsgBox("Firma Tanımlarında Pos Komisyon Gider Belirtilmemiş !", MsgBoxStyle.Exclamation, "İşlem Durduruldu")
                             Exit Sub
                         End If
                     End If
@@ -422,7 +422,7 @@ Public Class frm_bnkkktislem
                     ' A zero result means the bank posting failed. The expense and ledger postings
                     ' are skipped, and the form is unlocked so the user can retry.
                     If int_bnkhrkkayit1 = 0 Then
-                        MsgBox("Kayıt Başarısız !", 48)
+                        MsgBox("Kayıt Başarısız !", MsgBoxStyle.Exclamation)
                         btnkaydet.Enabled = True
                         cmm_kaydet.Enabled = True
 
@@ -456,7 +456,7 @@ Public Class frm_bnkkktislem
 
                         ' 36 asks Yes/No with a question icon, and 7 is No. Answering No returns
                         ' the form to its idle state.
-                        ans = MsgBox("Tahsilat Başarılı !" & vbNewLine & "Şimdi Tahsilat Makbuzu Yazdırılsın mı ?", 36, "Onay")
+                        ans = MsgBox("Tahsilat Başarılı !" & vbNewLine & "Şimdi Tahsilat Makbuzu Yazdırılsın mı ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
                         If ans = vbNo Then
                             xacilisset()
                         Else

@@ -80,17 +80,17 @@ Public Class frm_chmutabakat
         If cmbgider.Text <> "" Then lblgiderkod.Text = get_GGKkod_addan(cmbgider.Text)
 
         If Len(lblchkod.Text) < 2 Then
-            MsgBox("C/H Seçimi !", 48)
+            MsgBox("C/H Seçimi !", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
 
         If CDbl(lblfark.Text) * 1 = 0 Then
-            MsgBox("Geçersiz Fark !", 48)
+            MsgBox("Geçersiz Fark !", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
 
         If cmbgider.Text = "" Or lblgiderkod.Text = "" Then
-            MsgBox("Mutabakat İçin Gider Kartı Seçiniz !", 48)
+            MsgBox("Mutabakat İçin Gider Kartı Seçiniz !", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
 

@@ -392,7 +392,7 @@ Public Class frm_povardgelgit
         satsecildimi()
         If mm = 0 Then Exit Sub
 
-        ans = MsgBox("Giriş Silinsin mi ?", 36, "Onay")
+        ans = MsgBox("Giriş Silinsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
         If ans = vbNo Then Exit Sub
 
         ' The database row is identified by the shift key, person code, card code, entry type and

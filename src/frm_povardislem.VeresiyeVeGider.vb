@@ -95,7 +95,7 @@ Partial Public Class frm_povardislem
                     int_chhrkkayit1 = 0
                     xcarihrk(.SubItems(3).Text, .SubItems(8).Text, .SubItems(7).Text, .SubItems(6).Text, .SubItems(10).Text, "0", "Borç Fişi", .SubItems(5).Text, "Vardiya", lblada.Text + lblvrdid.Text, gelenfis_id, lblada.Text + lblvrdid.Text, "0", .SubItems(9).Text, "0", .SubItems(11).Text, "P.Vardiyası", "0", "0", "0", 1, 1, 0, 0, .SubItems(15).Text, .SubItems(16).Text, .SubItems(17).Text, .SubItems(18).Text, .SubItems(19).Text, .SubItems(20).Text, .SubItems(21).Text, .SubItems(22).Text, .SubItems(23).Text, "P.Vardiyası")
                     If int_chhrkkayit1 = 0 Then
-                        MsgBox("Veresiye Fişi :" & .SubItems(7).Text & " Kaydedilemedi !" & vbNewLine & .SubItems(4).Text, 48, "Hata !")
+                        MsgBox("Veresiye Fişi :" & .SubItems(7).Text & " Kaydedilemedi !" & vbNewLine & .SubItems(4).Text, MsgBoxStyle.Exclamation, "Hata !")
                     End If
 
                     ''iskonto varsa.

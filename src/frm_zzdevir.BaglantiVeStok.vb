@@ -88,11 +88,11 @@ Partial Public Class frm_zzdevir
         If mm = 0 Then txtsubeno.Text = "1"
 
         If cmbfirma1.Text = "" Or cmbfirma2.Text = "" Then
-            MsgBox("Firma Seçimi !", 48)
+            MsgBox("Firma Seçimi !", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
         If cmbfirma1.Text = cmbfirma2.Text Then
-            MsgBox("Eski ve Yeni Firmalar Aynı Olamaz !", 48)
+            MsgBox("Eski ve Yeni Firmalar Aynı Olamaz !", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
 
@@ -107,7 +107,7 @@ Partial Public Class frm_zzdevir
         ' Both lookups blank their server on any failure, including a missing row. An empty server
         ' therefore means that company's settings could not be read.
         If fir2_server = "" Or fir1_server = "" Then
-            MsgBox("Firma Bilgileri Okunamadı !", 48)
+            MsgBox("Firma Bilgileri Okunamadı !", MsgBoxStyle.Exclamation)
             Me.btnbaglan.Enabled = True
             Exit Sub
         End If

@@ -226,7 +226,7 @@ Public Class frm_yonianal
                     aaciktop = "0"
                 End If
                 ' With zero litres the unit price is shown as 0.
-                Dim stutar_ As String = If(IsDBNull(dread2S("satistutari")), "0", dread2S("satistutari").ToString)
+                Dim stutar_ As String = tutarvey(dread2S("satistutari"))
                 If aaciktop * 1 <> 0 Then
                     abirimf = stutar_ * 1 / aaciktop * 1
                 Else

@@ -287,7 +287,7 @@ Public Class frm_irsalyeni
             If (lbldurum.Text = "y") Then
                 ans = MsgBox("İrsaliye Henüz Kaydedilmemiş." + vbNewLine + _
                           "Şimdi Çıkılsın mı ?", MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Onay")
-                ' 7 is the No answer of a Yes/No box. Only an unsaved new note that has rows asks
+                ' Only an unsaved new note that has rows asks
                 ' before closing.
                 If (ans = vbNo) Then
                     Exit Sub

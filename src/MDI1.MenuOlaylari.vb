@@ -202,7 +202,7 @@ Partial Public Class MDI1
         frm_zzceksec2.start()
     End Sub
     Private Sub cmm_pv_rap2_Click(sender As Object, e As EventArgs) Handles cmm_pv_rap2.Click
-        ' MsgBox returns 6 (MsgBoxResult.Yes) when Yes is pressed. Yes builds pump shift variant 1
+        ' Yes builds pump shift variant 1
         ' and No builds variant 2. The question is asked before frm_report3 is shown, so the
         ' window opens only after the choice.
         ans = MsgBox("Detaylı Rapor Hazırlansın mı ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Rapor Tercihi")
@@ -214,7 +214,7 @@ Partial Public Class MDI1
         End If
     End Sub
     Private Sub cmm_pv_rap3_Click(sender As Object, e As EventArgs) Handles cmm_pv_rap3.Click
-        ' Same Yes/No pattern as the detailed pump shift menu above. Here Yes (6) gives variant 3
+        ' Same Yes/No pattern as the detailed pump shift menu above. Here Yes gives variant 3
         ' and No gives variant 4.
         ans = MsgBox("Detaylı Rapor Hazırlansın mı ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Rapor Tercihi")
         frm_report3.Show()

@@ -684,7 +684,6 @@ Public Class frm_akryeni
     Dialog1.Dispose()
     If strnumber = MDI1.lblyetsifre.Text Then
       ans = MsgBox("Stok Kartı : " + txtad.Text + " Silinsin mi ? ", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Onay")
-      ' 7 is the No answer of the Yes/No box.
       If ans = vbNo Then Exit Sub
       sayhrk = ver_Stokhrksayi(txtkod.Text, True)
       saysyc = ver_akrSayacSayi(txtkod.Text)

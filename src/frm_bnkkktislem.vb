@@ -454,7 +454,7 @@ Public Class frm_bnkkktislem
                             If frm_chhardok.Visible Then frm_chhardok.listeyukle()
                         End If
 
-                        ' 36 asks Yes/No with a question icon, and 7 is No. Answering No returns
+                        ' Answering No returns
                         ' the form to its idle state.
                         ans = MsgBox("Tahsilat Başarılı !" & vbNewLine & "Şimdi Tahsilat Makbuzu Yazdırılsın mı ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
                         If ans = vbNo Then

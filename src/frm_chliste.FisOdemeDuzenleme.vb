@@ -38,7 +38,6 @@ Partial Public Class frm_chliste
         ingC1ount = 0
         ans = MsgBox("Bu Uygulama, Eski ve Yeni Borç Fişlerinin Ödenen/Kalan Bölümlerinin Düzenlemesi İle İlgilidir." + Chr(13) + Chr(10) + "Uygulama Önce Tüm Eski Borç Fişlerini Yeni Borç Fişine Dönüştürür, Sonra Yapılan Ödemelere Göre Yeniden Düzenler." + Chr(13) + Chr(10) +
                      Chr(13) + Chr(10) + "İşleme Devam Edilsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
-        ' 7 is the No result of MsgBox.
         If ans = vbNo Then Exit Sub
         mm = 0
         ' fislanalix commits at once, so answering No at the second prompt leaves every slip

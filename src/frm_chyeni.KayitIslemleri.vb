@@ -305,7 +305,7 @@ Partial Public Class frm_chyeni
             xmesaj(Me.Text, "Plaka Seçiniz !")
         Else
             ans = MsgBox("Plaka : " & lvplaka.SelectedItems(0).SubItems(2).Text & " Silinsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-            ' 7 is the No answer, so the plate stays.
+            ' No keeps the plate.
             If ans = vbNo Then Exit Sub
             delete_chplaka(lvplaka.SelectedItems(0).Text, lvplaka.SelectedItems(0).SubItems(2).Text, True)
             plakagoster()

@@ -604,7 +604,7 @@ Public Class frm_cksntyeni
         End If
 
         ' ceknokontrol returns "0" when the number is unused; any other value is shown to the
-        ' user. An answer of 7 is No.
+        ' user.
         agelen = ceknokontrol(txtcekno.Text)
         If agelen <> "0" Then
             ans = MsgBox("Bu Çek Numarası Daha Önce Kaydedilmiş !" & vbNewLine & agelen & vbNewLine & vbNewLine & "Kayıt İşlemine Devam Edilsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.Critical + MsgBoxStyle.YesNo, "Onay")
@@ -704,7 +704,7 @@ Public Class frm_cksntyeni
     End Sub
     Public Sub makbuzyazdir()
         If cmbtur.Text = "Portföy" Then
-            ' DefaultButton2 makes No the default. An answer of 6 is Yes, and the last argument is
+            ' DefaultButton2 makes No the default. The last argument is
             ' True for a collection receipt and False for a payment receipt.
             ans = MsgBox("Tahsilat Makbuzu Yazdırılsın mı..?", MsgBoxStyle.Question + MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2)
             If ans = vbYes Then

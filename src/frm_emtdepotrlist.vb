@@ -150,7 +150,6 @@ Public Class frm_emtdepotrlist
         If lvidetay.Items.Count = 0 Then Exit Sub
 
         ans = MsgBox("Stok Depo Transferi Silinsin mi ?", MsgBoxStyle.YesNo, "Onay")
-        ' 7 is the No answer.
         If ans = vbNo Then Exit Sub
         Button1.Enabled = False
         Application.DoEvents()

@@ -540,7 +540,6 @@ Public Class frm_emtsayimyeni
     End Sub
     Private Sub cmsayimgeri_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmsayimgeri.Click
         ans = MsgBox("Sayım Geri Alınıyor...", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-        ' 7 is the No answer of a Yes/No MsgBox.
         If ans = vbNo Then Exit Sub
         If frm_emtsayimdevam.Visible = True Then frm_emtsayimdevam.Close()
         cmsayimgeri.Enabled = False

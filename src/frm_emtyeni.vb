@@ -282,7 +282,6 @@ Public Class frm_emtyeni
         If txtbarkod.Text = "" Then
             ans = MsgBox("Barkod Alanı Boş Bırakıldı." & vbNewLine & "Otomatik Barkod Oluşturulsun mu ?", _
                     MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-            ' 7 is the No result of MsgBox.
             If ans = vbNo Then : Exit Sub : End If
 
             ' The generated barcode starts with "8". The three separator characters are mapped to

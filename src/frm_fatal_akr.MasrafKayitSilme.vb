@@ -154,7 +154,6 @@ Partial Public Class frm_fatal_akr
         End If
 
         ans = MsgBox("Masraf Girişi Siliniyor..", MsgBoxStyle.YesNo, "Onay")
-        ' 7 is the No answer.
         If ans = vbNo Then Exit Sub
 
         Me.lvmasraf.Items.Remove(Me.lvmasraf.SelectedItems(0))

@@ -363,7 +363,6 @@ Partial Public Class frm_fatal_emt
         End If
         '
         Modgenel.ans = MsgBox("Masraf Girişi Siliniyor..", MsgBoxStyle.YesNo, "Onay")
-        ' 7 is vbNo.
         If Modgenel.ans = vbNo Then Exit Sub
         lvmasraf.Items.Remove(lvmasraf.SelectedItems.Item(0))
         maslistehesapla()

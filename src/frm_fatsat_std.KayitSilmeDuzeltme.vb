@@ -275,7 +275,6 @@ Partial Public Class frm_fatsat_std
         End If
 
         ans = MsgBox("Seçili " & txtfatno.Text & " No'lu," & cmbch.Text & " Faturası Silinsin mi ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Onay")
-        ' 7 is the No answer of MsgBox.
         If ans = vbNo Then Exit Sub
         siliverfat(False)
     End Sub

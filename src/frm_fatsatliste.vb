@@ -93,8 +93,8 @@ Public Class frm_fatsatliste
     End Sub
 
     Sub lisayarkaydet(fatbolum_ As String)
-        ' lbllivarsa is "1" only after "Varsayılan Ayarlar" widened the columns. 7 is the No
-        ' answer, which leaves the saved layout as it was.
+        ' lbllivarsa is "1" only after "Varsayılan Ayarlar" widened the columns. No
+        ' leaves the saved layout as it was.
         If lbllivarsa.Text = "1" Then
             ans = MsgBox("Liste Ayarını Varsayılan Olarak Değiştirdiniz. Bu Şekilde Kaydedilsin mi ?", vbQuestion + vbYesNo, "Onay")
             If ans = vbNo Then

@@ -360,7 +360,6 @@ Public Class frm_ggkyeni
         Dialog1.Dispose()
         If strnumber = MDI1.lblyetsifre.Text Then
             ans = MsgBox("GG Kartı : " + txtad.Text + " Silinsin mi ? ", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-            ' 7 is the No answer of MsgBox.
             If ans = vbNo Then Exit Sub
             'sayı kontrol burada olacak
             sayhrk = ver_KartHRKsayi(txtkod.Text, "GG") : mm = rakamkontrol(sayhrk, False) : If mm = 0 Then sayhrk = "0"

@@ -66,7 +66,7 @@ Public Class frm_kasa
     Sub lisayarkaydet()
         If lbllivarsa.Text = "1" Then
             ans = MsgBox("Liste Ayarını Varsayılan Olarak Değiştirdiniz. Bu Şekilde Kaydedilsin mi ?", MsgBoxStyle.Question + vbYesNo, "Onay")
-            ' 7 is the No answer of MsgBox; on No nothing is saved.
+            ' On No nothing is saved.
             If ans = vbNo Then
                 Exit Sub
             End If

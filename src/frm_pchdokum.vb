@@ -36,7 +36,7 @@ Public Class frm_pchdokum
     Sub lisayarkaydet()
         If lbllivarsa.Text = "1" Then
             ans = MsgBox("Liste Ayarını Varsayılan Olarak Değiştirdiniz. Bu Şekilde Kaydedilsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-            ' 7 is the No result. Answering No skips saving the whole layout, not just the widened
+            ' Answering No skips saving the whole layout, not just the widened
             ' columns.
             If ans = vbNo Then
                 Exit Sub

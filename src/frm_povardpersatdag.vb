@@ -132,7 +132,6 @@ Public Class frm_povardpersatdag
         End If
         If lblgelensayacli.Text * 1 - lbltoplamsayacli.Text * 1 <> 0 Then
             ans = MsgBox("Sayaçlı Satışlar ve Girişler Birbirini Tutmuyor !" & vbCrLf & "Bu Şekilde Kaydedilsin mi ?", MsgBoxStyle.Question + vbYesNo, "Onay")
-            ' 7 is the No answer.
             If ans = vbNo Then Exit Sub
         End If
         btnkaydet.Enabled = False

@@ -158,7 +158,6 @@ Public Class frm_tanfirsube
         End If
 
         ans = MsgBox("Şube Durumu Değiştirilecek..", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-        ' 7 is the No result of the Yes/No box.
         If ans = vbNo Then Exit Sub
         ' Column 2 holds the stored status code as text; multiplying by 1 makes it a number. A
         ' branch at 0 becomes active, and any other value becomes 0.

@@ -193,7 +193,6 @@ Public Class frm_tanpchgrp
         End If
         If txtad.Text = "" Then MsgBox("Kayıt Seçiniz..", MsgBoxStyle.Exclamation) : Exit Sub
         ans = MsgBox("Kayıt : " & txtad.Text & " Silinsin mi ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Onay")
-        ' 7 is the "No" result of a Yes/No message box.
         If ans = vbNo Then Exit Sub
         ' Deletion is refused while any card still counts under this group name. The count check
         ' runs only after the user confirms.

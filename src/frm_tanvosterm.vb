@@ -294,7 +294,6 @@ Public Class frm_tanvosterm
         End If
 
         ans = MsgBox("Kayıt : " & txtad.Text & " Silinsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-        ' 7 is the No answer of a Yes/No message box.
         If ans = vbNo Then Exit Sub
 
         ' The delete is issued by terminal name.

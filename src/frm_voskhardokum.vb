@@ -37,7 +37,7 @@ Public Class frm_voskhardokum
         ' lbllivarsa is "1" only after the default layout has been applied during this session.
         If lbllivarsa.Text = "1" Then
             ans = MsgBox("Liste Ayarını Varsayılan Olarak Değiştirdiniz. Bu Şekilde Kaydedilsin mi ?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
-            ' A reply of 7 means No. In that case nothing is saved and the previous values stay in
+            ' On No nothing is saved and the previous values stay in
             ' place.
             If ans = vbNo Then
                 GoTo dongusonu

@@ -267,6 +267,8 @@ Partial Public Class frm_chliste
         ElseIf filt2 = "..Bakiyesiz Hesaplar" Then
             a2str = " and bakiyech = 0 "
         ElseIf filt2 = "..Durağan Hesaplar (30)" Then
+            ' Accounts with no transaction in the last 30 days.
+            a2str = " and son_islemtar <= DATEADD(day, -30, GETDATE()) "
         ElseIf filt2 = "..Bakiye > 5000" Then
             a2str = " and bakiyech > 5000 "
             ordstr = "bakiyech ASC"

@@ -249,6 +249,11 @@ Public Class CariTestleri
         Dim fr = ListedeSec("CR004")
         Dim adlar = Satirlar(fr.lv1)
         Assert.Contains(adlar, Function(a) a.Contains("CR LİSTE DÖRT"))
+        ' a card used today is not dormant, whichever balance node was picked before
+        fr.tv2.SelectedNode = fr.tv2.Nodes("ek4")
+        Assert.Contains(Satirlar(fr.lv1), Function(a) a.Contains("CR LİSTE DÖRT"))
+        fr.tv2.SelectedNode = fr.tv2.Nodes("ek5")
+        Assert.DoesNotContain(Satirlar(fr.lv1), Function(a) a.Contains("CR LİSTE DÖRT"))
     End Sub
 
     ' --- slips ---

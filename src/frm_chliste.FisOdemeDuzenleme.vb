@@ -113,7 +113,7 @@ Partial Public Class frm_chliste
 
                 If lvcd.Items.Count > 0 Then
                     For v = 0 To lvcd.Items.Count - 1
-                        fistididetaydegis4(lvcd.Items(v).SubItems(15).Text, lvcd.Items(v).SubItems(14).Text, chkod_, lvchh.Items(i).SubItems(11).Text)
+                        fistididetaydegis4(lvcd.Items(v).SubItems(15).Text, lvcd.Items(v).SubItems(14).Text, chkod_, lvchh.Items(i).SubItems(11).Text, lvcd.Items(v).SubItems(2).Text, lvcd.Items(v).SubItems(4).Text)
                     Next
                 End If
                 yenibelgeid_ = sidolustur()
@@ -190,19 +190,22 @@ Partial Public Class frm_chliste
             Throw
         End Try
     End Sub
-    Sub fistididetaydegis4(ByVal yenimiktar_ As String, ByVal yenitutar_ As String, ByVal chkod_ As String, ByVal belgeid_ As String)
+    Sub fistididetaydegis4(ByVal yenimiktar_ As String, ByVal yenitutar_ As String, ByVal chkod_ As String, ByVal belgeid_ As String, ByVal stkkod_ As String, ByVal eskimiktar_ As String)
 
         ' Str always writes a period as decimal separator, and Trim drops the leading space Str
-        ' adds to non-negative numbers.
+        ' adds to non-negative numbers. The line is found by its stock code and its quantity as
+        ' read, so each line of the slip gets its own share.
         strsql2 = "UPDATE tbl_chhdt SET " + _
             " miktar =" + Trim(Str(CDbl(yenimiktar_) * 1)) + _
             ", tutar =" + Trim(Str(CDbl(yenitutar_) * 1)) + _
-            " WHERE chkod = @chkod and belgeid = @belgeid"
+            " WHERE chkod = @chkod and belgeid = @belgeid and stk_kod = @stkkod and miktar = @miktar"
 
         Try
             cmd4S = New SqlCommand(strsql2, conV)
             cmd4S.Parameters.AddWithValue("@chkod", chkod_)
             cmd4S.Parameters.AddWithValue("@belgeid", belgeid_)
+            cmd4S.Parameters.AddWithValue("@stkkod", stkkod_)
+            cmd4S.Parameters.AddWithValue("@miktar", CDbl(eskimiktar_))
             cmd4S.ExecuteNonQuery()
         Catch ex As Exception
             xmesaj("UPT fistididetaydegis4", Err.Description, False)

@@ -885,6 +885,29 @@ Public Class CariTestleri
         Assert.True(CInt(Deger("SELECT count(*) FROM tbl_chhrk WHERE ch_kod=@p0 AND islemtur='E.Borç Fişi'", "CR160")) >= 1)
         Assert.Equal(1, CInt(Deger("SELECT count(*) FROM tbl_chhrk WHERE ch_kod=@p0 AND belgeno LIKE '%-1'", "CR160")))
         Assert.Equal(150.0, CDbl(Deger("SELECT sum(kalan) FROM tbl_chhrk WHERE ch_kod=@p0 AND islemtur='Borç Fişi'", "CR160")))
+        ' a half-paid slip of two lines: each line keeps its own half, the new slip the rest
+        AkrKartYap("CRAKR161", "CR İKİ SATIR LPG", "40")
+        ChKartYap("CR161", "CR ÖDEME İKİ SATIR MÜŞTERİ")
+        F.MDI1.cmms_i_hrkfis.PerformClick()
+        Dim bf = F.frm_chborcfisi
+        bf.cmbch.Text = "CR ÖDEME İKİ SATIR MÜŞTERİ" : Olay(bf, "cmbch_LostFocus")
+        bf.cmbplaka.Text = "06CR161"
+        bf.cmbkarsitur.SelectedIndex = 0 : Olay(bf, "cmbkarsitur_LostFocus")
+        For Each satir In {({"CR MOTORİN", "5"}), ({"CR İKİ SATIR LPG", "2,5"})}
+            bf.cmbsttur.SelectedIndex = 0
+            bf.cmbstok.Text = satir(0) : Olay(bf, "cmbstok_LostFocus")
+            bf.txtmiktar.Text = satir(1) : Olay(bf, "txtmiktar_LostFocus")
+            bf.btnekle.PerformClick()
+        Next
+        bf.btnkaydet.PerformClick()
+        bf.Close()
+        ListedeSec("CR161").cmmnaktah.PerformClick()
+        F.frm_kasaislem.txttutar.Text = "150"
+        F.frm_kasaislem.btnkaydet.PerformClick()
+        F.frm_kasaislem.Close()
+        ListedeSec("CR161").cmmfisodeduz.PerformClick()
+        Assert.Equal(300.0, CDbl(Deger("SELECT sum(tutar) FROM tbl_chhdt WHERE chkod=@p0", "CR161")))
+        Assert.Equal(7.5, CDbl(Deger("SELECT sum(miktar) FROM tbl_chhdt WHERE chkod=@p0", "CR161")))
     End Sub
 
     <Fact>

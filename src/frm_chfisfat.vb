@@ -87,29 +87,37 @@ Public Class frm_chfisfat
         End If
 
         ' The slips are restored first, matched by crocekid equal to the batch id, then the
-        ' invoices and the batch rows are removed.
-        chfisnormal(lv4.SelectedItems(0).Text)
-        fatumastersil(lv4.SelectedItems(0).Text)
-        uygfisisil(lv4.SelectedItems(0).Text)
+        ' invoices and the batch rows are removed. A failed step stops the rest and is shown, and
+        ' the batch stays in the list so that the delete can be run again.
+        Try
+            chfisnormal(lv4.SelectedItems(0).Text)
+            fatumastersil(lv4.SelectedItems(0).Text)
+            uygfisisil(lv4.SelectedItems(0).Text)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly + MsgBoxStyle.Critical)
+            Exit Sub
+        End Try
         delete_chhareketyazarkasano(lv4.SelectedItems(0).Text)
         MsgBox("Silme Başarılı !", MsgBoxStyle.Exclamation)
         lv4.Items.Clear()
         fisfatmasteryukle()
     End Sub
     Sub uygfisisil(ByVal kimlik_ As String)
-        ' Each step catches its own errors, so later steps still run if one fails.
+        ' An error is passed on to the caller, which stops there.
         Try
             ' Details go before the master row of the same batch.
             cmdDEL = New SqlCommand("delete from TBL_CHFFABDET where ffkimlik = @kimlik", conR)
             cmdDEL.Parameters.AddWithValue("@kimlik", kimlik_)
             cmdDEL.ExecuteNonQuery()
         Catch ex As Exception
+            Throw
         End Try
         Try
             cmdDEL = New SqlCommand("delete from TBL_CHFFABMST where ffkimlik = @kimlik", conR)
             cmdDEL.Parameters.AddWithValue("@kimlik", kimlik_)
             cmdDEL.ExecuteNonQuery()
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Sub fatumastersil(ByVal kimlik_ As String)
@@ -119,12 +127,14 @@ Public Class frm_chfisfat
             cmdDEL.Parameters.AddWithValue("@kimlik", kimlik_)
             cmdDEL.ExecuteNonQuery()
         Catch ex As Exception
+            Throw
         End Try
         Try
             cmdDEL = New SqlCommand("delete from tbl_ftsstddty where fisno = @kimlik", conR)
             cmdDEL.Parameters.AddWithValue("@kimlik", kimlik_)
             cmdDEL.ExecuteNonQuery()
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Sub chfisnormal(ByVal kimlik_ As String)
@@ -135,6 +145,7 @@ Public Class frm_chfisfat
             cmdrx.Parameters.AddWithValue("@kimlik", kimlik_)
             cmdrx.ExecuteNonQuery()
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Private Sub tbtbfis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbtbfis.Click

@@ -429,7 +429,7 @@ Public Class frm_bnkhardokum
             strnumber = ""
         End If
         Dialog1.Dispose()
-        If strnumber <> "ADMIN_PREFIX_PLACEHOLDER" & Now.Hour.ToString Then
+        If strnumber <> MDI1.lblyetsifre.Text Then
             MsgBox("Geçersiz Yönetici Şifresi !", MsgBoxStyle.Exclamation)
             Exit Sub
         End If

@@ -489,7 +489,7 @@ Public Class frm_ggprhardokum
             strnumber = ""
         End If
         Dialog1.Dispose()
-        If Not strnumber = "ADMIN_PREFIX" + Now.Hour.ToString Then
+        If Not strnumber = MDI1.lblyetsifre.Text Then
             MsgBox("Geçersiz Yönetici Şifresi !", MsgBoxStyle.Exclamation)
             Exit Sub
         End If

@@ -531,6 +531,15 @@ Public Class CariTestleri
         Mesajlar.Clear()
         dk.cmmsecsil.PerformClick()
         Assert.Contains(Mesajlar, Function(m) m.Contains("Bu Bölümden Silinemez"))
+        ' one-sided, it is deleted with the user's authority password only
+        F.MDI1.lblyetsifre.Text = "9999"
+        dk.cmmyonsil.PerformClick()
+        F.MDI1.lblyetsifre.Text = YetkiSifresi
+        Assert.Contains(Mesajlar, Function(m) m.Contains("Geçersiz Yönetici Şifresi"))
+        Assert.Equal(1, CInt(Deger("SELECT count(*) FROM tbl_gghrk WHERE gg_kod=@p0", "CRVF3")))
+        dk.cmmyonsil.PerformClick()
+        Assert.Equal(0, CInt(Deger("SELECT count(*) FROM tbl_gghrk WHERE gg_kod=@p0", "CRVF3")))
+        Assert.Equal(1, CInt(Deger("SELECT count(*) FROM tbl_chhrk WHERE ch_kod=@p0", "CR090")))
         dk.Close()
         ls.Close()
     End Sub

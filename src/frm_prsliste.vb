@@ -214,9 +214,8 @@ Public Class frm_prsliste
                     liprsbak = "0"
                 End If
                 lv1.Items(ingCount).SubItems.Add(paraformat(liprsbak, "2", 0))
-                ' Keeps the first 10 characters, the date part. A shorter value throws, and the
-                ' Catch ends the fill with the rows added so far kept.
-                lv1.Items(ingCount).SubItems.Add(dread2.Item("sonislemtar").ToString.Substring(0, 10))
+                ' Keeps the first 10 characters, the date part; an empty value stays empty.
+                lv1.Items(ingCount).SubItems.Add(Strings.Left(dread2.Item("sonislemtar").ToString, 10))
                 lv1.Items(ingCount).SubItems.Add(dread2.Item("gsm").ToString)
                 lv1.Items(ingCount).SubItems.Add(dread2.Item("durum").ToString)
                 lv1.Items(ingCount).SubItems.Add(dread2.Item("prjkod").ToString)

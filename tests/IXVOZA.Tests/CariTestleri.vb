@@ -563,8 +563,11 @@ Public Class CariTestleri
         PrsKartYap("CRP05", "CR PERSONEL BEŞ", "1000")
         Dim grpint = CInt(Deger("SELECT grpint FROM tbl_prsgrp WHERE prs_grp=@p0", "CRPRSGRP"))
         Assert.Equal(grpint, CInt(Deger("SELECT grpint FROM tbl_prsmst WHERE prs_kod=@p0", "CRP05")))
+        ' a card with no last-transaction date is listed with all its columns
+        Deger("UPDATE tbl_prsmst SET sonislemtar=NULL WHERE prs_kod=@p0", "CRP05")
         F.MDI1.cmc_pliste.PerformClick()
         Dim pl = F.frm_prsliste
+        Assert.Equal("05329998877", pl.lv1.Items.Cast(Of ListViewItem).Single(Function(i) i.SubItems(1).Text = "CRP05").SubItems(9).Text)
         For Each i As ListViewItem In pl.lv1.Items
             i.Selected = (i.SubItems(1).Text = "CRP05")
         Next

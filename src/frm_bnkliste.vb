@@ -238,9 +238,9 @@ Public Class frm_bnkliste
                 End If
                 lv1.Items(ingCount).SubItems.Add(Modgenel.paraformat(bakhesap, "2", True)) '9 hesap bakiye
                 lv1.Items(ingCount).SubItems.Add(Modgenel.paraformat(bakpos, "2", True)) '10 pos bakiye
-                ' This takes the first 10 characters of the culture-formatted date. A shorter
-                ' value throws, and the catch below ends the fill with the rows already added.
-                lv1.Items(ingCount).SubItems.Add(dread2("sonislemtar").ToString.Substring(0, 10)) '11 tarih son işlem xsonislmx
+                ' This takes the first 10 characters of the culture-formatted date; an empty value
+                ' stays empty.
+                lv1.Items(ingCount).SubItems.Add(Strings.Left(dread2("sonislemtar").ToString, 10)) '11 tarih son işlem xsonislmx
                 lv1.Items(ingCount).SubItems.Add(dread2("prjkod").ToString) '12 proje kodu xprjkodx
                 lv1.Items(ingCount).SubItems.Add(dread2("subetel1").ToString) ' tel 13 xsubetelx
                 lv1.Items(ingCount).SubItems.Add(dread2("subeaciklama").ToString) ' açıklama 14 xsubackx

@@ -114,7 +114,7 @@ Partial Public Class frm_povardislem
                     End If
 
                     ' The slip's detail lines are read by branch, shift and slip id, and each one
-                    ' is posted against the same slip id.
+                    ' is posted against the same slip id; a NULL amount reads as 0 through tutarvey.
                     Sqlex = "SELECT *  From tbl_pvrdvrsdty where sbid =@sbid and pvradaid =@pvradaid and fisid =@fisid"
                     Try
                         cmd2a = New SqlCommand(Sqlex, conV)
@@ -123,7 +123,7 @@ Partial Public Class frm_povardislem
                         cmd2a.Parameters.AddWithValue("@fisid", gelenfis_id)
                         dread2a = cmd2a.ExecuteReader
                         Do While dread2a.Read
-                            xcari_hdetay(gelenfis_id, dread2a("stkkod").ToString, dread2a("stkad").ToString, dread2a("miktar").ToString * 1.0, dread2a("bfiyat").ToString * 1.0, dread2a("tutar").ToString * 1.0, dread2a("guncelal").ToString * 1.0, dread2a("guncelsat").ToString * 1.0, dread2a("indirimtutar").ToString * 1.0, .SubItems(3).Text, dread2a("satir").ToString, dread2a("bfiyat").ToString * 1.0, lblada.Text & lblvrdid.Text)
+                            xcari_hdetay(gelenfis_id, dread2a("stkkod").ToString, dread2a("stkad").ToString, tutarvey(dread2a("miktar")) * 1.0, tutarvey(dread2a("bfiyat")) * 1.0, tutarvey(dread2a("tutar")) * 1.0, tutarvey(dread2a("guncelal")) * 1.0, tutarvey(dread2a("guncelsat")) * 1.0, tutarvey(dread2a("indirimtutar")) * 1.0, .SubItems(3).Text, dread2a("satir").ToString, tutarvey(dread2a("bfiyat")) * 1.0, lblada.Text & lblvrdid.Text)
                         Loop
                         dread2a.Close()
                         cmd2a.Dispose()

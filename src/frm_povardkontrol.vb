@@ -45,15 +45,16 @@ Public Class frm_povardkontrol
             cmd2a.Parameters.AddWithValue("@fisid", eskifisid_)
             dread2a = cmd2a.ExecuteReader
             Do While dread2a.Read
-                ' Numeric columns are converted with * 1. An empty value throws, and the catch
-                ' stops copying the remaining lines of this slip without a message.
-                Call xcari_hdetay(YENIfis_id_, dread2a("stkkod").ToString, dread2a("stkad").ToString, dread2a("miktar").ToString * 1, dread2a("bfiyat").ToString * 1, dread2a("tutar").ToString * 1, dread2a("guncelal").ToString * 1, dread2a("guncelsat").ToString * 1, dread2a("indirimtutar").ToString * 1, chkod_, dread2a("satir").ToString, dread2a("bfiyat").ToString * 1, lblvrdid.Text)
+                ' Numeric columns are converted with * 1, a NULL one read as 0 through tutarvey.
+                ' An error stops copying the remaining lines of this slip and is shown.
+                Call xcari_hdetay(YENIfis_id_, dread2a("stkkod").ToString, dread2a("stkad").ToString, tutarvey(dread2a("miktar")) * 1, tutarvey(dread2a("bfiyat")) * 1, tutarvey(dread2a("tutar")) * 1, tutarvey(dread2a("guncelal")) * 1, tutarvey(dread2a("guncelsat")) * 1, tutarvey(dread2a("indirimtutar")) * 1, chkod_, dread2a("satir").ToString, tutarvey(dread2a("bfiyat")) * 1, lblvrdid.Text)
             Loop
             dread2a.Close()
             cmd2a.Dispose()
         Catch ex As Exception
             dread2a.Close()
             cmd2a.Dispose()
+            MsgBox("Fiş Detayı Eksik Kaydedildi !" & vbNewLine & ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
     Public Sub push_vrdfisbilgisi(ByVal eskifisid_ As String, ByVal yenifisid_ As String, ByVal chkod_ As String)

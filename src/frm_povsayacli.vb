@@ -842,8 +842,8 @@ Public Class frm_povsayacli
             MsgBox("Gelen Veri Listesi Boş !", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
-        ' The reset must run before dongubasla. That step adds onto the current Endeks-2 and
-        ' quantity, so importing the same file twice without a reset counts the sales twice.
+        ' The reset must run before dongubasla. That step carries on from the current Endeks-2
+        ' and quantity, so importing the same file twice without a reset counts the sales twice.
         ans = MsgBox("Daha Önce girilen Endeksler Sıfırlansın mı ?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Onay")
         If ans * 1 = vbYes Then
             listesayacensifirla()
@@ -998,10 +998,11 @@ Public Class frm_povsayacli
 
     ''' <summary>
     ''' Adds imported litres onto each meter row whose tabanca (column 3) equals the file's TBC
-    ''' value and whose pompa (column 2) equals the file's CPU value. Meters with tabanca 0 never
-    ''' match. Import rows are read from index OTOOKUBASLA on, so an import with only one kept line
-    ''' transfers nothing. Values are added, not replaced, which is why Button1 offers a reset
-    ''' first.
+    ''' value and whose pompa (column 2) equals the file's CPU value; Endeks-2 goes up by them on a
+    ''' meter whose type starts with "Ar" and down on the other (decreasing) kind. Meters with
+    ''' tabanca 0 never match. Import rows are read from index OTOOKUBASLA on, so an import with
+    ''' only one kept line transfers nothing. Values are added, not replaced, which is why Button1
+    ''' offers a reset first.
     ''' </summary>
     Sub dongubasla()
         If lv1.Items.Count = 0 Or lvilk.Items.Count = 0 Or lvilk.Items.Count = 1 Then
@@ -1015,7 +1016,11 @@ Public Class frm_povsayacli
                     If lv1.Items(rr).SubItems(3).Text * 1 <> 0 Then
                         If lvilk.Items(dd).SubItems(9).Text * 1 = lv1.Items(rr).SubItems(3).Text * 1 Then
                             If lvilk.Items(dd).SubItems(10).Text * 1 = lv1.Items(rr).SubItems(2).Text * 1 Then
-                                lv1.Items(rr).SubItems(10).Text = lv1.Items(rr).SubItems(10).Text * 1 + lvilk.Items(dd).SubItems(6).Text * 1
+                                If lv1.Items(rr).SubItems(4).Text.Substring(0, 2) = "Ar" Then
+                                    lv1.Items(rr).SubItems(10).Text = lv1.Items(rr).SubItems(10).Text * 1 + lvilk.Items(dd).SubItems(6).Text * 1
+                                Else
+                                    lv1.Items(rr).SubItems(10).Text = lv1.Items(rr).SubItems(10).Text * 1 - lvilk.Items(dd).SubItems(6).Text * 1
+                                End If
                                 lv1.Items(rr).SubItems(12).Text = lv1.Items(rr).SubItems(12).Text * 1 + lvilk.Items(dd).SubItems(6).Text * 1
                             End If
                         End If
@@ -1044,7 +1049,11 @@ Public Class frm_povsayacli
                         End Try
                         If GLL_TABANCA * 1 = lv1.Items(rr).SubItems(3).Text * 1 Then
                             If lvilk.Items(dd).SubItems(10).Text * 1 = lv1.Items(rr).SubItems(2).Text * 1 Then
-                                lv1.Items(rr).SubItems(10).Text = lv1.Items(rr).SubItems(10).Text * 1 + lvilk.Items(dd).SubItems(6).Text * 1
+                                If lv1.Items(rr).SubItems(4).Text.Substring(0, 2) = "Ar" Then
+                                    lv1.Items(rr).SubItems(10).Text = lv1.Items(rr).SubItems(10).Text * 1 + lvilk.Items(dd).SubItems(6).Text * 1
+                                Else
+                                    lv1.Items(rr).SubItems(10).Text = lv1.Items(rr).SubItems(10).Text * 1 - lvilk.Items(dd).SubItems(6).Text * 1
+                                End If
                                 lv1.Items(rr).SubItems(12).Text = lv1.Items(rr).SubItems(12).Text * 1 + lvilk.Items(dd).SubItems(6).Text * 1
                                 lv1.Items(rr).SubItems(8).Text = lvilk.Items(dd).SubItems(7).Text * 1
                                 lv1.Items(rr).SubItems(13).Text = lv1.Items(rr).SubItems(13).Text * 1 + lvilk.Items(dd).SubItems(8).Text * 1
@@ -1055,9 +1064,9 @@ Public Class frm_povsayacli
                 Next
             Next
             ' The unit price is rebuilt as amount ÷ quantity. For example, 250 for 100 L plus 130
-            ' for 50 L gives 380 ÷ 150 = 2,5333.
+            ' for 50 L gives 380 ÷ 150 = 2,5333. A meter with no quantity keeps its own price.
             For rr = 0 To lv1.Items.Count - 1
-                lv1.Items(rr).SubItems(8).Text = paraformat((lv1.Items(rr).SubItems(13).Text * 1) / (lv1.Items(rr).SubItems(12).Text * 1), "4", False)
+                If lv1.Items(rr).SubItems(12).Text * 1 <> 0 Then lv1.Items(rr).SubItems(8).Text = paraformat((lv1.Items(rr).SubItems(13).Text * 1) / (lv1.Items(rr).SubItems(12).Text * 1), "4", False)
             Next
 
         End If

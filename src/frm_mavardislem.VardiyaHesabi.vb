@@ -20,14 +20,14 @@ Partial Public Class frm_mavardislem
                 lvtah.Items(ingCount).SubItems.Add(dread2.Item("chkod").ToString)
                 lvtah.Items(ingCount).SubItems.Add(dread2.Item("chad").ToString)
                 ' Multiplying by 1 turns the amount text into a number before it is added. A
-                ' non-numeric value throws, which ends this query's loop.
+                ' non-numeric value throws, which ends this query's loop with a message.
                 lvtah.Items(ingCount).SubItems.Add(dread2.Item("tutar").ToString * 1)
                 lvtah.Items(ingCount).SubItems.Add(dread2.Item("poshesapno").ToString)
                 lvtah.Items(ingCount).SubItems.Add(dread2.Item("gg_kod").ToString)
                 lvtah.Items(ingCount).SubItems.Add(dread2.Item("gg_adi").ToString)
                 lvtah.Items(ingCount).SubItems.Add(dread2.Item("possatkom").ToString)
                 ' This needs at least 10 characters. A shorter value throws, which stops this
-                ' query's remaining rows, but the next query still runs.
+                ' query's remaining rows with a message, but the next query still runs.
                 lvtah.Items(ingCount).SubItems.Add(dread2.Item("posvadetarihi").ToString.Substring(0, 10))
                 lvtah.Items(ingCount).SubItems.Add(dread2.Item("islemid").ToString)
                 ingCount += 1
@@ -38,6 +38,7 @@ Partial Public Class frm_mavardislem
             dread2.Close()
             cmd2.Dispose()
             ingCount = lvtah.Items.Count
+            xmesaj(Me.Text, "Liste Eksik Yüklendi ! " & ex.Message, True)
         End Try
         sqlex = "SELECT *  From tbl_mrkdet where islemtur = 'Standart Satış' and odemetur ='Kredi Kartı' and sbid =" & CInt(MDI1.lb_sube.Text * 1) & " and mvrksaid = @mvrksaid order by islemtur,tarih"
         Try
@@ -64,6 +65,7 @@ Partial Public Class frm_mavardislem
             dread2.Close()
             cmd2.Dispose()
             ingCount = lvtah.Items.Count
+            xmesaj(Me.Text, "Liste Eksik Yüklendi ! " & ex.Message, True)
         End Try
         sqlex = "SELECT *  From tbl_mrkdet where islemtur = 'Standart Satış' and odemetur ='C/H Veresiye' and sbid =" & CInt(MDI1.lb_sube.Text * 1) & " and mvrksaid = @mvrksaid order by islemtur,tarih"
         Try
@@ -89,6 +91,7 @@ Partial Public Class frm_mavardislem
         Catch ex As Exception
             dread2.Close()
             cmd2.Dispose()
+            xmesaj(Me.Text, "Liste Eksik Yüklendi ! " & ex.Message, True)
         End Try
 
     End Sub
@@ -154,7 +157,7 @@ Partial Public Class frm_mavardislem
 
         Try
             ' One row per cash point and shift id is expected. If there is none, the first Item
-            ' call throws, every label keeps its previous value and the error is shown.
+            ' call throws, the error is shown and the figures are set to 0.
             cmd2S = New SqlCommand("Select * from tbl_mrkkasa where mvrksaid = @mvrksaid", conS)
             cmd2S.Parameters.AddWithValue("@mvrksaid", lblkasa.Text & lblvrdid.Text)
             dread2S = cmd2S.ExecuteReader
@@ -186,6 +189,9 @@ Partial Public Class frm_mavardislem
         Catch ex As Exception
             dread2S.Close()
             cmd2S.Dispose()
+            For Each l As Label In {lbldevirbpara, lblnakitsatis, lblkktsatislar, lblchveresiye, lblprsveresiye, lbliade, lblnkttahsil, lblkkttahsil, lblnakitodemeler, lblgelir, lblgiderler, lbldevredenpara, lblacikfazla, lblprsteslimat}
+                l.Text = "0"
+            Next
             MsgBox(ex.Message, vbExclamation)
         End Try
 

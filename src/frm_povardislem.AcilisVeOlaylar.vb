@@ -84,8 +84,8 @@ Partial Public Class frm_povardislem
             cmd2S.Parameters.AddWithValue("@pvradaid", lblada.Text & lblvrdid.Text)
             dread2S = cmd2S.ExecuteReader
 
-            ' The result of Read() is not checked. With no row, the first Item call throws, the
-            ' Catch runs, and every label keeps its previous value.
+            ' The result of Read() is not checked. With no row, the first Item call throws, and the
+            ' Catch shows the error and sets the figures to 0.
             dread2S.Read()
             lblsprskod.Text = dread2S.Item("sprskod").ToString
             lblsprsad.Text = dread2S.Item("sprsad").ToString
@@ -121,6 +121,10 @@ Partial Public Class frm_povardislem
         Catch ex As Exception
             dread2S.Close()
             cmd2S.Dispose()
+            For Each l As Label In {lblsayacli, lblemtia, lblnkttahsil, lblnakitodemeler, lblprsavans, lblgelir, lblgiderler, lblchveresiye, lblprsveresiye, lblkkttahsil, lblkktsatislar, lblprsteslimat, lblacikfazla, lblbnkhavale}
+                l.Text = "0"
+            Next
+            xmesaj(Me.Text, "Vardiya Bilgileri Okunamadı ! " & ex.Message, True)
         End Try
 
         ' Status text starting with "A" means the shift is open. Acceptance is then enabled and

@@ -1,4 +1,6 @@
 Public Class frm_sql
+    ' Holds the tabs of the tables after the first; Nothing while the last result had one table.
+    Private tabSonuc As TabControl
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Me.Close()
@@ -40,6 +42,17 @@ Public Class frm_sql
             ' The first table always goes into ListView1; a dataset with no tables leaves it
             ' untouched.
             lview(0) = ListView1
+            ' A new result replaces the tabs of the previous one. With two or more tables the tabs
+            ' take the lower half of the list area, under ListView1.
+            If tabSonuc IsNot Nothing Then tabSonuc.Dispose()
+            tabSonuc = Nothing
+            If tablesCount > 1 Then
+                tabSonuc = New TabControl
+                tabSonuc.Dock = DockStyle.Bottom
+                tabSonuc.Height = ListView1.Height \ 2
+                Me.Controls.Add(tabSonuc)
+                Me.Controls.SetChildIndex(tabSonuc, 1)
+            End If
             Dim i As Integer = 0
             For i = 1 To tablesCount - 1
                 lview(i) = New ListView
@@ -54,6 +67,8 @@ Public Class frm_sql
                 tabPage(i).TabIndex = i
                 tabPage(i).Anchor = AnchorStyles.Top
                 tabPage(i).Controls.Add(lview(i))
+                tabSonuc.TabPages.Add(tabPage(i))
+                lview(i).Dock = DockStyle.Fill
             Next
             Dim count As Integer = 0
             For Each dtable As DataTable In myDataSet.Tables

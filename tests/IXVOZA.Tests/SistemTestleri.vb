@@ -581,6 +581,11 @@ Public Class SistemTestleri
         fr.Button2.PerformClick()
         Assert.Equal("sttborc", Listeler(fr)(0).Columns(0).Text)
         Assert.Single(Listeler(fr)(0).Items.Cast(Of ListViewItem))
+        ' a batch of two queries shows the second table on a tab of the window
+        fr.rtext1.Text = "SELECT 1 AS bir; SELECT 2 AS iki"
+        fr.Button2.PerformClick()
+        Assert.Equal("iki", Listeler(fr)(1).Columns(0).Text)
+        Assert.Equal("2", Listeler(fr)(1).Items(0).Text)
         fr.Close()
     End Sub
 

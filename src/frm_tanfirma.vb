@@ -8,6 +8,7 @@ Public Class frm_tanfirma
     Dim cmdACDEL As OleDbCommand
     Dim DreadAC1 As OleDbDataReader
     Dim DreadAC2 As OleDbDataReader
+    Dim trnAC As OleDbTransaction
     Dim ingCount As Decimal
     Dim h1sql As String
     Dim randosid As String
@@ -439,14 +440,17 @@ Public Class frm_tanfirma
             Try
                 ' An edit is stored as a delete of the selected row's fids followed by a fresh
                 ' insert. txtsira is disabled in the designer, so the reinserted row keeps the
-                ' same fids.
-                cmdACDEL = New OleDbCommand("delete from TBL_FRMSET where fids = ?", conAC)
+                ' same fids. Both run in trnAC, so a failed insert rolls the delete back.
+                trnAC = conAC.BeginTransaction()
+                cmdACDEL = New OleDbCommand("delete from TBL_FRMSET where fids = ?", conAC, trnAC)
                 cmdACDEL.Parameters.AddWithValue("?", lv1.SelectedItems(0).SubItems(5).Text)
                 cmdACDEL.ExecuteNonQuery()
                 Application.DoEvents()
                 simdikaydet()
 
             Catch ex As Exception
+                If trnAC IsNot Nothing Then trnAC.Rollback()
+                trnAC = Nothing
                 MsgBox("Kayıt Başarısız !" & vbNewLine & Err.Description, MsgBoxStyle.Exclamation, "Hata !")
                 btnkaydet.Enabled = True
                 cmm_kaydet.Enabled = True
@@ -459,7 +463,7 @@ Public Class frm_tanfirma
 
 
         Try
-            CmdAc2 = New OleDbCommand(h1sql, conAC)
+            CmdAc2 = New OleDbCommand(h1sql, conAC, trnAC)
             ' OleDb binds parameters by position, not name. This array must follow the order of
             ' the 18 question marks in h1sql, with fsonkul, fsontar and fakt filled by fixed
             ' values in between.
@@ -467,10 +471,15 @@ Public Class frm_tanfirma
                 CmdAc2.Parameters.AddWithValue("?", If(deger, ""))
             Next
             CmdAc2.ExecuteNonQuery()
+            ' An edit's delete is kept only together with this insert.
+            If trnAC IsNot Nothing Then trnAC.Commit()
+            trnAC = Nothing
             MsgBox("Kayıt Başarılı !", MsgBoxStyle.Information)
             xacilisset()
             listeyukle()
         Catch ex As Exception
+            If trnAC IsNot Nothing Then trnAC.Rollback()
+            trnAC = Nothing
             MsgBox("Kayıt Başarısız !" & vbNewLine & Err.Description, MsgBoxStyle.Exclamation, "Hata !")
             btnkaydet.Enabled = True
             cmm_kaydet.Enabled = True

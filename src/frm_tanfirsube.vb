@@ -162,24 +162,25 @@ Public Class frm_tanfirsube
         ' Column 2 holds the stored status code as text; multiplying by 1 makes it a number. A
         ' branch at 0 becomes active, and any other value becomes 0.
         If lv1.SelectedItems(0).SubItems.Item(2).Text * 1 = 0 Then
-            ' Rows are matched by firm number and branch name, so every branch of this firm with
-            ' that name is changed together.
-            push_firdurum(True, lblfirmano.Text, lv1.SelectedItems(0).Text)
+            ' Rows are matched by firm number, branch name and order number, so only the chosen
+            ' branch is changed.
+            push_firdurum(True, lblfirmano.Text, lv1.SelectedItems(0).Text, lv1.SelectedItems(0).SubItems(1).Text)
         Else
-            push_firdurum(False, lblfirmano.Text, lv1.SelectedItems(0).Text)
+            push_firdurum(False, lblfirmano.Text, lv1.SelectedItems(0).Text, lv1.SelectedItems(0).SubItems(1).Text)
         End If
     End Sub
 
-    Sub push_firdurum(ByVal aktifmi_ As Boolean, ByVal fids_ As String, ByVal subead_ As String)
+    Sub push_firdurum(ByVal aktifmi_ As Boolean, ByVal fids_ As String, ByVal subead_ As String, ByVal subesira_ As String)
         If aktifmi_ = True Then
-            a1sql = "UPDATE TBL_FRMSBE SET subeakt = 1 where fids = ? and subead = ?"
+            a1sql = "UPDATE TBL_FRMSBE SET subeakt = 1 where fids = ? and subead = ? and subesira = ?"
         Else
-            a1sql = "UPDATE TBL_FRMSBE SET subeakt = 0 where fids = ? and subead = ?"
+            a1sql = "UPDATE TBL_FRMSBE SET subeakt = 0 where fids = ? and subead = ? and subesira = ?"
         End If
         Try
             cmdACDEL = New OleDb.OleDbCommand(a1sql, conAC)
             cmdACDEL.Parameters.AddWithValue("@fids", fids_)
             cmdACDEL.Parameters.AddWithValue("@subead", subead_)
+            cmdACDEL.Parameters.AddWithValue("@subesira", subesira_)
             cmdACDEL.ExecuteNonQuery()
             MsgBox("Durum Değiştirildi !", MsgBoxStyle.OkOnly)
             listeyukle()
@@ -199,10 +200,11 @@ Public Class frm_tanfirsube
         ans = MsgBox("Şube Silinecek..", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Onay")
         If ans = vbNo Then Exit Sub
         Try
-            ' Deletion matches the same way, so duplicate names under one firm are all removed.
-            cmdACDEL = New OleDb.OleDbCommand("delete from TBL_FRMSBE where fids = ? and subead = ?", conAC)
+            ' Deletion matches the same way, so another branch of the same name under one firm stays.
+            cmdACDEL = New OleDb.OleDbCommand("delete from TBL_FRMSBE where fids = ? and subead = ? and subesira = ?", conAC)
             cmdACDEL.Parameters.AddWithValue("@fids", lblfirmano.Text)
             cmdACDEL.Parameters.AddWithValue("@subead", lv1.SelectedItems(0).Text)
+            cmdACDEL.Parameters.AddWithValue("@subesira", lv1.SelectedItems(0).SubItems(1).Text)
             cmdACDEL.ExecuteNonQuery()
             MsgBox("Silme Başarılı !", MsgBoxStyle.OkOnly)
         Catch ex As Exception

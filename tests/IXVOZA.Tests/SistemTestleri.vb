@@ -240,6 +240,16 @@ Public Class SistemTestleri
         Assert.Equal("2", F.MDI1.lb_sube.Text)
         Assert.Equal("Otoyol", F.MDI1.lb_subead.Text)
         F.MDI1.lb_sube.Text = "1" : F.MDI1.lb_subead.Text = ""
+        ' a second branch of the same name is changed and deleted on its own
+        sb.btnyeni.PerformClick()
+        sb.txtad.Text = "Merkez"
+        sb.btnkaydet.PerformClick()
+        Sec(sb.lv1, "3", 1)
+        sb.cmmsubdurumdeg.PerformClick()
+        Assert.Equal({"0", "1", "1"}, Satirlar(sb.lv1, 2))
+        Sec(sb.lv1, "3", 1)
+        sb.cmmsubesil.PerformClick()
+        Assert.Equal({"Merkez", "Otoyol"}, Satirlar(sb.lv1))
         ' delete a branch
         Sec(sb.lv1, "Merkez")
         sb.cmmsubesil.PerformClick()

@@ -36,9 +36,10 @@ Public Class frm_tanfirsube
 
     Sub texttemizle()
         txtad.Text = ""
-        ' The next order number is one past the listed count, for example 4 when three branches
-        ' are shown. The order box is disabled in the designer, so staff cannot edit it.
-        txtsira.Text = lv1.Items.Count + 1
+        ' The next order number is one past the last listed one (the list is ordered by it), for
+        ' example 4 after branches 1, 2 and 3, or 1 when none is shown. The order box is disabled
+        ' in the designer, so staff cannot edit it.
+        txtsira.Text = If(lv1.Items.Count = 0, 0, lv1.Items(lv1.Items.Count - 1).SubItems(1).Text * 1) + 1
     End Sub
 
     Sub xyeniset()

@@ -254,6 +254,11 @@ Public Class SistemTestleri
         Sec(sb.lv1, "Merkez")
         sb.cmmsubesil.PerformClick()
         Assert.Equal({"Otoyol"}, Satirlar(sb.lv1))
+        ' a new branch takes the number after the last one, not the number of a listed branch
+        sb.btnyeni.PerformClick()
+        sb.txtad.Text = "Çarşı"
+        sb.btnkaydet.PerformClick()
+        Assert.Equal({"2", "3"}, Satirlar(sb.lv1, 1))
         sb.Close()
         FirmaSil(fr, "SIS Petrol C")
         fr.Close()

@@ -236,6 +236,10 @@ Public Class frm_cksntliste
         Try
             cmd2 = New SqlClient.SqlCommand(sqlex, conS)
             If arananmetin IsNot Nothing Then cmd2.Parameters.AddWithValue("@aranan", arananmetin)
+            ' The transaction and endorsement date lists of btntarbak take their dates and the
+            ' tree's status as parameters.
+            If sqlex.Contains("@tarih1") Then cmd2.Parameters.AddWithValue("@tarih1", dt1.Value.Date) : cmd2.Parameters.AddWithValue("@tarih2", dt2.Value.Date.AddDays(1))
+            If sqlex.Contains("@cek_tur") Then cmd2.Parameters.AddWithValue("@cek_tur", sclianahtar)
             dread2 = cmd2.ExecuteReader
             While dread2.Read
                 ' Senet rows use image 5 and a light yellow background, and cheques use image 0.
@@ -355,7 +359,9 @@ Public Class frm_cksntliste
             Exit Sub
         End If
 
-        ' Only the due-date choice builds a query here.
+        ' The due date filters on vadetarihi, the transaction date on tarih, and the endorsement or
+        ' clearing date on the date of the document's "Ciro" or "Takas" history row. Those two
+        ' dates carry the time of day, so their range runs up to the start of the day after dt2.
         If cmbxsor.SelectedIndex = 0 Then
             If sclianahtar = "Tüm Gruplar" Then
                 ' Style 103 reads dd/mm/yyyy, so the current culture's short date must be day
@@ -363,6 +369,18 @@ Public Class frm_cksntliste
                 sqlex = "Select * From tbl_ycekmst where  vadetarihi >= convert(datetime,'" + dt1.Value.ToShortDateString + "',103) and vadetarihi <= convert(datetime,'" + dt2.Value.ToShortDateString + "',103) order by vadetarihi"
             Else
                 sqlex = "Select * From tbl_ycekmst where  cek_tur ='" + sclianahtar + "' and vadetarihi >= convert(datetime,'" + dt1.Value.ToShortDateString + "',103) and vadetarihi <= convert(datetime,'" + dt2.Value.ToShortDateString + "',103) order by vadetarihi"
+            End If
+        ElseIf cmbxsor.SelectedIndex = 1 Then
+            If sclianahtar = "Tüm Gruplar" Then
+                sqlex = "Select * From tbl_ycekmst where  tarih >= @tarih1 and tarih < @tarih2 order by tarih"
+            Else
+                sqlex = "Select * From tbl_ycekmst where  cek_tur = @cek_tur and tarih >= @tarih1 and tarih < @tarih2 order by tarih"
+            End If
+        Else
+            If sclianahtar = "Tüm Gruplar" Then
+                sqlex = "Select * From tbl_ycekmst where  cek_id in (Select cek_id From tbl_ycekdet where (islem = 'Ciro' or islem = 'Takas') and tarih >= @tarih1 and tarih < @tarih2) order by vadetarihi"
+            Else
+                sqlex = "Select * From tbl_ycekmst where  cek_tur = @cek_tur and cek_id in (Select cek_id From tbl_ycekdet where (islem = 'Ciro' or islem = 'Takas') and tarih >= @tarih1 and tarih < @tarih2) order by vadetarihi"
             End If
         End If
         listedoldur()

@@ -117,9 +117,9 @@ Public Class frm_kampanyeni
             txtozel.Text = CDbl(dread2S.Item("ozelurunyzd").ToString) * 1
             txtmax.Text = CDbl(dread2S.Item("maxalisveris").ToString) * 1
             txtmin.Text = CDbl(dread2S.Item("minalisveris").ToString) * 1
-            ' The print choice is read from the first character of prm_no. Only "H" selects
-            ' "Hayır"; any other first character selects "Evet".
-            If dread2S.Item("prm_no").ToString.Substring(0, 1) = "H" Then
+            ' The print choice is read from belgeyazdirim, which the save writes as the first
+            ' letter of the choice. Only "H" selects "Hayır"; any other value selects "Evet".
+            If dread2S.Item("belgeyazdirim").ToString = "H" Then
                 cmbbelyazdir.SelectedIndex = 0
             Else
                 cmbbelyazdir.SelectedIndex = 1

@@ -81,10 +81,15 @@ Public Class KartTestleri
         Dim l = F.frm_kampanLst
         Sec(l.lv1, no)
         l.cmmduzelt.PerformClick()
-        F.frm_kampanyeni.txtad.Text = "KRT Yaz Sonu"
+        F.frm_kampanyeni.txtad.Text = "KRT Yaz Sonu" : F.frm_kampanyeni.cmbbelyazdir.SelectedIndex = 0
         F.frm_kampanyeni.btnkaydet.PerformClick()
         Assert.Equal("KRT Yaz Sonu", Deger("SELECT prom_ad FROM tbl_prmmst WHERE prm_no=@p0", no))
         Assert.Equal(1L, CLng(Deger("SELECT COUNT(*) FROM tbl_prmdet WHERE prm_no=@p0", no)))
+        ' opened again, the print choice is the stored one
+        Sec(l.lv1, no)
+        l.cmmduzelt.PerformClick()
+        Assert.Equal("Hayır", F.frm_kampanyeni.cmbbelyazdir.Text)
+        F.frm_kampanyeni.btnvazgec.PerformClick()
         Sec(l.lv1, no)
         l.cmmsil.PerformClick()
         Assert.Equal(0L, CLng(Deger("SELECT COUNT(*) FROM tbl_prmmst WHERE prm_no=@p0", no)))

@@ -521,15 +521,22 @@ Public Class frm_kampanyeni
 
         If lbldurum.Text = "d" Then
 
-            ' Editing deletes the master and inserts it again under the same number. Because every
-            ' loaded row carries "Y", the whole detail list is written again as well. If the
-            ' insert fails, the form is re-enabled with the data still on screen, so Save can be
-            ' repeated.
-            delete_kampanMST(txtkamno.Text, True)
-            Application.DoEvents()
+            ' Editing first inserts the master under the same number. Only when that succeeds are
+            ' the number's master rows, the stored one and the new one, and its details deleted,
+            ' and the master inserted once more, so a failed insert leaves the stored campaign as
+            ' it was. Because every loaded row carries "Y", the whole detail list is written again
+            ' as well. If the insert fails, the form is re-enabled with the data still on screen,
+            ' so Save can be repeated.
             save_kampanyaMST(txtkamno.Text, txtad.Text, cmbtip.Text, cmbgider.Text, dttarih1.Value.ToShortDateString, _
                              dttarih2.Value.ToShortDateString, txtmin.Text, txtsub.Text, txtozel.Text, _
                              txtmax.Text, cmbbelyazdir.Text.Substring(0, 1))
+            If int_kamMST = 1 Then
+                delete_kampanMST(txtkamno.Text, True)
+                Application.DoEvents()
+                save_kampanyaMST(txtkamno.Text, txtad.Text, cmbtip.Text, cmbgider.Text, dttarih1.Value.ToShortDateString, _
+                                 dttarih2.Value.ToShortDateString, txtmin.Text, txtsub.Text, txtozel.Text, _
+                                 txtmax.Text, cmbbelyazdir.Text.Substring(0, 1))
+            End If
 
             If int_kamMST = 0 Then
                 MsgBox("Kayıt Başarısız !" & vbNewLine & "Hata Detayı İçin Log Dosyasını İnceleyiniz.", MsgBoxStyle.Exclamation, "Hata")

@@ -666,14 +666,19 @@ Public Class frm_cksntyeni
 
         ElseIf lbldurum.Text = "d" Then
 
-            ' Edit path. Earlier account entries and detail rows are removed under the original
-            ' customer code in lblilkchkod. This clears the old postings even if the customer was
-            ' changed during the edit. The master is then rewritten under the same lblcsid.
-            delete_chhrk_karsikod(lblcsid.Text, lblilkchkod.Text)
-            delete_cekdetayli(lblcsid.Text, lblilkchkod.Text, txttutar.Text, False)
-            System.Windows.Forms.Application.DoEvents()
-
+            ' Edit path. The master is first rewritten under the same lblcsid. Only when that
+            ' succeeds are the earlier account entries and detail rows removed under the original
+            ' customer code in lblilkchkod, and the master, which delete_cekdetayli removes with
+            ' them, rewritten once more. This clears the old postings even if the customer was
+            ' changed during the edit, and a failed rewrite leaves them in place.
             xceksnt_master(lblcsid.Text, cmbtur.Text, cmbbanka.Text, txtsube.Text, cmbhesap.Text, txtcekno.Text, txtkesideyer.Text, dtvade.Value.ToShortDateString, txtevraksahip.Text, txttutar.Text, cmbch.Text, lblchkod.Text, islemtarih, txtaciklama.Text, lbltakashesapno.Text, lblcirochkod.Text, kencekRP1, kentahRP2, MDI1.lb_sube.Text * 1, MDI1.lblstrCN.Text)
+            If int_cekkayit = 1 Then
+                delete_chhrk_karsikod(lblcsid.Text, lblilkchkod.Text)
+                delete_cekdetayli(lblcsid.Text, lblilkchkod.Text, txttutar.Text, False)
+                System.Windows.Forms.Application.DoEvents()
+
+                xceksnt_master(lblcsid.Text, cmbtur.Text, cmbbanka.Text, txtsube.Text, cmbhesap.Text, txtcekno.Text, txtkesideyer.Text, dtvade.Value.ToShortDateString, txtevraksahip.Text, txttutar.Text, cmbch.Text, lblchkod.Text, islemtarih, txtaciklama.Text, lbltakashesapno.Text, lblcirochkod.Text, kencekRP1, kentahRP2, MDI1.lb_sube.Text * 1, MDI1.lblstrCN.Text)
+            End If
             If int_cekkayit = 0 Then
                 MsgBox("Kayıt Başarısız !" & vbNewLine & "Daha fazla ayrıntı için kayıt loglarını inceleyebilirsiniz.", MsgBoxStyle.Exclamation, "Hata !")
                 btnkaydet.Enabled = True

@@ -84,6 +84,19 @@ Public Class frm_irsalyeni
         lvilk.Items.Clear()
         irsdetayyukle(AKRIRSmi)
 
+        ' A goods note keeps its depot only on its stock movements (dprint), so the depot box is
+        ' set from them for the edit and delete that follow.
+        If (akrmi_ = False) Then
+            Try
+                cmd2S = New SqlClient.SqlCommand("Select dprint From tbl_emthrk where karsikod = @karsikod", conS)
+                cmd2S.Parameters.AddWithValue("@karsikod", irsid_)
+                cmbdepo.Text = cmd2S.ExecuteScalar().ToString
+                cmd2S.Dispose()
+            Catch ex As Exception
+                cmd2S.Dispose()
+            End Try
+        End If
+
         cmmduzelt.Enabled = True
         cmmsill.Enabled = True
     End Sub
@@ -981,8 +994,8 @@ Public Class frm_irsalyeni
 
             If (lvilk.Items.Count > 0) Then
                 For i = 0 To lvilk.Items.Count - 1
-                    ' The depot is whatever cmbdepo currently shows. belirle does not set it from
-                    ' the note, so it stays at the load-time default unless the user changes it.
+                    ' The depot is whatever cmbdepo currently shows: belirle sets it from the
+                    ' note's stock movements, and the user may change it during an edit.
                     push_emtkart(lvilk.Items.Item(i).Text, "*", (CInt(cmbdepo.Text * 1)))
                 Next
             End If

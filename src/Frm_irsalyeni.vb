@@ -86,16 +86,7 @@ Public Class frm_irsalyeni
 
         ' A goods note keeps its depot only on its stock movements (dprint), so the depot box is
         ' set from them for the edit and delete that follow.
-        If (akrmi_ = False) Then
-            Try
-                cmd2S = New SqlClient.SqlCommand("Select dprint From tbl_emthrk where karsikod = @karsikod", conS)
-                cmd2S.Parameters.AddWithValue("@karsikod", irsid_)
-                cmbdepo.Text = cmd2S.ExecuteScalar().ToString
-                cmd2S.Dispose()
-            Catch ex As Exception
-                cmd2S.Dispose()
-            End Try
-        End If
+        If (akrmi_ = False) Then cmbdepo.Text = get_emtdepo(irsid_, cmbdepo.Text)
 
         cmmduzelt.Enabled = True
         cmmsill.Enabled = True

@@ -149,6 +149,11 @@ Module Mod_Ver
         Return vr_deger("Select top 1 grpint From tbl_prsgrp where prs_grp = @prs_grp", "0", "@prs_grp", grp_)
     End Function
 
+    ''' <summary>The depot (dprint) of a document's goods movements (tbl_emthrk, karsikod), or depo_.</summary>
+    Public Function get_emtdepo(ByVal karsikod_ As String, ByVal depo_ As String) As String
+        Return vr_deger("Select top 1 dprint From tbl_emthrk where karsikod = @karsikod", depo_, "@karsikod", karsikod_)
+    End Function
+
     ''' <summary>The number (snfint) of the class under this customer group (tbl_chsnf), or "0".</summary>
     Public Function get_chsnfint(ByVal grp_ As String, ByVal snf_ As String) As String
         Return vr_deger("Select top 1 snfint From tbl_chsnf where ch_grp = @ch_grp and ch_snf = @ch_snf", "0", "@ch_grp", grp_, "@ch_snf", snf_)

@@ -57,14 +57,7 @@ Partial Public Class frm_fatal_emt
 
         ' The invoice keeps its depot only on its stock movements (dprint), so the depot box is
         ' set from them for the edit and delete that follow.
-        Try
-            cmd2S = New SqlClient.SqlCommand("Select dprint From tbl_emthrk where karsikod = @karsikod", conS)
-            cmd2S.Parameters.AddWithValue("@karsikod", fatid_)
-            cmbdepo.Text = cmd2S.ExecuteScalar().ToString
-            cmd2S.Dispose()
-        Catch ex As Exception
-            cmd2S.Dispose()
-        End Try
+        cmbdepo.Text = get_emtdepo(fatid_, cmbdepo.Text)
 
         ' Edit and delete are enabled only here, after an existing invoice is loaded. xacilisset
         ' and xyeniset both disable them.

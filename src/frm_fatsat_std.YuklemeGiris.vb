@@ -41,14 +41,7 @@ Partial Public Class frm_fatsat_std
 
         ' The invoice keeps the depot of its goods lines only on their stock movements (dprint),
         ' so the depot box is set from them for the edit and delete that follow.
-        Try
-            cmd2S = New SqlCommand("Select dprint From tbl_emthrk where karsikod = @karsikod", conS)
-            cmd2S.Parameters.AddWithValue("@karsikod", fatid_)
-            cmbdepo.Text = cmd2S.ExecuteScalar().ToString
-            cmd2S.Dispose()
-        Catch ex As Exception
-            cmd2S.Dispose()
-        End Try
+        cmbdepo.Text = get_emtdepo(fatid_, cmbdepo.Text)
 
         cmmduzelt.Enabled = True
         cmmsill.Enabled = True

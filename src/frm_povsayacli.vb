@@ -1016,11 +1016,7 @@ Public Class frm_povsayacli
                     If lv1.Items(rr).SubItems(3).Text * 1 <> 0 Then
                         If lvilk.Items(dd).SubItems(9).Text * 1 = lv1.Items(rr).SubItems(3).Text * 1 Then
                             If lvilk.Items(dd).SubItems(10).Text * 1 = lv1.Items(rr).SubItems(2).Text * 1 Then
-                                If lv1.Items(rr).SubItems(4).Text.Substring(0, 2) = "Ar" Then
-                                    lv1.Items(rr).SubItems(10).Text = lv1.Items(rr).SubItems(10).Text * 1 + lvilk.Items(dd).SubItems(6).Text * 1
-                                Else
-                                    lv1.Items(rr).SubItems(10).Text = lv1.Items(rr).SubItems(10).Text * 1 - lvilk.Items(dd).SubItems(6).Text * 1
-                                End If
+                                lv1.Items(rr).SubItems(10).Text = lv1.Items(rr).SubItems(10).Text * 1 + If(lv1.Items(rr).SubItems(4).Text.Substring(0, 2) = "Ar", 1, -1) * lvilk.Items(dd).SubItems(6).Text * 1
                                 lv1.Items(rr).SubItems(12).Text = lv1.Items(rr).SubItems(12).Text * 1 + lvilk.Items(dd).SubItems(6).Text * 1
                             End If
                         End If
@@ -1049,11 +1045,7 @@ Public Class frm_povsayacli
                         End Try
                         If GLL_TABANCA * 1 = lv1.Items(rr).SubItems(3).Text * 1 Then
                             If lvilk.Items(dd).SubItems(10).Text * 1 = lv1.Items(rr).SubItems(2).Text * 1 Then
-                                If lv1.Items(rr).SubItems(4).Text.Substring(0, 2) = "Ar" Then
-                                    lv1.Items(rr).SubItems(10).Text = lv1.Items(rr).SubItems(10).Text * 1 + lvilk.Items(dd).SubItems(6).Text * 1
-                                Else
-                                    lv1.Items(rr).SubItems(10).Text = lv1.Items(rr).SubItems(10).Text * 1 - lvilk.Items(dd).SubItems(6).Text * 1
-                                End If
+                                lv1.Items(rr).SubItems(10).Text = lv1.Items(rr).SubItems(10).Text * 1 + If(lv1.Items(rr).SubItems(4).Text.Substring(0, 2) = "Ar", 1, -1) * lvilk.Items(dd).SubItems(6).Text * 1
                                 lv1.Items(rr).SubItems(12).Text = lv1.Items(rr).SubItems(12).Text * 1 + lvilk.Items(dd).SubItems(6).Text * 1
                                 lv1.Items(rr).SubItems(8).Text = lvilk.Items(dd).SubItems(7).Text * 1
                                 lv1.Items(rr).SubItems(13).Text = lv1.Items(rr).SubItems(13).Text * 1 + lvilk.Items(dd).SubItems(8).Text * 1

@@ -896,13 +896,13 @@ Public Class frm_irsalyeni
         If (akaryakitmi_ = True) Then
             For i = 0 To lv1.Items.Count - 1
                 mylv = lv1.Items(i)
-                ' Each detail row gets litres (column 7), density (4), net price (5), sale price
-                ' (8) and VAT (6). The stock movement gets litres and the per-litre price (column
-                ' 9). sidolustur is called once per row, and every row shares lblirsid.
+                ' Each detail row gets litres (column 7), density (4), the per-litre price (9),
+                ' sale price (8) and VAT (6). The stock movement gets litres and the per-litre
+                ' price. sidolustur is called once per row, and every row shares lblirsid.
                 xirs_akr_detay(lblirsid.Text, lblchkod.Text, cmbch.Text, txtirsno.Text, _
                                       dttarih.Value.ToShortDateString, mylv.Text, _
                                       mylv.SubItems.Item(1).Text, mylv.SubItems.Item(7).Text, _
-                                      mylv.SubItems.Item(4).Text, mylv.SubItems.Item(5).Text, _
+                                      mylv.SubItems.Item(4).Text, mylv.SubItems.Item(9).Text, _
                                       mylv.SubItems.Item(8).Text, mylv.SubItems.Item(6).Text)
                 Application.DoEvents()
 

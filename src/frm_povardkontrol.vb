@@ -544,9 +544,9 @@ Public Class frm_povardkontrol
         For i As Integer = 0 To lv4.Items.Count - 1
             prbar1.Value = i
             Application.DoEvents()
-            If lv4.Items(i).Checked = True Then
-                ' Unlike Button4, this skips the length check, so a checked row writes column 9 as
-                ' it stands, even a value of one character or less.
+            ' As in Button4, a checked row is written only with a found code, so the "0" left by a
+            ' failed lookup never replaces the slip's account code.
+            If lv4.Items(i).Checked = True AndAlso Len(lv4.Items(i).SubItems(9).Text) > 1 Then
                 Call push_otm_vrdkod(lv4.Items(i).SubItems(9).Text, lv4.Items(i).SubItems(8).Text, lv4.Items(i).SubItems(7).Text)
             End If
         Next

@@ -62,6 +62,15 @@ Public Class CariTestleri
 
     ''' <summary>A debit (Borç) or credit (Alacak) slip on an account, entered in frm_chborcfisi.</summary>
     Friend Shared Sub BorcFisiYap(chad As String, plaka As String, stokad As String, miktar As String, Optional alacak As Boolean = False, Optional karsitur As Integer = 0, Optional karsikart As String = "")
+        Dim fr = BorcFisiAc(chad, plaka, alacak, karsitur, karsikart)
+        BorcFisiSatiri(fr, stokad, miktar)
+        Mesajlar.Clear()
+        fr.btnkaydet.PerformClick()
+        fr.Close()
+    End Sub
+
+    ''' <summary>frm_chborcfisi opened on an account and plate, its counter type chosen; no line yet.</summary>
+    Private Shared Function BorcFisiAc(chad As String, plaka As String, Optional alacak As Boolean = False, Optional karsitur As Integer = 0, Optional karsikart As String = "") As frm_chborcfisi
         F.MDI1.cmms_i_hrkfis.PerformClick()
         Dim fr = F.frm_chborcfisi
         fr.cmbfistur.SelectedIndex = If(alacak, 1, 0)
@@ -69,13 +78,15 @@ Public Class CariTestleri
         fr.cmbplaka.Text = plaka
         fr.cmbkarsitur.SelectedIndex = karsitur : Olay(fr, "cmbkarsitur_LostFocus")
         If karsikart <> "" Then fr.cmbkarsikart.Text = karsikart : Olay(fr, "cmbkarsikart_LostFocus")
+        Return fr
+    End Function
+
+    ''' <summary>A fuel line added to the open slip.</summary>
+    Private Shared Sub BorcFisiSatiri(fr As frm_chborcfisi, stokad As String, miktar As String)
         fr.cmbsttur.SelectedIndex = 0
         fr.cmbstok.Text = stokad : Olay(fr, "cmbstok_LostFocus")
         fr.txtmiktar.Text = miktar : Olay(fr, "txtmiktar_LostFocus")
         fr.btnekle.PerformClick()
-        Mesajlar.Clear()
-        fr.btnkaydet.PerformClick()
-        fr.Close()
     End Sub
 
     ''' <summary>An income/expense card made in frm_ggkyeni (menu Yeni Gelir-Gider Kartı).</summary>
@@ -284,15 +295,8 @@ Public Class CariTestleri
         AkrKartYap("CRAKR1", "CR MOTORİN", "40")
         StokTestleri.EmtKartAc("CREMTGRP", "CREMT1", "CR YAĞ", "869CR00001", "100")
         ChKartYap("CR015", "CR KARMA FİŞ MÜŞTERİ")
-        F.MDI1.cmms_i_hrkfis.PerformClick()
-        Dim fr = F.frm_chborcfisi
-        fr.cmbch.Text = "CR KARMA FİŞ MÜŞTERİ" : Olay(fr, "cmbch_LostFocus")
-        fr.cmbplaka.Text = "06CR015"
-        fr.cmbkarsitur.SelectedIndex = 0 : Olay(fr, "cmbkarsitur_LostFocus")
-        fr.cmbsttur.SelectedIndex = 0
-        fr.cmbstok.Text = "CR MOTORİN" : Olay(fr, "cmbstok_LostFocus")
-        fr.txtmiktar.Text = "10" : Olay(fr, "txtmiktar_LostFocus")
-        fr.btnekle.PerformClick()
+        Dim fr = BorcFisiAc("CR KARMA FİŞ MÜŞTERİ", "06CR015")
+        BorcFisiSatiri(fr, "CR MOTORİN", "10")
         fr.cmbsttur.SelectedIndex = 1 : Olay(fr, "cmbsttur_LostFocus")
         fr.cmbstok.Text = "CR YAĞ" : Olay(fr, "cmbstok_LostFocus")
         fr.txtmiktar.Text = "2" : Olay(fr, "txtmiktar_LostFocus")
@@ -888,11 +892,15 @@ Public Class CariTestleri
         BorcFisiYap("CR ÖDEME DÜZEN MÜŞTERİ", "06CR160", "CR MOTORİN", "2,5")
         BorcFisiYap("CR ÖDEME DÜZEN MÜŞTERİ", "06CR160", "CR MOTORİN", "5")
         KasaTanimla()
-        ListedeSec("CR160").cmmnaktah.PerformClick()
-        F.frm_kasaislem.txttutar.Text = "150"
-        F.frm_kasaislem.btnkaydet.PerformClick()
-        F.frm_kasaislem.Close()
-        ListedeSec("CR160").cmmfisodeduz.PerformClick()
+        ' 150 collected in cash on the account, then spread over its slips
+        Dim tahsilEtVeDagit = Sub(kod As String)
+                                  ListedeSec(kod).cmmnaktah.PerformClick()
+                                  F.frm_kasaislem.txttutar.Text = "150"
+                                  F.frm_kasaislem.btnkaydet.PerformClick()
+                                  F.frm_kasaislem.Close()
+                                  ListedeSec(kod).cmmfisodeduz.PerformClick()
+                              End Sub
+        tahsilEtVeDagit("CR160")
         Assert.Equal(300.0, CDbl(Deger("SELECT sum(borc) FROM tbl_chhrk WHERE ch_kod=@p0", "CR160")))
         Assert.True(CInt(Deger("SELECT count(*) FROM tbl_chhrk WHERE ch_kod=@p0 AND islemtur='E.Borç Fişi'", "CR160")) >= 1)
         Assert.Equal(1, CInt(Deger("SELECT count(*) FROM tbl_chhrk WHERE ch_kod=@p0 AND belgeno LIKE '%-1'", "CR160")))
@@ -900,24 +908,12 @@ Public Class CariTestleri
         ' a half-paid slip of two lines: each line keeps its own half, the new slip the rest
         AkrKartYap("CRAKR161", "CR İKİ SATIR LPG", "40")
         ChKartYap("CR161", "CR ÖDEME İKİ SATIR MÜŞTERİ")
-        F.MDI1.cmms_i_hrkfis.PerformClick()
-        Dim bf = F.frm_chborcfisi
-        bf.cmbch.Text = "CR ÖDEME İKİ SATIR MÜŞTERİ" : Olay(bf, "cmbch_LostFocus")
-        bf.cmbplaka.Text = "06CR161"
-        bf.cmbkarsitur.SelectedIndex = 0 : Olay(bf, "cmbkarsitur_LostFocus")
-        For Each satir In {({"CR MOTORİN", "5"}), ({"CR İKİ SATIR LPG", "2,5"})}
-            bf.cmbsttur.SelectedIndex = 0
-            bf.cmbstok.Text = satir(0) : Olay(bf, "cmbstok_LostFocus")
-            bf.txtmiktar.Text = satir(1) : Olay(bf, "txtmiktar_LostFocus")
-            bf.btnekle.PerformClick()
-        Next
+        Dim bf = BorcFisiAc("CR ÖDEME İKİ SATIR MÜŞTERİ", "06CR161")
+        BorcFisiSatiri(bf, "CR MOTORİN", "5")
+        BorcFisiSatiri(bf, "CR İKİ SATIR LPG", "2,5")
         bf.btnkaydet.PerformClick()
         bf.Close()
-        ListedeSec("CR161").cmmnaktah.PerformClick()
-        F.frm_kasaislem.txttutar.Text = "150"
-        F.frm_kasaislem.btnkaydet.PerformClick()
-        F.frm_kasaislem.Close()
-        ListedeSec("CR161").cmmfisodeduz.PerformClick()
+        tahsilEtVeDagit("CR161")
         Assert.Equal(300.0, CDbl(Deger("SELECT sum(tutar) FROM tbl_chhdt WHERE chkod=@p0", "CR161")))
         Assert.Equal(7.5, CDbl(Deger("SELECT sum(miktar) FROM tbl_chhdt WHERE chkod=@p0", "CR161")))
     End Sub
